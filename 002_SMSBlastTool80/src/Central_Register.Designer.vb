@@ -1,0 +1,661 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Central_Register
+    Inherits BaseForm
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Central_Register))
+        Me.grd = New SMS_Blast_Tool_8._0.NorvinixGridView
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.FromDate = New SMS_Blast_Tool_8._0.NorvinixDatePicker
+        Me.ToDate = New SMS_Blast_Tool_8._0.NorvinixDatePicker
+        Me.chkUseD = New SMS_Blast_Tool_8._0.NorvinixCheckBox
+        Me.cboCodeName = New SMS_Blast_Tool_8._0.NorvinixComboBox
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.NorvinixButton1 = New SMS_Blast_Tool_8._0.NorvinixButton
+        Me.btnExecute = New SMS_Blast_Tool_8._0.NorvinixButton
+        Me.txtSearchMobile = New SMS_Blast_Tool_8._0.NorvinixTextBox
+        Me.OptStretch = New SMS_Blast_Tool_8._0.NorvinixRadioButton
+        Me.OptFill = New SMS_Blast_Tool_8._0.NorvinixRadioButton
+        CType(Me.grd, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'grd
+        '
+        Me.grd.AdminPower = False
+        Me.grd.AllowUserToAddRows = False
+        Me.grd.AllowUserToDeleteRows = False
+        Me.grd.AllowUserToResizeRows = False
+        DataGridViewCellStyle1.BackColor = System.Drawing.Color.SeaShell
+        DataGridViewCellStyle1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.grd.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
+        Me.grd.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.grd.AutoNumberFirstRows = False
+        Me.grd.BackgroundColor = System.Drawing.Color.White
+        Me.grd.BodyGridPens = System.Drawing.Color.Black
+        Me.grd.CancelProcess = False
+        Me.grd.Caption = ""
+        Me.grd.CaptionColor = System.Drawing.Color.Black
+        Me.grd.CaptionFont = Nothing
+        Me.grd.CharacterCasing = SMS_Blast_Tool_8._0.CLVar.CharacterCasingOption.NormalCasing
+        Me.grd.Column2Hide = ""
+        Me.grd.Column2HideOption = False
+        Me.grd.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.grd.ColumnNOsToOmitWhilePrinting = ""
+        Me.grd.CommandText = ""
+        Me.grd.Control2Change = Nothing
+        Me.grd.Control2Disbable1 = Nothing
+        Me.grd.Control2Disbable2 = Nothing
+        Me.grd.CustomToolTip = "Double Click To Make Changes To The Record"
+        Me.grd.DefaultOrientation = SMS_Blast_Tool_8._0.NorvinixGridView.OrientationDefault.DefaultPortrait
+        Me.grd.DisplayGridError = False
+        Me.grd.DoubleClick2Act = True
+        Me.grd.EnableHeadersVisualStyles = False
+        Me.grd.FillControl = False
+        Me.grd.FillGridColorHeader = System.Drawing.Color.LightGray
+        Me.grd.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.grd.GridCellFont = Nothing
+        Me.grd.GridHeaderPen = System.Drawing.Color.Black
+        Me.grd.HeaderFont = Nothing
+        Me.grd.HoverControl = Nothing
+        Me.grd.HoverMessage = ""
+        Me.grd.HoverMessageLeave = ""
+        Me.grd.IsUniqueCol4WhereCluaseANumber = True
+        Me.grd.IsUniqueCol4WhereCluaseANumberB = True
+        Me.grd.LabelBackColor = System.Drawing.SystemColors.Control
+        Me.grd.Labelfont = Nothing
+        Me.grd.LabelForeColor = System.Drawing.Color.Red
+        Me.grd.LabelName = ""
+        Me.grd.Location = New System.Drawing.Point(2, 65)
+        Me.grd.LocationOfPageNo = 36
+        Me.grd.MultiSelect = False
+        Me.grd.Name = "grd"
+        Me.grd.PrintDate = False
+        Me.grd.ReadOnly = True
+        Me.grd.RecieptFormat = False
+        Me.grd.RowHeadersVisible = False
+        Me.grd.SelectedColumn = 0
+        Me.grd.SelectedRow = 0
+        Me.grd.SetSummaryReportAllowed = False
+        Me.grd.ShowEngine = False
+        Me.grd.ShowGridFillStatus = False
+        Me.grd.Size = New System.Drawing.Size(696, 507)
+        Me.grd.Start = False
+        Me.grd.TabIndex = 27
+        Me.grd.UniqueCol4WhereCluaseA = -12
+        Me.grd.UniqueCol4WhereCluaseB = -12
+        Me.grd.UseDataGridColorInreport = False
+        Me.grd.UseMyCaption = False
+        Me.grd.UserIDPgSp = Nothing
+        '
+        'Label2
+        '
+        Me.Label2.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.Label2.AutoSize = True
+        Me.Label2.BackColor = System.Drawing.Color.Transparent
+        Me.Label2.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Location = New System.Drawing.Point(294, 9)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(21, 15)
+        Me.Label2.TabIndex = 38
+        Me.Label2.Text = "To"
+        '
+        'Label3
+        '
+        Me.Label3.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.Label3.AutoSize = True
+        Me.Label3.BackColor = System.Drawing.Color.Transparent
+        Me.Label3.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Location = New System.Drawing.Point(447, 7)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(101, 15)
+        Me.Label3.TabIndex = 36
+        Me.Label3.Text = "Search By Mobile:"
+        '
+        'Label1
+        '
+        Me.Label1.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.Label1.AutoSize = True
+        Me.Label1.BackColor = System.Drawing.Color.Transparent
+        Me.Label1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(77, 9)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(96, 15)
+        Me.Label1.TabIndex = 35
+        Me.Label1.Text = "Select Date From"
+        '
+        'FromDate
+        '
+        Me.FromDate.AllowCaption = False
+        Me.FromDate.AllowFormating = False
+        Me.FromDate.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.FromDate.Authenticate = False
+        Me.FromDate.AuthenticateMsg = "Required data have not being entered"
+        Me.FromDate.AutoSeachSeperator = "///???\\\\\\"
+        Me.FromDate.BackColor = System.Drawing.Color.White
+        Me.FromDate.BackColorGotFocus = System.Drawing.Color.Yellow
+        Me.FromDate.BackColorLostFocus = System.Drawing.Color.White
+        Me.FromDate.BaseField = ""
+        Me.FromDate.BaseSQL4Unique = ""
+        Me.FromDate.BaseSQL4UniqueRestricted = ""
+        Me.FromDate.BaseSQL4UniqueTabbed = False
+        Me.FromDate.CaptionMsg = ""
+        Me.FromDate.Control2Change = Nothing
+        Me.FromDate.ControlObjectDisplayCaption = Nothing
+        Me.FromDate.ConvertToDisplayWord = Nothing
+        Me.FromDate.Currency = ""
+        Me.FromDate.DateTimeAlign = SMS_Blast_Tool_8._0.NorvinixDatePicker.AlignDateTime.DTPAlignRight
+        Me.FromDate.DecryptPassword = False
+        Me.FromDate.dotSide = ""
+        Me.FromDate.EnableEnterSearch = False
+        Me.FromDate.EncryptPassword = False
+        Me.FromDate.EntryCharacterType = SMS_Blast_Tool_8._0.NorvinixTextBox.AllowedXter.AllCharacters
+        Me.FromDate.fixCurrentDate = False
+        Me.FromDate.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FromDate.FontOnNone = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FromDate.FontOnPassword = Nothing
+        Me.FromDate.FontOnUsername = Nothing
+        Me.FromDate.FormatString = "{0:N}"
+        Me.FromDate.GrdView = Nothing
+        Me.FromDate.HideAssociatedControl = True
+        Me.FromDate.HoldingFilePath = False
+        Me.FromDate.HoverControl = Nothing
+        Me.FromDate.HoverMessage = ""
+        Me.FromDate.HoverMessageLeave = ""
+        Me.FromDate.Initialize2CurrentDate = True
+        Me.FromDate.Location = New System.Drawing.Point(174, 3)
+        Me.FromDate.Multiline = True
+        Me.FromDate.MySQL_DateType = True
+        Me.FromDate.Name = "FromDate"
+        Me.FromDate.NoClearStatus = False
+        Me.FromDate.OnClearInitialize = True
+        Me.FromDate.PasswordCaption = "Enter Password"
+        Me.FromDate.ReadOnly = True
+        Me.FromDate.SaveOnPressEnter = False
+        Me.FromDate.SearchAutoComplete = ""
+        Me.FromDate.SearchAutoCompleteAllow = False
+        Me.FromDate.Size = New System.Drawing.Size(116, 25)
+        Me.FromDate.SpecialSecurityEntry = SMS_Blast_Tool_8._0.NorvinixTextBox.TextSpecialXterType.TextNone
+        Me.FromDate.SQLStore = ""
+        Me.FromDate.SQLTag = ""
+        Me.FromDate.TabIndex = 33
+        Me.FromDate.Text = "2011-08-30"
+        Me.FromDate.TextBoxBaseDataInitializer = SMS_Blast_Tool_8._0.NorvinixTextBox.TextBoxInializerType.TextBoxNone
+        Me.FromDate.ToolTipBallon = True
+        Me.FromDate.ToolTipText = "Click at the nudge to display calender. Entry format: yyyy-mm-dd"
+        Me.FromDate.ToolTipValue = ""
+        Me.FromDate.UndoCurrencyFormat = False
+        Me.FromDate.UseEnterKey4Tab = False
+        Me.FromDate.UsernameCaption = "Enter Username"
+        Me.FromDate.ValueErrorMsg = ""
+        Me.FromDate.ValueIsUnique = False
+        '
+        'ToDate
+        '
+        Me.ToDate.AllowCaption = False
+        Me.ToDate.AllowFormating = False
+        Me.ToDate.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.ToDate.Authenticate = False
+        Me.ToDate.AuthenticateMsg = "Required data have not being entered"
+        Me.ToDate.AutoSeachSeperator = "///???\\\\\\"
+        Me.ToDate.BackColor = System.Drawing.Color.White
+        Me.ToDate.BackColorGotFocus = System.Drawing.Color.Yellow
+        Me.ToDate.BackColorLostFocus = System.Drawing.Color.White
+        Me.ToDate.BaseField = ""
+        Me.ToDate.BaseSQL4Unique = ""
+        Me.ToDate.BaseSQL4UniqueRestricted = ""
+        Me.ToDate.BaseSQL4UniqueTabbed = False
+        Me.ToDate.CaptionMsg = ""
+        Me.ToDate.Control2Change = Nothing
+        Me.ToDate.ControlObjectDisplayCaption = Nothing
+        Me.ToDate.ConvertToDisplayWord = Nothing
+        Me.ToDate.Currency = ""
+        Me.ToDate.DateTimeAlign = SMS_Blast_Tool_8._0.NorvinixDatePicker.AlignDateTime.DTPAlignRight
+        Me.ToDate.DecryptPassword = False
+        Me.ToDate.dotSide = ""
+        Me.ToDate.EnableEnterSearch = False
+        Me.ToDate.EncryptPassword = False
+        Me.ToDate.EntryCharacterType = SMS_Blast_Tool_8._0.NorvinixTextBox.AllowedXter.AllCharacters
+        Me.ToDate.fixCurrentDate = False
+        Me.ToDate.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToDate.FontOnNone = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToDate.FontOnPassword = Nothing
+        Me.ToDate.FontOnUsername = Nothing
+        Me.ToDate.FormatString = "{0:N}"
+        Me.ToDate.GrdView = Nothing
+        Me.ToDate.HideAssociatedControl = True
+        Me.ToDate.HoldingFilePath = False
+        Me.ToDate.HoverControl = Nothing
+        Me.ToDate.HoverMessage = ""
+        Me.ToDate.HoverMessageLeave = ""
+        Me.ToDate.Initialize2CurrentDate = True
+        Me.ToDate.Location = New System.Drawing.Point(318, 3)
+        Me.ToDate.Multiline = True
+        Me.ToDate.MySQL_DateType = True
+        Me.ToDate.Name = "ToDate"
+        Me.ToDate.NoClearStatus = False
+        Me.ToDate.OnClearInitialize = True
+        Me.ToDate.PasswordCaption = "Enter Password"
+        Me.ToDate.ReadOnly = True
+        Me.ToDate.SaveOnPressEnter = False
+        Me.ToDate.SearchAutoComplete = ""
+        Me.ToDate.SearchAutoCompleteAllow = False
+        Me.ToDate.Size = New System.Drawing.Size(118, 24)
+        Me.ToDate.SpecialSecurityEntry = SMS_Blast_Tool_8._0.NorvinixTextBox.TextSpecialXterType.TextNone
+        Me.ToDate.SQLStore = ""
+        Me.ToDate.SQLTag = ""
+        Me.ToDate.TabIndex = 34
+        Me.ToDate.Text = "2011-08-30"
+        Me.ToDate.TextBoxBaseDataInitializer = SMS_Blast_Tool_8._0.NorvinixTextBox.TextBoxInializerType.TextBoxNone
+        Me.ToDate.ToolTipBallon = True
+        Me.ToDate.ToolTipText = "Click at the nudge to display calender. Entry format: yyyy-mm-dd"
+        Me.ToDate.ToolTipValue = ""
+        Me.ToDate.UndoCurrencyFormat = False
+        Me.ToDate.UseEnterKey4Tab = False
+        Me.ToDate.UsernameCaption = "Enter Username"
+        Me.ToDate.ValueErrorMsg = ""
+        Me.ToDate.ValueIsUnique = False
+        '
+        'chkUseD
+        '
+        Me.chkUseD.ActionControl = Nothing
+        Me.chkUseD.ActionControl1 = Nothing
+        Me.chkUseD.ActionControlColor = System.Drawing.Color.Gainsboro
+        Me.chkUseD.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.chkUseD.AutoSize = True
+        Me.chkUseD.BackColor = System.Drawing.Color.Transparent
+        Me.chkUseD.CheckedLabel = ""
+        Me.chkUseD.Control2Enable1 = Nothing
+        Me.chkUseD.Control2Enable2 = Nothing
+        Me.chkUseD.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.chkUseD.ForRadionNCheckBox = False
+        Me.chkUseD.Hide_Show_Control = SMS_Blast_Tool_8._0.NorvinixCheckBox.HideShowControl.ControlNone
+        Me.chkUseD.HoverControl = Nothing
+        Me.chkUseD.HoverMessage = ""
+        Me.chkUseD.HoverMessageLeave = ""
+        Me.chkUseD.Location = New System.Drawing.Point(7, 8)
+        Me.chkUseD.Name = "chkUseD"
+        Me.chkUseD.NoClearStatus = False
+        Me.chkUseD.SetOnChecked = SMS_Blast_Tool_8._0.NorvinixCheckBox.EnumSetValue.SetObjectEmpty
+        Me.chkUseD.SetOnCheckedControl1 = Nothing
+        Me.chkUseD.SetOnCheckedControl2 = Nothing
+        Me.chkUseD.SetOnCheckedTextValue = ""
+        Me.chkUseD.SetOnUnCheckedControl1 = Nothing
+        Me.chkUseD.SetOnUnCheckedControl2 = Nothing
+        Me.chkUseD.SetOnUnCheckedTextValue = ""
+        Me.chkUseD.Size = New System.Drawing.Size(72, 19)
+        Me.chkUseD.TabIndex = 37
+        Me.chkUseD.Text = "Use Date"
+        Me.chkUseD.ToolTipBallon = True
+        Me.chkUseD.ToolTipValue = ""
+        Me.chkUseD.UnCheckedLabel = ""
+        Me.chkUseD.UseEnterKey4Tab = False
+        Me.chkUseD.UseVisualStyleBackColor = False
+        '
+        'cboCodeName
+        '
+        Me.cboCodeName.AllowCaption = False
+        Me.cboCodeName.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.cboCodeName.AssociateControl = Nothing
+        Me.cboCodeName.Authenticate = False
+        Me.cboCodeName.AuthenticateMsg = "Required data have not being entered"
+        Me.cboCodeName.BackColorFocused = System.Drawing.Color.Cornsilk
+        Me.cboCodeName.BackColorLostFocused = System.Drawing.Color.White
+        Me.cboCodeName.BaseField = ""
+        Me.cboCodeName.BaseSQL4Unique = ""
+        Me.cboCodeName.BaseSQL4UniqueRestricted = ""
+        Me.cboCodeName.BaseSQL4UniqueTabbed = False
+        Me.cboCodeName.CaptionMsg = ""
+        Me.cboCodeName.CharacterCasing = SMS_Blast_Tool_8._0.NorvinixComboBox.CasingCharacter.Normal
+        Me.cboCodeName.ClearItemList = False
+        Me.cboCodeName.ComboBoxType = SMS_Blast_Tool_8._0.NorvinixComboBox.ComboBox_Type.Single_ComboBox
+        Me.cboCodeName.CommandText = "select distinct codeName from register"
+        Me.cboCodeName.ControlObjectDisplayCaption = Nothing
+        Me.cboCodeName.EnableEnterSearch = False
+        Me.cboCodeName.EntryCharacterType = SMS_Blast_Tool_8._0.NorvinixComboBox.AllowedXter.AllCharacters
+        Me.cboCodeName.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cboCodeName.FormattingEnabled = True
+        Me.cboCodeName.GrdView = Nothing
+        Me.cboCodeName.HideAsscoiatedControl = True
+        Me.cboCodeName.HoverControl = Nothing
+        Me.cboCodeName.HoverMessage = ""
+        Me.cboCodeName.HoverMessageLeave = ""
+        Me.cboCodeName.Location = New System.Drawing.Point(174, 33)
+        Me.cboCodeName.Max_Number = 2147483647
+        Me.cboCodeName.Min_Number = 1
+        Me.cboCodeName.Name = "cboCodeName"
+        Me.cboCodeName.NoClearStatus = False
+        Me.cboCodeName.Number_Step = 1
+        Me.cboCodeName.PopulateControl = Nothing
+        Me.cboCodeName.PopulateControlx = Nothing
+        Me.cboCodeName.PopulateGridOnClick = True
+        Me.cboCodeName.RefreshAfterSave = False
+        Me.cboCodeName.RefreshAfterUpdate = False
+        Me.cboCodeName.SaveOnPressEnter = False
+        Me.cboCodeName.SelectOnly = True
+        Me.cboCodeName.SelectOnlyColor = System.Drawing.Color.Cornsilk
+        Me.cboCodeName.Size = New System.Drawing.Size(167, 26)
+        Me.cboCodeName.SQLTag = ""
+        Me.cboCodeName.TabIndex = 39
+        Me.cboCodeName.ToolTipBallon = True
+        Me.cboCodeName.ToolTipValue = ""
+        Me.cboCodeName.UseEnterKey4Tab = False
+        Me.cboCodeName.UseFirstAssociatedControl = False
+        Me.cboCodeName.ValueErrorMsg = ""
+        Me.cboCodeName.ValueIsUnique = False
+        '
+        'Label4
+        '
+        Me.Label4.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.Label4.AutoSize = True
+        Me.Label4.BackColor = System.Drawing.Color.Transparent
+        Me.Label4.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.Location = New System.Drawing.Point(12, 40)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(127, 15)
+        Me.Label4.TabIndex = 40
+        Me.Label4.Text = "Search By Code Name:"
+        '
+        'NorvinixButton1
+        '
+        Me.NorvinixButton1.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.NorvinixButton1.AssignOrdinaryPrivilage = SMS_Blast_Tool_8._0.NorvinixButton.OrdinaryPrivilageAssignment.NonePrivilage
+        Me.NorvinixButton1.AutoNumberGrid = True
+        Me.NorvinixButton1.BackColor = System.Drawing.Color.White
+        Me.NorvinixButton1.BackgroundImage = CType(resources.GetObject("NorvinixButton1.BackgroundImage"), System.Drawing.Image)
+        Me.NorvinixButton1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.NorvinixButton1.ButtonAlignment = SMS_Blast_Tool_8._0.NorvinixButton.GroupButtonAlign.None
+        Me.NorvinixButton1.ButtondbAction = SMS_Blast_Tool_8._0.NorvinixButton.ButtondbActionType.NormaldbAction
+        Me.NorvinixButton1.ButtonType = SMS_Blast_Tool_8._0.NorvinixButton.ActionButton.CloseForm
+        Me.NorvinixButton1.CanGenerate = False
+        Me.NorvinixButton1.ClearAfterSaving = True
+        Me.NorvinixButton1.CommandText = ""
+        Me.NorvinixButton1.ControlCaption = "&Save Record"
+        Me.NorvinixButton1.DeleteSQL = ""
+        Me.NorvinixButton1.DeleteSQLClauseControl = Nothing
+        Me.NorvinixButton1.FillGridType = SMS_Blast_Tool_8._0.CLVar.FillGridTypeOption.Normal
+        Me.NorvinixButton1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NorvinixButton1.ForeColor = System.Drawing.Color.White
+        Me.NorvinixButton1.frm = Me
+        Me.NorvinixButton1.frmContainingFunction = Nothing
+        Me.NorvinixButton1.GenSQLUsingTable = ""
+        Me.NorvinixButton1.GrdView = Nothing
+        Me.NorvinixButton1.HistoryBook = ""
+        Me.NorvinixButton1.HoverControl = Nothing
+        Me.NorvinixButton1.HoverImage = Nothing
+        Me.NorvinixButton1.HoverMessage = "Hit To Close The Window"
+        Me.NorvinixButton1.HoverMessageLeave = ""
+        Me.NorvinixButton1.InsertOrUpdate = False
+        Me.NorvinixButton1.LeaveImage = Nothing
+        Me.NorvinixButton1.Location = New System.Drawing.Point(616, 29)
+        Me.NorvinixButton1.Method2InvokeAfterDelete = ""
+        Me.NorvinixButton1.Method2InvokeAfterInsert = "Print_Report"
+        Me.NorvinixButton1.Method2InvokeAfterUpdate = ""
+        Me.NorvinixButton1.Method2InvokeOnDelete = ""
+        Me.NorvinixButton1.Method2InvokeOnInsert = "Perform_Generate"
+        Me.NorvinixButton1.Method2InvokeOnUpdate = ""
+        Me.NorvinixButton1.Name = "NorvinixButton1"
+        Me.NorvinixButton1.ProcessStatus = ""
+        Me.NorvinixButton1.ReLoadData = True
+        Me.NorvinixButton1.SetButton2Standard = True
+        Me.NorvinixButton1.SetCustomImage = SMS_Blast_Tool_8._0.NorvinixButton.SetCustomImageOption.CloseImageButton
+        Me.NorvinixButton1.ShowGridFillStatus = False
+        Me.NorvinixButton1.Size = New System.Drawing.Size(82, 36)
+        Me.NorvinixButton1.SQL4DataManipulation = Nothing
+        Me.NorvinixButton1.TabIndex = 42
+        Me.NorvinixButton1.TableName = ""
+        Me.NorvinixButton1.TestB4InsertSQL = False
+        Me.NorvinixButton1.Text = "C&lose"
+        Me.NorvinixButton1.ToolTipBallon = True
+        Me.NorvinixButton1.ToolTipValue = ""
+        Me.NorvinixButton1.UpdateCaption = "&Update Record"
+        Me.NorvinixButton1.UserWhereClauseFromGrid4Delete = False
+        Me.NorvinixButton1.UseVisualStyleBackColor = False
+        Me.NorvinixButton1.WhereClause4Update = ""
+        '
+        'btnExecute
+        '
+        Me.btnExecute.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.btnExecute.AssignOrdinaryPrivilage = SMS_Blast_Tool_8._0.NorvinixButton.OrdinaryPrivilageAssignment.NonePrivilage
+        Me.btnExecute.AutoNumberGrid = True
+        Me.btnExecute.BackColor = System.Drawing.Color.White
+        Me.btnExecute.BackgroundImage = CType(resources.GetObject("btnExecute.BackgroundImage"), System.Drawing.Image)
+        Me.btnExecute.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.btnExecute.ButtonAlignment = SMS_Blast_Tool_8._0.NorvinixButton.GroupButtonAlign.None
+        Me.btnExecute.ButtondbAction = SMS_Blast_Tool_8._0.NorvinixButton.ButtondbActionType.NormaldbAction
+        Me.btnExecute.ButtonType = SMS_Blast_Tool_8._0.NorvinixButton.ActionButton.OrdinaryType
+        Me.btnExecute.CanGenerate = False
+        Me.btnExecute.ClearAfterSaving = True
+        Me.btnExecute.CommandText = ""
+        Me.btnExecute.ControlCaption = "&Save Record"
+        Me.btnExecute.DeleteSQL = ""
+        Me.btnExecute.DeleteSQLClauseControl = Nothing
+        Me.btnExecute.FillGridType = SMS_Blast_Tool_8._0.CLVar.FillGridTypeOption.Normal
+        Me.btnExecute.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnExecute.ForeColor = System.Drawing.Color.White
+        Me.btnExecute.frmContainingFunction = Nothing
+        Me.btnExecute.GenSQLUsingTable = ""
+        Me.btnExecute.GrdView = Nothing
+        Me.btnExecute.HistoryBook = ""
+        Me.btnExecute.HoverControl = Nothing
+        Me.btnExecute.HoverImage = Nothing
+        Me.btnExecute.HoverMessage = "Hit To Save/Update Record"
+        Me.btnExecute.HoverMessageLeave = ""
+        Me.btnExecute.InsertOrUpdate = False
+        Me.btnExecute.LeaveImage = Nothing
+        Me.btnExecute.Location = New System.Drawing.Point(530, 29)
+        Me.btnExecute.Method2InvokeAfterDelete = ""
+        Me.btnExecute.Method2InvokeAfterInsert = "Print_Report"
+        Me.btnExecute.Method2InvokeAfterUpdate = ""
+        Me.btnExecute.Method2InvokeOnDelete = ""
+        Me.btnExecute.Method2InvokeOnInsert = "Perform_Generate"
+        Me.btnExecute.Method2InvokeOnUpdate = ""
+        Me.btnExecute.Name = "btnExecute"
+        Me.btnExecute.ProcessStatus = ""
+        Me.btnExecute.ReLoadData = True
+        Me.btnExecute.SetButton2Standard = True
+        Me.btnExecute.SetCustomImage = SMS_Blast_Tool_8._0.NorvinixButton.SetCustomImageOption.OrdinaryBackGround
+        Me.btnExecute.ShowGridFillStatus = False
+        Me.btnExecute.Size = New System.Drawing.Size(80, 36)
+        Me.btnExecute.SQL4DataManipulation = Nothing
+        Me.btnExecute.TabIndex = 41
+        Me.btnExecute.TableName = ""
+        Me.btnExecute.TestB4InsertSQL = False
+        Me.btnExecute.Text = "&Execute"
+        Me.btnExecute.ToolTipBallon = True
+        Me.btnExecute.ToolTipValue = ""
+        Me.btnExecute.UpdateCaption = "&Update Record"
+        Me.btnExecute.UserWhereClauseFromGrid4Delete = False
+        Me.btnExecute.UseVisualStyleBackColor = False
+        Me.btnExecute.WhereClause4Update = ""
+        '
+        'txtSearchMobile
+        '
+        Me.txtSearchMobile.AllowCaption = False
+        Me.txtSearchMobile.AllowFormating = False
+        Me.txtSearchMobile.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.txtSearchMobile.Authenticate = False
+        Me.txtSearchMobile.AuthenticateMsg = "Required data have not being entered"
+        Me.txtSearchMobile.AutoSeachSeperator = "///???\\\\\\"
+        Me.txtSearchMobile.BackColorGotFocus = System.Drawing.Color.Yellow
+        Me.txtSearchMobile.BackColorLostFocus = System.Drawing.Color.White
+        Me.txtSearchMobile.BaseField = ""
+        Me.txtSearchMobile.BaseSQL4Unique = ""
+        Me.txtSearchMobile.BaseSQL4UniqueRestricted = ""
+        Me.txtSearchMobile.BaseSQL4UniqueTabbed = False
+        Me.txtSearchMobile.CaptionMsg = ""
+        Me.txtSearchMobile.Control2Change = Nothing
+        Me.txtSearchMobile.ControlObjectDisplayCaption = Nothing
+        Me.txtSearchMobile.ConvertToDisplayWord = Nothing
+        Me.txtSearchMobile.Currency = ""
+        Me.txtSearchMobile.DecryptPassword = False
+        Me.txtSearchMobile.dotSide = ""
+        Me.txtSearchMobile.EnableEnterSearch = False
+        Me.txtSearchMobile.EncryptPassword = False
+        Me.txtSearchMobile.EntryCharacterType = SMS_Blast_Tool_8._0.NorvinixTextBox.AllowedXter.AllCharacters
+        Me.txtSearchMobile.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtSearchMobile.FontOnNone = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtSearchMobile.FontOnPassword = Nothing
+        Me.txtSearchMobile.FontOnUsername = Nothing
+        Me.txtSearchMobile.FormatString = "{0:N}"
+        Me.txtSearchMobile.GrdView = Nothing
+        Me.txtSearchMobile.HoldingFilePath = False
+        Me.txtSearchMobile.HoverControl = Nothing
+        Me.txtSearchMobile.HoverMessage = ""
+        Me.txtSearchMobile.HoverMessageLeave = ""
+        Me.txtSearchMobile.Location = New System.Drawing.Point(554, 2)
+        Me.txtSearchMobile.Multiline = True
+        Me.txtSearchMobile.Name = "txtSearchMobile"
+        Me.txtSearchMobile.NoClearStatus = False
+        Me.txtSearchMobile.PasswordCaption = "Enter Password"
+        Me.txtSearchMobile.SaveOnPressEnter = False
+        Me.txtSearchMobile.SearchAutoComplete = ""
+        Me.txtSearchMobile.SearchAutoCompleteAllow = False
+        Me.txtSearchMobile.Size = New System.Drawing.Size(144, 23)
+        Me.txtSearchMobile.SpecialSecurityEntry = SMS_Blast_Tool_8._0.NorvinixTextBox.TextSpecialXterType.TextNone
+        Me.txtSearchMobile.SQLStore = ""
+        Me.txtSearchMobile.SQLTag = ""
+        Me.txtSearchMobile.TabIndex = 94
+        Me.txtSearchMobile.Tag = ""
+        Me.txtSearchMobile.TextBoxBaseDataInitializer = SMS_Blast_Tool_8._0.NorvinixTextBox.TextBoxInializerType.TextBoxNone
+        Me.txtSearchMobile.ToolTipBallon = True
+        Me.txtSearchMobile.ToolTipValue = ""
+        Me.txtSearchMobile.UndoCurrencyFormat = False
+        Me.txtSearchMobile.UseEnterKey4Tab = False
+        Me.txtSearchMobile.UsernameCaption = "Enter Username"
+        Me.txtSearchMobile.ValueErrorMsg = ""
+        Me.txtSearchMobile.ValueIsUnique = False
+        '
+        'OptStretch
+        '
+        Me.OptStretch.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.OptStretch.AutoSize = True
+        Me.OptStretch.BackColor = System.Drawing.Color.Transparent
+        Me.OptStretch.CheckedLabel = ""
+        Me.OptStretch.ColorOnDisable = System.Drawing.SystemColors.ButtonFace
+        Me.OptStretch.Control2Disable1 = Nothing
+        Me.OptStretch.Control2Disable2 = Nothing
+        Me.OptStretch.Control2Enable = Nothing
+        Me.OptStretch.Control2EnableSecond = Nothing
+        Me.OptStretch.Control2HideOnChecked = Nothing
+        Me.OptStretch.Control2UnHideOnChecked = Nothing
+        Me.OptStretch.ControlNormalColor = System.Drawing.Color.White
+        Me.OptStretch.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.OptStretch.HoverControl = Nothing
+        Me.OptStretch.HoverMessage = ""
+        Me.OptStretch.HoverMessageLeave = ""
+        Me.OptStretch.Location = New System.Drawing.Point(425, 38)
+        Me.OptStretch.Name = "OptStretch"
+        Me.OptStretch.NoClearStatus = False
+        Me.OptStretch.OnEnableAction = SMS_Blast_Tool_8._0.NorvinixRadioButton.OnEnableDoWhat.SetEmpty
+        Me.OptStretch.SetTextOnEnable = Nothing
+        Me.OptStretch.Size = New System.Drawing.Size(87, 19)
+        Me.OptStretch.TabIndex = 96
+        Me.OptStretch.Text = "Stretch Grid"
+        Me.OptStretch.ToolTipBallon = True
+        Me.OptStretch.ToolTipValue = ""
+        Me.OptStretch.UnCheckedLabel = ""
+        Me.OptStretch.UseEnterKey4Tab = False
+        Me.OptStretch.UseVisualStyleBackColor = False
+        '
+        'OptFill
+        '
+        Me.OptFill.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.OptFill.AutoSize = True
+        Me.OptFill.BackColor = System.Drawing.Color.Transparent
+        Me.OptFill.Checked = True
+        Me.OptFill.CheckedLabel = ""
+        Me.OptFill.ColorOnDisable = System.Drawing.SystemColors.ButtonFace
+        Me.OptFill.Control2Disable1 = Nothing
+        Me.OptFill.Control2Disable2 = Nothing
+        Me.OptFill.Control2Enable = Nothing
+        Me.OptFill.Control2EnableSecond = Nothing
+        Me.OptFill.Control2HideOnChecked = Nothing
+        Me.OptFill.Control2UnHideOnChecked = Nothing
+        Me.OptFill.ControlNormalColor = System.Drawing.Color.White
+        Me.OptFill.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.OptFill.HoverControl = Nothing
+        Me.OptFill.HoverMessage = ""
+        Me.OptFill.HoverMessageLeave = ""
+        Me.OptFill.Location = New System.Drawing.Point(352, 39)
+        Me.OptFill.Name = "OptFill"
+        Me.OptFill.NoClearStatus = False
+        Me.OptFill.OnEnableAction = SMS_Blast_Tool_8._0.NorvinixRadioButton.OnEnableDoWhat.SetEmpty
+        Me.OptFill.SetTextOnEnable = Nothing
+        Me.OptFill.Size = New System.Drawing.Size(65, 19)
+        Me.OptFill.TabIndex = 95
+        Me.OptFill.TabStop = True
+        Me.OptFill.Text = "Fill Grid"
+        Me.OptFill.ToolTipBallon = True
+        Me.OptFill.ToolTipValue = ""
+        Me.OptFill.UnCheckedLabel = ""
+        Me.OptFill.UseEnterKey4Tab = False
+        Me.OptFill.UseVisualStyleBackColor = False
+        '
+        'Central_Register
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(702, 574)
+        Me.Controls.Add(Me.OptStretch)
+        Me.Controls.Add(Me.OptFill)
+        Me.Controls.Add(Me.txtSearchMobile)
+        Me.Controls.Add(Me.NorvinixButton1)
+        Me.Controls.Add(Me.btnExecute)
+        Me.Controls.Add(Me.cboCodeName)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.FromDate)
+        Me.Controls.Add(Me.ToDate)
+        Me.Controls.Add(Me.chkUseD)
+        Me.Controls.Add(Me.grd)
+        Me.MaximizeBox = True
+        Me.Name = "Central_Register"
+        Me.ShowIcon = True
+        Me.Text = "Registration Report"
+        CType(Me.grd, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents grd As SMS_Blast_Tool_8._0.NorvinixGridView
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents FromDate As SMS_Blast_Tool_8._0.NorvinixDatePicker
+    Friend WithEvents ToDate As SMS_Blast_Tool_8._0.NorvinixDatePicker
+    Friend WithEvents chkUseD As SMS_Blast_Tool_8._0.NorvinixCheckBox
+    Friend WithEvents cboCodeName As SMS_Blast_Tool_8._0.NorvinixComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents NorvinixButton1 As SMS_Blast_Tool_8._0.NorvinixButton
+    Friend WithEvents btnExecute As SMS_Blast_Tool_8._0.NorvinixButton
+    Friend WithEvents txtSearchMobile As SMS_Blast_Tool_8._0.NorvinixTextBox
+    Friend WithEvents OptStretch As SMS_Blast_Tool_8._0.NorvinixRadioButton
+    Friend WithEvents OptFill As SMS_Blast_Tool_8._0.NorvinixRadioButton
+End Class
