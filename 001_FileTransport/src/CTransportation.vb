@@ -10,6 +10,7 @@ Public Class CTransportation
             ' One code is shared by every backup from this run.
             Dim UniqueCode As String = GenerateUniqueCode()
             Dim FileName As String = ""
+            Directory.CreateDirectory(destfolder + "\preversion")
             For index As Integer = 0 To filecollection.Length - 1
                 FileName = Path.GetFileName(filecollection(index))
                 Try

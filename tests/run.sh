@@ -1,0 +1,18 @@
+#!/usr/bin/env bash
+# Builds both programs, the stand-ins and the tests into out/, starts what the tests need, runs the tests
+# under Mono and Xvfb, and ends with "N passed, N failed".
+set -u
+cd "$(dirname "$0")/.."
+if ! dotnet build SMSBlast.slnx -nologo -v q > /tmp/build.log 2>&1; then
+  grep -E "error" /tmp/build.log | sort -u | head -40; echo "0 passed, 1 failed"; exit 1
+fi
+cd out
+export MONO_IOMAP=all
+xvfb-run -a mono xunit.console.exe SMSBlastTool80.Tests.dll -parallel none -noshadow -xml ../out/results.xml 2>&1 | tee /tmp/xunit.log | grep -vE "^\s*$"
+total=$(grep -oE 'total="[0-9]+"' results.xml | head -1 | grep -oE '[0-9]+')
+failed=$(grep -oE 'failed="[0-9]+"' results.xml | head -1 | grep -oE '[0-9]+')
+errors=$(grep -oE 'errors="[0-9]+"' results.xml | head -1 | grep -oE '[0-9]+')
+skipped=$(grep -oE 'skipped="[0-9]+"' results.xml | head -1 | grep -oE '[0-9]+')
+total=${total:-0}; failed=$((${failed:-1} + ${errors:-0})); skipped=${skipped:-0}
+echo "$((total - failed - skipped)) passed, $failed failed"
+[ "$failed" = "0" ] && [ "$total" != "0" ]
