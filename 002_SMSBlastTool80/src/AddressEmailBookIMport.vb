@@ -150,7 +150,7 @@ Public Class AddressEmailBookIMport
         End Try
     End Sub
 
-    Private Sub txtSurnameSearch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtSurnameSearch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSurnameSearch.TextChanged
         CompleteSQL(" AND Surname like'" & txtSurnameSearch.Text.Replace("'", "''") & "%' Order By Surname")
 
     End Sub
@@ -162,7 +162,7 @@ Public Class AddressEmailBookIMport
         txtGruopID.Clear()
     End Sub
 
-    Private Sub txtMobileNo_TextChanged(sender As Object, e As System.EventArgs)
+    Private Sub txtMobileNo_TextChanged(sender As Object, e As System.EventArgs) Handles txtMobileNo.TextChanged
         CompleteSQL(" AND EmailAddress like'" & txtMobileNo.Text.Replace("'", "''") & "%' Order By Surname")
 
     End Sub

@@ -66,7 +66,7 @@ Public Class ErrorViewer
                         End If
                     Next
                     If msg = "" Then MessageBox.Show("No error report found during the process", "OK") : Exit Sub
-                    X = CLVar.GentoolWebClient.fastSystemEmail("mail.errorreports.example", "errormailbox@errorreports.example", "YOUR_MAIL_PASSWORD", msg, "ErrorMsg from " & CLVar.UniqueCode, New Mail.MailAddress("errormailbox@errorreports.example"), New Mail.MailAddress("errormailbox@errorreports.example"))
+                    X = CLVar.GentoolWebClient.fastSystemEmail("mail.errorreports.example", "errormailbox@errorreports.example", "YOUR_MAIL_PASSWORD", msg, "ErrorMsg from " & CLVar.UniqueCode, New MailAddress("errormailbox@errorreports.example"), New MailAddress("errormailbox@errorreports.example"))
                     If X Then
                         MessageBox.Show("Thanks, you have submitted your report to the server, we will look into it", "OK")
                         ' Rows are cleared only after the mail is sent, using the same filter as

@@ -4,10 +4,10 @@ Public Class GlobalBulkEmailCenter
     ''' <summary>
     ''' These files load when the form is built, and a missing file throws there.
     ''' </summary>
-    Friend MinuteP As New Bitmap(Application.StartupPath & "\minute.gif")
-    Friend SecondP As New Bitmap(Application.StartupPath & "\second.bmp")
-    Friend HourP As New Bitmap(Application.StartupPath & "\hour.gif")
-    Friend CenterP As New Bitmap(Application.StartupPath & "\center.bmp")
+    Friend MinuteP As New Bitmap(Application.StartupPath & "/minute.gif")
+    Friend SecondP As New Bitmap(Application.StartupPath & "/second.bmp")
+    Friend HourP As New Bitmap(Application.StartupPath & "/hour.gif")
+    Friend CenterP As New Bitmap(Application.StartupPath & "/center.bmp")
     Friend TMPIMG As New Bitmap(376, 376)
     Friend Graph As Graphics = Graphics.FromImage(TMPIMG)
 

@@ -26,7 +26,7 @@ Partial Class Mobile_Extractor
         Me.btnImportMySQL.ControlCaption = "&Save Record"
         Me.btnImportMySQL.DeleteSQL = ""
         Me.btnImportMySQL.DeleteSQLClauseControl = Nothing
-        Me.btnImportMySQL.FillGridType = Global.CLVar.FillGridTypeOption.Normal
+        Me.btnImportMySQL.FillGridType = CLVar.FillGridTypeOption.Normal
         Me.btnImportMySQL.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnImportMySQL.ForeColor = System.Drawing.Color.White
         Me.btnImportMySQL.frmContainingFunction = Nothing
@@ -134,7 +134,7 @@ Partial Class Mobile_Extractor
         Me.btnAddressOracle.ControlCaption = "&Save Record"
         Me.btnAddressOracle.DeleteSQL = ""
         Me.btnAddressOracle.DeleteSQLClauseControl = Nothing
-        Me.btnAddressOracle.FillGridType = Global.CLVar.FillGridTypeOption.Normal
+        Me.btnAddressOracle.FillGridType = CLVar.FillGridTypeOption.Normal
         Me.btnAddressOracle.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnAddressOracle.ForeColor = System.Drawing.Color.White
         Me.btnAddressOracle.frmContainingFunction = Nothing
@@ -479,7 +479,7 @@ Partial Class Mobile_Extractor
         Me.btnOracleStop.ControlCaption = "&Save Record"
         Me.btnOracleStop.DeleteSQL = ""
         Me.btnOracleStop.DeleteSQLClauseControl = Nothing
-        Me.btnOracleStop.FillGridType = Global.CLVar.FillGridTypeOption.Normal
+        Me.btnOracleStop.FillGridType = CLVar.FillGridTypeOption.Normal
         Me.btnOracleStop.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnOracleStop.ForeColor = System.Drawing.Color.White
         Me.btnOracleStop.frmContainingFunction = Nothing
@@ -535,7 +535,7 @@ Partial Class Mobile_Extractor
         Me.btnOracleFetchData.ControlCaption = "&Save Record"
         Me.btnOracleFetchData.DeleteSQL = ""
         Me.btnOracleFetchData.DeleteSQLClauseControl = Nothing
-        Me.btnOracleFetchData.FillGridType = Global.CLVar.FillGridTypeOption.Normal
+        Me.btnOracleFetchData.FillGridType = CLVar.FillGridTypeOption.Normal
         Me.btnOracleFetchData.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnOracleFetchData.ForeColor = System.Drawing.Color.White
         Me.btnOracleFetchData.frmContainingFunction = Nothing
@@ -661,7 +661,7 @@ Partial Class Mobile_Extractor
         Me.btnBlastFromOracle.ControlCaption = "&Save Record"
         Me.btnBlastFromOracle.DeleteSQL = ""
         Me.btnBlastFromOracle.DeleteSQLClauseControl = Nothing
-        Me.btnBlastFromOracle.FillGridType = Global.CLVar.FillGridTypeOption.Normal
+        Me.btnBlastFromOracle.FillGridType = CLVar.FillGridTypeOption.Normal
         Me.btnBlastFromOracle.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnBlastFromOracle.ForeColor = System.Drawing.Color.White
         Me.btnBlastFromOracle.frmContainingFunction = Nothing
@@ -786,7 +786,7 @@ Partial Class Mobile_Extractor
         Me.grdOracle.Caption = ""
         Me.grdOracle.CaptionColor = System.Drawing.Color.Black
         Me.grdOracle.CaptionFont = Nothing
-        Me.grdOracle.CharacterCasing = Global.CLVar.CharacterCasingOption.NormalCasing
+        Me.grdOracle.CharacterCasing = CLVar.CharacterCasingOption.NormalCasing
         Me.grdOracle.Column2Hide = ""
         Me.grdOracle.Column2HideOption = False
         Me.grdOracle.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -861,7 +861,7 @@ Partial Class Mobile_Extractor
         Me.btnOracleImportData.ControlCaption = "&Save Record"
         Me.btnOracleImportData.DeleteSQL = ""
         Me.btnOracleImportData.DeleteSQLClauseControl = Nothing
-        Me.btnOracleImportData.FillGridType = Global.CLVar.FillGridTypeOption.Normal
+        Me.btnOracleImportData.FillGridType = CLVar.FillGridTypeOption.Normal
         Me.btnOracleImportData.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnOracleImportData.ForeColor = System.Drawing.Color.White
         Me.btnOracleImportData.frmContainingFunction = Nothing
@@ -965,7 +965,7 @@ Partial Class Mobile_Extractor
         Me.btnAddressODBC.ControlCaption = "&Save Record"
         Me.btnAddressODBC.DeleteSQL = ""
         Me.btnAddressODBC.DeleteSQLClauseControl = Nothing
-        Me.btnAddressODBC.FillGridType = Global.CLVar.FillGridTypeOption.Normal
+        Me.btnAddressODBC.FillGridType = CLVar.FillGridTypeOption.Normal
         Me.btnAddressODBC.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnAddressODBC.ForeColor = System.Drawing.Color.White
         Me.btnAddressODBC.frmContainingFunction = Nothing

@@ -240,7 +240,7 @@ Public Class NorvinixButton
         End Set
     End Property
 
-    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Alternative form that houses the functions to call on the event Save,Update or Delete"), ComponentModel.DefaultValue(Nothing)> _
+    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Alternative form that houses the functions to call on the event Save,Update or Delete"), ComponentModel.DefaultValue(CObj(Nothing))> _
     Public Property frmContainingFunction() As Form
         Get
             Return _frmContainingFunction
@@ -442,7 +442,7 @@ Public Property ControlCaption() As String
         End Set
     End Property
 
-    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Select Leave Image"), ComponentModel.DefaultValue(Nothing)> _
+    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Select Leave Image"), ComponentModel.DefaultValue(CObj(Nothing))> _
 Public Property LeaveImage() As Image
         Get
             Return _LeaveImage
@@ -452,7 +452,7 @@ Public Property LeaveImage() As Image
         End Set
     End Property
 
-    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Select Hover Image"), ComponentModel.DefaultValue(Nothing)> _
+    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Select Hover Image"), ComponentModel.DefaultValue(CObj(Nothing))> _
       Public Property HoverImage() As Image
         Get
             Return _HoverImage
@@ -532,7 +532,7 @@ Public Property LeaveImage() As Image
         End Set
     End Property
 
-    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Form for SQL generation on Command Text"), ComponentModel.DefaultValue(Nothing)> _
+    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Form for SQL generation on Command Text"), ComponentModel.DefaultValue(CObj(Nothing))> _
     Public Property frm() As Control
         Get
             Return _frm
@@ -590,7 +590,7 @@ Public Property LeaveImage() As Image
         End Set
     End Property
 
-    <ComponentModel.Category("Norvinix"), ComponentModel.Description("The GridView that would be populated each time there is update in the database"), ComponentModel.DefaultValue(Nothing)> _
+    <ComponentModel.Category("Norvinix"), ComponentModel.Description("The GridView that would be populated each time there is update in the database"), ComponentModel.DefaultValue(CObj(Nothing))> _
     Public Property GrdView() As System.Windows.Forms.DataGridView
         Get
             Return _GrdView
@@ -619,7 +619,7 @@ Public Property LeaveImage() As Image
         End Set
     End Property
 
-    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Control to Change when clearing the form"), ComponentModel.DefaultValue(Nothing)> _
+    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Control to Change when clearing the form"), ComponentModel.DefaultValue(CObj(Nothing))> _
     Public Property CcControl() As Control
         Get
             Return _CControl
@@ -1021,7 +1021,7 @@ Public Property LeaveImage() As Image
     End Sub
 
 
-    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Specify Hover Control in which hover message will be displayed on"), ComponentModel.DefaultValue(Nothing)> _
+    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Specify Hover Control in which hover message will be displayed on"), ComponentModel.DefaultValue(CObj(Nothing))> _
     Public Property HoverControl() As System.Windows.Forms.Control
         Get
             Return _HoverControl
@@ -1035,7 +1035,7 @@ Public Property LeaveImage() As Image
     End Property
 
 
-    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Specify Hover Message"), ComponentModel.DefaultValue(Nothing)> _
+    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Specify Hover Message"), ComponentModel.DefaultValue(CObj(Nothing))> _
         Public Property HoverMessageLeave() As String
         Get
             Return _HoverMessageLeave
@@ -1046,7 +1046,7 @@ Public Property LeaveImage() As Image
     End Property
 
 
-    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Specify Hover Message"), ComponentModel.DefaultValue(Nothing)> _
+    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Specify Hover Message"), ComponentModel.DefaultValue(CObj(Nothing))> _
     Public Property HoverMessage() As String
         Get
             Return _HoverMessage

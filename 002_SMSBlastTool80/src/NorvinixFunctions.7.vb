@@ -63,6 +63,8 @@ Partial Public Class NorvinixFunctions
                 CLVar.ShowReseller = IIf(Val(.Item("ShowReseller").ToString) = 0, False, True)
 
             End With
+            CLVar.emailBlastSupport = Val(SingleValue("Select emailBlastSupport from config")) <> 0
+            CLVar.emailReadSupport = Val(SingleValue("Select emailReadSupport from config")) <> 0
         End If
     End Sub
 #End Region

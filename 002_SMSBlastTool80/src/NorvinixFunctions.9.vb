@@ -502,7 +502,7 @@ Partial Public Class NorvinixFunctions
                 connection.Open()
                 ' The four Nothing restrictions leave catalog, schema, table name and table type
                 ' unfiltered, so every kind of table the provider reports is included.
-                str = GenerateTbl(connection.GetOleDbSchemaTable(OleDb.OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Nothing, Nothing}))
+                str = GenerateTbl(connection.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, New Object() {Nothing, Nothing, Nothing, Nothing}))
                 connection.Close()
                 Return str
             ElseIf CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC3_5 Or _

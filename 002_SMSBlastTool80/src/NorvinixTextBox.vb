@@ -80,7 +80,7 @@ Public Class NorvinixTextBox
         ToolTip.SetToolTip(Me, _ToolTixText)
 
     End Sub
-    <Category("Norvinix"), Description("Specify Hover Control in which hover message will be displayed on"), DefaultValue(Nothing)> Public Property HoverControl() As Control
+    <Category("Norvinix"), Description("Specify Hover Control in which hover message will be displayed on"), DefaultValue(CObj(Nothing))> Public Property HoverControl() As Control
         Get
             Return _HoverControl
         End Get
@@ -92,7 +92,7 @@ Public Class NorvinixTextBox
 
         End Set
     End Property
-    <Category("Norvinix"), Description("Specify Hover Message"), DefaultValue(Nothing)> Public Property HoverMessageLeave() As String
+    <Category("Norvinix"), Description("Specify Hover Message"), DefaultValue(CObj(Nothing))> Public Property HoverMessageLeave() As String
         Get
             Return _HoverMessageLeave
         End Get
@@ -101,7 +101,7 @@ Public Class NorvinixTextBox
 
         End Set
     End Property
-    <Category("Norvinix"), Description("Specify Hover Message"), DefaultValue(Nothing)> Public Property HoverMessage() As String
+    <Category("Norvinix"), Description("Specify Hover Message"), DefaultValue(CObj(Nothing))> Public Property HoverMessage() As String
         Get
             Return _HoverMessage
         End Get
@@ -110,7 +110,7 @@ Public Class NorvinixTextBox
 
         End Set
     End Property
-    <Category("Norvinix"), Description("Use Enter key in lieu of Tab"), DefaultValue(Nothing)> Public Property UseEnterKey4Tab() As Boolean
+    <Category("Norvinix"), Description("Use Enter key in lieu of Tab"), DefaultValue(CObj(Nothing))> Public Property UseEnterKey4Tab() As Boolean
         Get
             Return _UseEnterKey4Tab
         End Get
@@ -119,7 +119,7 @@ Public Class NorvinixTextBox
 
         End Set
     End Property
-    <Category("Norvinix"), Description("The font in use when none is used"), DefaultValue(Nothing)> Public Property FontOnNone() As Font
+    <Category("Norvinix"), Description("The font in use when none is used"), DefaultValue(CObj(Nothing))> Public Property FontOnNone() As Font
         Get
             Return _FontOnNone
         End Get
@@ -127,7 +127,7 @@ Public Class NorvinixTextBox
             _FontOnNone = value
         End Set
     End Property
-    <Category("Norvinix"), Description("The name to diaplay in textbox for password"), DefaultValue(Nothing)> Public Property PasswordCaption() As String
+    <Category("Norvinix"), Description("The name to diaplay in textbox for password"), DefaultValue(CObj(Nothing))> Public Property PasswordCaption() As String
         Get
             Return _PasswordCaption
         End Get
@@ -135,7 +135,7 @@ Public Class NorvinixTextBox
             _PasswordCaption = value
         End Set
     End Property
-    <Category("Norvinix"), Description("The name to diaplay in textbox for username"), DefaultValue(Nothing)> Public Property UsernameCaption() As String
+    <Category("Norvinix"), Description("The name to diaplay in textbox for username"), DefaultValue(CObj(Nothing))> Public Property UsernameCaption() As String
         Get
             Return _UsernameCaption
         End Get
@@ -143,7 +143,7 @@ Public Class NorvinixTextBox
             _UsernameCaption = value
         End Set
     End Property
-    <Category("Norvinix"), Description("The font in use when username is used"), DefaultValue(Nothing)> Public Property FontOnUsername() As Font
+    <Category("Norvinix"), Description("The font in use when username is used"), DefaultValue(CObj(Nothing))> Public Property FontOnUsername() As Font
         Get
             Return _FontOnUsername
         End Get
@@ -151,7 +151,7 @@ Public Class NorvinixTextBox
             _FontOnUsername = value
         End Set
     End Property
-    <Category("Norvinix"), Description("The font in use when password is used"), DefaultValue(Nothing)> Public Property FontOnPassword() As Font
+    <Category("Norvinix"), Description("The font in use when password is used"), DefaultValue(CObj(Nothing))> Public Property FontOnPassword() As Font
         Get
             Return _FontOnPassword
         End Get
@@ -159,7 +159,7 @@ Public Class NorvinixTextBox
             _FontOnPassword = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Set Password or Username for security system"), DefaultValue(Nothing)> Public Property SpecialSecurityEntry() As TextSpecialXterType
+    <Category("Norvinix"), Description("Set Password or Username for security system"), DefaultValue(CObj(Nothing))> Public Property SpecialSecurityEntry() As TextSpecialXterType
         Get
             Return _SpecialSecurityEntry
         End Get
@@ -179,7 +179,7 @@ Public Class NorvinixTextBox
 
         End Set
     End Property
-    <Category("Norvinix"), Description("Filter type of character entered into the textbox"), DefaultValue(Nothing)> Public Property EntryCharacterType() As AllowedXter
+    <Category("Norvinix"), Description("Filter type of character entered into the textbox"), DefaultValue(CObj(Nothing))> Public Property EntryCharacterType() As AllowedXter
         Get
             Return _CharacterFilter
         End Get
@@ -187,7 +187,7 @@ Public Class NorvinixTextBox
             _CharacterFilter = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Tool Tip Value"), DefaultValue(Nothing)> Public Property ToolTipBallon() As Boolean
+    <Category("Norvinix"), Description("Tool Tip Value"), DefaultValue(CObj(Nothing))> Public Property ToolTipBallon() As Boolean
         Get
             Return _ToolTipBallon
         End Get
@@ -196,7 +196,7 @@ Public Class NorvinixTextBox
             ToolTip.IsBalloon = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Tool Tip Text"), DefaultValue(Nothing)> Public Property ToolTipValue() As String
+    <Category("Norvinix"), Description("Tool Tip Text"), DefaultValue(CObj(Nothing))> Public Property ToolTipValue() As String
         Get
             Return _ToolTixText
         End Get
@@ -205,7 +205,7 @@ Public Class NorvinixTextBox
             ToolTip.SetToolTip(Me, value)
         End Set
     End Property
-    <Category("Norvinix"), Description("This determines whether the control will be incharge of File path"), DefaultValue(Nothing)> Public Property HoldingFilePath() As Boolean
+    <Category("Norvinix"), Description("This determines whether the control will be incharge of File path"), DefaultValue(CObj(Nothing))> Public Property HoldingFilePath() As Boolean
         Get
             Return _HoldingFilePath
         End Get
@@ -213,7 +213,7 @@ Public Class NorvinixTextBox
             _HoldingFilePath = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Provides what would be used as where clause to generate the grid. Eg. BookTitle like'///???\\\%' for both string and number or BookTitle ='///???\\\%' for string  or BookTitle=///???\\\ for numbers"), DefaultValue(Nothing)> Public Property AutoSeachSeperator() As String
+    <Category("Norvinix"), Description("Provides what would be used as where clause to generate the grid. Eg. BookTitle like'///???\\\%' for both string and number or BookTitle ='///???\\\%' for string  or BookTitle=///???\\\ for numbers"), DefaultValue(CObj(Nothing))> Public Property AutoSeachSeperator() As String
         Get
             Return _AutoSeachSeperator
         End Get
@@ -221,7 +221,7 @@ Public Class NorvinixTextBox
             _AutoSeachSeperator = value
         End Set
     End Property
-    <Category("Norvinix"), Description("The GridView that would be populated each time there is update in the database"), DefaultValue(Nothing)> Public Property GrdView() As DataGridView
+    <Category("Norvinix"), Description("The GridView that would be populated each time there is update in the database"), DefaultValue(CObj(Nothing))> Public Property GrdView() As DataGridView
         Get
             Return _GrdView
         End Get
@@ -229,7 +229,7 @@ Public Class NorvinixTextBox
             _GrdView = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Determine whether the control would be use to auto search from the database and fill on the grid"), DefaultValue(Nothing)> Public Property SearchAutoCompleteAllow() As Boolean
+    <Category("Norvinix"), Description("Determine whether the control would be use to auto search from the database and fill on the grid"), DefaultValue(CObj(Nothing))> Public Property SearchAutoCompleteAllow() As Boolean
         Get
             Return _AllowSearchAutoComplete
         End Get
@@ -237,7 +237,7 @@ Public Class NorvinixTextBox
             _AllowSearchAutoComplete = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Determine whether if you enter value should reflect on the grid through the database searches"), DefaultValue(Nothing)> Public Property SearchAutoComplete() As String
+    <Category("Norvinix"), Description("Determine whether if you enter value should reflect on the grid through the database searches"), DefaultValue(CObj(Nothing))> Public Property SearchAutoComplete() As String
         Get
             Return _SearchAutoComplete
         End Get
@@ -245,7 +245,7 @@ Public Class NorvinixTextBox
             _SearchAutoComplete = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Determine whether the control can be cleared during form clear"), DefaultValue(Nothing)> Public Property NoClearStatus() As Boolean
+    <Category("Norvinix"), Description("Determine whether the control can be cleared during form clear"), DefaultValue(CObj(Nothing))> Public Property NoClearStatus() As Boolean
         Get
             Return _NoClearStatus
         End Get
@@ -253,7 +253,7 @@ Public Class NorvinixTextBox
             _NoClearStatus = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Determines whether the content of tool would be reformated to ordinary number during SQL generation"), DefaultValue(Nothing)> Public Property UndoCurrencyFormat() As Boolean
+    <Category("Norvinix"), Description("Determines whether the content of tool would be reformated to ordinary number during SQL generation"), DefaultValue(CObj(Nothing))> Public Property UndoCurrencyFormat() As Boolean
         Get
             Return _UndoCurrencyFormat
         End Get
@@ -261,7 +261,7 @@ Public Class NorvinixTextBox
             _UndoCurrencyFormat = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Determines whether the value of the control would be decrypted"), DefaultValue(Nothing)> Public Property DecryptPassword() As Boolean
+    <Category("Norvinix"), Description("Determines whether the value of the control would be decrypted"), DefaultValue(CObj(Nothing))> Public Property DecryptPassword() As Boolean
         Get
             Return _DecryptPassword
         End Get
@@ -269,7 +269,7 @@ Public Class NorvinixTextBox
             _DecryptPassword = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Determines whether the value of the control would be encrypted"), DefaultValue(Nothing)> Public Property EncryptPassword() As Boolean
+    <Category("Norvinix"), Description("Determines whether the value of the control would be encrypted"), DefaultValue(CObj(Nothing))> Public Property EncryptPassword() As Boolean
         Get
             Return _EncryptPassword
         End Get
@@ -277,7 +277,7 @@ Public Class NorvinixTextBox
             _EncryptPassword = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Base control that houses controls which are required to get SQL attention"), DefaultValue(Nothing)> Public Property frm() As Control
+    <Category("Norvinix"), Description("Base control that houses controls which are required to get SQL attention"), DefaultValue(CObj(Nothing))> Public Property frm() As Control
         Get
             Return _frm
         End Get
@@ -285,7 +285,7 @@ Public Class NorvinixTextBox
             _frm = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Determine whether the textbox would be used for UserID and Staffname Initialization"), DefaultValue(Nothing)> Public Property TextBoxBaseDataInitializer() As TextBoxInializerType
+    <Category("Norvinix"), Description("Determine whether the textbox would be used for UserID and Staffname Initialization"), DefaultValue(CObj(Nothing))> Public Property TextBoxBaseDataInitializer() As TextBoxInializerType
         Get
             Return _TextBoxBaseDataInitializer
         End Get
@@ -300,13 +300,13 @@ Public Class NorvinixTextBox
 
         End Set
     End Property
-    <Category("Norvinix"), Description("Complete SQL for data authentication"), DefaultValue(Nothing)> _
+    <Category("Norvinix"), Description("Complete SQL for data authentication"), DefaultValue(CObj(Nothing))> _
     ReadOnly Property SyntaxSQL() As String
         Get
             Return _SyntaxSQL
         End Get
     End Property
-    <Category("Norvinix"), Description("Optional field which when chose, the system will not use tag for its field value on unique SQL"), DefaultValue(Nothing)> Public Property BaseField() As String
+    <Category("Norvinix"), Description("Optional field which when chose, the system will not use tag for its field value on unique SQL"), DefaultValue(CObj(Nothing))> Public Property BaseField() As String
         Get
             Return _BaseField
         End Get
@@ -314,7 +314,7 @@ Public Class NorvinixTextBox
             _BaseField = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Base SQL that would be used for validating unique value in the database"), DefaultValue(Nothing)> _
+    <Category("Norvinix"), Description("Base SQL that would be used for validating unique value in the database"), DefaultValue(CObj(Nothing))> _
     Public Property BaseSQL4Unique() As String
         Get
             Return _BaseSQL4Unique
@@ -323,7 +323,7 @@ Public Class NorvinixTextBox
             _BaseSQL4Unique = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Base SQL for data authentication especially for primary key validation. This is often used when tab is used."), DefaultValue(Nothing)> Public Property BaseSQL4UniqueRestricted() As String
+    <Category("Norvinix"), Description("Base SQL for data authentication especially for primary key validation. This is often used when tab is used."), DefaultValue(CObj(Nothing))> Public Property BaseSQL4UniqueRestricted() As String
         Get
             Return _BaseSQL4UniqueRestricted
         End Get
@@ -331,7 +331,7 @@ Public Class NorvinixTextBox
             _BaseSQL4UniqueRestricted = value
         End Set
     End Property
-    <Category("Norvinix"), Description("This determines whether to use SQL base for tabbed or not. True for tabbed"), DefaultValue(Nothing)> Public Property BaseSQL4UniqueTabbed() As Boolean
+    <Category("Norvinix"), Description("This determines whether to use SQL base for tabbed or not. True for tabbed"), DefaultValue(CObj(Nothing))> Public Property BaseSQL4UniqueTabbed() As Boolean
         Get
             Return _BaseSQL4UniqueTabbed
         End Get
@@ -339,7 +339,7 @@ Public Class NorvinixTextBox
             _BaseSQL4UniqueTabbed = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Determine whether input to this field must be unique in the database"), DefaultValue(Nothing)> Public Property ValueErrorMsg() As String
+    <Category("Norvinix"), Description("Determine whether input to this field must be unique in the database"), DefaultValue(CObj(Nothing))> Public Property ValueErrorMsg() As String
         Get
             Return _ValueErrorMsg
         End Get
@@ -347,7 +347,7 @@ Public Class NorvinixTextBox
             _ValueErrorMsg = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Determine whether input to this field must be unique in the database"), DefaultValue(Nothing)> Public Property ValueIsUnique() As Boolean
+    <Category("Norvinix"), Description("Determine whether input to this field must be unique in the database"), DefaultValue(CObj(Nothing))> Public Property ValueIsUnique() As Boolean
         Get
             Return _ValueIsUnique
         End Get
@@ -355,7 +355,7 @@ Public Class NorvinixTextBox
             _ValueIsUnique = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Coins name of the currency in use"), DefaultValue(Nothing)> Public Property dotSide() As String
+    <Category("Norvinix"), Description("Coins name of the currency in use"), DefaultValue(CObj(Nothing))> Public Property dotSide() As String
         Get
             Return _dotSide
         End Get
@@ -363,7 +363,7 @@ Public Class NorvinixTextBox
             _dotSide = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Currency Name of the currency in use"), DefaultValue(Nothing)> Public Property Currency() As String
+    <Category("Norvinix"), Description("Currency Name of the currency in use"), DefaultValue(CObj(Nothing))> Public Property Currency() As String
         Get
             Return _Currency
         End Get
@@ -371,12 +371,12 @@ Public Class NorvinixTextBox
             _Currency = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Alternatively store the converted value"), DefaultValue(Nothing)> ReadOnly Property AlternativeConverString() As String
+    <Category("Norvinix"), Description("Alternatively store the converted value"), DefaultValue(CObj(Nothing))> ReadOnly Property AlternativeConverString() As String
         Get
             Return _AlternativeConverString
         End Get
     End Property
-    <Category("Norvinix"), Description("Determine whether the box is required during database validation"), DefaultValue(Nothing)> Public Property Authenticate() As Boolean
+    <Category("Norvinix"), Description("Determine whether the box is required during database validation"), DefaultValue(CObj(Nothing))> Public Property Authenticate() As Boolean
         Get
             Return _Authenticate
         End Get
@@ -384,7 +384,7 @@ Public Class NorvinixTextBox
             _Authenticate = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Show the message that User would see if not entered was entered as this box is marked authenticated"), DefaultValue(Nothing)> Public Property AuthenticateMsg() As String
+    <Category("Norvinix"), Description("Show the message that User would see if not entered was entered as this box is marked authenticated"), DefaultValue(CObj(Nothing))> Public Property AuthenticateMsg() As String
         Get
             Return _AuthenticateMsg
         End Get
@@ -392,7 +392,7 @@ Public Class NorvinixTextBox
             _AuthenticateMsg = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Control where the result of converted values are displayed"), DefaultValue(Nothing)> Public Property ConvertToDisplayWord() As System.Windows.Forms.Control
+    <Category("Norvinix"), Description("Control where the result of converted values are displayed"), DefaultValue(CObj(Nothing))> Public Property ConvertToDisplayWord() As System.Windows.Forms.Control
         Get
             Return _ConvertToWord
         End Get
@@ -400,7 +400,7 @@ Public Class NorvinixTextBox
             _ConvertToWord = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Changes BackColor of the control whenever the control get gets Focus"), DefaultValue(Nothing)> Public Property BackColorGotFocus() As Color
+    <Category("Norvinix"), Description("Changes BackColor of the control whenever the control get gets Focus"), DefaultValue(CObj(Nothing))> Public Property BackColorGotFocus() As Color
         Get
             Return _BackColorGotFocus
         End Get
@@ -408,7 +408,7 @@ Public Class NorvinixTextBox
             _BackColorGotFocus = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Changes BackColor of the control whenever the control get lost Focus"), DefaultValue(Nothing)> Public Property BackColorLostFocus() As Color
+    <Category("Norvinix"), Description("Changes BackColor of the control whenever the control get lost Focus"), DefaultValue(CObj(Nothing))> Public Property BackColorLostFocus() As Color
         Get
             Return _BackColorLostFocus
         End Get
@@ -416,7 +416,7 @@ Public Class NorvinixTextBox
             _BackColorLostFocus = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Store Additional SQL data required to effect database programming"), DefaultValue(Nothing)> Public Property SQLTag() As String
+    <Category("Norvinix"), Description("Store Additional SQL data required to effect database programming"), DefaultValue(CObj(Nothing))> Public Property SQLTag() As String
         Get
             Return _SQLtag
         End Get
@@ -424,7 +424,7 @@ Public Class NorvinixTextBox
             _SQLtag = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Reserves for any other thing SQL that will facilitate database programming"), DefaultValue(Nothing)> Public Property SQLStore() As String
+    <Category("Norvinix"), Description("Reserves for any other thing SQL that will facilitate database programming"), DefaultValue(CObj(Nothing))> Public Property SQLStore() As String
         Get
             Return _SQLstore
         End Get
@@ -432,7 +432,7 @@ Public Class NorvinixTextBox
             _SQLstore = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Stores data you would like to see only at form's title bar whenever mouse moves over it"), DefaultValue(Nothing)> Public Property CaptionMsg() As String
+    <Category("Norvinix"), Description("Stores data you would like to see only at form's title bar whenever mouse moves over it"), DefaultValue(CObj(Nothing))> Public Property CaptionMsg() As String
         Get
             Return _CaptionMsg
         End Get
@@ -440,7 +440,7 @@ Public Class NorvinixTextBox
             _CaptionMsg = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Allows you to choose the object where you want the caption to be displayed"), DefaultValue(Nothing)> Public Property ControlObjectDisplayCaption() As Control
+    <Category("Norvinix"), Description("Allows you to choose the object where you want the caption to be displayed"), DefaultValue(CObj(Nothing))> Public Property ControlObjectDisplayCaption() As Control
         Get
             Return _ControlObjectDisplayCaption
         End Get
@@ -448,7 +448,7 @@ Public Class NorvinixTextBox
             _ControlObjectDisplayCaption = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Format string allows numbers to formated in a particular format"), DefaultValue(Nothing)> Public Property FormatString() As String
+    <Category("Norvinix"), Description("Format string allows numbers to formated in a particular format"), DefaultValue(CObj(Nothing))> Public Property FormatString() As String
         Get
             Return _FormatString
         End Get
@@ -456,7 +456,7 @@ Public Class NorvinixTextBox
             _FormatString = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Gives persmission for formating"), DefaultValue(Nothing)> Public Property AllowFormating() As Boolean
+    <Category("Norvinix"), Description("Gives persmission for formating"), DefaultValue(CObj(Nothing))> Public Property AllowFormating() As Boolean
         Get
             Return _AllowFormating
         End Get
@@ -464,7 +464,7 @@ Public Class NorvinixTextBox
             _AllowFormating = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Allows caption to be displayed on the Object it is bound to"), DefaultValue(Nothing)> Public Property AllowCaption() As Boolean
+    <Category("Norvinix"), Description("Allows caption to be displayed on the Object it is bound to"), DefaultValue(CObj(Nothing))> Public Property AllowCaption() As Boolean
         Get
             Return _AllowCaption
         End Get
@@ -480,7 +480,7 @@ Public Class NorvinixTextBox
             _Control2Change = value
         End Set
     End Property
-    <Category("Norvinix"), Description("Mark Control hanlde to enable Save "), DefaultValue(Nothing)> Public Property SaveOnPressEnter() As Boolean
+    <Category("Norvinix"), Description("Mark Control hanlde to enable Save "), DefaultValue(CObj(Nothing))> Public Property SaveOnPressEnter() As Boolean
         Get
             Return _SaveOnPressEnter
         End Get
@@ -491,7 +491,7 @@ Public Class NorvinixTextBox
 
         End Set
     End Property
-    <Category("Norvinix"), Description("Determines whether the tool on enter key search and fill the form based on query generated"), DefaultValue(Nothing)> Public Property EnableEnterSearch() As Boolean
+    <Category("Norvinix"), Description("Determines whether the tool on enter key search and fill the form based on query generated"), DefaultValue(CObj(Nothing))> Public Property EnableEnterSearch() As Boolean
         Get
             Return _EnableEnterSearch
         End Get

@@ -99,7 +99,7 @@ Public Class NorvinixWebClient
                         fileTransCode = GenTool.GenerateRNDCode(True, True) & GenTool.GenerateUniqueCode()
 
                         attaches = fileName.Split(".")
-                        Extensionname = attaches(attaches.Length - 1)
+                        Extensionname = "." & attaches(attaches.Length - 1)
 
                         fileSave = ""
 
@@ -349,7 +349,7 @@ Public Class NorvinixWebClient
                 End With
                 EmailServer.Disconnect()
             Catch ex As Exception
-                GenTool.GrabError = ex.Message
+                GrabError(ex.Message, "")
             End Try
 
         Finally
@@ -456,7 +456,7 @@ Public Class NorvinixWebClient
             End With
 
         Catch ex As Exception
-            GenTool.GrabError = ex.Message
+            GrabError(ex.Message, "")
         Finally
             CLVar.SendMailChecker = False
         End Try

@@ -23,7 +23,7 @@ Public Class SMSViaModem
                 Exit Sub
             End If
             ' Removes one leading comma so the split does not start with an empty entry.
-            If Left(txtmobile.Text.Trim, 1) = "," Then
+            If Strings.Left(txtmobile.Text.Trim, 1) = "," Then
                 txtmobile.Text = Mid(txtmobile.Text, 2, Len(txtmobile.Text) - 1)
             End If
             If MessageBox.Show("Are you sure you want to save record", "Choose either Yes or No", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.No Then
@@ -36,7 +36,7 @@ Public Class SMSViaModem
                 ' that passed and index 1 the ones that failed.
                 Dim SplitHoldMobile() As String = Split(HoldmobileVal, "**||**")
 
-                If Left(SplitHoldMobile(1).Trim, 1) = "," Then
+                If Strings.Left(SplitHoldMobile(1).Trim, 1) = "," Then
                     SplitHoldMobile(1) = Mid(SplitHoldMobile(1), 2, Len(SplitHoldMobile(1)) - 1)
                 End If
 

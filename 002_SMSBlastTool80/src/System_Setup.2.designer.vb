@@ -2808,6 +2808,7 @@ Partial Class System_Setup
         Me.Controls.Add(Me.txtVersionName)
         Me.Controls.Add(Me.btnSave)
         Me.Controls.Add(Me.NorvinixButton1)
+        Me.Controls.Add(Me.grd)
         Me.Name = "System_Setup"
         Me.Text = "System Setup"
         Me.GroupBox2.ResumeLayout(False)

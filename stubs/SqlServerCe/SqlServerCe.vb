@@ -99,12 +99,28 @@ Namespace System.Data.SqlServerCe
         Public Sub New(ByVal commandText As String, ByVal connection As SqlCeConnection)
             _command = New SqliteCommand(SqlCeConnection.Translate(commandText), connection.Inner)
         End Sub
+        ' Values of the @name parameters in the command text (Parameters.AddWithValue).
+        Public ReadOnly Property Parameters As SqlCeParameterCollection
+            Get
+                Return New SqlCeParameterCollection(_command.Parameters)
+            End Get
+        End Property
         ' The real count of rows inserted, changed or deleted.
         Public Function ExecuteNonQuery() As Integer
             Return _command.ExecuteNonQuery()
         End Function
         Public Sub Dispose() Implements IDisposable.Dispose
             _command.Dispose()
+        End Sub
+    End Class
+
+    Public Class SqlCeParameterCollection
+        Private ReadOnly _parameters As SqliteParameterCollection
+        Friend Sub New(ByVal parameters As SqliteParameterCollection)
+            _parameters = parameters
+        End Sub
+        Public Sub AddWithValue(ByVal parameterName As String, ByVal value As Object)
+            _parameters.AddWithValue(parameterName, value)
         End Sub
     End Class
 
