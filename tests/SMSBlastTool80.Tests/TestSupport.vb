@@ -1,0 +1,49 @@
+Imports SMS_Blast_Tool_8._0
+
+' What the tests share: the program's database made fresh beside the program, as a first start does,
+' a logged-in user, and message boxes answered the way a user would answer them.
+Public Module TestSupport
+    Public ReadOnly Seen As New List(Of String)
+    Public Answer As DialogResult = DialogResult.OK
+    Private WithEvents closer As Timer
+
+    ' The first start: no database beside the program, so setRealConnectionString creates it.
+    Public Sub FreshDatabase()
+        StartAnswering()
+        Dim db As String = Path.Combine(Application.StartupPath, "xsmsblaster1.sdf")
+        If File.Exists(db) Then File.Delete(db)
+        CLVar.GenTool.setRealConnectionString()
+    End Sub
+
+    ' Logs in as the administrator through the program's own login form.
+    Public Function LoginAsAdmin() As Boolean
+        If CLVar._ConnectionString = "" Then CLVar.GenTool.setRealConnectionString()
+        Dim f As New Login
+        f.Show()
+        f.txtUserName.Text = "sysadm"
+        f.txtPassword.Text = "master"
+        f.btnLogin.PerformClick()
+        Return f.IsDisposed
+    End Function
+
+    Public Function Value(ByVal sql As String) As String
+        Return CLVar.GenTool.SingleValue(sql)
+    End Function
+
+    ' Message boxes are modal: a timer on the UI thread closes each one with Answer and keeps its text.
+    Public Sub StartAnswering()
+        If closer IsNot Nothing Then Return
+        closer = New Timer With {.Interval = 100}
+        closer.Start()
+    End Sub
+
+    Private Sub closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles closer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim t = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Seen.Add(If(t IsNot Nothing, CStr(t.GetValue(f)), f.Text))
+                f.DialogResult = Answer
+            End If
+        Next
+    End Sub
+End Module
