@@ -17,9 +17,8 @@ Public Class NorvinixTimePicker
         End Get
         Set(ByVal Value As Boolean)
             _Initialize2CurrentDate = Value
-            ' Assigning a Date to Text goes through string conversion. Setting the property to
-            ' False leaves the shown time as it is.
-            If Value Then Me.Text = Date.Now
+            ' Setting the property to False leaves the shown time as it is.
+            If Value Then Me.Value = Date.Now
         End Set
     End Property
     Dim _ToolTixText As String = ""
@@ -131,7 +130,7 @@ Public Class NorvinixTimePicker
         Me.ShowUpDown = True
         ' The constructor always starts on the current time, whatever Initialize2CurrentDate is
         ' later set to.
-        Me.Text = Date.Now
+        Me.Value = Date.Now
     End Sub
 
     Private Sub NorvinixTimePicker_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus

@@ -118,18 +118,14 @@ Module Service
         End Try
     End Function
 
-    ''' <summary>The members of a data-class parameter by local name ("" when absent).</summary>
-    Function Obj(ByVal p As Dictionary(Of String, XmlElement), ByVal name As String) As Dictionary(Of String, String)
-        Dim d As New Dictionary(Of String, String)
+    ''' <summary>The members of a data-class parameter by local name.</summary>
+    Function Obj(ByVal p As Dictionary(Of String, XmlElement), ByVal name As String) As Members
+        Dim d As New Members
         If p.ContainsKey(name) Then
             For Each n As XmlNode In p(name).ChildNodes
                 If TypeOf n Is XmlElement Then d(n.LocalName) = n.InnerText
             Next
         End If
-        For Each k As String In AccountMap.Select(Function(m) m.Split("="c)(0)).Concat(ResellerMembers).Concat(
-                {"uniqueCode", "cUniqueCode", "freshRegistration", "isActivateClient", "resellerCode"})
-            If Not d.ContainsKey(k) Then d(k) = ""
-        Next
         Return d
     End Function
 
@@ -145,7 +141,7 @@ Module Service
         Return d
     End Function
 
-    Function ModifyRegistration(ByVal c As Dictionary(Of String, String)) As Dictionary(Of String, Object)
+    Function ModifyRegistration(ByVal c As Members) As Dictionary(Of String, Object)
         Dim fresh As Boolean = c("freshRegistration") = "true"
         Dim uc As String = If(fresh, "", c("uniqueCode")), report As String
         If c("username") = "" OrElse c("password") = "" Then Return Msg("Username and password are required|0")
@@ -163,7 +159,7 @@ Module Service
         Else
             report = "Account was updated successfully|1"
         End If
-        For Each m As String In AccountMap
+        For Each m As String In AccountMap.Where(Function(x) c.ContainsKey(x.Split("="c)(0)))
             Store.Exec("UPDATE clienthistory SET " & m.Split("="c)(1) & "=@p1 WHERE UniqueCode=@p0", uc, c(m.Split("="c)(0)))
         Next
         Return Account(uc, report)
@@ -226,7 +222,7 @@ Module Service
                    "VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, now())", op, uc, cuc, mobile, text, sender, msgType, trans, host, units)
     End Sub
 
-    Function NewReseller(ByVal r As Dictionary(Of String, String)) As Dictionary(Of String, Object)
+    Function NewReseller(ByVal r As Members) As Dictionary(Of String, Object)
         Dim uc As String = r("uniqueCode"), report As String
         If Store.Scalar("SELECT UniqueCode FROM clienthistory WHERE UniqueCode=@p0", uc) Is Nothing Then Return Msg("This account was not found on the server|0")
         Dim code = Store.Scalar("SELECT resellerCode FROM resellers WHERE uniqueCode=@p0", uc)
@@ -243,9 +239,9 @@ Module Service
         Else
             report = "Reseller details updated|1"
         End If
-        r("showResellerModule") = If(r("showResellerModule").ToLower() = "true" OrElse r("showResellerModule") = "1", "1", "0")
+        If r.ContainsKey("showResellerModule") Then r("showResellerModule") = If(r("showResellerModule").ToLower() = "true" OrElse r("showResellerModule") = "1", "1", "0")
         For Each m As String In ResellerMembers
-            If m <> "Password" OrElse r(m) <> "" Then Store.Exec("UPDATE resellers SET " & m & "=@p1 WHERE resellerCode=@p0", code, r(m))
+            If r.ContainsKey(m) AndAlso (m <> "Password" OrElse r(m) <> "") Then Store.Exec("UPDATE resellers SET " & m & "=@p1 WHERE resellerCode=@p0", code, r(m))
         Next
         Dim d = Reseller(code, False)
         d("messageReport") = report
@@ -297,3 +293,16 @@ Module Service
         Return sw.ToString()
     End Function
 End Module
+
+''' <summary>Members of a request's data class; a member the request leaves out reads as "".</summary>
+Public Class Members
+    Inherits Dictionary(Of String, String)
+    Default Public Shadows Property Item(ByVal key As String) As String
+        Get
+            Return If(ContainsKey(key), MyBase.Item(key), "")
+        End Get
+        Set(ByVal value As String)
+            MyBase.Item(key) = value
+        End Set
+    End Property
+End Class

@@ -5,6 +5,8 @@ Imports SMS_Blast_Tool_8._0
 Public Module TestSupport
     Public ReadOnly Seen As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
+    ' Where True, other modal forms are closed too, and "form:<name>" is kept.
+    Public CloseDialogs As Boolean
     Private WithEvents closer As Timer
 
     ' The first start: no database beside the program, so setRealConnectionString creates it.
@@ -26,6 +28,12 @@ Public Module TestSupport
         Return f.IsDisposed
     End Function
 
+    ' Begins behind the registration and edition checks: writes to config what a passed registration
+    ' of a Premium (3) account leaves there (ActivateOldUser writes the same columns).
+    Public Sub RegisteredPremium()
+        CLVar.GenTool.ExecuteSQL("update config set UniqueCode='222222222222', ServiceType='" & CLVar.GenTool.PasswordEncrypt("3", True).Replace("'", "''") & "'")
+    End Sub
+
     Public Function Value(ByVal sql As String) As String
         Return CLVar.GenTool.SingleValue(sql)
     End Function
@@ -43,6 +51,9 @@ Public Module TestSupport
                 Dim t = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Seen.Add(If(t IsNot Nothing, CStr(t.GetValue(f)), f.Text))
                 f.DialogResult = Answer
+            ElseIf CloseDialogs AndAlso f.Modal Then
+                Seen.Add("form:" & f.Name)
+                f.Close()
             End If
         Next
     End Sub
