@@ -141,6 +141,9 @@ Public Class NorvinixGridView
         CLVar.GenTool.frm = _frm
         CLVar._CharacterCasing = _CharacterCasing
         CLVar._DisplayGridError = _DisplayGridError
+        ' Mono keeps no value written into the new-record row, and putting that row back after a
+        ' fill empties the grid, so a grid filled from CommandText has no new-record row.
+        AllowUserToAddRows = False
         If CLVar._FillGridType = CLVar.FillGridTypeOption.Normal Then
             CLVar.GenTool.FillGrid(Me, Wait, _FillWithHeader)
         ElseIf CLVar._FillGridType = CLVar.FillGridTypeOption.Extended Then

@@ -143,8 +143,8 @@ Public Class import_text_file
     End Function
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' The caller reads GenMobile after this form is disposed, so it must be set first.
+        ' The caller reads GenMobile after this dialog closes, so it must be set first.
         GenMobile = Me.txtRealText.Text
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class

@@ -14,7 +14,16 @@ Namespace Printing
         Public Property DocumentName As String = "document"
         Public Property Form As Form
         Public Property PrintAction As PrintAction = PrintAction.PrintToPrinter
-        Public Property PrinterSettings As New PrinterSettings
+        Private _printerSettings As New PrinterSettings
+        ' A form's resources may hold no settings: the printer's defaults are used then.
+        Public Property PrinterSettings As PrinterSettings
+            Get
+                Return _printerSettings
+            End Get
+            Set(ByVal value As PrinterSettings)
+                _printerSettings = If(value, New PrinterSettings)
+            End Set
+        End Property
         Public Property PrintFileName As String
 
         Public Sub New(container As IContainer)
