@@ -10,7 +10,7 @@ for p in mariadb-server odbc-mariadb unixodbc; do dpkg -s "$p" >/dev/null 2>&1 |
 
 for d in "MySQL ODBC 3.51 Driver" "MySQL ODBC 5.1 Driver"; do
   grep -qF "[$d]" /etc/odbcinst.ini 2>/dev/null ||
-    printf '[%s]\nDriver=/usr/lib/x86_64-linux-gnu/odbc/libmaodbc.so\n\n' "$d" >> /etc/odbcinst.ini
+    printf '[%s]\nDriver=libmaodbc.so\n\n' "$d" >> /etc/odbcinst.ini
 done
 grep -qF "[smsblasttool7]" /etc/odbc.ini 2>/dev/null ||
   printf '[smsblasttool7]\nDriver=MySQL ODBC 3.51 Driver\nSERVER=127.0.0.1\nDATABASE=smsextract\nUSER=smsuser\nPASSWORD=smspass\n\n' >> /etc/odbc.ini

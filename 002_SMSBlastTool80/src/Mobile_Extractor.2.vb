@@ -126,7 +126,7 @@ Partial Public Class Mobile_Extractor
     ''' </summary>
     Private Sub setOriginal()
         GenTool.ConnectionString = dbOriginal
-        _TypeOfDatabase = DataBaseTypes.db_ACCESS
+        _TypeOfDatabase = dbTypical
     End Sub
     Private Sub btnFetchDataAccess_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnFetchDataAccess.Click
         ' Nothing is fetched until a table has been listed and chosen.
@@ -274,6 +274,7 @@ Partial Public Class Mobile_Extractor
             ' Keeps the MySQL connection string that GetTables built, so the fetch button can
             ' reuse it without asking for the details again.
             MySQLpath = GenTool.ConnectionString
+            setOriginal()
             cboMySQLTable.Items.Clear()
             For ii = 0 To TableList.Length - 1
                 cboMySQLTable.Items.Add(TableList(ii))

@@ -27,6 +27,7 @@ Partial Public Class Mobile_Extractor
         ' The connection string is read after GetTables has run, so OraclePath holds the one that
         ' call built, ready for later fetches.
         OraclePath = GenTool.ConnectionString
+        setOriginal()
         cboOracleTable.Items.Clear()
         For i As Int16 = 0 To mgs1.Length - 1
             cboOracleTable.Items.Add(mgs1(i))
@@ -75,11 +76,11 @@ Partial Public Class Mobile_Extractor
     Private Sub btnODBCImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnODBCImport.Click
         If txtODBCDNS.Text = "" Then MessageBox.Show("You have not entered your Data Source Name ", "Error", MessageBoxButtons.OK, MessageBoxIcon.Information) : Exit Sub
         Try
-            ' For a DSN source GetTables is passed empty arguments, so the connection string has
-            ' to be set before the call.
+            ' The tables are listed from the DSN typed here, so the type is set before the call.
             GenTool.ConnectionString = "Dsn=" & txtODBCDNS.Text
             ODBCPath = "Dsn=" & txtODBCDNS.Text
-            Dim tableList As String = GenTool.GetTables("", "", "", "", DataBaseTypes.db_DSN)
+            _TypeOfDatabase = DataBaseTypes.db_DSN
+            Dim tableList As String = GenTool.GetTables(ODBCPath, DataBaseTypes.db_DSN)
             Dim mgs1() As String = tableList.Split(";")
             cboODBCTable.Items.Clear()
             For i As Int16 = 0 To mgs1.Length - 1

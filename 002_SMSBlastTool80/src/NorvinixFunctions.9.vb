@@ -510,7 +510,8 @@ Partial Public Class NorvinixFunctions
             CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_DSN Then
                 Dim connection As New Odbc.OdbcConnection(Connstring)
                 connection.Open()
-                str = GenerateTbl(connection.GetSchema("Tables"))
+                ' Mono's ODBC provider has no GetSchema metadata, so the tables come from information_schema.
+                str = GenerateTbl(DataSetDataTable("Select TABLE_NAME, TABLE_TYPE from information_schema.tables where table_schema = database()", Connstring, CLVar._TypeOfDatabase))
                 Return str
             ElseIf dbTypeA = CLVar.DataBaseTypes.db_Oracle Then
                 Dim connection As New OracleClient.OracleConnection(Connstring)

@@ -1,0 +1,45 @@
+' Mobile Extractor's MySQL and ODBC DSN tabs, read from the local MariaDB that tests/mariadb.sh starts
+' (database smsextract, table contacts, DSN smsblasttool7).
+Public Class ExtractorDbTests
+    Private Shared Function OpenExtractor() As Mobile_Extractor
+        StartAnswering()
+        GenTool.setRealConnectionString()
+        Dim f As New Mobile_Extractor
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub MySQLTabFetchesContactsIntoItsGrid()
+        Dim f As Mobile_Extractor = OpenExtractor()
+        f.MainTab.SelectedTab = f.MySQL
+        f.txtMySQLHostName.Text = "127.0.0.1"
+        f.txtMySQLdbname.Text = "smsextract"
+        f.txtMySQLUsername.Text = "smsuser"
+        f.txtMySQLPassword.Text = "smspass"
+        f.btnImportMySQL.PerformClick()
+        Assert.Equal("contacts", f.cboMySQLTable.Items(0))
+        f.cboMySQLTable.SelectedIndex = 0
+        f.btnFetchDataMySQL.PerformClick()
+        Assert.Equal("Chidi Eze", f.grdMySQL.Rows(2).Cells(0).Value)
+        Assert.Equal("08059876543", f.grdMySQL.Rows(1).Cells(1).Value)
+        Assert.Equal(DataBaseTypes.SQL_Server_Compact_Edition, CLVar._TypeOfDatabase)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DsnTabFetchesContactsIntoItsGrid()
+        Dim f As Mobile_Extractor = OpenExtractor()
+        f.MainTab.SelectedTab = f.ODBC
+        f.txtODBCDNS.Text = "smsblasttool7"
+        f.btnODBCImport.PerformClick()
+        Assert.Equal("contacts", f.cboODBCTable.Items(0))
+        f.cboODBCTable.SelectedIndex = 0
+        f.btnODBCFetchData.PerformClick()
+        Assert.Equal("Ada Obi", f.grdODBC.Rows(0).Cells(0).Value)
+        Assert.Equal("07061112222", f.grdODBC.Rows(2).Cells(1).Value)
+        Assert.Equal(DataBaseTypes.SQL_Server_Compact_Edition, CLVar._TypeOfDatabase)
+        f.Close()
+    End Sub
+End Class
