@@ -201,8 +201,6 @@ Public Class Account_Information
             Dim rbankBranch As String
             Dim rbankName As String
             Dim rMessage As String
-            ' This local hides the CurName field, so loading here leaves the field unchanged.
-            Dim CurName As String
             If Records.Tables(0).Rows.Count > 0 Then
                 With Records.Tables(0).Rows(0)
                     ramt = IIf(.IsNull("ramt"), "", .Item("ramt"))

@@ -397,6 +397,7 @@ Partial Class MobileDisplayer
         Me.grd.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
         Me.grd.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.grd.AllowUserToAddRows = False
         Me.grd.AutoNumberFirstRows = False
         Me.grd.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.grd.BackgroundColor = System.Drawing.Color.White

@@ -22,9 +22,7 @@ Public Class MobileDisplayer
             StartTime.Text = "Extracting..."
             Dim FindString As String = ""
 
-            ' Row 0 is never read, so the first grid row never reaches the list; the last index
-            ' read is RowCount - 1.
-            For mType As Long = 1 To grd.RowCount() - 1
+            For mType As Long = 0 To grd.RowCount() - 1
 
                 ' Only the last row gets no comma. With RowCount 4, rows 1 to 3 give "a,b,c" with
                 ' no trailing comma.

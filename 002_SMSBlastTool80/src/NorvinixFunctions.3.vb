@@ -352,9 +352,9 @@ Partial Public Class NorvinixFunctions
     ''' </summary>
     Public Function GetFileName(ByVal Path As String, Optional ByVal FileNameOrPath As Boolean = True) As String
         If FileNameOrPath Then
-            Return Path.Substring(Path.LastIndexOf("\") + 1)
+            Return Path.Substring(Path.LastIndexOfAny("\/".ToCharArray) + 1)
         Else
-            Return Path.Substring(0, Path.LastIndexOf("\") + 1)
+            Return Path.Substring(0, Path.LastIndexOfAny("\/".ToCharArray) + 1)
         End If
 
     End Function

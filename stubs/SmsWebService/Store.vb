@@ -28,7 +28,7 @@ Module Store
         "CREATE TABLE IF NOT EXISTS outbox (sysID INTEGER PRIMARY KEY, Method text, UniqueCode text, cUniqueCode text, Mobile text, Message text, " & _
         "SenderName text, MsgType text, TransCode text, HostComputer text, Units int, DateSent text);" & _
         "INSERT OR IGNORE INTO routes VALUES (1, 'Standard route');INSERT OR IGNORE INTO routes VALUES (2, 'Priority route');" & _
-        "INSERT OR IGNORE INTO resellers (resellerCode, companyName) VALUES (0, 'SMS web service (local stand-in)')"
+        "INSERT OR IGNORE INTO resellers (resellerCode, companyName, ptqty, ptamt, pacurrencyName) VALUES (0, 'SMS web service (local stand-in)', '0,100,500', '2,1.5,1', 'NGN')"
 
     Sub Open(ByVal file As String)
         SqliteFunction.RegisterFunction(GetType(NowFunction))
