@@ -6,6 +6,7 @@ cd "$(dirname "$0")/.."
 if ! dotnet build SMSBlast.slnx -nologo -v q > /tmp/build.log 2>&1; then
   grep -E "error" /tmp/build.log | sort -u | head -40; echo "0 passed, 1 failed"; exit 1
 fi
+bash tests/gsmmodem.sh
 bash tests/mariadb.sh
 pkill -f SmsWebService.exe; rm -f out/SmsWebService.db
 (cd out && nohup mono SmsWebService.exe 8089 > /tmp/smswebservice.log 2>&1 &)

@@ -105,7 +105,7 @@ Partial Public Class NorvinixFunctions
     ''' (setting DTR fails there with an IOException), so such a port is opened as its device file,
     ''' with separate read and write streams (one read-write FileStream would write its read buffer back).
     ''' </summary>
-    Private Function OpenModem(ByVal portName As String, ByVal portSpeed As Integer) As IO.Stream()
+    Friend Function OpenModem(ByVal portName As String, ByVal portSpeed As Integer) As IO.Stream()
         Dim port As New IO.Ports.SerialPort(portName, If(portSpeed > 0, portSpeed, 9600))
         Try
             port.Open()

@@ -5,7 +5,8 @@ Public Class SetupGSMPorts
         Try
             If Not (SerialPort1.IsOpen) Then
                 SerialPort1.PortName = cboPortname.Text
-                SerialPort1.Open()
+                ' GenTool.OpenModem also opens a pseudo-terminal, which Mono's SerialPort.Open cannot.
+                Array.ForEach(GenTool.OpenModem(cboPortname.Text, SerialPort1.BaudRate), Sub(s) s.Close())
             End If
             ' BaudRate is the port's configured setting, not a speed read from the modem.
             txtPortSpeed.Text = SerialPort1.BaudRate
