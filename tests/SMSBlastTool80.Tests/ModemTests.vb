@@ -129,6 +129,10 @@ Public Class ModemTests
         p.cboCodeGroup.Text = "VOTEA"
         p.btnViewOnTable.PerformClick()
         Assert.Equal("100%", p.grd.Rows(0).Cells(4).Value)
+        p.btnViewOnChart.PerformClick()
+        Dim chart As pollChart = Shown(Of pollChart)()
+        Assert.Equal("100%", chart.Panel1.Controls.OfType(Of Label)().First(Function(l) l.Text.EndsWith("%")).Text)
+        chart.Close()
         frmGlobalSMSCenter.mnuReportComplaint.PerformClick()
         Assert.Equal("no signal", Shown(Of ComplainMessages)().grd.Rows(0).Cells(2).Value)
         For Each r As Form In {Shown(Of InboundMessages)(), Shown(Of Central_Register)(), p, Shown(Of ComplainMessages)()}
