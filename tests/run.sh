@@ -8,6 +8,7 @@ if ! dotnet build SMSBlast.slnx -nologo -v q > /tmp/build.log 2>&1; then
 fi
 bash tests/gsmmodem.sh
 bash tests/mariadb.sh
+bash tests/mailserver.sh
 pkill -f SmsWebService.exe; rm -f out/SmsWebService.db
 (cd out && nohup mono SmsWebService.exe 8089 > /tmp/smswebservice.log 2>&1 &)
 cd out

@@ -46,7 +46,7 @@ Public Class FileAttachment
             End If
         Next
 
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 

@@ -9,7 +9,10 @@ Public Class System_Setup
         btnSave.TableName = "config"
         btnSave.ControlCaption = btnSave.UpdateCaption
         btnSave.ClearAfterSaving = False
-        CLVar.GenTool.FillTaggedBoxWSQL(Me, "Select * from config")
+        ' The hidden grd holds the row: a grid made in code keeps no values under Mono.
+        grd.CommandText = "Select * from config"
+        grd.FillGrid()
+        CLVar.GenTool.FillTaggedBox(Me, grd, 0)
     End Sub
 
     Private Sub System_Setup_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

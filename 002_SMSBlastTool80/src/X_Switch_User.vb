@@ -31,7 +31,8 @@ Public Class X_Switch_User
         ' Taken before the lookup, so a changed UserID afterwards means a different user signed in
         ' and the other windows must close.
         Dim UID As Integer = UserID
-        If GenTool.GetUserInformation(Me, txtUserName.Text, txtPassword.Text, False, True) Then
+        ' Closed below, not disposed: Mono re-enables the windows this dialog disabled only on close.
+        If GenTool.GetUserInformation(Nothing, txtUserName.Text, txtPassword.Text, False, True) Then
             QuitAtSpot = True
             If Not UID = UserID Then
                 CloseOtherForms()
@@ -46,7 +47,7 @@ Public Class X_Switch_User
                 frmGlobalSMSCenter.TimerAutoSwitch.Start()
             End If
             Try
-                Me.Dispose()
+                Me.Close()
             Catch ex As Exception
 
             End Try

@@ -12,6 +12,12 @@ Public Module TestSupport
     ' The first start: no database beside the program, so setRealConnectionString creates it.
     Public Sub FreshDatabase()
         StartAnswering()
+        Answer = DialogResult.OK
+        ' The windows an earlier test left open are closed, as at a new start.
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f IsNot MoreVariables.frmGlobalSMSCenter Then f.Close()
+        Next
+        MoreVariables.frmGlobalSMSCenter.Hide()
         Dim db As String = Path.Combine(Application.StartupPath, "xsmsblaster1.sdf")
         If File.Exists(db) Then File.Delete(db)
         CLVar.GenTool.setRealConnectionString()

@@ -101,7 +101,7 @@ GO
 CREATE TABLE refundmoney (Qty text COLLATE NOCASE, UniqueCode text COLLATE NOCASE, username text COLLATE NOCASE, Wpassword text COLLATE NOCASE)
 GO
 INSERT INTO config (sysID,UniqueCode,ResellerPackage,cUniqueCode,WebUserName,WebPassword,SenderName,ServiceType,ZipCode,rMobileContacts,rCompanyName,rCompanyEmail,rCompanyWebSite,rCompanyAddress,raccountName,raccountNumber,rbankBranch,rbankName,rMessage,rqty,ramt,CurName,IsReseller,FTPLANAddress,FTPLANUsername,FTPLANPassword,SMTPAddress,SMTPUsername,SMTPPassword,SMTPEmail,BackupFolder,RegisteredCompanyName,DisplayMsg,freeze,serverpath,smsParty,ActivationCode,BaseSMS,SMSQuery,SMTPSysCode,SMPPSysCode,QtyBase,DownLoadRange)
- VALUES (1,'111111111111','0','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','')
+ VALUES (1,'111111111111','0','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','101115104102114','','','','','','','')
 GO
 INSERT INTO applicationgroup (sysID,GroupName,RecordStatus,DateCreated,UserID,SystemAdministrator,ReportRight,UpdateRight,DeleteRight,SaveRight,CodeConfigRight,MobileGenRight,MobileExtractRight,OpinionPollRight,ComplaintRight,RegisterRight,AuditRight)
  VALUES (1,'Administrator',0,date('now','localtime'),1,1,1,1,1,1,1,1,1,1,1,1,1)

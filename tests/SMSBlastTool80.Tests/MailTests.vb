@@ -1,0 +1,217 @@
+' The e-mail jobs (issue 8) through the program's own forms against the local mail server that
+' tests/mailserver.sh starts (postfix on localhost:25 with STARTTLS, dovecot POP3 on localhost:110,
+' local domains only). Sending and reading are Premium-only and switched in config: each test begins
+' behind those checks, its setup writing the edition and a registered UniqueCode as a passed
+' registration check leaves them, and the SMTP fields and switches as System Setup saves them.
+Public Class MailTests
+    Const Box As String = "/var/mail/vhosts/"
+    Private Shared AttachFile As String = ""
+
+    ' Runs a test body on the test's thread, where TestSupport answers message boxes and a timer
+    ' picks AttachFile in Attach File's dialog.
+    <ThreadStatic> Private Shared Answerer As Timer
+    Private Shared Sub OnUi(body As Action)
+        StartAnswering()
+        If Answerer Is Nothing Then
+            Answerer = New Timer With {.Interval = 200, .Enabled = True}
+            AddHandler Answerer.Tick, AddressOf Answer
+        End If
+        body()
+    End Sub
+
+    Private Shared Sub Answer(sender As Object, e As EventArgs)
+        For Each f As FileAttachment In Application.OpenForms.OfType(Of FileAttachment).ToArray()
+            If f.Visible AndAlso f.Tag Is Nothing Then
+                f.Tag = "seen"      ' picked at the next tick, once the dialog is up
+            ElseIf f.Visible Then
+                f.lstFile.Items.Add(AttachFile)
+                f.btnOk.PerformClick()
+            End If
+        Next
+    End Sub
+
+    Private Shared Function WaitFor(cond As Func(Of Boolean), Optional seconds As Integer = 40) As Boolean
+        Dim t As Date = Now.AddSeconds(seconds)
+        Do Until cond() OrElse Now > t
+            Application.DoEvents() : Threading.Thread.Sleep(50)
+        Loop
+        Return cond()
+    End Function
+
+    Private Shared Function Shown(Of T As Form)() As T
+        Dim f As T = Nothing
+        WaitFor(Function()
+                    f = Application.OpenForms.OfType(Of T).LastOrDefault()
+                    Return f IsNot Nothing
+                End Function, 10)
+        Return f
+    End Function
+
+    Private Shared Sub Sql(text As String, ParamArray values As Object())
+        Using cn As New System.Data.SqlServerCe.SqlCeConnection(CLVar._ConnectionString)
+            cn.Open()
+            Dim cmd = New System.Data.SqlServerCe.SqlCeCommand(text, cn)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ' The rows of a table whose column col holds value.
+    Private Shared Function Rows(table As String, col As String, value As String) As DataRow()
+        Return CLVar.GenTool.DataSetData("select * from " & table).Tables(0).Select().Where(Function(r) r(col).ToString = value).ToArray()
+    End Function
+
+    Private Shared Function Status(subject As String) As String
+        Return Rows("messagehistory", "Subject", subject).Select(Function(r) r("Status").ToString).FirstOrDefault()
+    End Function
+
+    Private Shared Function Count(user As String) As Integer
+        Dim d As String = Box & user.Split("@"c)(1) & "/" & user.Split("@"c)(0) & "/new"
+        Return If(Directory.Exists(d), Directory.GetFiles(d).Length, 0)
+    End Function
+
+    Private Shared Function InBox(user As String, text As String) As Boolean
+        Dim d As String = Box & user.Split("@"c)(1) & "/" & user.Split("@"c)(0) & "/new"
+        Return Directory.Exists(d) AndAlso Directory.GetFiles(d).Any(Function(f) File.ReadAllText(f).Contains(text))
+    End Function
+
+    ' Logs in as the administrator (sysadm/master) with config as described at the top.
+    Private Shared Sub Start(sendMail As Boolean, readMail As Boolean, Optional fresh As Boolean = True)
+        If fresh Then FreshDatabase()
+        Dim login As New Login
+        login.Show()
+        Sql("Update config set UniqueCode=@p0, ServiceType=@p1, SMTPAddress=@p2, SMTPUsername=@p3, SMTPEmail=@p3, SMTPPassword=@p4, emailBlastSupport=@p5, emailReadSupport=@p6, FetchTaskSecond=5",
+            "BLAST0000001", CLVar.GenTool.PasswordEncrypt("3", True), "localhost", "blast@blast.test", "blastpass", If(sendMail, 1, 0), If(readMail, 1, 0))
+        login.txtUserName.Text = "sysadm"
+        login.txtPassword.Text = "master"
+        login.btnLogin.PerformClick()
+        Assert.True(WaitFor(Function() frmGlobalSMSCenter.Visible, 20), "main window not shown")
+        Assert.Equal(CLVar.GeneralToolVersionType.PremiumVersion, CLVar.ToolVersionType)
+    End Sub
+
+    ' Email System > Compose Mail, attach a file, Send Mail queues it (the sender is off).
+    Private Shared Function Compose(subject As String, draft As Boolean) As SendBulkMail
+        frmGlobalSMSCenter.mnuMsgBlastEmail.PerformClick()
+        Shown(Of GlobalBulkEmailCenter)().ToolComposeMail.PerformClick()
+        Dim m As SendBulkMail = Shown(Of SendBulkMail)()
+        AttachFile = Path.Combine(Path.GetTempPath(), "note.txt")
+        File.WriteAllText(AttachFile, "attached " & subject)
+        m.btnAttachment.PerformClick()
+        m.txtTo.Text = "friend@blast.test"
+        m.txtSubject.Text = subject
+        m.txtBody.Text = "Body of " & subject
+        If draft Then m.btnSaveDraft.PerformClick() Else m.btnSendMail.PerformClick()
+        Return m
+    End Function
+
+    <Fact>
+    Public Sub ComposeQueuesMailWithAttachmentAndSavesDraft()
+        OnUi(Sub()
+                 Start(False, False)
+                 Dim s As String = "Queued " & Guid.NewGuid().ToString("N")
+                 Compose(s, False).Close()
+                 Assert.Contains("Message successfully queued", Seen)
+                 Assert.Equal("pending", Status(s))
+                 Assert.Equal("note.txt", Rows("messagefiles", "TransCode", Rows("messagehistory", "Subject", s)(0)("TransCode"))(0)("realFileName"))
+                 s = "Draft " & Guid.NewGuid().ToString("N")
+                 Compose(s, True).Close()
+                 Assert.Equal("Draft", Status(s))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BackgroundSenderDeliversQueuedMailAndMarksItSent()
+        OnUi(Sub()
+                 Start(False, False)
+                 Dim s As String = "Sent " & Guid.NewGuid().ToString("N")
+                 Compose(s, False).Close()
+                 Start(True, False, False)
+                 Assert.True(WaitFor(Function() Status(s) = "success", 60), "not sent")
+                 Assert.True(InBox("friend@blast.test", s), "not in the mailbox")
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ReaderTakesMailIntoInboxReadMailOpensAttachmentAndReplies()
+        OnUi(Sub()
+                 Dim s As String = "Incoming " & Guid.NewGuid().ToString("N")
+                 Using c As New Net.Mail.SmtpClient("localhost", 25) With {.EnableSsl = True, .Credentials = New Net.NetworkCredential("friend@blast.test", "friendpass")},
+                       m As New Net.Mail.MailMessage("friend@blast.test", "blast@blast.test", s, "Hello")
+                     m.Attachments.Add(New Net.Mail.Attachment(New MemoryStream(Text.Encoding.ASCII.GetBytes("report body")), "report.txt"))
+                     c.Send(m)
+                 End Using
+                 Start(False, True)
+                 Assert.True(WaitFor(Function() Status(s) = "success", 60), "not read")
+                 frmGlobalSMSCenter.mnuMsgBlastEmail.PerformClick()
+                 Shown(Of GlobalBulkEmailCenter)().ToolInbox.PerformClick()
+                 Dim box As MailInbox = Shown(Of MailInbox)()
+                 box.btnExecute.PerformClick()
+                 box.grd.SelectedRow = box.grd.Rows.Cast(Of DataGridViewRow).First(Function(r) s.Equals(r.Cells(3).Value)).Index
+                 GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box.grd, {New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)})
+                 Dim read As Read_Mail = Shown(Of Read_Mail)()
+                 Assert.Equal("Hello", read.txtBody.Text.Trim())
+                 WaitFor(Function() read.Panel1.Controls.Count > 0, 10)
+                 read.Panel1.Controls.OfType(Of NorvinixButton).First(Function(b) b.Text = "report.txt").PerformClick()
+                 Assert.Equal("report body", File.ReadAllText(Shown(Of Object_Display)().File2Load))
+                 box.ResendMsg.PerformClick()
+                 Dim reply As SendBulkMail = Shown(Of SendBulkMail)()
+                 Assert.Equal("friend@blast.test", reply.txtTo.Text)
+                 Assert.Equal(s, reply.txtSubject.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OutboxResendsMail()
+        OnUi(Sub()
+                 Start(True, False)
+                 Dim s As String = "Resend " & Guid.NewGuid().ToString("N")
+                 Compose(s, False).Close()
+                 Assert.True(WaitFor(Function() Status(s) = "success", 60), "not sent")
+                 Dim before As Integer = Count("friend@blast.test")
+                 Shown(Of GlobalBulkEmailCenter)().ToolMessageHistory.PerformClick()
+                 Dim box As MailOubox = Shown(Of MailOubox)()
+                 box.btnExecute.PerformClick()
+                 box.grd.SelectedRow = box.grd.Rows.Cast(Of DataGridViewRow).First(Function(r) s.Equals(r.Cells(3).Value)).Index
+                 box.ResendMsg.PerformClick()
+                 Shown(Of SendBulkMail)().btnSendMail.PerformClick()
+                 Assert.True(WaitFor(Function() Count("friend@blast.test") > before AndAlso Status(s) = "success", 60), "not resent")
+                 Assert.Single(Rows("messagehistory", "Subject", s))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ContactUsSends()
+        OnUi(Sub()
+                 Start(False, False)
+                 Dim before As Integer = Count("inbox@support.example")
+                 frmGlobalSMSCenter.mnuContactUs.PerformClick()
+                 Dim f As Contact_Us = Shown(Of Contact_Us)()
+                 f.txtFullName.Text = "Ada Tester"
+                 f.txtTo.Text = "ada@blast.test"
+                 f.txtSubject.SelectedIndex = 4
+                 f.txtBody.Text = "Hello support"
+                 Seen.Clear()
+                 f.btnSend.PerformClick()
+                 Assert.Contains("Thanks, you have submitted your message to the server", Seen)
+                 Assert.True(WaitFor(Function() Count("inbox@support.example") > before, 20))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SystemSetupSmtpTestReportsSuccessAndWrongPassword()
+        OnUi(Sub()
+                 Start(False, False)
+                 frmGlobalSMSCenter.mnuHomeSysSetup.PerformClick()
+                 Dim f As System_Setup = Shown(Of System_Setup)()
+                 Assert.True(WaitFor(Function() f.txtDisplayedEmail.Text <> "" AndAlso f.txtSMPTPassword.Text <> "", 10), "config not loaded")
+                 Seen.Clear()
+                 f.btnTestEmail.PerformClick()
+                 f.txtSMPTPassword.Text = "wrong"
+                 f.btnTestEmail.PerformClick()
+                 Assert.Equal({"Test mail was sent to blast@blast.test", "Test mail was not sent, please check the SMTP settings"}, Seen.ToArray())
+                 f.Close()
+             End Sub)
+    End Sub
+End Class

@@ -1,0 +1,117 @@
+Imports System.Reflection
+
+' The shared pieces of issues 4 and 6 as the main window reaches them: a grid form's fill and row pick,
+' System Setup, LogOff with another user's login, the background tick, an image attachment, and the
+' error table the Error Viewer reads.
+Public Class SharedCodeTests
+    Implements IDisposable
+
+    Private Shared Function Opened(Of T As Form)(ByVal item As ToolStripItem) As T
+        item.PerformClick()
+        Application.DoEvents()
+        Return Application.OpenForms.OfType(Of T).Last()
+    End Function
+
+    ' Raises a protected On<Event> of a control as the user's action would.
+    Private Shared Sub Raise(ByVal c As Object, ByVal name As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In frmGlobalSMSCenter.MdiChildren : f.Dispose() : Next
+        frmGlobalSMSCenter.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub UserGroupsGridShowsRowsAndTheDoubleClickedRowIsUpdated()
+        FreshDatabase()
+        Assert.True(LoginAsAdmin())
+        CLVar.GenTool.ExecuteSQL("insert into applicationgroup (sysID,GroupName,RecordStatus,ReportRight) values (7,'Zulu',0,1)")
+        Dim f = Opened(Of UserGroup)(frmGlobalSMSCenter.mnuHomeSysSecurityGroup)
+        Assert.Equal("Zulu", f.grd.Rows(1).Cells(2).Value)
+        ' A user's double click: the first press picks the cell, the second acts on the row.
+        Dim r = f.grd.GetCellDisplayRectangle(2, 1, False)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, r.X + 3, r.Y + 3, 0)
+        Raise(f.grd, "OnMouseDown", e) : Raise(f.grd, "OnMouseUp", e)
+        Raise(f.grd, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, e.X, e.Y, 0))
+        Assert.Equal("Zulu", f.txtUsername.Text)
+        Assert.Equal("7", f.txtSysID.Text)
+        Assert.Equal(f.btnSave.UpdateCaption, f.btnSave.Text)
+        f.txtUsername.Text = "Yankee"
+        f.btnSave.PerformClick()
+        Assert.Equal("Yankee", Value("select GroupName from applicationgroup where sysID=7"))
+        Assert.Equal("2", Value("select count(*) from applicationgroup"))
+    End Sub
+
+    <Fact>
+    Public Sub SystemSetupShowsTheConfigRowAndSavesAChange()
+        FreshDatabase()
+        Assert.True(LoginAsAdmin())
+        CLVar.GenTool.ExecuteSQL("update config set SMTPAddress='smtp.example.org'")
+        Dim f = Opened(Of System_Setup)(frmGlobalSMSCenter.mnuHomeSysSetup)
+        Assert.Equal("smtp.example.org", f.txtSMPTAddress.Text)
+        f.txtSMPTAddress.Text = "mail.example.org"
+        f.btnSave.PerformClick()
+        Assert.Equal("mail.example.org", Value("select SMTPAddress from config"))
+    End Sub
+
+    ' The login dialog LogOff shows is modal: a UI timer signs in there as LoginAs.
+    Private Shared LoginAs As String, waited As Form
+    Private Shared WithEvents login As New Timer With {.Interval = 150, .Enabled = True}
+    Private Shared Sub login_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles login.Tick
+        Dim x = Application.OpenForms.OfType(Of X_Switch_User).FirstOrDefault()
+        If x Is Nothing OrElse LoginAs = "" Then Return
+        ' The first tick can come before the dialog's modal loop has begun.
+        If x IsNot waited Then waited = x : Return
+        x.txtUserName.Text = LoginAs : x.txtPassword.Text = "master"
+        LoginAs = ""
+        x.btnSwitcher.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub LogOffAsksForALoginAndAnotherUserClosesTheOpenWindows()
+        FreshDatabase()
+        Assert.True(LoginAsAdmin())
+        CLVar.GenTool.ExecuteSQL("insert into applicationusers (sysID,UserName,UserPassword,GroupID,RecordStatus,StaffNames) select 2,'clerk',UserPassword,GroupID,0,'Clerk' from applicationusers where sysID=1")
+        Dim f = Opened(Of UserGroup)(frmGlobalSMSCenter.mnuHomeSysSecurityGroup)
+        LoginAs = "clerk"
+        frmGlobalSMSCenter.mnuHomeLogOut.PerformClick()
+        Assert.Equal("1", Value("select count(*) from audit where Activity='Logged Out' and UserID=1"))
+        Assert.Equal(2, CLVar.UserID)
+        Assert.True(f.IsDisposed, "window left open")
+        Assert.True(frmGlobalSMSCenter.Enabled, "main window left disabled")
+    End Sub
+
+    ' A main window's first tick runs the activation check: a registered copy without this
+    ' computer's activation code is given 10 days' grace.
+    <Fact>
+    Public Sub FirstBackgroundTickRunsTheActivationCheck()
+        FreshDatabase()
+        CLVar.GenTool.ExecuteSQL("update config set smsParty='" & CLVar.GenTool.EncryptSQL("registered").Replace("'", "''") & "'")
+        Dim main As New GlobalSMSCenter
+        Raise(main.Timer4Download, "OnTick", EventArgs.Empty)
+        main.Timer4Download.Enabled = False
+        Assert.Equal("graceperiod", CLVar.GenTool.DecryptSQL(Value("select smsParty from config")))
+        Assert.Equal(Now.Date.AddDays(10), CDate(CLVar.GenTool.DecryptSQL(Value("select SMSQuery from config"))))
+    End Sub
+
+    <Fact>
+    Public Sub AnImageAttachmentOpensInThePhotoViewer()
+        Dim png As String = Path.Combine(Path.GetTempPath(), "attachment.png")
+        Using b As New Bitmap(40, 30) : b.Save(png, Imaging.ImageFormat.Png) : End Using
+        CLVar.GenTool.ViewGlobalObject(png, "Receipt", png, False)
+        Dim p = Application.OpenForms.OfType(Of FrmPhoto).Last()
+        Application.DoEvents()
+        Assert.Equal("Receipt", p.Text)
+        Assert.Equal(New Size(40, 30), p.PictureBox1.Image.Size)
+        p.Dispose()
+    End Sub
+
+    ' What the Error Viewer shows: a failed query is kept in errortable with its statement.
+    <Fact>
+    Public Sub AFailedQueryIsLoggedForTheErrorViewer()
+        FreshDatabase()
+        Assert.Null(CLVar.GenTool.DataSetData("select NoSuchColumn from config"))
+        Assert.Equal("1", Value("select count(*) from errortable where Host_Form like '%select NoSuchColumn from config'"))
+    End Sub
+End Class
