@@ -327,6 +327,7 @@ Partial Public Class NorvinixFunctions
                 If tmcheck <> "" Then
                     Trg1 = UpdateFilePath(Trg1)
                     If Trg1 <> "" Then
+                        Directory.CreateDirectory(Path.GetDirectoryName(Trg1))
                         Base64Decode(Trg1, tmcheck)
                     End If
                 End If

@@ -164,13 +164,14 @@ chking:         If frm.CancelStartedProcess = True Then
         btnContinue.Enabled = False
         btnResend.Enabled = False
 
-        ' Polls every 200 ms for the worker to finish.
+        ' Polls every 200 ms for the blast to finish.
         timeChecker.Interval = 200
         timeChecker.Start()
         IsProcessFinished = False
         Me.Text = "Please wait while system blast your messages"
-        Dim th As New System.Threading.Thread(AddressOf ProceedTheBlast)
-        th.Start()
+        ' The blast runs on the UI thread: it updates this form's controls, which Mono's drawing
+        ' library cannot take from another thread; Docountering's DoEvents keeps the window live.
+        ProceedTheBlast()
     End Sub
     Private Sub StartDirectBlast_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' Cell indexes used in ProceedTheBlast and btnResend_Click follow this column order: 0 SN,

@@ -7,7 +7,7 @@ Public Class resetpassword
             CLVar.cUniqueCode = CLVar.GenTool.SingleValue("Select cUniqueCode from config")
             Dim svc As xsmsblast.mitatiasmsBlast = CLVar.GenTool.MakeSoapLink
             Dim ok As Boolean
-            ok = svc.ResetPassword(CLVar.UniqueCode, CLVar.cUniqueCode, txtemail.Text)
+            ok = svc.ResetPassword(CLVar.UniqueCode, txtemail.Text, CLVar.cUniqueCode)
             If ok = False Then
                 If MessageBox.Show("Are you sure you want to reset your system credential", "Choose either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Exit Sub
                 Dim password As String = CLVar.GenTool.PasswordEncrypt("master") 'Encryption of password

@@ -89,11 +89,15 @@ Module Service
                 Dim code = Store.Scalar("SELECT resellerCode FROM resellers WHERE uniqueCode=@p0 AND webusername=@p1 AND Password=@p2",
                                         s("rUniqueCode"), s("rUsername"), s("rPassword"))
                 If code Is Nothing Then Return "Invalid reseller username or password|0"
+                Dim qty As Long = Val(s("qtyTransfer"))
+                If qty = 0 Then ' no credit moved: points the client (NewClient4Reseller) to this reseller
+                    If Store.Exec("UPDATE clienthistory SET resellerNo=@p1 WHERE UniqueCode=@p0", s("cUniqueCode"), code) = 0 Then Return "This client was not found|0"
+                    Return "The client now uses your reseller account|1"
+                End If
                 If CLng(Store.Scalar("SELECT count(*) FROM clienthistory WHERE UniqueCode=@p0 AND resellerNo=@p1", s("cUniqueCode"), code)) = 0 Then
                     Return "This client is not on your reseller account|0"
                 End If
-                Dim qty As Long = Val(s("qtyTransfer"))
-                If qty <= 0 Then Return "Nothing to transfer|0"
+                If qty < 0 Then Return "Nothing to transfer|0"
                 Dim refused As String = Charge(s("rUniqueCode"), qty, "this transfer")
                 If refused <> "" Then Return refused
                 Store.Exec("UPDATE clienthistory SET smsQty=smsQty+@p1 WHERE UniqueCode=@p0", s("cUniqueCode"), qty)

@@ -30,23 +30,6 @@ Public Class MailTests
         Next
     End Sub
 
-    Private Shared Function WaitFor(cond As Func(Of Boolean), Optional seconds As Integer = 40) As Boolean
-        Dim t As Date = Now.AddSeconds(seconds)
-        Do Until cond() OrElse Now > t
-            Application.DoEvents() : Threading.Thread.Sleep(50)
-        Loop
-        Return cond()
-    End Function
-
-    Private Shared Function Shown(Of T As Form)() As T
-        Dim f As T = Nothing
-        WaitFor(Function()
-                    f = Application.OpenForms.OfType(Of T).LastOrDefault()
-                    Return f IsNot Nothing
-                End Function, 10)
-        Return f
-    End Function
-
     Private Shared Sub Sql(text As String, ParamArray values As Object())
         Using cn As New System.Data.SqlServerCe.SqlCeConnection(CLVar._ConnectionString)
             cn.Open()

@@ -7,18 +7,6 @@
 Public Class ModemTests
     Const Port As String = "/dev/ttyUSB0", Modem As String = "/tmp/gsmmodem/"
 
-    Private Shared Function WaitFor(cond As Func(Of Boolean), Optional seconds As Integer = 60) As Boolean
-        Dim t As Date = Now.AddSeconds(seconds)
-        Do Until cond() OrElse Now > t
-            Application.DoEvents() : Threading.Thread.Sleep(50)
-        Loop
-        Return cond()
-    End Function
-
-    Private Shared Function Shown(Of T As Form)() As T
-        Return Application.OpenForms.OfType(Of T).Last()
-    End Function
-
     Private Shared Function Sent() As String
         Return If(File.Exists(Modem & "sent.txt"), File.ReadAllText(Modem & "sent.txt"), "")
     End Function

@@ -40,6 +40,25 @@ Public Module TestSupport
         CLVar.GenTool.ExecuteSQL("update config set UniqueCode='222222222222', ServiceType='" & CLVar.GenTool.PasswordEncrypt("3", True).Replace("'", "''") & "'")
     End Sub
 
+    ' Runs the UI until cond holds: background work reports through UI timers and worker threads.
+    Public Function WaitFor(ByVal cond As Func(Of Boolean), Optional ByVal seconds As Integer = 60) As Boolean
+        Dim limit As Date = Now.AddSeconds(seconds)
+        Do Until cond() OrElse Now > limit
+            Application.DoEvents() : Threading.Thread.Sleep(50)
+        Loop
+        Return cond()
+    End Function
+
+    ' The newest open form of type T, once it is open.
+    Public Function Shown(Of T As Form)() As T
+        Dim f As T = Nothing
+        WaitFor(Function()
+                    f = Application.OpenForms.OfType(Of T).LastOrDefault()
+                    Return f IsNot Nothing
+                End Function, 10)
+        Return f
+    End Function
+
     Public Function Value(ByVal sql As String) As String
         Return CLVar.GenTool.SingleValue(sql)
     End Function
