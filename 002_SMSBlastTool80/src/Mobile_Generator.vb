@@ -43,7 +43,7 @@ Public Class Mobile_Generator
                     gsm &= rnd.Next(10).ToString
                 Loop
                 If made.Add(gsm) Then
-                    CLVar.GenTool.ExecuteSQL("Insert into generatedmobile (GSM,TransCode,GTransCode,UniqueID) values (" & CLVar.GenTool.addbackslash(gsm, 0, True) & CLVar.GenTool.addbackslash(Transcode, 0, True) & CLVar.GenTool.addbackslash(gsm, 0, True) & CLVar.GenTool.addbackslash(prefix, 0, False) & ")")
+                    CLVar.GenTool.ExecuteWithValues("Insert into generatedmobile (GSM,TransCode,GTransCode,UniqueID) values (@p0,@p1,@p0,@p2)", gsm, Transcode, prefix)
                     If made.Count Mod 100 = 0 Then Me.Text = "Mobile Generator:: " & made.Count & " generated" : Application.DoEvents()
                 End If
             Loop

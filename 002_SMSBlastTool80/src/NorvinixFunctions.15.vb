@@ -28,14 +28,7 @@ Partial Public Class NorvinixFunctions
                             sent = False
                         End If
                     Next
-                    Dim conn As New SqlServerCe.SqlCeConnection(CLVar._ConnectionString)
-                    Dim cmd As New SqlServerCe.SqlCeCommand(If(sent, "Update draft Set Status='success' Where sysID=@sysID", "Update draft Set SendAttempt=SendAttempt+1,Status='fail' Where sysID=@sysID"), conn)
-                    cmd.Parameters.AddWithValue("@sysID", draftRow("sysID").ToString)
-                    conn.Open()
-                    cmd.ExecuteNonQuery()
-                    cmd.Dispose()
-                    conn.Close()
-                    conn.Dispose()
+                    ExecuteWithValues(If(sent, "Update draft Set Status='success' Where sysID=@p0", "Update draft Set SendAttempt=SendAttempt+1,Status='fail' Where sysID=@p0"), draftRow("sysID").ToString)
                 Next
             Catch ex As Exception
                 GrabError(ex.Message, "BlastViaPhone")
@@ -96,6 +89,17 @@ Partial Public Class NorvinixFunctions
     ''' Collapses each run of spaces, tabs and line breaks to one space and trims the ends, so that
     ''' "  VOTE" & vbCrLf & "A" starts with the code "VOTE A".
     ''' </summary>
+    ' Runs one statement on the program's database with its values as parameters @p0, @p1, ...
+    Friend Function ExecuteWithValues(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+        Using conn As New SqlServerCe.SqlCeConnection(CLVar._ConnectionString), cmd As New SqlServerCe.SqlCeCommand(sql, conn)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            conn.Open()
+            Return cmd.ExecuteNonQuery()
+        End Using
+    End Function
+
     Public Function reformatinboxmsg(ByVal msg As String) As String
         Return System.Text.RegularExpressions.Regex.Replace(msg, "\s+", " ").Trim
     End Function

@@ -9,7 +9,10 @@ Public Class Save_Preview
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         If grdAddress.RowCount < 1 Then Exit Sub
         If MessageBox.Show("Are you sure you want to save " & grdAddress.RowCount & " contact(s) into the address book", "Choose either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Exit Sub
-        Dim groups As New Dictionary(Of String, String)
+        Dim groups As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+        For Each g As DataRow In CLVar.GenTool.DataSetData("select GroupName,TransCode from addressgroup").Tables(0).Rows
+            groups(g(0).ToString) = g(1).ToString
+        Next
         Dim saved As Integer = 0
         Try
             With CLVar.GenTool
@@ -19,21 +22,17 @@ Public Class Save_Preview
                     If mobile = "" Then Continue For
                     Dim gName As String = Trim(CStr(c(6).Value))
                     If Not groups.ContainsKey(gName) Then
-                        Dim gCode As String = .getSingleValue("select TransCode from addressgroup where GroupName=" & .addbackslash(gName, 0, False))
-                        If gCode = "" Then
-                            gCode = .GenerateRNDCode(True, True) & .GenerateUniqueCode() & .GenerateRNDCode(True, True)
-                            .ExecuteDatabase("Insert Into AddressGroup (IsPublic,GroupName,UserID,TransCode) VALUES (" & GStatus & "," & .addbackslash(gName, 0, True) & CLVar.UserID & "," & .addbackslash(gCode, 0, False) & ")", False)
-                            .SaveInTempTable("AddressGroup", 1, gCode, "")
-                        End If
+                        Dim gCode As String = .GenerateRNDCode(True, True) & .GenerateUniqueCode() & .GenerateRNDCode(True, True)
+                        .ExecuteWithValues("Insert Into AddressGroup (IsPublic,GroupName,UserID,TransCode) VALUES (@p0,@p1,@p2,@p3)", GStatus, gName, CLVar.UserID, gCode)
+                        .SaveInTempTable("AddressGroup", 1, gCode, "")
                         groups(gName) = gCode
                     End If
+                    ' A DOB is stored as the address book stores it, yyyy-MM-dd; one that isn't a date as NULL.
                     Dim dob As String = Trim(CStr(c(7).Value))
-                    dob = IIf(IsDate(dob), .addbackslash(dob, 2, False), "NULL")
+                    Dim dobValue As Object = If(IsDate(dob), CObj(Format(CDate(dob), "yyyy-MM-dd")), DBNull.Value)
                     Dim tCode As String = .GenerateRNDCode(True, True) & .GenerateUniqueCode() & .GenerateRNDCode(True, True)
-                    If .ExecuteDatabase("Insert into addressbook (Surname,Othernames,Mobile,EmailAddress,GeneralNote,GroupID,DOB,UserID,TransCode) values (" & _
-                        .addbackslash(CStr(c(1).Value), 0, True) & .addbackslash(CStr(c(2).Value), 0, True) & .addbackslash(mobile, 0, True) & _
-                        .addbackslash(CStr(c(4).Value), 0, True) & .addbackslash(CStr(c(5).Value), 0, True) & .addbackslash(groups(gName), 0, True) & _
-                        dob & "," & CLVar.UserID & "," & .addbackslash(tCode, 0, False) & ")", False) Then
+                    If .ExecuteWithValues("Insert into addressbook (Surname,Othernames,Mobile,EmailAddress,GeneralNote,GroupID,DOB,UserID,TransCode) values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8)", _
+                        CStr(c(1).Value), CStr(c(2).Value), mobile, CStr(c(4).Value), CStr(c(5).Value), groups(gName), dobValue, CLVar.UserID, tCode) = 1 Then
                         .SaveInTempTable("addressbook", 1, tCode, "")
                         saved += 1
                     End If
