@@ -45,7 +45,7 @@ Public Class Send_Recharge_Card
                     Exit Sub
                 End If
             End If
-            If Not CLVar.SystemConfigRight Then CLVar.GenTool.ExecuteSQL("Update applicationusers set QtySent=QtySent-" & CLVar.Qty2Send.ToString & " where sysID=" & CLVar.UserID.ToString)
+            If Not CLVar.SystemConfigRight Then CLVar.GenTool.ExecuteWithValues("Update applicationusers set QtySent=QtySent-@p0 where sysID=@p1", CLVar.Qty2Send, CLVar.UserID)
             Dim TransID As String = CLVar.GenTool.GenerateRNDCode(True, True) & CLVar.GenTool.GenerateUID() & CLVar.GenTool.GenerateUniqueCode()
             For Each m As String() In msgs
                 CLVar.GenTool.GoSaveDraftMsg(m(1), m(0), txtName.Text, "pending", CLVar.GenTool.GenerateRNDCode(True, True) & CLVar.GenTool.GenerateUniqueCode() & CLVar.GenTool.GenerateUID(), "", "Text", TransID, ReportLocation)
