@@ -17,10 +17,16 @@ Public Module TestSupport
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f IsNot MoreVariables.frmGlobalSMSCenter Then f.Close()
         Next
-        MoreVariables.frmGlobalSMSCenter.Hide()
+        Dim main As GlobalSMSCenter = MoreVariables.frmGlobalSMSCenter
+        main.Hide()
+        ' The background tick waits while the database is made again: its activation check ends the
+        ' program when it finds no config row.
+        Dim ticking As Boolean = main.Timer4Download.Enabled
+        main.Timer4Download.Enabled = False
         Dim db As String = Path.Combine(Application.StartupPath, "xsmsblaster1.sdf")
         If File.Exists(db) Then File.Delete(db)
         CLVar.GenTool.setRealConnectionString()
+        main.Timer4Download.Enabled = ticking
     End Sub
 
     ' Logs in as the administrator through the program's own login form.
