@@ -9,7 +9,7 @@ fi
 bash tests/gsmmodem.sh
 bash tests/mariadb.sh
 bash tests/mailserver.sh
-pkill -f SmsWebService.exe; rm -f out/SmsWebService.db
+pkill -f "mono SmsWebService.exe"; rm -f out/SmsWebService.db
 (cd out && nohup mono SmsWebService.exe 8089 > /tmp/smswebservice.log 2>&1 &)
 cd out
 export MONO_IOMAP=all
@@ -19,5 +19,6 @@ failed=$(grep -oE 'failed="[0-9]+"' results.xml | head -1 | grep -oE '[0-9]+')
 errors=$(grep -oE 'errors="[0-9]+"' results.xml | head -1 | grep -oE '[0-9]+')
 skipped=$(grep -oE 'skipped="[0-9]+"' results.xml | head -1 | grep -oE '[0-9]+')
 total=${total:-0}; failed=$((${failed:-1} + ${errors:-0})); skipped=${skipped:-0}
-echo "$((total - failed - skipped)) passed, $failed failed"
+passed=$((total - failed - skipped)); [ "$passed" -lt 0 ] && passed=0
+echo "$passed passed, $failed failed"
 [ "$failed" = "0" ] && [ "$total" != "0" ]
