@@ -379,7 +379,7 @@ Public Class BackupRestore
             If Me.AutoBackUp Then
                 MakeUp(False)
                 If Not System.IO.Directory.Exists(CLVar.BackupFolderPaths(0)) Then
-                    Me.Dispose()
+                    Me.Close()
                     Exit Sub
                 End If
                 Me._BackupPath = CLVar.BackupFolderPaths(0) & "\" & Now.DayOfWeek.ToString & "\smsblasttool7.cyc"
@@ -394,14 +394,14 @@ Public Class BackupRestore
                         CLVar.GrabError(pp.Message, Me.Text)
                     End Try
                 Next
-                Me.Dispose()
+                Me.Close()
             End If
         Catch ex As Exception
             If Not Me.AutoBackUp Then
                 MessageBox.Show("Error Occured Please Try Again", "Connection Error", _
                             MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
-            Me.Dispose()
+            Me.Close()
         End Try
     End Sub
 
@@ -464,7 +464,7 @@ Public Class BackupRestore
     Private Sub CompleteBackup()
         Try
             If Not (System.IO.File.Exists(GetRealPath)) Then
-                Me.Dispose()
+                Me.Close()
                 Exit Sub
             End If
             For g As Integer = 1 To CLVar.BackupFolderPaths.Length - 1

@@ -984,7 +984,8 @@ Public Property LeaveImage() As Image
                 GoSave()
             End If
             If _ButtonType = ActionButton.CloseForm Then
-                _frm.Dispose()
+                ' A form is closed, not disposed: Mono re-enables the windows a modal dialog disabled only on close.
+                If TypeOf _frm Is Form Then CType(_frm, Form).Close() Else _frm.Dispose()
             End If
             If _ButtonType = ActionButton.DeleteRecord Then
                 GoDelete()

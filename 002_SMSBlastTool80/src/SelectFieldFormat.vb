@@ -10,7 +10,7 @@ Public Class SelectFieldFormat
     End Property
 
     Private Sub Select_Field_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If _grdFormat Is Nothing Then Dispose() : Exit Sub
+        If _grdFormat Is Nothing Then Close() : Exit Sub
         Dim i, x As Int16
         ' Drops the designer's fixed names so only this grid's headers are listed.
         ChkField.Items.Clear()
@@ -40,7 +40,7 @@ Public Class SelectFieldFormat
                     x += 1
                 End If
             Next
-            Dispose()
+            Close()
         Catch ex As Exception
             MessageBox.Show("Error Occured, cannot continue", "Error!!!")
         End Try

@@ -20,7 +20,7 @@ Public Class ServerConnection
             Exit Sub
         End If
         CLVar.Backup2Server = True
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub NorvinixButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NorvinixButton4.Click

@@ -22,7 +22,7 @@ Public Class SetSummary
         'Fill the grid with the column headers of the report grid
         '*******************************************
         If _grdFormat Is Nothing Then
-            Me.Dispose()
+            Me.Close()
             Return
         End If
         Dim RI, CI As Int16
@@ -105,7 +105,7 @@ Public Class SetSummary
                 ' summing can be listed here.
                 _grdFormat.Rows(_grdFormat.RowCount - 1).Cells(CI).Value = Format(Val(_grdFormat.Rows(_grdFormat.RowCount - 1).Cells(CI).Value), "0,0.00")
             Next
-            Me.Dispose()
+            Me.Close()
         Catch ex As Exception
             MessageBox.Show("Error Occured, cannot continue", "Error!!!")
         End Try

@@ -163,18 +163,18 @@ Public Class WebRegistration
                     x.lblDOB.Text = dptDOB.Text
                     x.LblPasswordHint.Text = txtpasswordHint.Text
 
-                    ' A new registration shows the summary modally before disposing. Account
+                    ' A new registration shows the summary modally before closing. Account
                     ' movement shows it modeless as an MDI child, so it stays open after this form
-                    ' is disposed.
+                    ' is closed.
                     If Not _IsAccountMovement Then
                         x.ShowDialog(Me)
                         _IsSuccessful = True
-                        Dispose()
+                        Close()
                     Else
                         x.Show()
                         x.MdiParent = frmGlobalSMSCenter
                         _IsSuccessful = True
-                        Dispose()
+                        Close()
                     End If
 
                 Else

@@ -63,12 +63,12 @@ Public Class XActivation
         ' The match is an exact string comparison on the raw text, so case or stray spaces make it
         ' fail.
         If CLVar.GenTool.getActivationCode(My.Computer.Name & NewCodePlusQ) = txtActivationCode.Text Then
-            ' The flag is cleared before Dispose so that closing does not end the application.
+            ' The flag is cleared before Close so that closing does not end the application.
             CLVar.DontAskClose = False
             Dim sql As String = "Update config set ActivationCode='" & txtActivationCode.Text.Replace("'", "''") & "',smsParty='" & CLVar.GenTool.EncryptSQL("registered") & "'"
             CLVar.GenTool.ExecuteSQL(sql)
             MessageBox.Show("Software activated successfully,thanks for your patronage", "Software Activated")
-            Dispose()
+            Close()
         Else
             CLVar.DontAskClose = True
             MessageBox.Show("Wrong Activation Code", "Wrong!!!")

@@ -65,6 +65,6 @@ Public Class X_Switch_User
         If QuitIfNotCorrect Then
             QuitAtSpot = False
         End If
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class

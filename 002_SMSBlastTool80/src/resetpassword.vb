@@ -19,7 +19,7 @@ Public Class resetpassword
                 Dim sql As String = "Update applicationusers SET RecordStatus=0,Username='sysadm',Userpassword=" & CLVar.GenTool.addbackslash(password, 0, False) & " Where Username=" & CLVar.GenTool.addbackslash(username, 0, False)
                 If CLVar.GenTool.ExecuteSQL(sql) Then
                     MessageBox.Show("Reset was successful, username: sysadm, password: master", "success")
-                    Me.Dispose()
+                    Me.Close()
                 Else
                     MessageBox.Show("Reset was not successful", "Fail")
                 End If

@@ -27,4 +27,37 @@ Public Class LoginTests
         Assert.Equal("1", Value("select count(*) from audit where Activity like 'Wrong Password On Login X%sysadm'"))
         f.Dispose()
     End Sub
+
+    ' Reset Password and Forgotten Web Password are modal dialogs of the Log In window: each ends with
+    ' the Log In window taking input again. A UI timer works the open dialog as the user would.
+    <Fact>
+    Public Sub TheLoginWindowIsEnabledAfterItsDialogs()
+        FreshDatabase()
+        Answer = DialogResult.Yes
+        Dim f As New Login
+        f.Show()
+        Dim waited As Form = Nothing
+        Dim t As New Timer With {.Interval = 150, .Enabled = True}
+        AddHandler t.Tick, Sub()
+                               Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso (TypeOf x Is resetpassword OrElse TypeOf x Is ForgottenWebPassword))
+                               If d Is Nothing Then Return
+                               ' The first tick can come before the dialog's modal loop has begun.
+                               If d IsNot waited Then waited = d : Return
+                               t.Stop() ' the message boxes run their own loops
+                               If TypeOf d Is resetpassword Then
+                                   CType(d, resetpassword).txtemail.Text = "nobody@acme.example"
+                                   CType(d, resetpassword).btnresetPassword.PerformClick()
+                               Else
+                                   CType(d, ForgottenWebPassword).NorvinixButton2.PerformClick()
+                               End If
+                               t.Start()
+                           End Sub
+        For Each link In {f.lnkResetPassword, f.lnkForgottenWebPassword}
+            AddressBookTests.Raise(link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link.Links(0)))
+            Assert.True(f.Enabled, link.Name & " left the Log In window disabled")
+        Next
+        t.Dispose()
+        Assert.Contains("Reset was successful, username: sysadm, password: master", Seen)
+        f.Dispose()
+    End Sub
 End Class

@@ -17,10 +17,20 @@ Public Class WebServiceTests
         f.txtUsername.Text = user : f.txtPassword.Text = "secret1" : f.txtReTypePassword.Text = "secret1"
         f.txtCompName.Text = "Acme" : f.txtContactPhone.Text = "08031234567" : f.txtContactEmail.Text = user & "@acme.example"
         f.txtpasswordHint.Text = "pet" : f.dptDOB.Text = "1980-05-04"
-        CloseDialogs = True
+        ' The registration slip is closed with its own Close button; the main window takes input again.
+        Dim slip As Print_Preview = Nothing
+        Dim t As New Timer With {.Interval = 150, .Enabled = True}
+        AddHandler t.Tick, Sub()
+                               Dim p = Application.OpenForms.OfType(Of Print_Preview).FirstOrDefault(Function(x) x.Visible)
+                               If p Is Nothing Then Return
+                               If p IsNot slip Then slip = p : Return ' its modal loop begins after this tick
+                               p.NorvinixButton1.PerformClick()
+                           End Sub
         f.btnUpload.PerformClick()
-        CloseDialogs = False
+        t.Dispose()
         Assert.True(f.IsDisposed, String.Join("; ", Seen))
+        Assert.NotNull(slip)
+        Assert.True(MoreVariables.frmGlobalSMSCenter.Enabled, "main window left disabled")
         Return user
     End Function
 
@@ -62,7 +72,6 @@ Public Class WebServiceTests
     <Fact>
     Public Sub RegisterThenModifyTheWebAccount()
         Dim user = Registered()
-        Assert.Contains("form:Print_Preview", Seen)
         Assert.Equal(user, Value("select WebUserName from config"))
         Assert.Equal(CLVar.UniqueCode, Value("select UniqueCode from config"))
         Assert.NotEqual("111111111111", CLVar.UniqueCode)
