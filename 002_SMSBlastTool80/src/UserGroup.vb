@@ -30,7 +30,7 @@ Public Class UserGroup
     ''' </summary>
     Sub GenSysID()
 higher:
-        Dim xStrSysId As String = Microsoft.VisualBasic.Left(CLVar.GenTool.GenerateUniqueCode(), 6)
+        Dim xStrSysId As String = Microsoft.VisualBasic.Right(CLVar.GenTool.GenerateUniqueCode(), 6)
         ' Retries with a fresh code until no row has this sysID, with no retry limit.
         If CLVar.GenTool.HasRows("Select sysID from applicationgroup where sysID=" & Val(xStrSysId)) = True Then GoTo higher Else txtSysID.Text = xStrSysId
     End Sub

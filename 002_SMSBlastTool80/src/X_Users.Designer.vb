@@ -465,7 +465,7 @@ Partial Class X_Users
         Me.btnSave.Method2InvokeAfterInsert = ""
         Me.btnSave.Method2InvokeAfterUpdate = ""
         Me.btnSave.Method2InvokeOnDelete = ""
-        Me.btnSave.Method2InvokeOnInsert = ""
+        Me.btnSave.Method2InvokeOnInsert = "GenSysID"
         Me.btnSave.Method2InvokeOnUpdate = ""
         Me.btnSave.Name = "btnSave"
         Me.btnSave.ProcessStatus = ""

@@ -38,7 +38,7 @@ Public Class X_Users
 
     Public Sub GenSysID()
 lbkRecheckGenBookRef:
-        Dim xText As String = Microsoft.VisualBasic.Left(CLVar.GenTool.GenerateUniqueCode, 6)
+        Dim xText As String = Microsoft.VisualBasic.Right(CLVar.GenTool.GenerateUniqueCode, 6)
         ' Draws a new code until no account holds this sysID. Val reads only the leading digits of
         ' the six characters.
         If CLVar.GenTool.HasRows("Select sysID from applicationusers where sysID=" & Val(xText)) = True Then GoTo lbkRecheckGenBookRef

@@ -12,20 +12,20 @@ Public Class UserTests
         Return f.IsDisposed
     End Function
 
-    ' As the administrator: a group "Clerks" with the given right boxes ticked, and user clerk/pw1 in it.
-    Private Shared Sub AddClerk(ParamArray rights As String())
+    ' As the administrator: the group with the given right boxes ticked, and the user (password pw1) in it.
+    Private Shared Sub AddClerk(group As String, user As String, ParamArray rights As String())
         Dim g = AddressBookTests.Open(Of UserGroup)(Main.mnuHomeSysSecurityGroup)
-        g.txtUsername.Text = "Clerks"
+        g.txtUsername.Text = group
         For Each c In g.GroupBox1.Controls.OfType(Of CheckBox)()
             c.Checked = rights.Contains(CStr(c.Tag))
         Next
         g.btnSave.PerformClick()
         g.Dispose()
         Dim u = AddressBookTests.Open(Of X_Users)(Main.mnuHomeSysSecurity)
-        u.txtUsername.Text = "clerk"
+        u.txtUsername.Text = user
         u.txtPassword.Text = "pw1"
         u.NorvinixTextBox4.Text = "Clerk One"
-        u.cboClass.Text = "Clerks"
+        u.cboClass.Text = group
         u.btnSave.PerformClick()
         u.Dispose()
     End Sub
@@ -33,7 +33,7 @@ Public Class UserTests
     <Fact>
     Public Sub GroupAndUserSavedAndUserGetsGroupRights()
         FreshDatabase() : LoginAsAdmin()
-        AddClerk("SaveRight", "ReportRight")
+        AddClerk("Clerks", "clerk", "SaveRight", "ReportRight")
         Assert.Equal("1|0", Value("select SaveRight || '|' || SystemAdministrator from applicationgroup where GroupName='Clerks'"))
         Assert.Equal("Clerks", Value("select GroupName from applicationusers, applicationgroup where GroupID=applicationgroup.sysID and UserName='clerk'"))
         Assert.True(LoginAs("clerk", "pw1"))
@@ -44,6 +44,17 @@ Public Class UserTests
         Assert.Equal("clerk", n.grd.Rows(0).Cells(2).Value)
         Assert.False(n.btnDelete.Enabled)
         n.Dispose()
+    End Sub
+
+    ' Issue 15: each new group and user draws a sysID of its own (a second group hung, a second user was refused).
+    <Fact>
+    Public Sub SecondGroupAndSecondUserAreSaved()
+        FreshDatabase() : LoginAsAdmin()
+        AddClerk("Viewers", "clerk1", "ReportRight")
+        AddClerk("Operators", "clerk2", "SaveRight")
+        Assert.Equal("3|3", Value("select (select count(*) from applicationgroup) || '|' || (select count(*) from applicationusers where sysID<>0)"))
+        Assert.True(LoginAs("clerk2", "pw1"))
+        Assert.True(CLVar.SaveRight)
     End Sub
 
     <Fact>
@@ -76,7 +87,7 @@ Public Class UserTests
     <Fact>
     Public Sub UserWithoutSaveRightIsRefused()
         FreshDatabase() : LoginAsAdmin()
-        AddClerk("ReportRight")
+        AddClerk("Clerks", "clerk", "ReportRight")
         LoginAs("clerk", "pw1") : Seen.Clear()
         Dim f = AddressBookTests.NewBook("Smith:08031111111")
         Assert.Contains("You don't have save priviledge", Seen)
