@@ -58,7 +58,7 @@ Public Class MailInbox
             SMSBulk.txtBcc.Text = grd.Rows(grd.SelectedRow).Cells(6).Value
             SMSBulk.cboPriority.SelectedIndex = 3
             ' Val turns a non-numeric sysID into 0.
-            SMSBulk.UpdateStatement = " Where sysID=" & Val(grd.Rows(grd.SelectedRow).Cells(0).Value)
+            SMSBulk.UpdateStatement = " Where sysID=" & Val(grd.Rows(grd.SelectedRow).Cells(1).Value)
             SMSBulk.txtStatus.Text = "Pending"
             SMSBulk.MdiParent = frmGlobalSMSCenter
             SMSBulk.Show()
@@ -107,7 +107,6 @@ Public Class MailInbox
             SMSBulk.txtCC.Text = grd.Rows(grd.SelectedRow).Cells(5).Value
             SMSBulk.txtBcc.Text = grd.Rows(grd.SelectedRow).Cells(6).Value
             SMSBulk.cboPriority.SelectedIndex = 3
-            SMSBulk.UpdateStatement = " Where sysID=" & Val(grd.Rows(grd.SelectedRow).Cells(0).Value)
             SMSBulk.txtStatus.Text = "Pending"
             SMSBulk.MdiParent = frmGlobalSMSCenter
             SMSBulk.Show()

@@ -8,9 +8,9 @@ Public Class MailOubox
     End Sub
     Dim Whc As String = ""
     ''' <summary>
-    ''' Column order is load-bearing: the menu handlers read cells 0 and 2–7 by index (sysID,
-    ''' Message, Subject, Recipient, CarbonCopy, BlindCarbonCopy, Priority). Reordering these
-    ''' columns breaks resend and delete.
+    ''' Column order is load-bearing: the menu handlers read cells 1–7 by index (sysID,
+    ''' Message, Subject, Recipient, CarbonCopy, BlindCarbonCopy, Priority); the grid writes the
+    ''' row number into cell 0. Reordering these columns breaks resend and delete.
     ''' </summary>
     Dim SQLM As String = "select sysID as [SN],sysID,Message,Subject,Recipient,CarbonCopy,BlindCarbonCopy,Priority, dateCreated , timeCreated,Status,transcode  from messagehistory where MsgType='outbox' "
     Private Sub btnExecute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExecute.Click
@@ -56,8 +56,7 @@ Public Class MailOubox
                 grd.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.DisplayedCells
             End If
             Me.Text = "Message Display ::: (" & grd.RowCount & " )"
-            ' Column 0 duplicates sysID, but it is the one the handlers read, so it is hidden
-            ' rather than removed.
+            ' Column 0 holds the grid's row number, so it is hidden rather than removed.
             grd.Columns(0).Visible = False
         Catch ex As Exception
         End Try
@@ -88,7 +87,7 @@ Public Class MailOubox
             ' The stored priority is used directly as the list index. Val gives 0 for non-numeric
             ' text.
             SendBulk.cboPriority.SelectedIndex = Val(grd.Rows(grd.SelectedRow).Cells(7).Value)
-            SendBulk.UpdateStatement = " Where sysID=" & Val(grd.Rows(grd.SelectedRow).Cells(0).Value)
+            SendBulk.UpdateStatement = " Where sysID=" & Val(grd.Rows(grd.SelectedRow).Cells(1).Value)
             SendBulk.txtStatus.Text = "Pending"
             SendBulk.Show()
         Catch ex As Exception
@@ -99,7 +98,7 @@ Public Class MailOubox
 
     Private Sub DeleteMsg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteMsg.Click
         If grd.ColumnCount = 0 Then Exit Sub
-        Dim sn As String = grd.Rows(grd.SelectedRow).Cells(0).Value
+        Dim sn As String = grd.Rows(grd.SelectedRow).Cells(1).Value
         Try
             If MessageBox.Show("Are you sure you want to delete the current message ", "Choose either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Exit Sub
             CLVar.GenTool.ExecuteSQL("Delete  from messagehistory where sysID=" & Val(sn))
@@ -115,7 +114,7 @@ Public Class MailOubox
     Private Sub ResendAndDeleteCurrentMessageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResendAndDeleteCurrentMsg.Click
         Try
             If grd.ColumnCount = 0 Then Exit Sub
-            Dim sn As String = grd.Rows(grd.SelectedRow).Cells(0).Value
+            Dim sn As String = grd.Rows(grd.SelectedRow).Cells(1).Value
             If MessageBox.Show("Are you sure you want to resend the message ", "Choose either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Exit Sub
             Dim SendBulk As New SendBulkMail
             ' The row is deleted first. Its fields are still copied below because the grid is not
@@ -127,7 +126,6 @@ Public Class MailOubox
             SendBulk.txtCC.Text = grd.Rows(grd.SelectedRow).Cells(5).Value
             SendBulk.txtBcc.Text = grd.Rows(grd.SelectedRow).Cells(6).Value
             SendBulk.cboPriority.SelectedIndex = Val(grd.Rows(grd.SelectedRow).Cells(7).Value)
-            SendBulk.UpdateStatement = " Where sysID=" & Val(grd.Rows(grd.SelectedRow).Cells(0).Value)
             SendBulk.txtStatus.Text = "pending"
             SendBulk.Show()
         Catch ex As Exception

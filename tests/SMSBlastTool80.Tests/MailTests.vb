@@ -145,22 +145,76 @@ Public Class MailTests
              End Sub)
     End Sub
 
+    ' Picks the grid row whose Subject is subject, as a click on it does.
+    Private Shared Sub Pick(grd As NorvinixGridView, subject As String)
+        grd.SelectedRow = grd.Rows.Cast(Of DataGridViewRow).First(Function(r) subject.Equals(r.Cells(3).Value)).Index
+    End Sub
+
+    Private Shared Sub SendShown()
+        Dim m As SendBulkMail = Shown(Of SendBulkMail)()
+        m.btnSendMail.PerformClick()
+        m.Close()
+    End Sub
+
+    ' Mail of the other box comes first, so sysIDs differ from the grid's row numbers.
     <Fact>
-    Public Sub OutboxResendsMail()
+    Public Sub OutboxResendDeleteAndResendAndDeleteActOnTheChosenRow()
         OnUi(Sub()
                  Start(True, False)
-                 Dim s As String = "Resend " & Guid.NewGuid().ToString("N")
-                 Compose(s, False).Close()
-                 Assert.True(WaitFor(Function() Status(s) = "success", 60), "not sent")
+                 Sql("insert into messagehistory (Message,Subject,Recipient,MsgType,Status,TransCode) values ('Hi','Received','friend@blast.test','inbox','success','IN1')")
+                 Dim s As String() = {"A", "B", "C"}.Select(Function(x) "Out" & x & " " & Guid.NewGuid().ToString("N")).ToArray()
+                 For Each x As String In s
+                     Compose(x, False).Close()
+                 Next
+                 Assert.True(WaitFor(Function() s.All(Function(x) Status(x) = "success"), 60), "not sent")
                  Dim before As Integer = Count("friend@blast.test")
                  Shown(Of GlobalBulkEmailCenter)().ToolMessageHistory.PerformClick()
                  Dim box As MailOubox = Shown(Of MailOubox)()
                  box.btnExecute.PerformClick()
-                 box.grd.SelectedRow = box.grd.Rows.Cast(Of DataGridViewRow).First(Function(r) s.Equals(r.Cells(3).Value)).Index
+                 Pick(box.grd, s(0))
+                 box.DeleteMsg.PerformClick()
+                 Assert.Empty(Rows("messagehistory", "Subject", s(0)))
+                 Assert.DoesNotContain(box.grd.Rows.Cast(Of DataGridViewRow), Function(r) s(0).Equals(r.Cells(3).Value))
+                 Pick(box.grd, s(1))
                  box.ResendMsg.PerformClick()
-                 Shown(Of SendBulkMail)().btnSendMail.PerformClick()
-                 Assert.True(WaitFor(Function() Count("friend@blast.test") > before AndAlso Status(s) = "success", 60), "not resent")
-                 Assert.Single(Rows("messagehistory", "Subject", s))
+                 SendShown()
+                 Pick(box.grd, s(2))
+                 box.ResendAndDeleteCurrentMsg.PerformClick()
+                 SendShown()
+                 Assert.True(WaitFor(Function() Count("friend@blast.test") >= before + 2 AndAlso Status(s(1)) = "success" AndAlso Status(s(2)) = "success", 60), "not resent")
+                 Assert.Single(Rows("messagehistory", "Subject", s(1)))
+                 Assert.Single(Rows("messagehistory", "Subject", s(2)))
+                 Assert.Equal("inbox", Rows("messagehistory", "Subject", "Received").Single()("MsgType"))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InboxReplyDeleteAndResendAndDeleteActOnTheChosenRow()
+        OnUi(Sub()
+                 Start(True, False)
+                 Sql("insert into messagehistory (Message,Subject,Recipient,MsgType,Status,TransCode) values ('Hi','Sent','friend@blast.test','outbox','success','OUT1')")
+                 Dim s As String() = {"A", "B", "C"}.Select(Function(x) "In" & x & " " & Guid.NewGuid().ToString("N")).ToArray()
+                 For Each x As String In s
+                     Sql("insert into messagehistory (Message,Subject,Recipient,CarbonCopy,MsgType,Status,TransCode) values ('Hello',@p0,'friend@blast.test','','inbox','success',@p0)", x)
+                 Next
+                 Dim before As Integer = Count("friend@blast.test")
+                 frmGlobalSMSCenter.mnuMsgBlastEmail.PerformClick()
+                 Shown(Of GlobalBulkEmailCenter)().ToolInbox.PerformClick()
+                 Dim box As MailInbox = Shown(Of MailInbox)()
+                 box.btnExecute.PerformClick()
+                 Pick(box.grd, s(0))
+                 box.DeleteMsg.PerformClick()
+                 Assert.Empty(Rows("messagehistory", "Subject", s(0)))
+                 Pick(box.grd, s(1))
+                 box.ResendMsg.PerformClick()
+                 SendShown()
+                 Pick(box.grd, s(2))
+                 box.ResendAndDeleteCurrentMsg.PerformClick()
+                 SendShown()
+                 Assert.True(WaitFor(Function() Count("friend@blast.test") >= before + 2 AndAlso Status(s(1)) = "success" AndAlso Status(s(2)) = "success", 60), "not resent")
+                 Assert.Single(Rows("messagehistory", "Subject", s(1)))
+                 Assert.Equal("outbox", Rows("messagehistory", "Subject", s(2)).Single()("MsgType"))
+                 Assert.Single(Rows("messagehistory", "Subject", "Sent"))
              End Sub)
     End Sub
 
