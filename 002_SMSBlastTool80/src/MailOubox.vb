@@ -88,6 +88,7 @@ Public Class MailOubox
             ' text.
             SendBulk.cboPriority.SelectedIndex = Val(grd.Rows(grd.SelectedRow).Cells(7).Value)
             SendBulk.UpdateStatement = " Where sysID=" & Val(grd.Rows(grd.SelectedRow).Cells(1).Value)
+            SendBulk.txtTransCode.Text = grd.Rows(grd.SelectedRow).Cells(11).Value
             SendBulk.txtStatus.Text = "Pending"
             SendBulk.Show()
         Catch ex As Exception

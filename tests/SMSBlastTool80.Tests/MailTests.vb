@@ -182,7 +182,7 @@ Public Class MailTests
                  box.ResendAndDeleteCurrentMsg.PerformClick()
                  SendShown()
                  Assert.True(WaitFor(Function() Count("friend@blast.test") >= before + 2 AndAlso Status(s(1)) = "success" AndAlso Status(s(2)) = "success", 60), "not resent")
-                 Assert.Single(Rows("messagehistory", "Subject", s(1)))
+                 Assert.Single(Rows("messagefiles", "TransCode", Rows("messagehistory", "Subject", s(1)).Single()("TransCode")))
                  Assert.Single(Rows("messagehistory", "Subject", s(2)))
                  Assert.Equal("inbox", Rows("messagehistory", "Subject", "Received").Single()("MsgType"))
              End Sub)
