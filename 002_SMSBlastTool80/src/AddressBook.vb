@@ -51,6 +51,8 @@ Public Class AddressBook
         End If
         If MessageBox.Show("Are you sure you want to delete this record", "Choose either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Return
         If GenTool.ExecuteDatabase("Delete  from AddressGroup where transCode=" & GenTool.addbackslash(transCode, 0, False), False) Then
+            GenTool.ExecuteWithValues("Insert into uploadtable(TableName,DbType,dbUID,ExtraSQL) select 'addressbook',3,TransCode,'' from addressbook where GroupID=@p0", transCode)
+            GenTool.ExecuteWithValues("Delete from addressbook where GroupID=@p0", transCode)
             GenTool.CreateAuditHistory(" Address Group Name ::: " & txtGroup.Text & " :::Deleted!")
             MessageBox.Show("Records Deleted Successfully", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
             GenTool.SaveInTempTable("AddressGroup", 3, transCode, "")

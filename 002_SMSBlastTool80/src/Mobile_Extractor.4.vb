@@ -162,7 +162,7 @@ Partial Public Class Mobile_Extractor
                            "Values (" & _
                            CLVar.GenTool.addbackslash(grdText.Rows(i).Cells(1).Value, 0, True) & _
                            CLVar.GenTool.addbackslash(grdText.Rows(i).Cells(2).Value, 0, True) & _
-                           CLVar.GenTool.addbackslash(grdText.Rows(i).Cells(4).Value, 0, True) & _
+                           CLVar.GenTool.addbackslash(CLVar.GenTool.GenerateRNDCode(True, True) & CLVar.GenTool.GenerateUniqueCode() & CLVar.GenTool.GenerateRNDCode(True, True), 0, True) & _
                            CLVar.GenTool.addbackslash(grdText.Rows(i).Cells(4).Value, 0, True) & _
                            CLVar.UserID & ")")
                     Call CLVar.GenTool.ExecuteDatabase(sql, False)

@@ -230,10 +230,10 @@ Partial Public Class NorvinixFunctions
                 End If
             End If
         Next
-        If Microsoft.VisualBasic.Left(InvalidList.Trim, 1) = "," Then
-            InvalidList = Mid(InvalidList, 2, Len(InvalidList) - 1)
+        If Microsoft.VisualBasic.Left(MobileList.Trim, 1) = "," Then
+            MobileList = Mid(MobileList, 2, Len(MobileList) - 1)
         End If
-        Return InvalidList & "**||**" & MobileList
+        Return MobileList & "**||**" & InvalidList
     End Function
 
     Private Function AddComm(ByVal sx As String) As String

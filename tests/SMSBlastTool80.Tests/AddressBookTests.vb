@@ -62,6 +62,19 @@ Public Class AddressBookTests
         f.Dispose()
     End Sub
 
+    ' Deleting a group that has contacts clears them, each queued for the sync as Empty Group does.
+    <Fact>
+    Public Sub DeletingAGroupClearsItsContacts()
+        FreshDatabase() : LoginAsAdmin()
+        Dim f = NewBook("Smith:08031111111", "Jones:08032222222")
+        Dim codes = Value("select group_concat(TransCode) from addressbook")
+        PickGroup(f, "Friends")
+        f.btnDeleteGroup.PerformClick()
+        Assert.Equal("0", Value("select count(*) from addressbook"))
+        Assert.Equal(codes, Value("select group_concat(dbUID) from uploadtable where TableName='addressbook' and DbType=3 and ExtraSQL=''"))
+        f.Dispose()
+    End Sub
+
     <Fact>
     Public Sub ContactsSaveRefuseDuplicateUpdateSearchDelete()
         FreshDatabase() : LoginAsAdmin() : Seen.Clear()

@@ -114,4 +114,28 @@ Public Class SharedCodeTests
         Assert.Null(CLVar.GenTool.DataSetData("select NoSuchColumn from config"))
         Assert.Equal("1", Value("select count(*) from errortable where Host_Form like '%select NoSuchColumn from config'"))
     End Sub
+
+    ' Bulk SMS Via Internet with the numbers checked (C24; every send form checks them the same way):
+    ' the incorrect ones are named, No keeps the correct ones only, and those are what is sent.
+    <Fact>
+    Public Sub BulkSmsNamesTheIncorrectNumbersAndNoKeepsTheCorrectOnes()
+        WebServiceTests.Registered()
+        WebServiceTests.GiveCredit(5) ' the test pays for the message
+        Dim f = WebServiceTests.Opened(Of Send_SMS)()
+        f.txtmobile.Text = "2348031111111,2348032222222,08033333333" : f.txtmsg.Text = "Hello" : f.txtName.Text = "Acme"
+        f.chkFormatWithZip.Checked = False
+        Answer = DialogResult.No ' No to the incorrect numbers, then No to going on
+        Seen.Clear()
+        f.btnDirectSMSBlast.PerformClick()
+        Assert.StartsWith("You have 2 incorrect mobile number(s)" & vbNewLine & "They are" & vbNewLine & "2348031111111,2348032222222" & vbNewLine, Seen(0))
+        Assert.Equal("08033333333", f.txtmobile.Text)
+        Answer = DialogResult.Yes
+        f.btnDirectSMSBlast.PerformClick()
+        Dim b = Shown(Of StartDirectBlast)()
+        Dim n = Seen.Count
+        b.btnContinue.PerformClick()
+        Assert.True(WaitFor(Function() b.btnContinue.Enabled AndAlso Seen.Count > n), "blast did not end")
+        Assert.Equal("08033333333", WebServiceTests.Sent().Rows(0)("Mobile"))
+        WebServiceTests.Cleanup()
+    End Sub
 End Class

@@ -108,7 +108,7 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
-    Public Sub TextFileNumbersFillTheGridAndGoToBulkSms()
+    Public Sub TextFileNumbersFillTheGridAreSavedAndGoToBulkSms()
         Dim f = Open(Of Mobile_Extractor)("insert into addressgroup (GroupName,UserID,TransCode) values ('Friends',1,'G1')")
         PickPath = Path.Combine(Path.GetTempPath(), "numbers.txt")
         File.WriteAllText(PickPath, "08011111111,08022222222" & vbCrLf & "08033333333")
@@ -119,6 +119,8 @@ Public Class ToolsTests
         f.btnFetchText.PerformClick()
         Assert.Equal(3, f.grdText.RowCount)
         Assert.Equal("08033333333", f.grdText.Rows(2).Cells(2).Value)
+        f.btnSaveText.PerformClick() ' each contact in the group with a code of its own
+        Assert.Equal("3", Value("select count(distinct TransCode) from addressbook where GroupID='G1' and TransCode<>'G1'"))
         f.txtTextColName.Text = "2" : f.txtTextZipName.Text = "234"
         f.btnTextBulksms.PerformClick()
         Assert.Equal("08011111111,08022222222,08033333333", Last(Of Send_SMS)().txtmobile.Text)
