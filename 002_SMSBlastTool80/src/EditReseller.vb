@@ -180,8 +180,8 @@ Public Class EditReseller
                 If Trim(xRep.splashScreen) <> "" Then CLVar.GenTool.Base64Decode(Application.StartupPath & "\smssplashA.jpg", xRep.splashScreen)
                 If Trim(xRep.aboutusScreen) <> "" Then CLVar.GenTool.Base64Decode(Application.StartupPath & "\smsaboutusA.jpg", xRep.aboutusScreen)
                 ' Bitmap.FromFile keeps the file open for as long as the image is in use.
-                If IO.File.Exists(Application.StartupPath & "\smsaboutusA.jpg") = True Then PicAboutUS.BackgroundImage = Bitmap.FromFile(Application.StartupPath & "\smsaboutusA.jpg")
-                If IO.File.Exists(Application.StartupPath & "\smssplashA.jpg") = True Then picSplashScreen.BackgroundImage = Bitmap.FromFile(Application.StartupPath & "\smssplashA.jpg")
+                If IO.File.Exists(Application.StartupPath & "/smsaboutusA.jpg") = True Then PicAboutUS.BackgroundImage = Bitmap.FromFile(Application.StartupPath & "/smsaboutusA.jpg")
+                If IO.File.Exists(Application.StartupPath & "/smssplashA.jpg") = True Then picSplashScreen.BackgroundImage = Bitmap.FromFile(Application.StartupPath & "/smssplashA.jpg")
                 goResponse()
             Else
                 MessageBox.Show(xResult, "System Notice")

@@ -12,6 +12,9 @@ Public Class System_Setup
         ' The hidden grd holds the row: a grid made in code keeps no values under Mono.
         grd.CommandText = "Select * from config"
         grd.FillGrid()
+        For Each c In {cboBackupFreq, cboBlastSpeed, cboMaxDigit, cboAbnormalDigit, cboClientVersion, CboUploadSeekTime, cboMailRetryTime, cboSMSBlastTime}
+            c.Refresh_SQL(False, "")
+        Next
         CLVar.GenTool.FillTaggedBox(Me, grd, 0)
     End Sub
 

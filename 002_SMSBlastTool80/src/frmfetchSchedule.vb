@@ -28,7 +28,15 @@ Public Class frmfetchSchedule
     End Sub
     Private Sub ResendMsg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResendMsg.Click
         If grd.RowCount = 0 Then Exit Sub
-
+        Schedule_Message.txtmobile.Text = grd.Rows(grd.SelectedRow).Cells(7).Value
+        Schedule_Message.txtmsg.Text = grd.Rows(grd.SelectedRow).Cells(6).Value
+        CLVar.SendersName = grd.Rows(grd.SelectedRow).Cells(8).Value
+        Schedule_Message.txtName.Text = CLVar.SendersName
+        Schedule_Message.MdiParent = MoreVariables.frmGlobalSMSCenter
+        Schedule_Message.Show()
+        ' The date box takes today again when the form is first shown, so date and time are set after.
+        Schedule_Message.schDate.Text = grd.Rows(grd.SelectedRow).Cells(2).Value
+        Schedule_Message.schTime.Text = grd.Rows(grd.SelectedRow).Cells(3).Value
     End Sub
 
     Private Sub mnuDeleteMessage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDeleteMessage.Click

@@ -18,6 +18,10 @@ Public Class ResellerTests
         f.txtPassword.Text = "rpass1" : f.txtPasswordRetry.Text = "rpass1" : f.txtBankName.Text = "Bank" : f.txtBankBranch.Text = "Main"
         f.txtAccountName.Text = "Resell Co" : f.txtAcountNumber.Text = "0123" : f.txtCurSymbol.Text = "NGN" : f.txtPayNotice.Text = "Pay to the bank"
         For i = 0 To f.grd.RowCount - 1 : f.grd.Rows(i).Cells(1).Value = (5 - i / 5).ToString() : Next
+        ' The splash and About Us pictures, encoded as the form's picture buttons encode a chosen file.
+        Using b As New Bitmap(8, 8), ms As New MemoryStream
+            b.Save(ms, Imaging.ImageFormat.Jpeg) : f.txtSplashScreen.Text = Convert.ToBase64String(ms.ToArray()) : f.txtAboutUS.Text = f.txtSplashScreen.Text
+        End Using
         f.btnUpload.PerformClick()
         Return f
     End Function
@@ -33,8 +37,10 @@ Public Class ResellerTests
 
         Dim m = WebServiceTests.Opened(Of EditReseller)()
         m.txtRellerusername.Text = "r" & CLVar.UniqueCode : m.txtPassword.Text = "rpass1"
-        m.btnDisplay.PerformClick()
+        m.btnDisplay.PerformClick() ' Retrieve shows the downloaded pictures and fills the price grid
         Assert.Equal("Bank", m.txtBankName.Text)
+        Assert.NotNull(m.picSplashScreen.BackgroundImage)
+        Assert.Equal(10, m.grd.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.Cells(1).Value <> ""))
         m.txtCompName.Text = "Resell Two" : m.txtNewPassword.Text = "rpass1" : m.txtRetryNewPassword.Text = "rpass1"
         m.btnUpload.PerformClick()
         Assert.Equal("Your reseller's acount was modified successfully", Seen.Last())
