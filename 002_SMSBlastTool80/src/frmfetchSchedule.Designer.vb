@@ -110,6 +110,7 @@ Partial Class frmfetchSchedule
         Me.NorvinixButton1.InsertOrUpdate = False
         Me.NorvinixButton1.LeaveImage = Nothing
         Me.NorvinixButton1.Location = New System.Drawing.Point(288, 44)
+        Me.NorvinixButton1.frm = Me
         Me.NorvinixButton1.Method2InvokeAfterDelete = ""
         Me.NorvinixButton1.Method2InvokeAfterInsert = "Print_Report"
         Me.NorvinixButton1.Method2InvokeAfterUpdate = ""

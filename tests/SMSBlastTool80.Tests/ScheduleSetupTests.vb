@@ -29,7 +29,8 @@ Public Class ScheduleSetupTests
         Assert.Equal({"08031111111", "Meeting at noon", "Acme", Format(Now.AddDays(1), "yyyy-MM-dd"), "21:30"},
                      {s.txtmobile.Text, s.txtmsg.Text, s.txtName.Text, s.schDate.Text, Format(s.schTime.Value, "HH:mm")})
         e.mnuDeleteMessage.PerformClick() ' the schedule is withdrawn again
-        e.Dispose()
+        e.NorvinixButton1.PerformClick() ' Close
+        Assert.True(e.IsDisposed)
     End Sub
 
     ' Home->System Setup: the SMS defaults' lists are filled, and a changed default is saved.
