@@ -9,8 +9,10 @@ fi
 bash tests/gsmmodem.sh
 bash tests/mariadb.sh
 bash tests/mailserver.sh
+# The stand-in also answers on port 80 the host that Help -> Move Version fixes in the code.
+grep -qE "^127\.0\.0\.1[[:space:]].*[[:space:]]www\.smsvendor\.example([[:space:]]|$)" /etc/hosts || echo "127.0.0.1 www.smsvendor.example" >> /etc/hosts
 pkill -f "mono SmsWebService.exe"; rm -f out/SmsWebService.db
-(cd out && nohup mono SmsWebService.exe 8089 > /tmp/smswebservice.log 2>&1 &)
+(cd out && nohup mono SmsWebService.exe 8089,80 > /tmp/smswebservice.log 2>&1 &)
 cd out
 export MONO_IOMAP=all
 xvfb-run -a mono xunit.console.exe SMSBlastTool80.Tests.dll -parallel none -noshadow -xml ../out/results.xml 2>&1 | tee /tmp/xunit.log | grep -vE "^\s*$"

@@ -36,8 +36,10 @@ Public Class NorvinixWebClient
 
     Public Shared Function StringFromURL(ByVal URL As String) As String
         Try
-            Dim sr As New StreamReader(StreamFromURL(URL))
-            Return sr.ReadToEnd
+            ' Closed when read: under Mono an open reply keeps its connection, and the third call to a host waits out its timeout.
+            Using sr As New StreamReader(StreamFromURL(URL))
+                Return sr.ReadToEnd
+            End Using
         Catch ex As Exception
             Return ""
         End Try

@@ -50,6 +50,8 @@ Public Class VersionConverter
                     registrationWebtrans.txtReTypePassword.Text = y(6).ToString
                     registrationWebtrans.txtReligion.Text = y(7).ToString
                     registrationWebtrans.txtCountry.Text = y(8).ToString
+                    ' Not reset to today when the form is shown (BaseForm.Look4DatePicker).
+                    registrationWebtrans.dptDOB.Initialize2CurrentDate = False
                     registrationWebtrans.dptDOB.Text = y(9).ToString
                     registrationWebtrans.txtpasswordHint.Text = y(10).ToString
                     registrationWebtrans.RouteId = IIf(Val(y(11).ToString) = 0, 1, Val(y(11)))

@@ -174,7 +174,7 @@ Public Class WebRegistration
                         x.Show()
                         x.MdiParent = frmGlobalSMSCenter
                         _IsSuccessful = True
-                        Dispose()
+                        Close()
                     End If
 
                 Else

@@ -5,15 +5,20 @@
 ' Endpoints for tests only (the program never calls them):
 '   POST /test/credit?uniqueCode=..&qty=..[&version=..]  gives the account qty SMS units (and an edition); answers the balance
 '   GET  /test/sent[?uniqueCode=..]                       answers the accepted sends (table outbox) as DataSet XML
+'   POST /test/oldaccount?username=..&password=..&CompanyName=..  places an old-version account (table oldaccounts, columns by name)
 Module Program
     Const SoapNs As String = "http://schemas.xmlsoap.org/soap/envelope/"
 
     Sub Main(ByVal args As String())
         Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
-        Dim port As Integer = If(args.Length > 0, CInt(args(0)), 8089)
+        Dim ports As String() = If(args.Length > 0, args(0), "8089").Split(","c)
+        Dim port As Integer = CInt(ports(0))
         Store.Open(If(args.Length > 1, args(1), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SmsWebService.db")))
         Dim listener As New HttpListener
         listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        For Each p As String In ports.Skip(1)
+            listener.Prefixes.Add("http://www.smsvendor.example:" & CInt(p) & "/")
+        Next
         listener.Start()
         Console.WriteLine("SmsWebService listening on http://127.0.0.1:" & port & "/")
         Do
@@ -39,9 +44,17 @@ Module Program
             Reply(c, If(balance = "", 404, 200), "text/plain", balance)
         ElseIf path = "/test/sent" Then
             Reply(c, 200, "text/xml; charset=utf-8", Service.Sent(q("uniqueCode")))
+        ElseIf path = "/test/oldaccount" AndAlso req.HttpMethod = "POST" Then
+            Service.AddOldAccount(q)
+            Reply(c, 200, "text/plain", "")
         ElseIf path.EndsWith("checkregister.php") OrElse path.EndsWith("activatexmobileoffice.php") Then
             ' Licence calls: registration checks and online activation always refuse.
             Reply(c, 200, "text/plain", "licence++++refused++++No registration or activation is granted by this server")
+        ElseIf path.EndsWith("checkaccountmove.php") OrElse path.EndsWith("EditRecordnet.php") Then
+            ' Help -> Move Version: an old-version account not yet moved, by its login; anything else is refused.
+            Dim rec As String = Service.OldAccount(q("username"), q("password"))
+            Reply(c, 200, "text/plain", If(rec Is Nothing, "move++++refused++++No old-version account waits to be moved with this login",
+                                           "move++++success" & If(path.EndsWith("EditRecordnet.php"), "++++" & rec, "")))
         ElseIf path.EndsWith(".php") Then
             Reply(c, 404, "text/plain", "")
         ElseIf req.HttpMethod = "GET" Then

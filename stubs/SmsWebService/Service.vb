@@ -18,6 +18,10 @@ Module Service
         "paaccountName", "paaccountNumber", "pabankBranch", "pabankName", "pacurrencyName", "paMessage", "ptqty", "ptamt", "showResellerModule",
         "splashScreen", "aboutusScreen"}
 
+    ' Old-version accounts (oldaccounts) in the order VersionConverter reads EditRecordnet's fields
+    ReadOnly OldAccountFields As String() = {"CompanyName", "CompanyAddress", "ContactPerson", "contactEmail", "contactPhone", "username", "password",
+        "contactReligion", "contactCountry", "DOB", "passwordHint", "route", "IsReseller", "resellerNo"}
+
     Function Invoke(ByVal op As String, ByVal p As Dictionary(Of String, XmlElement), ByRef responseMessage As String) As Object
         Dim s = Function(n As String) If(p.ContainsKey(n), p(n).InnerText, "")
         Select Case op
@@ -158,6 +162,7 @@ Module Service
                        "VALUES (@p0, @p1, date('now','localtime'), date('now','localtime'), date('now','localtime'))", uc, NewCode())
             Store.Exec("INSERT INTO clientsubhistory (UniqueCode, cUniqueCode, DateRegistered) SELECT UniqueCode, cUniqueCode, now() FROM clienthistory WHERE UniqueCode=@p0", uc)
             report = "Registration was successful|1"
+            If c("isAccountActivation") = "true" Then Store.Exec("UPDATE oldaccounts SET moved=1 WHERE username=@p0 AND password=@p1", c("netUsername"), c("netPassword"))
         ElseIf Store.Scalar("SELECT UniqueCode FROM clienthistory WHERE UniqueCode=@p0 AND cUniqueCode=@p1", uc, c("cUniqueCode")) Is Nothing Then
             Return Msg("This account was not found on the server|0")
         Else
@@ -284,7 +289,18 @@ Module Service
         Return String.Join(",", done)
     End Function
 
-    ' ---- for tests only (Program.vb: /test/credit, /test/sent) ----
+    ''' <summary>An old-version account not yet moved, its fields joined by "||||"; Nothing when there is none.</summary>
+    Function OldAccount(ByVal user As String, ByVal pw As String) As String
+        Dim a = Store.Row("SELECT " & String.Join(", ", OldAccountFields) & " FROM oldaccounts WHERE username=@p0 AND password=@p1 AND moved=0", user, pw)
+        Return If(a Is Nothing, Nothing, String.Join("||||", a.Values))
+    End Function
+
+    ' ---- for tests only (Program.vb: /test/credit, /test/sent, /test/oldaccount) ----
+    Sub AddOldAccount(ByVal q As Specialized.NameValueCollection)
+        Store.Exec("INSERT INTO oldaccounts (" & String.Join(", ", OldAccountFields) & ") VALUES (" &
+                   String.Join(", ", OldAccountFields.Select(Function(f, i) "@p" & i)) & ")", OldAccountFields.Select(Function(f) q(f)).ToArray())
+    End Sub
+
     Function GiveCredit(ByVal uc As String, ByVal qty As Long, ByVal version As String) As String
         If Store.Exec("UPDATE clienthistory SET smsQty=smsQty+@p1 WHERE UniqueCode=@p0", uc, qty) = 0 Then Return ""
         If version <> "" Then Store.Exec("UPDATE clienthistory SET registeredVersion=@p1 WHERE UniqueCode=@p0", uc, Val(version))

@@ -1,7 +1,8 @@
 ' Stands in for the database of the vendor's SMS web service (see Program.vb for how to start it): a SQLite file
 ' through Debian Mono's Mono.Data.Sqlite, holding the accounts (clienthistory), credit (clienthistory.smsQty),
-' resellers, schedules, routes, updates, the server copies of addressgroup/addressbook and the outbox of
-' accepted sends. now() and datediff() are added for the MySQL-flavoured SQL the program sends.
+' resellers, old-version accounts waiting to be moved (oldaccounts), schedules, routes, updates, the server copies of
+' addressgroup/addressbook and the outbox of accepted sends. now() and datediff() are added for the MySQL-flavoured
+' SQL the program sends.
 Module Store
     Private Db As SqliteConnection
 
@@ -27,6 +28,9 @@ Module Store
         "Othernames text, Mobile text, DOB text, EmailAddress text, GeneralNote text, GroupID text, UserID int, GName text, Status int);" & _
         "CREATE TABLE IF NOT EXISTS outbox (sysID INTEGER PRIMARY KEY, Method text, UniqueCode text, cUniqueCode text, Mobile text, Message text, " & _
         "SenderName text, MsgType text, TransCode text, HostComputer text, Units int, DateSent text);" & _
+        "CREATE TABLE IF NOT EXISTS oldaccounts (CompanyName text, CompanyAddress text, ContactPerson text, contactEmail text, contactPhone text, " & _
+        "username text, password text, contactReligion text, contactCountry text, DOB text, passwordHint text, route int DEFAULT 0, " & _
+        "IsReseller int DEFAULT 0, resellerNo int DEFAULT 0, moved int DEFAULT 0);" & _
         "INSERT OR IGNORE INTO routes VALUES (1, 'Standard route');INSERT OR IGNORE INTO routes VALUES (2, 'Priority route');" & _
         "INSERT OR IGNORE INTO resellers (resellerCode, companyName, ptqty, ptamt, pacurrencyName) VALUES (0, 'SMS web service (local stand-in)', '0,100,500', '2,1.5,1', 'NGN')"
 
