@@ -248,6 +248,11 @@ Module Service
         Else
             report = "Reseller details updated|1"
         End If
+        If r.ContainsKey("ptqty") AndAlso r.ContainsKey("ptamt") Then ' price tiers are kept lowest quantity first, whatever order the form sends
+            Dim qty As String() = r("ptqty").Split(","c), amt As String() = r("ptamt").Split(","c)
+            Dim order = Enumerable.Range(0, Math.Min(qty.Length, amt.Length)).OrderBy(Function(i) Val(qty(i))).ToArray()
+            r("ptqty") = String.Join(",", order.Select(Function(i) qty(i))) : r("ptamt") = String.Join(",", order.Select(Function(i) amt(i)))
+        End If
         If r.ContainsKey("showResellerModule") Then r("showResellerModule") = If(r("showResellerModule").ToLower() = "true" OrElse r("showResellerModule") = "1", "1", "0")
         For Each m As String In ResellerMembers
             If r.ContainsKey(m) AndAlso (m <> "Password" OrElse r(m) <> "") Then Store.Exec("UPDATE resellers SET " & m & "=@p1 WHERE resellerCode=@p0", code, r(m))

@@ -40,7 +40,7 @@ Public Class ResellerTests
         m.btnDisplay.PerformClick() ' Retrieve shows the downloaded pictures and fills the price grid
         Assert.Equal("Bank", m.txtBankName.Text)
         Assert.NotNull(m.picSplashScreen.BackgroundImage)
-        Assert.Equal(10, m.grd.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.Cells(1).Value <> ""))
+        Assert.Equal(Enumerable.Range(0, 10).Select(Function(i) (5 - i / 5).ToString()), m.grd.Rows.Cast(Of DataGridViewRow).Take(10).Select(Function(r) CStr(r.Cells(1).Value))) ' each tier's price in its own row
         m.txtCompName.Text = "Resell Two" : m.txtNewPassword.Text = "rpass1" : m.txtRetryNewPassword.Text = "rpass1"
         m.btnUpload.PerformClick()
         Assert.Equal("Your reseller's acount was modified successfully", Seen.Last())
