@@ -86,9 +86,9 @@ Public Class Account_Information
             H = 0
             If Val(txtSMSAmt.Text) > 100 Then H = (Val(txtSMSAmt.Text) / 100)
             Dim BasedValuedAmount As Single = Val(txtSMSAmt.Text)
-            ' Steps one sms at a time until the cost first goes over the amount. DoEvents keeps
+            ' Steps one sms at a time while one more still fits the amount. DoEvents keeps
             ' the window painting meanwhile.
-            While Val(GoGenerate(H.ToString)) <= BasedValuedAmount
+            While Val(GoGenerate((H + 1).ToString)) <= BasedValuedAmount
                 H += 1
                 Application.DoEvents()
             End While
@@ -135,6 +135,7 @@ Public Class Account_Information
             CboQty.Items.Add(sms(mI).ToString)
         Next
         'this section grid view
+        grd.AllowUserToAddRows = False
         grd.RowCount = cboPriceTab.Items.Count
         For mI As Integer = 0 To cboPriceTab.Items.Count - 1
             ' Only the last row gets an open range. With rqty "0,100,500" and ramt "2,1.5,1", the

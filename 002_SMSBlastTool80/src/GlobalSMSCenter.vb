@@ -425,7 +425,7 @@ Public Class GlobalSMSCenter
             CLVar.NumberReady = CLVar.AutoSwitchTime
             x.QuitIfNotCorrect = True
             x.ShowDialog()
-            TimerAutoSwitch.Enabled = True
+            TimerAutoSwitch.Enabled = CLVar.AutoSwitchTime > 0
         End If
         MouseLocation = System.Windows.Forms.Control.MousePosition.X
 

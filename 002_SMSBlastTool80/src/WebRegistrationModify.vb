@@ -165,14 +165,11 @@ Public Class WebRegistrationModify
                 txtContactPhone.Text = gAccdetails.contactMobile
                 txtManager.Text = gAccdetails.contactPerson
                 dptDOB.Text = gAccdetails.DOB
-                ' The retrieved fields are crossed: the password hint fills the question box and
-                ' the security answer fills the hint box. btnUpload_Click crosses them back the
-                ' same way, so a retrieved record uploads unchanged. Change both places together.
-                ddlsQuestion.Text = gAccdetails.passwordHint
+                ddlsQuestion.Text = gAccdetails.netSecurityNameAsnwer
                 txtReligion.Text = gAccdetails.religion
                 CLVar.ResellerPackage = Val(gAccdetails.resellerNo)
                 chkWebLogin.Checked = IIf(gAccdetails.webAccess = 1, True, False)
-                txtpasswordHint.Text = gAccdetails.netSecurityNameAsnwer
+                txtpasswordHint.Text = gAccdetails.passwordHint
                 GenTool.CreateAuditHistory("Account Retrieved!")
                 lblHoverControl.Text = "Account retrival was successful"
             Else

@@ -1,5 +1,5 @@
 ' Backup and restore, inbox archive, Message Report over draft rows (search, edit, delete, Export To
-' Excel) and Account Details' price calculator. Confirmations are answered Yes.
+' Excel) and Account Details' price tiers and calculators. Confirmations are answered Yes.
 Public Class ReportTests
     Implements IDisposable
 
@@ -82,16 +82,21 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub PriceCalculatorUsesTheTierOfTheQuantity()
+    Public Sub PriceAndAmountCalculatorsUseEveryTierShown()
         ' The price table comes from the web service stand-in (tiers 1-100 at 2, 101-500 at 1.5, above at 1).
         Dim f = Open(Of Account_Information)()
         Dim t = Now.AddSeconds(30)
         Do Until f.grd.RowCount = 3 AndAlso f.btnCalculate.Enabled OrElse Now > t : Application.DoEvents() : Threading.Thread.Sleep(50) : Loop
+        Assert.Equal({"NGN 2", "NGN 1.5", "NGN 1"}, f.grd.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value))
+        Assert.Equal("Above 501", f.grd.Rows(2).Cells(0).Value)
         f.txtCalculate.Text = "250"
         f.btnCalculate.PerformClick()
         Assert.StartsWith("To Purchase 250 sms , you will pay NGN375.00", f.lblResult.Text)
         f.txtCalculate.Text = "600"
         f.btnCalculate.PerformClick()
         Assert.StartsWith("To Purchase 600 sms , you will pay NGN600.00", f.lblResult.Text)
+        f.txtSMSAmt.Text = "300"
+        f.btnSMSAmt.PerformClick()
+        Assert.StartsWith("With NGN300 you can purchase  200 sms", f.lblResult.Text)
     End Sub
 End Class
