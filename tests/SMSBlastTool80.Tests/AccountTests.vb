@@ -1,28 +1,9 @@
-' The web account's Modify Web Account (against the web service stand-in) and the idle lock's Switch
-' User window after a re-login.
+' The idle lock's Switch User window after a re-login.
 Public Class AccountTests
     Implements IDisposable
 
     Public Sub Dispose() Implements IDisposable.Dispose
         WebServiceTests.Cleanup()
-    End Sub
-
-    ' Retrieve then Update keeps the security question and the password hint each in its own place.
-    <Fact>
-    Public Sub ModifyWebAccountKeepsTheQuestionAndTheHint()
-        Dim user = WebServiceTests.Registered()
-        Dim m = WebServiceTests.Opened(Of WebRegistrationModify)()
-        For Each question In {"", "Mother maiden "}
-            m.txtUsername1.Text = user : m.txtPassword1.Text = "secret1"
-            m.btnRetrieve.PerformClick()
-            Assert.True(WaitFor(Function() m.txtCompName.Text = "Acme"), m.lblHoverControl.Text)
-            Assert.Equal("pet", m.txtpasswordHint.Text)
-            Assert.Equal(question, m.ddlsQuestion.Text)
-            m.ddlsQuestion.Text = "Mother maiden "
-            m.txtUsername.Text = user : m.txtPassword.Text = "secret1" : m.txtReTypePassword.Text = "secret1"
-            m.btnUpload.PerformClick()
-            Assert.Equal("Account Updated Succesfully", m.lblHoverControl.Text)
-        Next
     End Sub
 
     ' Home -> LogOff, back in with a security time of a minute; the minute passes idle and the Switch

@@ -76,15 +76,20 @@ Public Class WebServiceTests
         Assert.Equal(CLVar.UniqueCode, Value("select UniqueCode from config"))
         Assert.NotEqual("111111111111", CLVar.UniqueCode)
 
+        ' Retrieve then Update, twice: the security question and the password hint each stay in their own place.
         Dim m = Opened(Of WebRegistrationModify)()
-        m.txtUsername1.Text = user : m.txtPassword1.Text = "secret1"
-        m.btnRetrieve.PerformClick()
-        Assert.True(WaitFor(Function() m.txtCompName.Text = "Acme"), m.lblHoverControl.Text)
-        m.txtCompName.Text = "Acme Two" : m.txtpasswordHint.Text = "pet"
-        m.txtUsername.Text = user : m.txtPassword.Text = "secret2" : m.txtReTypePassword.Text = "secret2"
-        m.btnUpload.PerformClick()
-        Assert.Equal("Account Updated Succesfully", m.lblHoverControl.Text)
-        Assert.Equal("Acme Two", Value("select RegisteredCompanyName from config"))
+        For Each pw In {"secret1", "secret2"}
+            m.txtUsername1.Text = user : m.txtPassword1.Text = pw
+            m.btnRetrieve.PerformClick()
+            Assert.True(WaitFor(Function() m.txtCompName.Text <> ""), m.lblHoverControl.Text)
+            Assert.Equal("pet", m.txtpasswordHint.Text)
+            Assert.Equal(If(pw = "secret1", "", "Mother maiden "), m.ddlsQuestion.Text)
+            m.txtCompName.Text = "Acme Two" : m.ddlsQuestion.Text = "Mother maiden "
+            m.txtUsername.Text = user : m.txtPassword.Text = "secret2" : m.txtReTypePassword.Text = "secret2"
+            Seen.Clear() : m.btnUpload.PerformClick()
+            Assert.Contains("Account Updated Succesfully", Seen) ' the status label follows the hint box's focus
+            Assert.Equal("Acme Two", Value("select RegisteredCompanyName from config"))
+        Next
     End Sub
 
     ' Activate Existing Account on another start, then Help's lost-password forms.
