@@ -57,8 +57,6 @@ Public Class MailInbox
             SMSBulk.txtCC.Text = grd.Rows(grd.SelectedRow).Cells(5).Value
             SMSBulk.txtBcc.Text = grd.Rows(grd.SelectedRow).Cells(6).Value
             SMSBulk.cboPriority.SelectedIndex = 3
-            ' Val turns a non-numeric sysID into 0.
-            SMSBulk.UpdateStatement = " Where sysID=" & Val(grd.Rows(grd.SelectedRow).Cells(1).Value)
             SMSBulk.txtStatus.Text = "Pending"
             SMSBulk.MdiParent = frmGlobalSMSCenter
             SMSBulk.Show()

@@ -84,9 +84,8 @@ Public Class MailOubox
             SendBulk.txtTo.Text = grd.Rows(grd.SelectedRow).Cells(4).Value
             SendBulk.txtCC.Text = grd.Rows(grd.SelectedRow).Cells(5).Value
             SendBulk.txtBcc.Text = grd.Rows(grd.SelectedRow).Cells(6).Value
-            ' The stored priority is used directly as the list index. Val gives 0 for non-numeric
-            ' text.
-            SendBulk.cboPriority.SelectedIndex = Val(grd.Rows(grd.SelectedRow).Cells(7).Value)
+            ' Send Mail stores 5 - the list index; a stored 0 was saved with no priority chosen.
+            SendBulk.cboPriority.SelectedIndex = If(Val(grd.Rows(grd.SelectedRow).Cells(7).Value) = 0, -1, 5 - Val(grd.Rows(grd.SelectedRow).Cells(7).Value))
             SendBulk.UpdateStatement = " Where sysID=" & Val(grd.Rows(grd.SelectedRow).Cells(1).Value)
             SendBulk.txtTransCode.Text = grd.Rows(grd.SelectedRow).Cells(11).Value
             SendBulk.txtStatus.Text = "Pending"
@@ -126,7 +125,7 @@ Public Class MailOubox
             SendBulk.txtTo.Text = grd.Rows(grd.SelectedRow).Cells(4).Value
             SendBulk.txtCC.Text = grd.Rows(grd.SelectedRow).Cells(5).Value
             SendBulk.txtBcc.Text = grd.Rows(grd.SelectedRow).Cells(6).Value
-            SendBulk.cboPriority.SelectedIndex = Val(grd.Rows(grd.SelectedRow).Cells(7).Value)
+            SendBulk.cboPriority.SelectedIndex = If(Val(grd.Rows(grd.SelectedRow).Cells(7).Value) = 0, -1, 5 - Val(grd.Rows(grd.SelectedRow).Cells(7).Value))
             SendBulk.txtStatus.Text = "pending"
             SendBulk.Show()
         Catch ex As Exception

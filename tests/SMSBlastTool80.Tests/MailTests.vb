@@ -75,7 +75,7 @@ Public Class MailTests
     End Sub
 
     ' Email System > Compose Mail, attach a file, Send Mail queues it (the sender is off).
-    Private Shared Function Compose(subject As String, draft As Boolean) As SendBulkMail
+    Private Shared Function Compose(subject As String, draft As Boolean, Optional priority As Integer = -1) As SendBulkMail
         frmGlobalSMSCenter.mnuMsgBlastEmail.PerformClick()
         Shown(Of GlobalBulkEmailCenter)().ToolComposeMail.PerformClick()
         Dim m As SendBulkMail = Shown(Of SendBulkMail)()
@@ -85,6 +85,7 @@ Public Class MailTests
         m.txtTo.Text = "friend@blast.test"
         m.txtSubject.Text = subject
         m.txtBody.Text = "Body of " & subject
+        If priority >= 0 Then m.cboPriority.SelectedIndex = priority
         If draft Then m.btnSaveDraft.PerformClick() Else m.btnSendMail.PerformClick()
         Return m
     End Function
@@ -156,15 +157,16 @@ Public Class MailTests
         m.Close()
     End Sub
 
-    ' Mail of the other box comes first, so sysIDs differ from the grid's row numbers.
+    ' Mail of the other box comes first, so sysIDs differ from the grid's row numbers. B goes out
+    ' Very High and C High; a resend keeps each priority, and a stored 0 (none chosen) resends too.
     <Fact>
     Public Sub OutboxResendDeleteAndResendAndDeleteActOnTheChosenRow()
         OnUi(Sub()
                  Start(True, False)
                  Sql("insert into messagehistory (Message,Subject,Recipient,MsgType,Status,TransCode) values ('Hi','Received','friend@blast.test','inbox','success','IN1')")
                  Dim s As String() = {"A", "B", "C"}.Select(Function(x) "Out" & x & " " & Guid.NewGuid().ToString("N")).ToArray()
-                 For Each x As String In s
-                     Compose(x, False).Close()
+                 For i As Integer = 0 To 2
+                     Compose(s(i), False, i - 1).Close()
                  Next
                  Assert.True(WaitFor(Function() s.All(Function(x) Status(x) = "success"), 60), "not sent")
                  Dim before As Integer = Count("friend@blast.test")
@@ -184,6 +186,14 @@ Public Class MailTests
                  Assert.True(WaitFor(Function() Count("friend@blast.test") >= before + 2 AndAlso Status(s(1)) = "success" AndAlso Status(s(2)) = "success", 60), "not resent")
                  Assert.Single(Rows("messagefiles", "TransCode", Rows("messagehistory", "Subject", s(1)).Single()("TransCode")))
                  Assert.Single(Rows("messagehistory", "Subject", s(2)))
+                 Assert.Equal({5, 4}, {s(1), s(2)}.Select(Function(x) CInt(Rows("messagehistory", "Subject", x).Single()("Priority"))))
+                 Sql("update messagehistory set Priority=0 where Subject=@p0", s(1))
+                 box.btnExecute.PerformClick()
+                 Pick(box.grd, s(1))
+                 box.ResendMsg.PerformClick()
+                 Dim again As SendBulkMail = Shown(Of SendBulkMail)()
+                 Assert.Equal(-1, again.cboPriority.SelectedIndex)
+                 again.Close()
                  Assert.Equal("inbox", Rows("messagehistory", "Subject", "Received").Single()("MsgType"))
              End Sub)
     End Sub
@@ -212,7 +222,8 @@ Public Class MailTests
                  box.ResendAndDeleteCurrentMsg.PerformClick()
                  SendShown()
                  Assert.True(WaitFor(Function() Count("friend@blast.test") >= before + 2 AndAlso Status(s(1)) = "success" AndAlso Status(s(2)) = "success", 60), "not resent")
-                 Assert.Single(Rows("messagehistory", "Subject", s(1)))
+                 Assert.Equal({"inbox", "outbox"}, Rows("messagehistory", "Subject", s(1)).Select(Function(r) r("MsgType").ToString).OrderBy(Function(x) x))
+                 Assert.Equal("inbox", Rows("messagehistory", "TransCode", s(1)).Single()("MsgType"))
                  Assert.Equal("outbox", Rows("messagehistory", "Subject", s(2)).Single()("MsgType"))
                  Assert.Single(Rows("messagehistory", "Subject", "Sent"))
              End Sub)
