@@ -24,7 +24,7 @@ Public Class MobileDisplayer
 
             For mType As Long = 0 To grd.RowCount() - 1
 
-                ' Only the last row gets no comma. With RowCount 4, rows 1 to 3 give "a,b,c" with
+                ' Only the last row gets no comma. With RowCount 3, rows 0 to 2 give "a,b,c" with
                 ' no trailing comma.
                 If mType = grd.RowCount() - 1 Then
                     ' Cell 1 is the number column, since every query selects sysID first.

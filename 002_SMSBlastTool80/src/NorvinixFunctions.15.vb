@@ -85,10 +85,6 @@ Partial Public Class NorvinixFunctions
         GoSaveDraftMsg(Message, Mobile, senderName, "pending", GenerateRNDCode(True, True) & GenerateUniqueCode(), portName, "Text", GenerateUniqueCode() & GenerateRNDCode(True, True), location)
     End Sub
 
-    ''' <summary>
-    ''' Collapses each run of spaces, tabs and line breaks to one space and trims the ends, so that
-    ''' "  VOTE" & vbCrLf & "A" starts with the code "VOTE A".
-    ''' </summary>
     ' Runs one statement on the program's database with its values as parameters @p0, @p1, ...
     Friend Function ExecuteWithValues(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
         Using conn As New SqlServerCe.SqlCeConnection(CLVar._ConnectionString), cmd As New SqlServerCe.SqlCeCommand(sql, conn)
@@ -100,6 +96,10 @@ Partial Public Class NorvinixFunctions
         End Using
     End Function
 
+    ''' <summary>
+    ''' Collapses each run of spaces, tabs and line breaks to one space and trims the ends, so that
+    ''' "  VOTE" & vbCrLf & "A" starts with the code "VOTE A".
+    ''' </summary>
     Public Function reformatinboxmsg(ByVal msg As String) As String
         Return System.Text.RegularExpressions.Regex.Replace(msg, "\s+", " ").Trim
     End Function
