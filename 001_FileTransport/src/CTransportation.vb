@@ -25,7 +25,11 @@ Public Class CTransportation
                     ' Delete is reached only if the copy succeeded.
                     File.Delete((startFolder + "\") & FileName)
                 Catch ex As System.Exception
-
+                    ' The updater runs unattended after the main window closes, so no message is
+                    ' shown: the run ends with a failure code and the file stays in newversion\
+                    ' to be applied by the next run.
+                    Environment.ExitCode = 1
+                    Exit For
                 End Try
             Next
         Catch ex As System.Exception
