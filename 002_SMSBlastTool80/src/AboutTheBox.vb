@@ -9,9 +9,11 @@ Public Class AboutTheBox
         If File.Exists(CLVar.GlobalSettingsFolder & "/smsaboutus.jpg") = True Then
             Try
 
-                ' A load failure is swallowed and the designer background stays. FromFile keeps
-                ' the image file locked while this image is in use.
-                Me.BackgroundImage = System.Drawing.Image.FromFile(CLVar.GlobalSettingsFolder & "/smsaboutus.jpg")
+                ' A load failure is swallowed and the designer background stays. The image is
+                ' copied so the file is closed and unlocked as soon as it has been read.
+                Using img As System.Drawing.Image = System.Drawing.Image.FromFile(CLVar.GlobalSettingsFolder & "/smsaboutus.jpg")
+                    Me.BackgroundImage = New System.Drawing.Bitmap(img)
+                End Using
                 Me.BackgroundImageLayout = ImageLayout.Stretch
             Catch ex As Exception
 
