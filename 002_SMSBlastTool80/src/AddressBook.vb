@@ -148,7 +148,7 @@ Public Class AddressBook
                 End If
                 If GenTool.ExecuteDatabase("Delete from addressbook where GroupID=" & GenTool.addbackslash(txtGruopID.Text, 0, False), False) Then
                     If nosRecord <> 0 Then GenTool.CreateAuditHistory("Deleted " & nosRecord.ToString & " contact(s) from " & cboUser.Text)
-                    Dim fields() As String = delData.Split(",")
+                    Dim fields() As String = delData.Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries)
                     Prg.Text = "Cleaing up the system...please wait"
                     Application.DoEvents()
                     For a As Long = 0 To fields.Length - 1
@@ -164,6 +164,8 @@ Public Class AddressBook
                 MessageBox.Show("You have not selected the group you want to empty", "Choose Group Name")
             End If
         Catch ex As Exception
+            CLVar.GrabError(ex.Message, Me.Text & ":::btnEmptyGroup")
+            MessageBox.Show("Group empty failed", "failed")
         Finally
             ' Finally runs on every exit, including the Exit Sub after a No answer, so the
             ' progress window is always disposed.
