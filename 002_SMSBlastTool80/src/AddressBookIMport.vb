@@ -202,8 +202,8 @@ Public Class AddressBookIMport
                     CompleteSQL(" AND " & " DOB=" & CLVar.GenTool.addbackslash(dtV.Value.Date, 2, False) & " Order By Surname")
                 ElseIf CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_MSSQL _
                 OrElse CLVar._TypeOfDatabase = CLVar.DataBaseTypes.SQL_Server_Compact_Edition Then
-                    CompleteSQL(" AND " & " convert(varchar, DOB, 101)=convert(varchar, " _
-                                & dtV.Value.Date & ", 101)  Order By Surname")
+                    CompleteSQL(" AND " & " DOB='" _
+                                & Format(dtV.Value.Date, "yyyy-MM-dd") & "'  Order By Surname")
                 Else
                     CompleteSQL(" AND " & " format(DOB,'yyyy-mm-dd')='" _
                                 & (Format(dtV.Value.Date, "yyyy-MM-dd")) & "'  Order By Surname")
@@ -217,8 +217,8 @@ Public Class AddressBookIMport
                                 & " Order By Surname")
                 ElseIf CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_MSSQL _
            OrElse CLVar._TypeOfDatabase = CLVar.DataBaseTypes.SQL_Server_Compact_Edition Then
-                    CompleteSQL("  AND " & " convert(varchar, DOB, 101)=convert(varchar, " _
-                                & dtV.Value.Date & ", 101) AND GroupID=" & CLVar.GenTool.addbackslash(txtGruopID.Text, 0, False) _
+                    CompleteSQL("  AND " & " DOB='" _
+                                & Format(dtV.Value.Date, "yyyy-MM-dd") & "' AND GroupID=" & CLVar.GenTool.addbackslash(txtGruopID.Text, 0, False) _
                                 & " Order By Surname")
                 Else
                     CompleteSQL("  AND " & " format(DOB,'yyyy-mm-dd')='" _
@@ -228,7 +228,8 @@ Public Class AddressBookIMport
             End If
 
         Catch ex As Exception
-
+            CLVar.GrabError(ex.Message, Text)
+            MessageBox.Show("Error occured please try again", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
