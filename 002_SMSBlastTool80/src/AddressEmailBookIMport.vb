@@ -23,7 +23,7 @@ Public Class AddressEmailBookIMport
                 cboStaffName.Refresh_SQL(False, "")
             End If
         Catch ex As Exception
-
+            MessageBox.Show("Error occured please try again", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -80,10 +80,10 @@ Public Class AddressEmailBookIMport
             Dim sb As New StringBuilder
             ' Joins the EmailAddress cell (column 2) of every row into one comma list, dropping
             ' empty pieces. For example, rows "a@x,b@y" and "c@z" give "a@x,b@y,c@z". A cell whose
-            ' Value is Nothing throws on ToString and ends in the Catch.
+            ' Value is Nothing, such as the uncommitted new row, is skipped.
             For i As Integer = 0 To grd.RowCount - 1
 
-                If grd.Rows(i).Cells(2).Value.ToString.Trim <> "" Then
+                If Convert.ToString(grd.Rows(i).Cells(2).Value).Trim <> "" Then
                     Dim spl() As String = grd.Rows(i).Cells(2).Value.ToString.Trim.Split(",")
                     If i = grd.RowCount - 1 Then
                         For k As Short = 0 To spl.Length - 1
@@ -110,12 +110,13 @@ Public Class AddressEmailBookIMport
                 End If
             Next
             ' The caller can set frmw to the composer that receives the recipients. Otherwise a
-            ' new SendBulkMail is created.
+            ' new SendBulkMail is created and shown.
             If frmw Is Nothing Then
                 frmw = New SendBulkMail
+                frmw.Show()
             End If
             Dim frm As SendBulkMail = frmw
-            frm.txtTo.Text = sb.ToString()
+            frm.txtTo.Text = sb.ToString().TrimEnd(","c)
             ' This screen closes only after txtTo has been set.
             Me.Dispose()
         Catch ex As Exception
@@ -132,21 +133,24 @@ Public Class AddressEmailBookIMport
             ' Text that is not a valid date throws here and is ignored, leaving the grid
             ' unchanged.
             dtV.Value = CDate(dptbirthday.Text)
+            Dim dobText As String = dtV.Value.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture)
             If txtGruopID.Text = "" Then
                 If CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC3_5 OrElse CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC5_1 Then
-                    CompleteSQL(" AND  DOB=" & CLVar.GenTool.addbackslash(CStr(dtV.Value.Date), NorvinixFunctions.DBType.DBString, False) & " Order By Surname")
+                    CompleteSQL(" AND  DOB=" & CLVar.GenTool.addbackslash(dobText, NorvinixFunctions.DBType.DBString, False) & " Order By Surname")
                 Else
-                    ' format() is applied to both sides so that only the date part is compared.
-                    CompleteSQL(" AND  format(DOB,'yyyy-mm-dd')=format(" & dtV.Value.Date & "),'yyyy-mm-dd') Order By Surname")
+                    ' format() is applied to DOB so that only the date part is compared.
+                    CompleteSQL(" AND  format(DOB,'yyyy-mm-dd')='" & dobText & "' Order By Surname")
                 End If
             Else
                 If CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC3_5 OrElse CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC5_1 Then
-                    CompleteSQL("  AND   DOB=" & CLVar.GenTool.addbackslash(CStr(dtV.Value.Date), NorvinixFunctions.DBType.DBString, False) & "  AND GroupID=" & CLVar.GenTool.addbackslash(txtGruopID.Text, NorvinixFunctions.DBType.DBNumber, False) & " Order By Surname")
+                    CompleteSQL("  AND   DOB=" & CLVar.GenTool.addbackslash(dobText, NorvinixFunctions.DBType.DBString, False) & "  AND GroupID=" & CLVar.GenTool.addbackslash(txtGruopID.Text, NorvinixFunctions.DBType.DBString, False) & " Order By Surname")
                 Else
-                    CompleteSQL("  AND  format(DOB,'yyyy-mm-dd')=format(" & dtV.Value.Date & "),'yyyy-mm-dd') AND GroupID=" & CLVar.GenTool.addbackslash(txtGruopID.Text, NorvinixFunctions.DBType.DBNumber, False) & " Order By Surname")
+                    CompleteSQL("  AND  format(DOB,'yyyy-mm-dd')='" & dobText & "' AND GroupID=" & CLVar.GenTool.addbackslash(txtGruopID.Text, NorvinixFunctions.DBType.DBString, False) & " Order By Surname")
                 End If
             End If
+        Catch ex As InvalidCastException
         Catch ex As Exception
+            MessageBox.Show("Error occured please try again", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
