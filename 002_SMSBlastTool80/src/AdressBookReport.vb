@@ -26,6 +26,7 @@ Public Class AdressBookReport
         End If
         grd.CommandText = Sql
         grd.FillGrid()
+        Me.Text = "Address Book( " & CStr(grd.RowCount) & " )"
 
     End Sub
     Private Sub AdressBookReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
