@@ -101,6 +101,9 @@ Public Class BackupRestore
                         MyDataAdapter.Fill(MyDataSet.Tables(i))
                         MyDataSet.WriteXml(_BackupPath, System.Data.XmlWriteMode.WriteSchema)
                     Catch ex As Exception
+                        MyDataAdapter.Dispose()
+                        MyConnection.Close()
+                        Return False
                     End Try
                     MyDataSet.Dispose()
                     MyDataAdapter.Dispose()
@@ -124,6 +127,9 @@ Public Class BackupRestore
                         MyDataAdapter.Fill(MyDataSet.Tables(i))
                         MyDataSet.WriteXml(_BackupPath, System.Data.XmlWriteMode.WriteSchema)
                     Catch ex As Exception
+                        MyDataAdapter.Dispose()
+                        MyConnection.Close()
+                        Return False
                     End Try
                     MyDataSet.Dispose()
                     MyDataAdapter.Dispose()
@@ -247,8 +253,11 @@ Public Class BackupRestore
                             If MessageBox.Show("Are you sure you want to cancel this process", "Choose either Yes or No", _
                                            MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
                                 StopDataBaseBackup = False
+                            Else
+                                StopDataBaseBackup = False
+                                CLVar.GenTool.ExecuteTransSetOff("Rollback", NorvinixFunctions.TransType.RollbackTransaction)
+                                Throw New OperationCanceledException("Restore cancelled")
                             End If
-                            CLVar.GenTool.ExecuteTransSetOff("Rollback", NorvinixFunctions.TransType.RollbackTransaction)
 
                         End If
                         If ClearTableFirst And row = 0 Then
@@ -338,6 +347,7 @@ Public Class BackupRestore
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
         End Try
     End Sub
     Private Function WriteBinaryFile() As Boolean
@@ -439,22 +449,33 @@ Public Class BackupRestore
                     Application.DoEvents()
                     Me.Text = "BR Service::: Database backup continues"
                     CLVar.GenTool.CreateAuditHistory("Backup Database")
-                    WriteXMLBakcup()
+                    Dim ServerBacked As Boolean = WriteXMLBakcup()
                     Me.CurrentBar.Style = ProgressBarStyle.Continuous
                     Me.OverallBar.Value = 0
-                    MessageBox.Show("Database Backup was Successful")
+                    If ServerBacked Then
+                        MessageBox.Show("Database Backup was Successful")
+                    Else
+                        MessageBox.Show("Error Occured Please Try Again", "Error", _
+                                     MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    End If
                     Exit Sub
                 End If
                 Me.CurrentBar.Style = ProgressBarStyle.Marquee
                 Application.DoEvents()
                 Me.btnStop.Visible = True
-                WriteXMLBakcup()
-                CompleteBackup()
+                Dim Backed As Boolean = WriteXMLBakcup()
+                If Backed Then CompleteBackup()
                 Me.CurrentBar.Style = ProgressBarStyle.Continuous
                 Me.OverallBar.Value = 0
                 Me.btnStop.Visible = False
-                MessageBox.Show("Database backup was successful")
+                If Backed Then
+                    MessageBox.Show("Database backup was successful")
+                Else
+                    MessageBox.Show("Error Occured Please Try Again", "Error", _
+                                 MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End If
             Catch ex As Exception
+                MessageBox.Show("Error occured please try again", "Error")
             End Try
         Finally
             MakeUp(True)
