@@ -28,6 +28,7 @@ Public Class CheckDuplicate
             DeleteOneByOne.MobileSQL = "Select addressbook.TransCode,Mobile,GroupName,Surname,Othernames from addressbook,addressgroup where addressbook.GroupID=addressgroup.TransCode AND Mobile=" & CLVar.GenTool.addbackslash(CStr(grd.Rows(grd.SelectedRow).Cells(3).Value), 0, False)
             DeleteOneByOne.Show()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -40,10 +41,12 @@ Public Class CheckDuplicate
             DeleteOneByOne.MobileSQL = "Select addressbook.TransCode,Mobile,GroupName,Surname,Othernames from addressbook,addressgroup where addressbook.GroupID=addressgroup.TransCode AND Mobile=" & CLVar.GenTool.addbackslash(CStr(grd.Rows(grd.SelectedRow).Cells(3).Value), 0, False)
             DeleteOneByOne.Show()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
     Private Sub btnDeleteAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteAll.Click
+        btnExecute_Click(sender, e)
         Dim DeleteAll As New DeleteAllDuplicate
         If CkhByGroupName.Checked Then
             DeleteAll.GTransCode = txtGroupID.Text
