@@ -3,9 +3,13 @@ Public Class ClientFileUploadWindow
         Try
             Dim tmpString As String = gentool.getAnyFile("*.*|*.*", False, True)
             Dim selectedFiles As String() = tmpString.Split(","c)
-            ' Items are appended on each browse without clearing, so picking a file twice lists
-            ' and uploads it twice.
-            Me.cchkSelFiles.Items.AddRange(selectedFiles)
+            ' Items are appended on each browse without clearing; a file already listed is not
+            ' added again.
+            For Each selFile As String In selectedFiles
+                If Not Me.cchkSelFiles.Items.Contains(selFile) Then
+                    Me.cchkSelFiles.Items.Add(selFile)
+                End If
+            Next
         Catch ex As Exception
 
         End Try
