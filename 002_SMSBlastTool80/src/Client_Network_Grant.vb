@@ -28,6 +28,7 @@ Public Class Client_Network_Grant
         Dim iret As String = ""
         Dim sys As String = ""
         Dim countSys As Integer = 0
+        Me.Enabled = False
         Try
             Dim i As Integer
             For i = 0 To chkSystem.Items.Count - 1
@@ -41,10 +42,10 @@ Public Class Client_Network_Grant
                         iret = "Insert into mysql.user ( host, user, password, select_priv, insert_priv, update_priv, delete_priv, " & _
                                " create_priv, drop_priv, reload_priv, shutdown_priv, process_priv, " & _
                                " file_priv, grant_priv, references_priv, index_priv, alter_priv , ssl_type, ssl_cipher, x509_issuer, x509_subject) values ( '" & SqlText(sys) & "','" & SqlText(CLVar.LocaldbUsername) & "', PASSWORD('" & SqlText(CLVar.LocaldbPassword) & "'), 'Y', 'Y', 'Y', 'Y', 'Y', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N' ,' ','p','p','p' )"
-                        CLVar.GenTool.ExecuteDatabase(iret, False)
+                        RunGrantSQL(iret)
                         ' Rows written straight into the grant tables take effect only after FLUSH
                         ' PRIVILEGES.
-                        CLVar.GenTool.ExecuteDatabase("flush privileges", False)
+                        RunGrantSQL("flush privileges")
                     End If
                     sys = CLVar.GenTool.getIPAddresses(sys)
                     iret = "SELECT USER from mysql.user where user='" & SqlText(CLVar.LocaldbUsername) & "' and host='" & SqlText(sys) & "'"
@@ -54,8 +55,8 @@ Public Class Client_Network_Grant
                         iret = "Insert into mysql.user ( host, user, password, select_priv, insert_priv, update_priv, delete_priv, " & _
                                " create_priv, drop_priv, reload_priv, shutdown_priv, process_priv, " & _
                                " file_priv, grant_priv, references_priv, index_priv, alter_priv , ssl_type, ssl_cipher, x509_issuer, x509_subject) values ( '" & SqlText(sys) & "','" & SqlText(CLVar.LocaldbUsername) & "', PASSWORD('" & SqlText(CLVar.LocaldbPassword) & "'), 'Y', 'Y', 'Y', 'Y', 'Y', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N' ,' ','p','p','p' )"
-                        CLVar.GenTool.ExecuteDatabase(iret, False)
-                        CLVar.GenTool.ExecuteDatabase("flush privileges", False)
+                        RunGrantSQL(iret)
+                        RunGrantSQL("flush privileges")
                     End If
                     ' sys was overwritten by the address lookup, so the list item is read again.
                     sys = chkSystem.Items(i)
@@ -66,28 +67,30 @@ Public Class Client_Network_Grant
                         iret = "Insert into mysql.user ( host, user, password, select_priv, insert_priv, update_priv, delete_priv, " & _
                               " create_priv, drop_priv, reload_priv, shutdown_priv, process_priv, " & _
                               " file_priv, grant_priv, references_priv, index_priv, alter_priv , ssl_type, ssl_cipher, x509_issuer, x509_subject) values ( '" & SqlText(sys) & "','" & SqlText(CLVar.LocaldbUsername) & "', PASSWORD('" & SqlText(CLVar.LocaldbPassword) & "'), 'Y', 'Y', 'Y', 'Y', 'Y', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N' ,' ','p','p','p' )"
-                        CLVar.GenTool.ExecuteDatabase(iret, False)
-                        CLVar.GenTool.ExecuteDatabase("flush privileges", False)
+                        RunGrantSQL(iret)
+                        RunGrantSQL("flush privileges")
                     End If
                 End If
-                ' Keeps the form painting during a long loop, but also lets other clicks run
-                ' before it ends.
+                ' Keeps the form painting during a long loop; the form is disabled, so no other
+                ' click runs before it ends.
                 Application.DoEvents()
             Next
             ' Runs even when nothing was checked. The localhost row is deleted before the insert
             ' because the host and user pair must be unique.
-            CLVar.GenTool.ExecuteDatabase("delete from mysql.user where user='" & SqlText(CLVar.LocaldbUsername) & "' and host='localhost'", False)
+            RunGrantSQL("delete from mysql.user where user='" & SqlText(CLVar.LocaldbUsername) & "' and host='localhost'")
             iret = "insert into mysql.user ( host, user, password, select_priv, insert_priv, update_priv, delete_priv, " & _
                               " create_priv, drop_priv, reload_priv, shutdown_priv, process_priv, " & _
                               " file_priv, grant_priv, references_priv, index_priv, alter_priv ,Show_db_priv , Super_priv, Create_tmp_table_priv,Lock_tables_priv, Execute_priv, Repl_slave_priv,Repl_client_priv, Create_view_priv, Show_view_priv,Create_routine_priv, Alter_routine_priv, Create_user_priv, Event_priv, Trigger_priv,ssl_type, ssl_cipher, x509_issuer, x509_subject) values ( 'localhost', '" & SqlText(CLVar.LocaldbUsername) & "', PASSWORD('" & SqlText(CLVar.LocaldbPassword) & "'), 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y', 'Y','Y', 'Y', 'Y', 'Y', 'Y','Y','Y','Y','Y','Y','Y','Y','Y','Y','Y','Y','Y','Y','Y' ,' ','p','p','p' )"
-            CLVar.GenTool.ExecuteDatabase(iret, False)
-            CLVar.GenTool.ExecuteDatabase("flush privileges", False)
+            RunGrantSQL(iret)
+            RunGrantSQL("flush privileges")
             ' countSys counts checked machines, not rows inserted; machines that already had all
             ' rows still count.
             MessageBox.Show(countSys.ToString & " system(s) has/have been granted access to server", "Grant process successful", MessageBoxButtons.OK)
             SetCheckUnchecked(False)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Grant process failed", MessageBoxButtons.OK)
+        Finally
+            Me.Enabled = True
         End Try
 
     End Sub
@@ -101,27 +104,30 @@ Public Class Client_Network_Grant
         Dim iret As String = ""
         Dim sys As String = ""
         Dim countSys As Integer = 0
+        Me.Enabled = False
         Try
             Dim i As Integer
             For i = 0 To chkSystem.Items.Count - 1
                 If chkSystem.GetItemChecked(i) Then
                     countSys += 1
                     sys = chkSystem.Items(i)
-                    CLVar.GenTool.ExecuteDatabase("delete from mysql.user where user='" & SqlText(CLVar.LocaldbUsername) & "' and host='" & SqlText(sys) & "'", False)
+                    RunGrantSQL("delete from mysql.user where user='" & SqlText(CLVar.LocaldbUsername) & "' and host='" & SqlText(sys) & "'")
                     sys = CLVar.GenTool.getIPAddresses(sys)
-                    CLVar.GenTool.ExecuteDatabase("delete from mysql.user where user='" & SqlText(CLVar.LocaldbUsername) & "' and host='" & SqlText(sys) & "'", False)
+                    RunGrantSQL("delete from mysql.user where user='" & SqlText(CLVar.LocaldbUsername) & "' and host='" & SqlText(sys) & "'")
                     sys = chkSystem.Items(i)
                     sys = Trim(sys) & Trim(".mshome.net")
-                    CLVar.GenTool.ExecuteDatabase("delete from mysql.user where user='" & SqlText(CLVar.LocaldbUsername) & "' and host='" & SqlText(sys) & "'", False)
+                    RunGrantSQL("delete from mysql.user where user='" & SqlText(CLVar.LocaldbUsername) & "' and host='" & SqlText(sys) & "'")
                     ' One flush covers the three deletes for this machine.
-                    CLVar.GenTool.ExecuteDatabase("flush privileges", False)
+                    RunGrantSQL("flush privileges")
                 End If
                 Application.DoEvents()
             Next
             MessageBox.Show(countSys.ToString & " system(s) has/have been revoked", "Revoke successful", MessageBoxButtons.OK)
             SetCheckUnchecked(False)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Revoke failed", MessageBoxButtons.OK)
+        Finally
+            Me.Enabled = True
         End Try
 
     End Sub
@@ -130,8 +136,8 @@ Public Class Client_Network_Grant
     ''' Grants only the typed name and its ".mshome.net" form; no address lookup is done here.
     ''' </summary>
     Private Sub btnGrant_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGrant.Click
-        ' Only an empty box stops here; spaces alone pass through.
-        If txtSystemName.Text = "" Then Exit Sub
+        ' An empty box or one holding only spaces stops here.
+        If txtSystemName.Text.Trim() = "" Then Exit Sub
         If MessageBox.Show("Are you sure you want to grant access to the system entered", "Choose either Yes or No", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.No Then Exit Sub
         Try
             Dim iret As String = ""
@@ -142,8 +148,8 @@ Public Class Client_Network_Grant
                 iret = "Insert into mysql.user ( host, user, password, select_priv, insert_priv, update_priv, delete_priv, " & _
                        " create_priv, drop_priv, reload_priv, shutdown_priv, process_priv, " & _
                        " file_priv, grant_priv, references_priv, index_priv, alter_priv , ssl_type, ssl_cipher, x509_issuer, x509_subject) values ( '" & SqlText(sys) & "','" & SqlText(CLVar.LocaldbUsername) & "', PASSWORD('" & SqlText(CLVar.LocaldbPassword) & "'), 'Y', 'Y', 'Y', 'Y', 'Y', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N' ,' ','p','p','p' )"
-                CLVar.GenTool.ExecuteDatabase(iret, False)
-                CLVar.GenTool.ExecuteDatabase("flush privileges", False)
+                RunGrantSQL(iret)
+                RunGrantSQL("flush privileges")
             End If
             ' The first row used the text as typed, while this one is trimmed: " PC01 " gives rows
             ' " PC01 " and "PC01.mshome.net".
@@ -153,19 +159,19 @@ Public Class Client_Network_Grant
                 iret = "Insert into mysql.user ( host, user, password, select_priv, insert_priv, update_priv, delete_priv, " & _
                        " create_priv, drop_priv, reload_priv, shutdown_priv, process_priv, " & _
                        " file_priv, grant_priv, references_priv, index_priv, alter_priv , ssl_type, ssl_cipher, x509_issuer, x509_subject) values ( '" & SqlText(sys) & "','" & SqlText(CLVar.LocaldbUsername) & "', PASSWORD('" & SqlText(CLVar.LocaldbPassword) & "'), 'Y', 'Y', 'Y', 'Y', 'Y', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N', 'N' ,' ','p','p','p' )"
-                CLVar.GenTool.ExecuteDatabase(iret, False)
-                CLVar.GenTool.ExecuteDatabase("flush privileges", False)
+                RunGrantSQL(iret)
+                RunGrantSQL("flush privileges")
             End If
             MessageBox.Show("Grant Successful", "Ok")
             txtSystemName.Clear()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Grant failed", MessageBoxButtons.OK)
         End Try
 
     End Sub
 
     ''' <summary>
-    ''' Deletes only the row whose host equals the typed text exactly; ".mshome.net" and address
+    ''' Deletes the row whose host equals the typed text exactly and its ".mshome.net" row; address
     ''' rows for that machine stay.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -174,12 +180,14 @@ Public Class Client_Network_Grant
         Dim sys As String = ""
         Try
             sys = txtSystemName.Text
-            CLVar.GenTool.ExecuteDatabase("delete from mysql.user where user='" & SqlText(CLVar.LocaldbUsername) & "' and host='" & SqlText(sys) & "'", False)
-            CLVar.GenTool.ExecuteDatabase("flush privileges", False)
+            RunGrantSQL("delete from mysql.user where user='" & SqlText(CLVar.LocaldbUsername) & "' and host='" & SqlText(sys) & "'")
+            sys = Trim(sys) & Trim(".mshome.net")
+            RunGrantSQL("delete from mysql.user where user='" & SqlText(CLVar.LocaldbUsername) & "' and host='" & SqlText(sys) & "'")
+            RunGrantSQL("flush privileges")
             MessageBox.Show("System has been revoked", "Revoke successful", MessageBoxButtons.OK)
             txtSystemName.Clear()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Revoke failed", MessageBoxButtons.OK)
         End Try
 
     End Sub
@@ -192,6 +200,12 @@ Public Class Client_Network_Grant
         For i = 0 To chkSystem.Items.Count - 1
             chkSystem.SetItemChecked(i, iret)
         Next
+    End Sub
+
+    'ExecuteDatabase returns False rather than throwing, so a failed statement is raised here for
+    'the handler's Catch to report.
+    Private Sub RunGrantSQL(ByVal sql As String)
+        If Not CLVar.GenTool.ExecuteDatabase(sql, True) Then Throw New Exception(CLVar.GenTool.CommandText)
     End Sub
 
     'Escapes a value for use inside a quoted MySQL string literal.
