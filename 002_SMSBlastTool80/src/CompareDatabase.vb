@@ -60,7 +60,11 @@ Public Class CompareDatabase
                 End If
             Next
             For i = 0 To dbCount1.Length - 1
-                grd.Rows(i).Cells(3).Value = Val(grd.Rows(i).Cells(1).Value.ToString().Replace(",", "")) - Val(grd.Rows(i).Cells(2).Value.ToString().Replace(",", ""))
+                If grd.Rows(i).Cells(2).Value.ToString() = "error!" Then
+                    grd.Rows(i).Cells(3).Value = "error!"
+                Else
+                    grd.Rows(i).Cells(3).Value = Val(grd.Rows(i).Cells(1).Value.ToString().Replace(",", "")) - Val(grd.Rows(i).Cells(2).Value.ToString().Replace(",", ""))
+                End If
             Next
         Catch ex As Exception
             GrabError(ex.Message, Me.Text)
