@@ -16,7 +16,7 @@ Public Class ComplainMessages
 
     End Sub
     Private Sub txtSearchMobile_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtSearchMobile.TextChanged
-        LoadSQL(" AND Mobile=" & CLVar.GenTool.addbackslash(txtSearchMobile.Text, 0, False))
+        btnExecute_Click(Nothing, Nothing)
     End Sub
 
     Private Sub btnExecute_Click(sender As System.Object, e As System.EventArgs) Handles btnExecute.Click
