@@ -23,7 +23,7 @@ Public Class Contact_Us
             MessageBox.Show("You have not entered message body", "Error")
         Else
             If MessageBox.Show("Are you sure you want to continue sending the message", "Choose either yes or no", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Exit Sub
-            Dim msg As String = "Location: " & txtLocation.Text & vbCrLf & " Sender's Name: " & txtFullName.Text & vbCrLf & " Message Body: " & txtBody.Text
+            Dim msg As String = If(txtSubject.SelectedIndex = 0, "Slip Number: ", "Location: ") & txtLocation.Text & vbCrLf & " Sender's Name: " & txtFullName.Text & vbCrLf & " Sender's Email: " & txtTo.Text & vbCrLf & " Contact Reason: " & txtSubject.Text & vbCrLf & " Message Body: " & txtBody.Text
             Dim result As Boolean
             ' Sender and recipient are the same mailbox, and the subject carries CLVar.UniqueCode.
             ' Any False result is reported as a connection failure.
