@@ -68,11 +68,13 @@ Public Class DbNetDownload
 
                 Else
                     PrepareDbRestore(frmW)
+                    ValueSQL = ""
                 End If
             Else
                 ' tblNumber is still 0 at this point, so PrepareDbRestore clears every local
                 ' table, not just those after the saved one.
                 PrepareDbRestore(frmW)
+                ValueSQL = ""
             End If
             ' DownLoadRange is stored as "start=max=tableIndex", for example "1201=5000=3" resumes
             ' table 3 from SysID 1201 up to 5000.
@@ -87,7 +89,7 @@ Public Class DbNetDownload
                 ' This first request only asks the server for the SysID range of the table,
                 ' limited to this account's unique codes.
                 xcnt2store = "Select Max(SysID),Min(SysID) from " & x2NetDB(iVx) & " where sysID>=" & TmpcntID & " AND uniqueCode=" & CLVar.GenTool.addbackslash(CLVar.UniqueCode, 0, False) & "  AND cuniqueCode=" & CLVar.GenTool.addbackslash(CLVar.cUniqueCode, 0, False)
-                CLVar.GenTool.Docountering(frmW.Bar1, frmW.lblCaption, x2LocalDB.Length - 1, tblNumber, "Downloading... " & frmW.grd.Rows(iVx).Cells(0).Value.ToString & ":::")
+                CLVar.GenTool.Docountering(frmW.Bar1, frmW.lblCaption, x2LocalDB.Length - 1, iVx, "Downloading... " & frmW.grd.Rows(iVx).Cells(0).Value.ToString & ":::")
                 Dim dset As DataSet = SoapR.getDataSet(CLVar.UniqueCode, CLVar.GenTool.EncryptSQL(My.Computer.Name) & "|||" & xcnt2store, My.Computer.Name)
                 ' A missing or empty reply ends the whole restore and leaves DownLoadRange as last
                 ' written, so it can be resumed.
@@ -95,7 +97,7 @@ Public Class DbNetDownload
                     MaxContactID = Val(dset.Tables(0).Rows(0).Item(0)) 'this value should be gathered from server
                     MinContactID = Val(dset.Tables(0).Rows(0).Item(1))
                     'Now perform checking of user option
-                    If chkContinue.Checked Then
+                    If refreshOption Then
                         If ValueSQL.Split("=").Length >= 2 AndAlso tblNumber = iVx Then
                             found = True
                         Else
@@ -135,7 +137,7 @@ Public Class DbNetDownload
                         Dim Count001 As Short = 0
                         Do While success = False AndAlso Count001 < 20
                             Count001 = Count001 + 1
-                            dset.Dispose()
+                            If Not dset Is Nothing Then dset.Dispose()
                             frmW.lblCaption.Text = "Querying server,please wait..."
                             Application.DoEvents()
                             dset = SoapR.getDataSet(CLVar.UniqueCode, CLVar.GenTool.EncryptSQL(My.Computer.Name) & "|||" & xcnt2store, My.Computer.Name)
@@ -161,6 +163,9 @@ Public Class DbNetDownload
                         Application.DoEvents()
                         If frmW.StopProcess Then
                             If MessageBox.Show("Do you want to save the current downloaded data to be continued", "Choose either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+                                msg = MinContactID.ToString & "=" & MaxContactID.ToString & "=" & iVx.ToString
+                                CLVar.GenTool.ExecuteSQL("Update config set DownLoadRange='" & msg & "'")
+                                Exit Sub
 
                             Else
                                 Exit Sub
