@@ -33,7 +33,8 @@ Public Class DeleteOnlyDuplicate
             grd.Columns(1).ReadOnly = True
             grd.Columns(2).ReadOnly = True
         Catch ex As Exception
-
+            GrabError(ex.Message, Text)
+            MessageBox.Show("Error occured please try again", "Error", MessageBoxButtons.OK)
         End Try
     End Sub
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
