@@ -37,7 +37,7 @@ Public Class Delete_GSM
 
             ' Val yields 0 when no row matches, and the audit entry is then skipped. This lookup
             ' must run before the delete, while the rows still exist.
-            Dim UniqueID = Val(CLVar.GenTool.getSingleValue("Select sysID  from generatedmobile where UniqueID='" & CboNetworkID.Text.Replace("'", "''") & "'"))
+            Dim UniqueID = Val(CLVar.GenTool.getSingleValue("Select count(sysID)  from generatedmobile where UniqueID='" & CboNetworkID.Text.Replace("'", "''") & "'"))
             Dim deleteSQL = "Delete  from generatedmobile where UniqueID='" & CboNetworkID.Text.Replace("'", "''") & "'"
             CLVar.GenTool.ExecuteSQL(deleteSQL)
 
