@@ -76,6 +76,7 @@ Public Class ErrorViewer
                         MessageBox.Show("Error, the system could not connect to the server", "Please check your internet")
                     End If
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                 Finally
                     ' Runs on every exit, including the Exit Sub paths.
