@@ -11,9 +11,10 @@ Public Class FileAttachment
         Dim szFileName As String = CLVar.GenTool.getAnyFile("*.*|*.*", False, True)
 
         If szFileName = "" Then Exit Sub
-        If lstFile.Items.Contains(szFileName) Then Exit Sub
         ' Each ";"-separated part becomes its own list entry.
-        lstFile.Items.AddRange(szFileName.Split(";"))
+        For Each szPart As String In szFileName.Split(";")
+            If Not lstFile.Items.Contains(szPart) Then lstFile.Items.Add(szPart)
+        Next
 
 
     End Sub
