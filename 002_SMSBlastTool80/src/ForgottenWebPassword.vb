@@ -33,6 +33,7 @@ Public Class ForgottenWebPassword
 
         Catch ex As Exception
             Me.Text = "Connection failed"
+            lblNotice.Text = "Connection failed: " & ex.Message
 
         End Try
 
