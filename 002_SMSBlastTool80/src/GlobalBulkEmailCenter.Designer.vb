@@ -26,7 +26,9 @@ Partial Class GlobalBulkEmailCenter
         Me.ToolMessageHistory = New System.Windows.Forms.ToolStripButton
         Me.ToolClose = New System.Windows.Forms.ToolStripButton
         Me.ClockI = New System.Windows.Forms.PictureBox
+        Me.components = New System.ComponentModel.Container
         Me.Timer1 = New System.Timers.Timer
+        Me.components.Add(Me.Timer1)
         Me.ToolStrip1.SuspendLayout()
         CType(Me.ClockI, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Timer1, System.ComponentModel.ISupportInitialize).BeginInit()
