@@ -49,13 +49,21 @@ Public Class GlobalBulkEmailCenter
     Private Sub ToolClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolClose.Click
         Dispose()
     End Sub
+    Private Sub GlobalBulkEmailCenter_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        Graph.Dispose()
+        TMPIMG.Dispose()
+        MinuteP.Dispose()
+        SecondP.Dispose()
+        HourP.Dispose()
+        CenterP.Dispose()
+    End Sub
     Private Sub ToolComposeMail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolComposeMail.Click
         Try
             Dim Frm As New SendBulkMail
             Frm.MdiParent = frmGlobalSMSCenter
             Frm.Show()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub ToolMessageHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolMessageHistory.Click
