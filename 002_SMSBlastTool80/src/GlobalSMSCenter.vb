@@ -175,13 +175,13 @@ Public Class GlobalSMSCenter
                 If CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC3_5 Or CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC5_1 Then
                     ' Val turns an empty or non-numeric result into 0, which skips the birthday
                     ' prompt.
-                    totalBirthDay = Val(CLVar.GenTool.getSingleValue("Select count(GroupID) from addressbook where DOB=date(now())"))
+                    totalBirthDay = Val(CLVar.GenTool.getSingleValue("Select count(GroupID) from addressbook where date_format(DOB,'%m-%d')=date_format(now(),'%m-%d')"))
                 ElseIf CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_MSSQL Then
-                    totalBirthDay = Val(CLVar.GenTool.getSingleValue("Select count(GroupID) from addressbook where convert(varchar, DOB, 101)=convert(varchar, getdate(), 101)"))
+                    totalBirthDay = Val(CLVar.GenTool.getSingleValue("Select count(GroupID) from addressbook where convert(varchar(5), DOB, 101)=convert(varchar(5), getdate(), 101)"))
                 ElseIf CLVar._TypeOfDatabase = CLVar.DataBaseTypes.SQL_Server_Compact_Edition Then
-                    totalBirthDay = Val(CLVar.GenTool.getSingleValue("Select count(GroupID) from addressbook where convert(nvarchar, DOB, 101)=convert(nvarchar, getdate(), 101)"))
+                    totalBirthDay = Val(CLVar.GenTool.getSingleValue("Select count(GroupID) from addressbook where convert(nvarchar(5), DOB, 101)=convert(nvarchar(5), getdate(), 101)"))
                 Else
-                    totalBirthDay = Val(CLVar.GenTool.getSingleValue("Select count(GroupID) from addressbook where format(DOB,'yyyy-mm-dd')=format(now(),'yyyy-mm-dd')"))
+                    totalBirthDay = Val(CLVar.GenTool.getSingleValue("Select count(GroupID) from addressbook where format(DOB,'mm-dd')=format(now(),'mm-dd')"))
                 End If
                 If totalBirthDay > 0 Then
                     If MessageBox.Show("You have " & totalBirthDay & " person(s) celebrating his/her/their birth day today,do you want to send good will message(s) to him/her/them", "Choose either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
@@ -194,13 +194,13 @@ Public Class GlobalSMSCenter
                         x.cboSearchGruop.Enabled = False
                         x.Show()
                         If CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC3_5 Or CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC5_1 Then
-                            x.grd.CommandText = "Select  GroupID,concat(Surname , ' ' , Othernames) as CompleteName, Mobile,DOB from addressbook where DOB=date(now())"
+                            x.grd.CommandText = "Select  GroupID,concat(Surname , ' ' , Othernames) as CompleteName, Mobile,DOB from addressbook where date_format(DOB,'%m-%d')=date_format(now(),'%m-%d')"
                         ElseIf CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_MSSQL Then
-                            x.grd.CommandText = "Select  GroupID,Surname & ' ' & Othernames as CompleteName, Mobile,DOB from addressbook where  convert(varchar, DOB, 101)=convert(varchar, getdate(), 101)"
+                            x.grd.CommandText = "Select  GroupID,Surname + ' ' + Othernames as CompleteName, Mobile,DOB from addressbook where  convert(varchar(5), DOB, 101)=convert(varchar(5), getdate(), 101)"
                         ElseIf CLVar._TypeOfDatabase = CLVar.DataBaseTypes.SQL_Server_Compact_Edition Then
-                            x.grd.CommandText = "Select  GroupID,Surname & ' ' & Othernames as CompleteName, Mobile,DOB from addressbook where  convert(nvarchar, DOB, 101)=convert(nvarchar, getdate(), 101)"
+                            x.grd.CommandText = "Select  GroupID,Surname + ' ' + Othernames as CompleteName, Mobile,DOB from addressbook where  convert(nvarchar(5), DOB, 101)=convert(nvarchar(5), getdate(), 101)"
                         Else
-                            x.grd.CommandText = "Select  GroupID,Surname & ' ' & Othernames as CompleteName, Mobile,DOB from addressbook where format(DOB,'yyyy-mm-dd')=format(now(),'yyyy-mm-dd')"
+                            x.grd.CommandText = "Select  GroupID,Surname & ' ' & Othernames as CompleteName, Mobile,DOB from addressbook where format(DOB,'mm-dd')=format(now(),'mm-dd')"
                         End If
                         x.grd.FillGrid()
 

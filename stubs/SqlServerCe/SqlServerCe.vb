@@ -71,8 +71,8 @@ Namespace System.Data.SqlServerCe
                                                                  If Regex.IsMatch(v, "^'\d{1,2}/\d{1,2}/\d{4}[^']*'$") Then v = IsoDate(v.Trim("'"c))
                                                                  Return keep(v)
                                                              End Function)
-            ' convert(nvarchar, X, 101) is mm/dd/yyyy text.
-            s = Regex.Replace(s, "\bconvert\s*\(\s*n?varchar\s*,\s*([^,]+?)\s*,\s*101\s*\)", Function(m) "strftime(" & keep("'%m/%d/%Y'") & "," & m.Groups(1).Value & ")", RegexOptions.IgnoreCase)
+            ' convert(nvarchar, X, 101) is mm/dd/yyyy text; a length, as in nvarchar(5), cuts it (mm/dd).
+            s = Regex.Replace(s, "\bconvert\s*\(\s*n?varchar\s*(?:\(\s*(\d+)\s*\))?\s*,\s*([^,]+?)\s*,\s*101\s*\)", Function(m) If(m.Groups(1).Success, "substr(", "") & "strftime(" & keep("'%m/%d/%Y'") & "," & m.Groups(2).Value & ")" & If(m.Groups(1).Success, ",1," & m.Groups(1).Value & ")", ""), RegexOptions.IgnoreCase)
             ' String concatenation: & always, + next to a text literal (a numeric + stays arithmetic).
             s = Regex.Replace(s, "&", "||")
             s = Regex.Replace(s, "(?<=\x01\s*)\+|\+(?=\s*\x01)", "||")
