@@ -78,10 +78,10 @@ Public Class Import_To_Address_Book
             Dim J As Short = 0
             For I As Integer = J To Grd.RowCount - 1
                 For K As Integer = 0 To Grd.ColumnCount - 1
-                    ' Only values longer than six characters are copied. Empty or shorter cells
+                    ' Only values that are not empty are copied. Empty or database null cells
                     ' stay blank in grdAddress.
-                    If Not String.IsNullOrEmpty(Grd.Rows(I).Cells(K).Value) AndAlso _
-                    Grd.Rows(I).Cells(K).Value.ToString.Length > 6 Then
+                    If Not IsDBNull(Grd.Rows(I).Cells(K).Value) AndAlso _
+                    Not String.IsNullOrEmpty(Grd.Rows(I).Cells(K).Value) Then
                         grdAddress.Rows(I - J).Cells(K).Value = Grd.Rows(I).Cells(K).Value
                     End If
                 Next K
@@ -96,7 +96,7 @@ Public Class Import_To_Address_Book
     ''' <summary>
     ''' Returns False when the number starts with any comma-separated entry in txtRemove. It returns
     ''' True when txtRemove is blank or on any error. A blank entry, as from a trailing comma,
-    ''' matches every number.
+    ''' is ignored.
     ''' </summary>
     Private Function findRejectZIpCode(ByVal ms As String) As Boolean
 
@@ -113,7 +113,7 @@ Public Class Import_To_Address_Book
                 ' The prefix is compared against the number after any zip reformatting. Rejected
                 ' prefixes must therefore include the zip when reformatting is on.
                 Dim KSS As String = Microsoft.VisualBasic.Left(ms.Trim, RemovedZip(J).Trim.Length)
-                If KS = KSS Then
+                If KS <> "" AndAlso KS = KSS Then
                     Return False
                 End If
             Next
@@ -237,10 +237,6 @@ Public Class Import_To_Address_Book
                             GN.grdAddress.Rows(MyNewRecNo - 1).Cells(2).Value = grdAddress.Rows(I).Cells(StartBal).Value
                         End If
 
-                        If MobileStr.Length < 7 Then
-                            GoTo bullstForTheOpenPlacit
-                        End If
-
                         If chkNoFormat.Checked Then
                             ' Zip without "+" plus the last (max digit - 1) characters. For
                             ' example, "+99" with max 11 and "01234567890" gives "991234567890".
@@ -254,17 +250,17 @@ Public Class Import_To_Address_Book
                         If Not myArrayListString.Contains(MobileStr) Then
                             myArrayListString.Add(MobileStr)
                         Else
-                            GoTo bullstForTheOpenPlacit
+                            Continue For
                         End If
 
                         If MobileStr.Length < 7 Then
-                            GoTo bullstForTheOpenPlacit
+                            Continue For
                         End If
 
                         If findRejectZIpCode(MobileStr) = True Then
                             GN.grdAddress.Rows(MyNewRecNo - 1).Cells(3).Value = MobileStr.Replace(" ", "").Replace("'", "").Replace("`", "").Replace("-", "").Replace(".", "").Replace(")", "").Replace("(", "")
                         Else
-                            GoTo bullstForTheOpenPlacit
+                            Continue For
                         End If
                         If cboEmail.Text <> "" Then
                             StartBal = CShort(Val(cboEmail.Text) - 1)
@@ -359,8 +355,7 @@ Public Class Import_To_Address_Book
 
                 End If
 
-' Target for every skipped entry. In split mode, jumping here also drops the remaining numbers of
-' that cell.
+' Target for every skipped source row.
 bullstForTheOpenPlacit:
 40:
                 ' Keeps the progress window responsive and lets the cancel flag be set between
@@ -368,6 +363,10 @@ bullstForTheOpenPlacit:
                 Application.DoEvents()
 
             Next
+
+            If GN.grdAddress.RowCount = MyNewRecNo Then
+                GN.grdAddress.Rows.RemoveAt(MyNewRecNo - 1)
+            End If
 
         Catch ex As Exception
             CLVar.GrabError(ex.Message, Me.Text)
