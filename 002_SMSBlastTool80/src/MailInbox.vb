@@ -128,7 +128,8 @@ Public Class MailInbox
             ReplyMsg.MdiParent = frmGlobalSMSCenter
             ReplyMsg.Show()
         Catch ex As Exception
-
+            MessageBox.Show("Error occured please try again", "Error", MessageBoxButtons.OK)
+            GrabError(ex.Message, Me.Text)
         End Try
 
     End Sub
@@ -164,6 +165,8 @@ Public Class MailInbox
             End If
             WareHouse.Dispose()
         Catch ex As Exception
+            MessageBox.Show("Error occured please try again", "Error", MessageBoxButtons.OK)
+            GrabError(ex.Message, Me.Text)
         End Try
     End Sub
 End Class
