@@ -59,6 +59,8 @@ Public Class MailOubox
             ' Column 0 holds the grid's row number, so it is hidden rather than removed.
             grd.Columns(0).Visible = False
         Catch ex As Exception
+            MessageBox.Show("Error occured please try again", "Error", MessageBoxButtons.OK)
+            CLVar.GrabError(ex.Message, Me.Text)
         End Try
     End Sub
 
