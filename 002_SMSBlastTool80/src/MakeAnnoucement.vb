@@ -30,7 +30,7 @@ Public Class MakeAnnoucement
             getAnnoucement.Cname = Trim(grd.Rows(grd.SelectedRow).Cells(2).Value)
             getAnnoucement.Show()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
