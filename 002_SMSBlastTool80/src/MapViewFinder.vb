@@ -125,6 +125,8 @@ Imports System.Drawing.Drawing2D
         corners(2) = New PointF(xm, ym + hgt)
         ' This constructor maps the rectangle's top-left, top-right and bottom-left corners onto
         ' the three points.
+        If m_Transformation IsNot Nothing Then m_Transformation.Dispose()
+        If m_InverseTransformation IsNot Nothing Then m_InverseTransformation.Dispose()
         m_Transformation = New Matrix(m_MapImage.GetBounds(GraphicsUnit.Pixel), corners)
         ' The inverse turns mouse positions back into image pixels.
         m_InverseTransformation = m_Transformation.Clone
@@ -167,7 +169,7 @@ Imports System.Drawing.Drawing2D
         If x < 0 Then x = 0
         If y < 0 Then y = 0
         If x > m_MapImage.Width - m_ThumbLocation.Width - 1 Then _
-            x = m_MapImage.Width - m_ThumbLocation.Width
+            x = m_MapImage.Width - m_ThumbLocation.Width - 1
         If y > m_MapImage.Height - m_ThumbLocation.Height - 1 Then _
             y = m_MapImage.Height - m_ThumbLocation.Height - 1
 
