@@ -53,11 +53,17 @@ Public Class MessageArchive
             If MessageBox.Show("Are you really sure you want to move " & num.ToString & " record(s) to archive", "Choose either Yes or No", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.No Then
                 Exit Sub
             End If
-            str = "insert into intboundtemp (Message,Mobile,DateSent,TimeSent,executed,CodeName,ComplaintMsg,transCode)  Select Message,Mobile,DateSent,TimeSent,executed,CodeName,ComplaintMsg,transCode from intbound " & GenWhere
+            Dim maxID As Int64 = CLng(Val(GenTool.getSingleValue("select max(sysID) from intbound " & GenWhere)))
+            Dim archWhere As String
+            If GenWhere.Trim = "" Then archWhere = " where sysID<=" & maxID.ToString Else archWhere = GenWhere & " AND sysID<=" & maxID.ToString
+            str = "insert into intboundtemp (Message,Mobile,DateSent,TimeSent,executed,CodeName,ComplaintMsg,transCode)  Select Message,Mobile,DateSent,TimeSent,executed,CodeName,ComplaintMsg,transCode from intbound " & archWhere
             If GenTool.ExecuteSQL(str) Then
-                str = "Delete from intbound " & GenWhere
-                GenTool.ExecuteSQL(str)
-                MessageBox.Show("Archiving records was successful", "OK")
+                str = "Delete from intbound " & archWhere
+                If GenTool.ExecuteSQL(str) Then
+                    MessageBox.Show("Archiving records was successful", "OK")
+                Else
+                    MessageBox.Show("Records were copied to archive but could not be removed from inbound", "Fail")
+                End If
                 LoadSQL(GenWhere)
             Else
                 MessageBox.Show("Archiving records was not successful", "Fail")
