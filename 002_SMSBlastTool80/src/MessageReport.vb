@@ -32,7 +32,7 @@ Public Class MessageReport
                     Whc = " where Status='" & Replace(cboProvider.Text, "'", "''") & "' AND DateSaved>=" & CLVar.GenTool.addbackslash(FromDate.Text, 0, False) & " AND  DateSaved<=" & CLVar.GenTool.addbackslash(ToDate.Text, 0, False)
                 End If
                 If CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_MSSQL OrElse CLVar._TypeOfDatabase = CLVar.DataBaseTypes.SQL_Server_Compact_Edition Then
-                    Whc = " where Status='" & Replace(cboProvider.Text, "'", "''") & "' AND DateSaved>=" & FromDate.Text & " AND  DateSaved<=" & CDate(ToDate.Text).AddDays(1)
+                    Whc = " where Status='" & Replace(cboProvider.Text, "'", "''") & "' AND DateSaved>=" & CLVar.GenTool.addbackslash(FromDate.Text, 0, False) & " AND  DateSaved<=" & CLVar.GenTool.addbackslash(CStr(CDate(ToDate.Text).AddDays(1)), 0, False)
                 End If
 
             ElseIf cboProvider.Text <> "" Then
@@ -296,7 +296,7 @@ Public Class MessageReport
 
             Me.Dispose()
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -342,8 +342,9 @@ Public Class MessageReport
                     multiple = IIf(multiple = 0, 1, multiple)
                     CLVar.DeductSentSMS = AllMNo.Length * multiple
                     If CLVar.SystemConfigRight = False Then
-                        Dim sql As String = ("Select QtySms from applicationusers where QtySms>" & CLVar.DeductSentSMS.ToString)
+                        Dim sql As String = ("Select QtySms from applicationusers where QtySms>" & CLVar.DeductSentSMS.ToString & " and sysID=" & CLVar.UserID.ToString)
                         If CLVar.GenTool.HasRows(sql) = False Then
+                            st.Dispose()
                             MessageBox.Show("You have exceeded the privilege given to you.", "SMS exhausted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                             Exit Sub
                         Else
@@ -360,10 +361,10 @@ Public Class MessageReport
                         Dim RandomCode As String
                         RandomCode = CLVar.GenTool.GenerateUniqueCode() & CLVar.GenTool.GenerateRNDCode(True, True) & CLVar.GenTool.GenerateUniqueCode() & CLVar.GenTool.GenerateRNDCode(True, True)
                         MobileNo = grd.Rows(CInt(N)).Cells(2).Value
-                        SenderName = grd.Rows(grd.SelectedRow).Cells(3).Value
+                        SenderName = grd.Rows(CInt(N)).Cells(3).Value
                         MessageX = grd.Rows(CInt(N)).Cells(4).Value
-                        ReportLoc = grd.Rows(grd.SelectedRow).Cells(7).Value
-                        SmsMode = grd.Rows(grd.SelectedRow).Cells(13).Value
+                        ReportLoc = grd.Rows(CInt(N)).Cells(7).Value
+                        SmsMode = grd.Rows(CInt(N)).Cells(13).Value
                         G = grd.Rows(CInt(N)).Cells(6).Value
                         CLVar.GenTool.GoSaveDraftMsg(MessageX, MobileNo, SenderName, "pending", RandomCode, "", G, TransCodeX, ReportLoc)
                         If G = "pending" OrElse G = "fail" Then
@@ -395,7 +396,7 @@ Public Class MessageReport
                 Exit Sub
             End If
             Dim GtrancodX As String = grd.Rows(grd.SelectedRow).Cells(12).Value.ToString
-            Dim MessageX As String = grd.Rows(grd.SelectedRow).Cells(4).Value.ToString
+            MessageX = grd.Rows(grd.SelectedRow).Cells(4).Value.ToString
 
             Dim SQLs As String = "Select GSM,SenderName,ReportLocation,MessageBody from draft where GTransCode=" & CLVar.GenTool.addbackslash(GtrancodX, 0, False)
             Dim ds As DataSet
@@ -414,8 +415,8 @@ Public Class MessageReport
                         AA = Split(MessageX, "to")
                         Dim amt As String = Trim(Replace(AA(0), "Enter", ""))
                         Dim BB() As String = Split(AA(1))
-                        Dim unit As String = Trim(BB(5))
-                        Dim email As String = Val(Replace(BB(4), "N", ""))
+                        Dim unit As String = Trim(BB(4))
+                        Dim email As String = Trim(Replace(BB(3), "N", ""))
                         MobileNo = Trim(IIf(ds.Tables(0).Rows(N).IsNull(0), "", ds.Tables(0).Rows(N).Item(0)))
 
 
@@ -449,7 +450,7 @@ Public Class MessageReport
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show("Error occured please try again", "Error", MessageBoxButtons.OK)
         End Try
 
 
