@@ -56,9 +56,10 @@ Partial Public Class Mobile_Extractor
             btnOracleStop.Visible = False
             setOriginal()
         Catch ex As Exception
-
+            btnOracleStop.Visible = False
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK)
         Finally
-            ' Fetch errors are swallowed, but the title still shows the grid's row count, which
+            ' Fetch errors are reported, and the title still shows the grid's row count, which
             ' can be zero.
             Me.Text = "Mobile Extractor(" & grdOracle.RowCount & ")"
             setOriginal()
@@ -110,7 +111,8 @@ Partial Public Class Mobile_Extractor
             grdODBC.FillGrid()
             btnODBCStop.Visible = False
         Catch ex As Exception
-
+            btnODBCStop.Visible = False
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK)
         Finally
             Me.Text = "Mobile Extractor(" & grdODBC.RowCount & ")"
             setOriginal()
@@ -146,19 +148,22 @@ Partial Public Class Mobile_Extractor
             Dim allContacts As Outlook.MAPIFolder = [nameSpace].GetDefaultFolder(Outlook.OlDefaultFolders.olFolderContacts)
             ' Outlook collections are 1-based, so the loop below runs from 1 to Count.
             allContacts.Items.Sort("CompanyName")
-            Dim cItem As Outlook.ContactItem, I As Integer = 0
+            Dim cItem As Outlook.ContactItem, I As Integer = 0, lastCompany As String = ""
+            grdOutlook.Rows.Clear()
             For I = 1 To allContacts.Items.Count
+                If Not TypeOf allContacts.Items.Item(I) Is Outlook.ContactItem Then Continue For
                 cItem = allContacts.Items.Item(I)
-                ' ExtractMore runs once for each contact that has a company name. A company shared
-                ' by several contacts is therefore queried once per contact. Contacts with no
-                ' company are never read.
-                If cItem.CompanyName <> "" Then ExtractMore(cItem.CompanyName, allContacts)
+                ' ExtractMore runs once for each company name; the items are sorted by company, so
+                ' contacts sharing a company follow each other. Contacts with no company are never
+                ' read.
+                If cItem.CompanyName <> "" AndAlso StrComp(cItem.CompanyName, lastCompany, CompareMethod.Text) <> 0 Then ExtractMore(cItem.CompanyName, allContacts)
+                lastCompany = cItem.CompanyName
             Next
             ' An exception ends the extraction, and the rows added before it stay in the grid.
             Me.Text = "Mobile Extractor(" & grdOutlook.RowCount & ")"
             GenTool.CreateAuditHistory("Extracted " & grdOutlook.RowCount.ToString & " names from MS OutLook")
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK)
         End Try
     End Sub
 
@@ -167,9 +172,9 @@ Partial Public Class Mobile_Extractor
         ' Restrict matches contacts whose CompanyName equals Query exactly, with the value wrapped
         ' in double quotes.
         Dim R1 As Outlook._Items = allContacts.Items.Restrict("[CompanyName]=" & Chr(34) & Query & Chr(34))
-        ' This sets the grid to four rows on every call, before any matching contacts are
+        ' This sets the grid to four columns on every call, before any matching contacts are
         ' appended.
-        grdOutlook.RowCount = 4
+        grdOutlook.ColumnCount = 4
         grdOutlook.Columns(0).HeaderText = "Company Name"
         grdOutlook.Columns(1).HeaderText = "Telephone Number"
         grdOutlook.Columns(2).HeaderText = "Other Numbers"
@@ -250,6 +255,7 @@ Partial Public Class Mobile_Extractor
                     End If
                 End If
             Next
+            MobileA = MobileA.TrimEnd(","c)
 
             SMSBar.Text = "Please wait while....."
             Application.DoEvents()
