@@ -129,16 +129,18 @@ Public Class NetworkProviders
             CLVar.GenTool.ExecuteSQL(SqlComm)
             CLVar.GenTool.CreateAuditHistory("Deleted Record")
 
+            Dim nNo As Int64 = Val(CLVar.GenTool.getSingleValue("Select Count(*)  from generatedmobile where UniqueID='" & txtNetwordID.Text.Trim.Replace("'", "''") & "'"))
+
             'delete genrated mobile
             SqlComm = "Delete  from generatedmobile where UniqueID='" & txtNetwordID.Text.Trim.Replace("'", "''") & "'"
             CLVar.GenTool.ExecuteSQL(SqlComm)
 
-            Dim nNo As Int64 = Val(CLVar.GenTool.getSingleValue("Select sysID  from generatedmobile where UniqueID='" & txtNetwordID.Text.Trim.Replace("'", "''") & "'"))
             If nNo <> 0 Then
                 CLVar.GenTool.CreateAuditHistory("Deleted " & nNo.ToString & " when " & cboProvider.Text & " was deleted")
             End If
 
             MessageBox.Show("Record deleted successfully", "Success", MessageBoxButtons.OK)
+            ResetClearForm()
             grd.FillGrid()
             Me.Text = "Network Providers:: " & grd.RowCount
         Catch ex As Exception
