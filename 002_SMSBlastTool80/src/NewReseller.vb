@@ -180,13 +180,13 @@ Public Class NewReseller
                     MessageBox.Show(xReponseResult, "Some section failed,please modify your account to downaload for final configuration")
                 End If
                 CLVar.GenTool.ClearControls(Me)
-                ' Column 0 range labels are blanked too. The Tag bounds remain, so genCollection
-                ' can still build quantities, but the labels only come back when the form loads
-                ' again.
+                ' Column 0 range labels are blanked too, then the load routine puts the labels and
+                ' Tag bounds back so the grid is ready for the next entry.
                 For i As Int16 = 0 To grd.RowCount - 1
                     grd.Rows(i).Cells(0).Value = ""
                     grd.Rows(i).Cells(1).Value = ""
                 Next
+                NewReseller_Load(Me, EventArgs.Empty)
             Else
                 MessageBox.Show(xReponseResult, "System Notice")
             End If
@@ -203,10 +203,12 @@ Public Class NewReseller
         ' Rows are read from last to first, so both lists run from the highest tier down. Position
         ' n in the prices pairs with position n in the bounds. Example bounds:
         ' "5000000,2000000,1000000,500000,200000,100000,50000,10000,1000,0". If one price cell is
-        ' empty, this returns without touching txtAmt or txtQty.
+        ' empty, this empties txtAmt and txtQty and returns.
         For i As Int16 = grd.RowCount - 1 To 0 Step -1
             If grd.Rows(i).Cells(1).Value Is Nothing OrElse grd.Rows(i).Cells(1).Value.ToString = "" Then
                 MessageBox.Show("You Have Not Entered Price Per Sms For The Row Containing " & grd.Rows(i).Cells(0).Value.ToString, "Please Fill All The Fields")
+                Me.txtAmt.Text = ""
+                Me.txtQty.Text = ""
                 Exit Sub
             End If
             If xsAmt = "" Then
@@ -238,7 +240,9 @@ Public Class NewReseller
         Dim xfilevalue As String = ""
         Try
             ' Image.FromFile keeps the file locked while the image is in use.
+            Dim xOldImage As Image = picSplashScreen.BackgroundImage
             picSplashScreen.BackgroundImage = Bitmap.FromFile(xPathSS)
+            If xOldImage IsNot Nothing Then xOldImage.Dispose()
             picSplashScreen.BackgroundImageLayout = ImageLayout.Stretch
             txtSplashScreen.Text = CLVar.GenTool.Base64Encode(xPathSS, xfilevalue)
         Catch ex As Exception
@@ -265,10 +269,13 @@ Public Class NewReseller
         ' the empty Catch swallows it.
         If xPathSS = "" Then MessageBox.Show("Please choose your splash screen image", "Invalid image")
         Try
-            Dim xSplashScreen_temp As New Splash_Screen_temp()
-            xSplashScreen_temp.BackgroundImage = Bitmap.FromFile(xPathSS)
-            xSplashScreen_temp.BackgroundImageLayout = ImageLayout.Stretch
-            xSplashScreen_temp.ShowDialog()
+            Using xSplashScreen_temp As New Splash_Screen_temp()
+                Using xImage As Image = Bitmap.FromFile(xPathSS)
+                    xSplashScreen_temp.BackgroundImage = xImage
+                    xSplashScreen_temp.BackgroundImageLayout = ImageLayout.Stretch
+                    xSplashScreen_temp.ShowDialog()
+                End Using
+            End Using
         Catch ex As Exception
 
         End Try
