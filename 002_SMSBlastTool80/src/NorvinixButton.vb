@@ -102,8 +102,13 @@ Public Class NorvinixButton
     Public Sub New()
         ' Prepare Tool Tip
         ToolTip.SetToolTip(Me, _ToolTixText)
+        ToolTip.IsBalloon = _ToolTipBallon
         InitializeComponent()
         Me.Font = New Font("Tahoma", 9)
+    End Sub
+
+    Private Sub NorvinixButton_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        ToolTip.Dispose()
     End Sub
 
     Public Property SetButton2Standard() As Boolean
@@ -280,7 +285,7 @@ Public Class NorvinixButton
         End Set
     End Property
 
-    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Method name to be called in a form after button inserts record"), ComponentModel.DefaultValue("")> _
+    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Method name to be called in a form after button inserts record"), ComponentModel.DefaultValue("Print_Report")> _
    Public Property Method2InvokeAfterInsert() As String
         Get
             Return _Method2InvokeAfterInsert
@@ -300,7 +305,7 @@ Public Class NorvinixButton
         End Set
     End Property
 
-    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Method name to be called in a form before button inserts record"), ComponentModel.DefaultValue("")> _
+    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Method name to be called in a form before button inserts record"), ComponentModel.DefaultValue("Perform_Generate")> _
     Public Property Method2InvokeOnInsert() As String
         Get
             Return _Method2InvokeOnInsert
@@ -432,7 +437,7 @@ Public Property ControlCaption() As String
         End Set
     End Property
 
-    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Check Whether to clear the form after saving"), ComponentModel.DefaultValue(False)> _
+    <ComponentModel.Category("Norvinix"), ComponentModel.Description("Check Whether to clear the form after saving"), ComponentModel.DefaultValue(True)> _
     Public Property ClearAfterSaving() As Boolean
         Get
             Return _ClearAfterSaving
@@ -888,6 +893,7 @@ Public Property LeaveImage() As Image
                 End If
             End If
 
+            Dim SavedAsInsert As Boolean = CLVar.dbHandleState
             Me.Text = _ControlCaption
             PrepareEdit()
             If _ReLoadData = True Then ReloadDataOK()
@@ -895,12 +901,12 @@ Public Property LeaveImage() As Image
             If _ClearAfterSaving = True And CLVar.OnInsertClose = False Then
                 CLVar.GenTool.ClearControls(_frm)
             End If
-            If CLVar.dbHandleState = True Then
+            If SavedAsInsert = True Then
                 If Not _frm Is Nothing Then
                     Dim TempControl As New Windows.Forms.Control
                     For Each TempControl In _frm.Controls
                         'Refreshes Combo Data based on Insert
-                        If TypeOf TempControl Is ComboBox Then
+                        If TypeOf TempControl Is NorvinixComboBox Then
                             Dim Cb As NorvinixComboBox = TempControl
                             If Cb.RefreshAfterSave = True Then
                                 CLVar.GenTool.InvokeMethodByName(Cb, "Refresh_SQL", NorvinixFunctions.FindTypeOption.TextOption)
@@ -913,7 +919,7 @@ Public Property LeaveImage() As Image
                     Dim TempControl As New Windows.Forms.Control
                     For Each TempControl In _frm.Controls
                         'Refreshes Combo Data based on Update
-                        If TypeOf TempControl Is ComboBox Then
+                        If TypeOf TempControl Is NorvinixComboBox Then
                             Dim Cb As NorvinixComboBox = TempControl
                             If Cb.RefreshAfterUpdate = True Then
                                 CLVar.GenTool.InvokeMethodByName(Cb, "Refresh_SQL", NorvinixFunctions.FindTypeOption.TextOption)
