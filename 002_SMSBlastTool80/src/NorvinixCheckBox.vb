@@ -59,6 +59,7 @@ Public Class NorvinixCheckBox
         ' Registers the tooltip with empty text. ToolTipValue registers it again with the real
         ' text.
         ToolTip.SetToolTip(Me, _ToolTixText)
+        ToolTip.IsBalloon = _ToolTipBallon
     End Sub
 
 #Region "ClassProperties"
@@ -455,9 +456,9 @@ Public Class NorvinixCheckBox
             End If
         End If
 
-        ' The SetOn targets are written on every run, whether checked or not. SetOnChecked picks
-        ' the mode for all four targets: blank text, or the configured value.
-        If Not _SetOnUnCheckedControl1 Is Nothing Then
+        ' The SetOnUnChecked targets are written while unchecked, the SetOnChecked targets while
+        ' checked. SetOnChecked picks the mode for all four targets: blank text, or the configured value.
+        If Not _SetOnUnCheckedControl1 Is Nothing AndAlso Not Checked Then
             If _SetOnChecked = EnumSetValue.SetObjectEmpty Then
                 _SetOnUnCheckedControl1.Text = ""
             Else
@@ -465,7 +466,7 @@ Public Class NorvinixCheckBox
             End If
         End If
 
-        If Not _SetOnUnCheckedControl2 Is Nothing Then
+        If Not _SetOnUnCheckedControl2 Is Nothing AndAlso Not Checked Then
             If _SetOnChecked = EnumSetValue.SetObjectEmpty Then
                 _SetOnUnCheckedControl2.Text = ""
             Else
@@ -473,7 +474,7 @@ Public Class NorvinixCheckBox
             End If
         End If
 
-        If Not _SetOnCheckedControl1 Is Nothing Then
+        If Not _SetOnCheckedControl1 Is Nothing AndAlso Checked Then
             If _SetOnChecked = EnumSetValue.SetObjectEmpty Then
                 _SetOnCheckedControl1.Text = ""
             Else
@@ -481,7 +482,7 @@ Public Class NorvinixCheckBox
             End If
         End If
 
-        If Not _SetOnCheckedControl2 Is Nothing Then
+        If Not _SetOnCheckedControl2 Is Nothing AndAlso Checked Then
             If _SetOnChecked = EnumSetValue.SetObjectEmpty Then
                 _SetOnCheckedControl2.Text = ""
             Else
@@ -523,6 +524,10 @@ Public Class NorvinixCheckBox
             End If
         End If
 
+    End Sub
+
+    Private Sub NorvinixCheckBox_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Disposed
+        ToolTip.Dispose()
     End Sub
 
 #End Region
