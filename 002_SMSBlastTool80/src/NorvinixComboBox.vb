@@ -104,6 +104,10 @@ Public Class NorvinixComboBox
         InitializeComponent()
         Me.Font = New Font("Tahoma", 9)
         Me.ToolTip.SetToolTip(CType(Me, Control), _ToolTixText)
+        Me.ToolTip.IsBalloon = _ToolTipBallon
+    End Sub
+    Private Sub NorvinixComboBox_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        Me.ToolTip.Dispose()
     End Sub
     <Description("Specify Hover Control in which hover message will be displayed on"), Category("Norvinix"), DefaultValue(0)> _
     Public Property HoverControl() As Control
@@ -689,7 +693,7 @@ Public Class NorvinixComboBox
         ' rather than being cleared.
         If _ValueIsUnique And SQL.Trim <> "" Then
             ' The column comes from BaseField, or from Tag when BaseField is empty.
-            Dim Sexp As String = IIf(_BaseField = "", Me.Tag, _BaseField)
+            Dim Sexp As String = IIf(_BaseField = "", Convert.ToString(Me.Tag), _BaseField)
             If Sexp.Trim = "" Then
                 _SyntaxSQL = ""
                 Exit Sub
@@ -729,10 +733,10 @@ Public Class NorvinixComboBox
         If e.KeyChar = ChrW(13) And _EnableEnterSearch And CLVar.FillGrdSQL.Trim <> "" Then
             Dim xSQL As String = ""
             ' Here any AccessibleName other than 0 means numeric, while the uniqueness query needs
-            ' exactly 1, so a value such as 2 is numeric here but quoted there. Even the quoted
-            ' form passes through Val, so "007" is searched as '7'.
+            ' exactly 1, so a value such as 2 is numeric here but quoted there. The quoted
+            ' form uses the text as entered, with apostrophes doubled.
             If Val(Me.AccessibleName) = 0 Then
-                xSQL = CLVar.FillGrdSQL & " where " & Me.Tag & "=" & "'" & Val(Me.Text) & "'"
+                xSQL = CLVar.FillGrdSQL & " where " & Me.Tag & "=" & "'" & Me.Text.Replace("'", "''") & "'"
             Else
                 xSQL = CLVar.FillGrdSQL & " where " & Me.Tag & "=" & Val(Me.Text)
             End If
@@ -745,7 +749,7 @@ Public Class NorvinixComboBox
                 Dim frm As PleaseWait = New PleaseWait
                 CLVar.GenTool.FillGrid(xgrd, frm, True)
                 CLVar.GenTool.FillTaggedBox(_frm, xgrd, 1, False)
-                If Trim(Me.Text) = "" Then
+                If Trim(Me.Text) = "" OrElse Not CLVar.GenTool.HasRows(xSQL) Then
                     If Not _Control2Change Is Nothing Then
                         ' The cast requires the target to be a NorvinixButton; any other control
                         ' type throws here.
