@@ -16,7 +16,7 @@ Public Class NorvinixDatePicker
 
     Private ToolTop1 As System.Windows.Forms.ToolTip
     Private _ToolTipText As String = "Click at the nudge to display calender. Entry format: yyyy-mm-dd"
-    Private _DateTimeAlign As AlignDateTime
+    Private _DateTimeAlign As AlignDateTime = AlignDateTime.DTPAlignRight
     Private _HideAssociatedControl As Boolean = True
     Private _Initialize2CurrentDate As Boolean = True
     Private _OnClearInitialize As Boolean = True
@@ -219,6 +219,11 @@ Public Class NorvinixDatePicker
                 Me.Text = Format(Now, "yyyy-MM-dd")
             End If
         End If
+        MyBase.OnTextChanged(e)
+    End Sub
+
+    Private Sub NorvinixDatePicker_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        Me.ToolTop1.Dispose()
     End Sub
 
     Private Sub NorvinixDTPicker_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Validated
@@ -235,9 +240,13 @@ Public Class NorvinixDatePicker
                     Me.Text = Format(Me.DTP.Value.Date, "yyyy-MM-dd")
                 Else
                     ' A day-first entry is reversed into year-first, so 25-12-2023 becomes
-                    ' 2023-12-25. With fewer than three dash parts this indexing throws, and the
-                    ' catch keeps the text as typed.
-                    strval = substring(2) & "-" & substring(1) & "-" & substring(0)
+                    ' 2023-12-25. Other valid entries, such as slashed or month-first ones, are
+                    ' read as typed.
+                    If UBound(substring) = 2 AndAlso IsDate(substring(2) & "-" & substring(1) & "-" & substring(0)) Then
+                        strval = substring(2) & "-" & substring(1) & "-" & substring(0)
+                    Else
+                        strval = Me.Text
+                    End If
                     Me.DTP.Value = CDate(strval)
                     Me.Text = Format(Me.DTP.Value.Date, "yyyy-MM-dd")
 
