@@ -22,11 +22,10 @@ Partial Public Class NorvinixFunctions
         For i As Integer = 0 To SchemaTable.Rows.Count - 1
 
             If SchemaTable.Rows(i)("TABLE_TYPE").ToString = "TABLE" Or SchemaTable.Rows(i)("TABLE_TYPE").ToString = "BASE TABLE" Then
-                If i = SchemaTable.Rows.Count - 1 Then
-                    GENERATE_TABLE_TEXT &= SchemaTable.Rows(i)("TABLE_NAME").ToString
-                Else
-                    GENERATE_TABLE_TEXT &= SchemaTable.Rows(i)("TABLE_NAME").ToString & ";"
+                If GENERATE_TABLE_TEXT <> "" Then
+                    GENERATE_TABLE_TEXT &= ";"
                 End If
+                GENERATE_TABLE_TEXT &= SchemaTable.Rows(i)("TABLE_NAME").ToString
             End If
 
         Next
@@ -438,6 +437,7 @@ Partial Public Class NorvinixFunctions
         If Not System.IO.Directory.Exists(FolderName) Then
             System.IO.Directory.CreateDirectory(FolderName)
         End If
+        Return System.IO.Directory.Exists(FolderName)
     End Function
 
     Public Sub FillComboBoxOrListBox(ByRef ctl As Control)
