@@ -231,8 +231,8 @@ Partial Public Class NorvinixFunctions
                 Next
             End If
 
-            ' With no rows and no header request, the grid ends with zero rows.
-            grd.RowCount = ds.Tables(0).Rows.Count
+            ' A grid that allows user-added rows keeps its one new-record row when the result has none.
+            grd.RowCount = IIf(ds.Tables(0).Rows.Count = 0 And grd.AllowUserToAddRows, 1, ds.Tables(0).Rows.Count)
             For r As Integer = 0 To ds.Tables(0).Rows.Count - 1
                 Application.DoEvents()
                 If _CancelProcess Then
@@ -363,10 +363,10 @@ Partial Public Class NorvinixFunctions
                                 If dtp.Format = DateTimePickerFormat.Time Then
 
                                     ' An empty cell sets the picker to the current time.
-                                    dtp.Text = IIf(grdView.Rows(rowIndex).Cells(c).Value = "", Date.Now.ToLocalTime, grdView.Rows(rowIndex).Cells(c).Value)
+                                    dtp.Text = IIf(Convert.ToString(grdView.Rows(rowIndex).Cells(c).Value) = "", Date.Now.ToLocalTime, grdView.Rows(rowIndex).Cells(c).Value)
                                 Else
 
-                                    dtp.Value = IIf(grdView.Rows(rowIndex).Cells(c).Value = "", Date.Now, grdView.Rows(rowIndex).Cells(c).Value)
+                                    dtp.Value = IIf(Convert.ToString(grdView.Rows(rowIndex).Cells(c).Value) = "", Date.Now, grdView.Rows(rowIndex).Cells(c).Value)
                                 End If
 
 
@@ -411,9 +411,8 @@ Partial Public Class NorvinixFunctions
                     Next
                 End If
                 If ctl.HasChildren Then
-                    ' Nested controls are searched too, but UseHeaderName isn't passed on, so they
-                    ' always match by HeaderText.
-                    FillTaggedBox(ctl, grdView, rowIndex)
+                    ' Nested controls are searched too, with the same UseHeaderName setting.
+                    FillTaggedBox(ctl, grdView, rowIndex, UseHeaderName)
                 End If
             Next
         Catch ex As Exception
