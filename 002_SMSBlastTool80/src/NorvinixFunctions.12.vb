@@ -81,7 +81,7 @@ Partial Public Class NorvinixFunctions
             If CLVar.Freeze = 1 Then 'check if user wants to freeze background
 
                 Dim oBtn As New Control
-                Dim frmBtn As NorvinixButton
+                Dim frmBtn As Button
                 For Each oBtn In frmC.Controls
 
                     If TypeOf oBtn Is Button Then
@@ -94,6 +94,7 @@ Partial Public Class NorvinixFunctions
 
             End If
         Catch ex As Exception
+            ErrorMessage = ex.Message
         End Try
     End Sub
     Public Function Getpercentage(ByVal MinNumber As Long, ByVal MaxNumber As Long) As String
