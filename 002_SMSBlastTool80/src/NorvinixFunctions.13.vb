@@ -17,6 +17,7 @@ Partial Public Class NorvinixFunctions
 #Region "Process Phone Message"
 
     Public Sub ProcessPhoneMessage()
+        If CLVar.HasInboxProcessOn Then Exit Sub
         Try
             If Not CLVar.HasInboxProcessOn Then
                 CLVar.HasInboxProcessOn = True
@@ -122,7 +123,7 @@ Partial Public Class NorvinixFunctions
         If sm = "MySQL" Then Return CLVar.DataBaseTypes.db_ODBC3_5
         If sm = "MSSQL" Then Return CLVar.DataBaseTypes.db_MSSQL
         If sm = "Oracle" Then Return CLVar.DataBaseTypes.db_Oracle
-        If sm = "Access" Then Return CLVar.DataBaseTypes.db_Oracle
+        If sm = "Access" Then Return CLVar.DataBaseTypes.db_ACCESS
         If sm = "DSN" Then Return CLVar.DataBaseTypes.db_DSN
         Return CLVar.DataBaseTypes.db_ODBC3_5
     End Function
@@ -192,10 +193,10 @@ Partial Public Class NorvinixFunctions
                 If Not codeparameters(0) Is Nothing Then
                     firstPart = codeparameters(0)
                 End If
-                If Not codeparameters(1) Is Nothing Then
+                If codeparameters.Length > 1 AndAlso Not codeparameters(1) Is Nothing Then
                     secondPart = codeparameters(1)
                 End If
-                If Not codeparameters(2) Is Nothing Then
+                If codeparameters.Length > 2 AndAlso Not codeparameters(2) Is Nothing Then
                     thirdPart = ""
                     Dim fox As Int16
                     For fox = 2 To codeparameters.Length - 1
