@@ -13,8 +13,8 @@ Partial Public Class NorvinixFunctions
             ' kilobytes, so the file may grow to about 4000 MB.
             GenTool.ConnectionString = "Data Source=" + _
            Application.StartupPath + "\xsmsblaster1.sdf;Max Database Size=4000;Password=YOUR_DB_PASSWORD;Persist Security Info=True;Temp File Max Size=4000;Max Buffer Size=60969"
-            ' The database is created and filled only when the file is missing; once it exists, a
-            ' later start never reruns the script, even if an earlier run stopped partway.
+            ' The database is created and filled only when the file is missing; a run whose script
+            ' fails partway removes the file, so a later start runs the script again.
             If File.Exists(Application.StartupPath + "\xsmsblaster1.sdf") = False Then
                 Dim en As New SqlCeEngine(GenTool.ConnectionString)
                 en.CreateDatabase()
@@ -36,7 +36,7 @@ Partial Public Class NorvinixFunctions
 
         pof.Show()
         Try
-            Dim myConn As New SqlCeConnection(CLVar._ConnectionString)
+            Using myConn As New SqlCeConnection(CLVar._ConnectionString)
             myConn.Open()
             For i As Integer = 0 To x.Length - 1
                 _CommandText = x(i)
@@ -44,16 +44,17 @@ Partial Public Class NorvinixFunctions
                 ' Empty pieces, such as the one after a trailing GO, are skipped.
                 If _CommandText <> "" Then
                     Dim cmd As New SqlCeCommand(_CommandText, myConn)
-                    ' If a statement throws, the remaining pieces are not run and no message is
-                    ' shown.
+                    ' If a statement throws, the remaining pieces are not run; the error is
+                    ' reported and the database file is removed.
                     cmd.ExecuteNonQuery()
                 End If
                 ' Keeps the progress form repainting while the statements run on the UI thread.
                 Application.DoEvents()
             Next
-            myConn.Dispose()
+            End Using
         Catch ex As Exception
-
+            MessageBox.Show("Error occured please try again", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If File.Exists(Application.StartupPath + "\xsmsblaster1.sdf") Then File.Delete(Application.StartupPath + "\xsmsblaster1.sdf")
         Finally
             pof.Dispose()
         End Try
@@ -357,6 +358,8 @@ Partial Public Class NorvinixFunctions
                         If MessageBox.Show("Are you sure you want to stop the process", "Choose either Yes or No", MessageBoxButtons.YesNo) = MsgBoxResult.No Then
                             CancelBlastAuto = False
                         Else
+                            xlWorkBook.Close(False)
+                            xlApp.Quit()
                             pforFmtFarm.Dispose()
                             Return
                         End If
@@ -374,7 +377,7 @@ Partial Public Class NorvinixFunctions
 
 
                 Dim fname As String = SaveExcelFile(".xls|*.xls|.xlsx|*.xlsx", "")
-                If fname = "" Then Return
+                If fname = "" Then xlWorkBook.Close(False) : xlApp.Quit() : Return
 
 
                 Dim bGoodFile As Boolean = False
@@ -436,7 +439,7 @@ Partial Public Class NorvinixFunctions
             CLVar.StopProcess = False
             Application.DoEvents()
 
-            If Not System.IO.File.Exists(Filepath) = True Then Exit Sub
+            If Not System.IO.File.Exists(Filepath) = True Then xlApp.Quit() : Exit Sub
 
             xlWorkbook = xlApp.Workbooks.Open(Filepath)
 
@@ -524,8 +527,9 @@ Partial Public Class NorvinixFunctions
                 Next
 20:         Next
 SendReport:
-40:         xlApp = Nothing
             xlWorkbook.Close()
+40:         xlApp.Quit()
+            xlApp = Nothing
             xlWorkSheet = Nothing
             xlWorkbook = Nothing
 

@@ -31,6 +31,13 @@ Public Class ApplicationClass
         End Set
     End Property
 
+    ' Closes the workbooks still open, unsaved, as quitting a hidden Excel does.
+    Public Sub Quit()
+        For Each wb In Workbooks.List.ToList()
+            wb.Close()
+        Next
+    End Sub
+
     ' The cells of the active sheet of the active (last added or opened) workbook.
     Public ReadOnly Property Cells As Range
         Get
@@ -101,7 +108,8 @@ Public Class Workbook
         FullName = fileName
     End Sub
 
-    Public Sub Close()
+    ' Closes without saving; SaveChanges False is what the callers pass.
+    Public Sub Close(Optional SaveChanges As Object = Nothing)
         Owner.List.Remove(Me)
         Book.Close()
     End Sub

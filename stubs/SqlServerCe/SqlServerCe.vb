@@ -26,7 +26,8 @@ Namespace System.Data.SqlServerCe
             SqliteFunction.RegisterFunction(GetType(DateDiffFunction))
         End Sub
         Public Sub New(ByVal connectionString As String)
-            Inner = New SqliteConnection(New SqliteConnectionStringBuilder With {.DataSource = FilePath(connectionString)}.ToString)
+            ' As in SQL Server Compact, opening a missing database file fails; only SqlCeEngine creates one.
+            Inner = New SqliteConnection(New SqliteConnectionStringBuilder With {.DataSource = FilePath(connectionString), .FailIfMissing = True}.ToString)
         End Sub
         ' Data Source is the only key kept; Max Database Size, Password, Persist Security Info, Temp File Max Size
         ' and Max Buffer Size mean nothing to SQLite and are dropped.
