@@ -20,7 +20,7 @@ Partial Public Class NorvinixFunctions
             ' Lets the form repaint and take a stop click before the workbook opens.
             Application.DoEvents()
             ' A missing file returns without any message and leaves the grid as it was.
-            If File.Exists(Filepath) = False Then Exit Sub
+            If File.Exists(Filepath) = False Then MyApp.Quit() : Exit Sub
             MyWb = MyApp.Workbooks.Open(Filepath)
             ' SheetNo is a 1-based index into the workbook's sheets.
             MyWs = MyWb.Worksheets(SheetNo)
@@ -60,6 +60,11 @@ Partial Public Class NorvinixFunctions
                     ' Columns A to H all empty ends the whole import, so any rows below the first
                     ' blank row are never loaded.
                     If StrRowFirstCell = "" And cell12 = "" And cell13 = "" And cell14 = "" And cell15 = "" And cell16 = "" And cell17 = "" And cell18 = "" Then
+                        If NoHearder = True Then
+                            If x <> 0 Then grd.RowCount = x - 1
+                        Else
+                            grd.RowCount = x
+                        End If
                         GoTo 40
                     End If
 
@@ -75,8 +80,8 @@ Partial Public Class NorvinixFunctions
                     Xrow = rowcolumn.Length - 1
                 End If
                 For y = 0 To Xrow
-                    ' Column count comes from the first sheet row only. Later rows write into
-                    ' those columns.
+                    ' Column count comes from the first sheet row. Later rows with more cells
+                    ' add columns before writing.
                     If x = 0 Then
                         grd.ColumnCount = y + 1
                     End If
@@ -133,6 +138,7 @@ Partial Public Class NorvinixFunctions
                     If Strcell = "" And StrColumn1 = "" And StrColumn2 = "" And StrColumn3 = "" And StrColumn4 = "" And StrColumn5 = "" And StrColumn6 = "" And StrColumn7 = "" And StrColumn8 = "" And StrColumn9 = "" Then
                         GoTo 20
                     End If
+                    If y >= grd.ColumnCount Then grd.ColumnCount = y + 1
 
 
                     If NoHearder = True Then
@@ -166,8 +172,9 @@ Partial Public Class NorvinixFunctions
 40:
             ' Reached at the end of all rows, on a blank row, or on a confirmed stop. Rows written
             ' so far stay in the grid.
-            MyApp = Nothing
             MyWb.Close()
+            MyApp.Quit()
+            MyApp = Nothing
             MyWs = Nothing
             MyWb = Nothing
 
@@ -196,8 +203,9 @@ Partial Public Class NorvinixFunctions
                     SheetName.Add(MyWs.Name)
                 Next
             End If
+            If MyWb IsNot Nothing Then MyWb.Close()
+            MyApp.Quit()
             MyApp = Nothing
-            MyWb.Close()
             MyWs = Nothing
             MyWb = Nothing
             Return ExcelFile
@@ -230,8 +238,9 @@ Partial Public Class NorvinixFunctions
                     Next
                 End If
             End If
+            If MyWb IsNot Nothing Then MyWb.Close()
+            MyApp.Quit()
             MyApp = Nothing
-            MyWb.Close()
             MyWs = Nothing
             MyWb = Nothing
             Return ExcelFile
@@ -261,8 +270,9 @@ Partial Public Class NorvinixFunctions
                 Next
             End If
             SheetName = SheetsNames
+            If MyWb IsNot Nothing Then MyWb.Close()
+            MyApp.Quit()
             MyApp = Nothing
-            MyWb.Close()
             MyWs = Nothing
             MyWb = Nothing
             Return ExcelFile
@@ -371,9 +381,11 @@ Partial Public Class NorvinixFunctions
         End If
     End Function
 
+    Private Shared ReadOnly m_UniqueCodeRandom As New Random
+
     Public Function GenerateUniqueCode() As String
         Dim id As String = ""
-        Dim r As New Random
+        Dim r As Random = m_UniqueCodeRandom
         Dim m_Time As DateTime = Now
         Dim Rand_Num As Long = r.Next
         ' & joins text, so the code is the digits of the sum followed by the digits of the
