@@ -52,11 +52,14 @@ Partial Public Class NorvinixFunctions
         Dim xImage As Image = Image.FromFile(filename)
         Try
             Dim serializer As XmlSerializer = New XmlSerializer(xImage.GetType())
-            Dim fs As New FileStream(filename, FileMode.Open)
-            Return serializer.Deserialize(fs)
+            Using fs As New FileStream(filename, FileMode.Open)
+                Return serializer.Deserialize(fs)
+            End Using
         Catch ex As Exception
             MsgBox(ex.InnerException.ToString(), vbCritical + vbOKOnly, ex.Message)
             Return ""
+        Finally
+            xImage.Dispose()
         End Try
     End Function
     Public Sub SaveBinary(ByVal filename As String, ByVal obj As Object)
@@ -72,7 +75,7 @@ Partial Public Class NorvinixFunctions
         End Try
     End Sub
     Public Function LoadBinary(ByVal filename As String) As Object
-        Dim path As System.IO.Stream
+        Dim path As System.IO.Stream = Nothing
         Dim binaryformatter As BinaryFormatter
         '
         Try
@@ -86,7 +89,7 @@ Partial Public Class NorvinixFunctions
         Catch ex As Exception
             Return ""
         Finally
-
+            If path IsNot Nothing Then path.Dispose()
         End Try
 
     End Function
@@ -94,6 +97,7 @@ Partial Public Class NorvinixFunctions
         Try
             Dim path As System.IO.Stream = File.Open(Application.StartupPath & "\" & FileName, FileMode.OpenOrCreate, FileAccess.ReadWrite)
             If ReadingWriting = ReaderTypeOption.WriteType Then
+                path.SetLength(0)
                 Dim Writer As New System.IO.StreamWriter(path)
                 Writer.Write(User2Write)
                 Writer.Dispose()
@@ -119,6 +123,7 @@ Partial Public Class NorvinixFunctions
 
             Dim path As System.IO.Stream = File.Open(GlobalSettingsFolder & FileName, FileMode.OpenOrCreate, FileAccess.ReadWrite)
             If ReadingWriting = ReaderTypeOption.WriteType Then
+                path.SetLength(0)
                 Dim Writer As New System.IO.StreamWriter(path)
                 Writer.Write(User2Write)
                 Writer.Dispose()
@@ -212,13 +217,13 @@ Partial Public Class NorvinixFunctions
         For I As Long = 0 To rw.Length - 1
             If rw(I).Length <= MobileMaxDigit Then
                 If rw.Length - 1 = I Then
-                    MobileList &= AddComm(rw(I))
+                    MobileList &= IIf(MobileList = "", rw(I), AddComm(rw(I)))
                 Else
                     MobileList &= IIf(MobileList = "", rw(I), "," & rw(I))
                 End If
             ElseIf rw(I).Length > AbnormalMobileDigit Then
                 If rw.Length - 1 = I Then
-                    MobileList &= AddComm(rw(I))
+                    MobileList &= IIf(MobileList = "", rw(I), AddComm(rw(I)))
                 Else
                     MobileList &= IIf(MobileList = "", rw(I), "," & rw(I))
                 End If
