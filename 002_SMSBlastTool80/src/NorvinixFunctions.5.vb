@@ -146,9 +146,11 @@ Partial Public Class NorvinixFunctions
                 Application.DoEvents()
                 SendSMSProcess.Dispose()
                 Call goUploadData()
+                NoTried = 0
+                Exit Sub
             End If
-            ' This runs after the retry call returns, so the counter is reset and the message
-            ' below is shown whether or not a retry happened.
+            ' This runs only when no retry is made, so the counter is reset and the message
+            ' below is shown once.
             NoTried = 0
 
             If Me.DontShowProgressBar = False Then MessageBox.Show("Upload was not successful,please try again later", "connection error")
@@ -344,7 +346,7 @@ Partial Public Class NorvinixFunctions
                         value = IIf(chController.Checked = True, "1", "0")
                     ElseIf FindObjectProp(txt, "NorvinixDateTimeUniqueName", FindTypeOption.TextOption) = True Then
                         value = IIf(txt.Text <> "", txt.Text, "0000-00-00")
-                    ElseIf Not Boolean.TryParse(GetObjectProp(txt, "UndoCurrencyFormat", FindTypeOption.TextOption), IsNorvinixDateField) Then
+                    ElseIf Boolean.TryParse(GetObjectProp(txt, "UndoCurrencyFormat", FindTypeOption.TextOption), IsNorvinixDateField) AndAlso IsNorvinixDateField Then
                         value = txt.Text.Replace(",", "")
                     Else
                         IsFlaggedField = False
@@ -358,6 +360,10 @@ Partial Public Class NorvinixFunctions
                             ' EncryptPassword result does not carry over.
                             Boolean.TryParse(GetObjectProp(txt, "HoldingFilePath", FindTypeOption.TextOption), IsFlaggedField)
                             If IsFlaggedField Then
+                                value = txt.Text.Replace("\", "\\")
+                            ElseIf (_TypeOfDatabase = DataBaseTypes.db_ODBC3_5 Or _TypeOfDatabase = DataBaseTypes.db_ODBC5_1) And Convert.ToInt16(txt.AccessibleName) = 0 Then
+                                ' MySQL reads a backslash as an escape, so it is doubled there;
+                                ' SQL Server Compact keeps the text as typed.
                                 value = txt.Text.Replace("\", "\\")
                             Else
                                 value = txt.Text
