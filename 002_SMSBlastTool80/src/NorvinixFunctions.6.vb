@@ -171,20 +171,30 @@ Partial Public Class NorvinixFunctions
                     End If
                 End If
                 If txt.HasChildren Then
+                    _onlySqlCols = ""
+                    _onlySqlVals = ""
                     GenerateOnlySQL(txt, _InsertOrUpdate_True_4_Insert)
+                    If _InsertOrUpdate_True_4_Insert Then
+                        dev1 += _onlySqlCols
+                        dev2 += _onlySqlVals
+                    End If
                 End If
             Next
             If _InsertOrUpdate_True_4_Insert Then
+                _onlySqlCols = dev1
+                _onlySqlVals = dev2
                 dev1 = dev1.Trim
                 dev2 = dev2.Trim
                 SQL = "( " & dev1.Substring(0, dev1.Length - 1) & " ) Values (" & dev2.Substring(0, dev2.Length - 1) & " )"
             End If
-            Return IIf(SQL.Trim = "", SQL, SQL.Substring(0, SQL.Length - 1))
+            Return IIf(SQL.Trim = "" Or _InsertOrUpdate_True_4_Insert, SQL, SQL.Substring(0, SQL.Length - 1))
         Catch ex As Exception
             Me.LogError = ex.Message
         End Try
         Return ""
     End Function
+    Private _onlySqlCols As String = ""
+    Private _onlySqlVals As String = ""
     Private Function NumericSqlLiteral(ByVal value As String) As String
         Dim _num As Decimal
         If Not Decimal.TryParse(value, System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.InvariantCulture, _num) Then
@@ -214,7 +224,11 @@ Partial Public Class NorvinixFunctions
         Dim _recs As System.Data.DataRow
 
         Dim _sqlupdate As String = ""
-        _ds = Me.DataSetData("Select applicationusers.sysID,SystemAdministrator,QtySms,Frequency,StaffNames,MaxQty, AutoSwitchTime, Export2ExcelRight,GroupID,ReportRight,NoAutoRefill,CodeConfigRight,MobileGenRight,MobileExtractRight,OpinionPollRight,ComplaintRight,RegisterRight,UpdateRight,DeleteRight,SaveRight, StartDate ,QtySent,AuditRight,SMSRight,EmailRight from applicationusers,applicationgroup where applicationusers.GroupID=applicationgroup.sysID AND applicationusers.RecordStatus = 0 AND  applicationgroup.RecordStatus=0 AND UserName='" & Username.Replace("'", "''") & "' AND UserPassword='" & PasswordEncrypt(Password) & "'")
+        Dim _user As String = Username.Replace("'", "''")
+        If CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC3_5 Or CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC5_1 Then
+            _user = Username.Replace("\", "\\").Replace("'", "''")
+        End If
+        _ds = Me.DataSetData("Select applicationusers.sysID,SystemAdministrator,QtySms,Frequency,StaffNames,MaxQty, AutoSwitchTime, Export2ExcelRight,GroupID,ReportRight,NoAutoRefill,CodeConfigRight,MobileGenRight,MobileExtractRight,OpinionPollRight,ComplaintRight,RegisterRight,UpdateRight,DeleteRight,SaveRight, StartDate ,QtySent,AuditRight,SMSRight,EmailRight from applicationusers,applicationgroup where applicationusers.GroupID=applicationgroup.sysID AND applicationusers.RecordStatus = 0 AND  applicationgroup.RecordStatus=0 AND UserName='" & _user & "' AND UserPassword='" & PasswordEncrypt(Password) & "'")
         If _ds IsNot Nothing AndAlso _ds.Tables(0).Rows.Count > 0 Then
             Try
                 _recs = _ds.Tables(0).Rows(0)
@@ -265,6 +279,7 @@ Partial Public Class NorvinixFunctions
                     End If
                 End If
                 CLVar.QtySent = Val(_recs("QtySent"))
+                If _sqlupdate <> "" Then CLVar.QtySent = Val(_recs("QtySms"))
                 CLVar.AutoSwitchTime = Val(_recs("AutoSwitchTime")) * 60
                 CLVar.NumberReady = CLVar.AutoSwitchTime
 
