@@ -168,12 +168,12 @@ Partial Public Class NorvinixFunctions
     Public Function PreparePendingMSG(ByVal Mmessage As String, ByVal Mmobile As String, ByVal SenderNameTemp As String, ByVal ReportLoc As String, ByVal StatusMsg As String, Optional ByVal sDate As String = "", Optional ByVal sTime As String = "", Optional ByVal portName As String = "") As Boolean
         Try
             If sDate = "" Then
-                sDate = Now.Date
+                sDate = "'" & Format(Now.Date, "yyyy-MM-dd") & "'"
             Else
                 sDate = "'" & sDate.Replace("'", "\'") & "'"
             End If
             If sTime = "" Then
-                sTime = Now.Hour & ":" & Now.Minute & ":" & Now.Second
+                sTime = "'" & Now.Hour & ":" & Now.Minute & ":" & Now.Second & "'"
             Else
                 sTime = "'" & sTime.Replace("'", "\'") & "'"
             End If
