@@ -47,7 +47,7 @@ Partial Public Class NorvinixFunctions
                 Return Val(svalue) & IIf(addcomma, ",", "")
             End If
         Catch ex As Exception
-            Return "''"
+            Return "''" & IIf(addcomma, ",", "")
         End Try
     End Function
 
@@ -104,7 +104,7 @@ Partial Public Class NorvinixFunctions
             dateObj.Format = DateTimePickerFormat.Time
             Dim objTime As TimeSpan
             Try
-                dateObj.Value = CDate(TypeValue)
+                dateObj.Value = Today.Add(CDate(TypeValue).TimeOfDay)
             Catch ex As Exception
                 dateObj.Value = Now
             End Try
@@ -224,7 +224,7 @@ redo:
     End Function
 
     Public Function getSingleValue(ByVal SQLScript As String, ByVal connectionstring As String) As String
-        Dim ds As DataSet = DataSetData(SQLScript)
+        Dim ds As DataSet = DataSetData(SQLScript, connectionstring, _TypeOfDatabase)
         Try
             If Not (ds Is Nothing) AndAlso ds.Tables(0).Rows.Count > 0 Then
                 getSingleValue = IIf(ds.Tables(0).Rows(0).Item(0) Is DBNull.Value, "", ds.Tables(0).Rows(0).Item(0).ToString)
