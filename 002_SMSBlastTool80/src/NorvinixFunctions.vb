@@ -140,10 +140,12 @@ Partial Public Class NorvinixFunctions
     Public Function Base64Encode(filepath As String, ByRef decodedData As String) As String
         Try
             If Not String.IsNullOrEmpty(filepath) Then
-                Dim fs As New FileStream(filepath, FileMode.Open, FileAccess.Read)
-                Dim data As Byte() = New Byte(fs.Length - 1) {}
-                fs.Read(data, 0, Convert.ToInt32(fs.Length))
-                fs.Close()
+                Dim data As Byte()
+                Using fs As New FileStream(filepath, FileMode.Open, FileAccess.Read)
+                    data = New Byte(fs.Length - 1) {}
+                    fs.Read(data, 0, Convert.ToInt32(fs.Length))
+                    fs.Close()
+                End Using
                 decodedData = System.Convert.ToBase64String(data, Base64FormattingOptions.InsertLineBreaks)
                 Return decodedData
 
@@ -160,10 +162,11 @@ Partial Public Class NorvinixFunctions
         Try
             If Not String.IsNullOrEmpty(Outputfilepath) Then
                 Dim data As Byte() = Convert.FromBase64String(encodedeData)
-                Dim stream As New FileStream(Outputfilepath, FileMode.CreateNew, FileAccess.Write, FileShare.None)
-                stream.Write(data, 0, data.Length)
+                Using stream As New FileStream(Outputfilepath, FileMode.Create, FileAccess.Write, FileShare.None)
+                    stream.Write(data, 0, data.Length)
 
-                stream.Close()
+                    stream.Close()
+                End Using
 
             End If
             Return True
@@ -245,6 +248,7 @@ Partial Public Class NorvinixFunctions
                 Next
                 Return CLng(sngl + strText)
             End If
+            Return CLng(Math.Floor(DateTimeValue.Subtract(epochStart).TotalMilliseconds))
 
         Catch ex As OverflowException
             Return -1
@@ -365,7 +369,7 @@ Partial Public Class NorvinixFunctions
         Dim memailaddress() As String = emailaddress.Split("@"c)
         If memailaddress.Length <= 1 Then Return False
         If memailaddress(0) = "" Or memailaddress(1) = "" Then Return False
-        memailaddress = emailaddress.Split("."c)
+        memailaddress = memailaddress(1).Split("."c)
         If memailaddress.Length <= 1 Then Return False
         If memailaddress(0) = "" Or memailaddress(1) = "" Then Return False
         Return True
@@ -405,7 +409,7 @@ Partial Public Class NorvinixFunctions
                 Select Case Domain.SchemaClassName
                     Case "Domain"
                         Dim DomainNode As New TreeNode(Domain.Name)
-                        Dim NetworkEntry As New DirectoryEntry()
+                        Using NetworkEntry As New DirectoryEntry()
                         NetworkEntry.Path = "WinNT://" & Domain.Name
                         For Each ComputersADs As DirectoryEntry In NetworkEntry.Children
                             Dim ComputerNode As New TreeNode(ComputersADs.Name)
@@ -414,8 +418,11 @@ Partial Public Class NorvinixFunctions
                                     DomainNode.Nodes.Add(ComputerNode)
                                     netList &= ComputersADs.Name & ";"
                             End Select
+                            ComputersADs.Dispose()
                         Next
+                        End Using
                 End Select
+                Domain.Dispose()
             Next
             If netList.Length > 2 Then
                 netList = netList.Substring(0, netList.Length - 1)
@@ -424,6 +431,7 @@ Partial Public Class NorvinixFunctions
         Catch ex As Exception
             Return (netList)
         Finally
+            MyDirectoryEntry.Dispose()
             MyDirectoryEntry = Nothing
         End Try
         Return (netList)
@@ -508,13 +516,14 @@ Partial Public Class NorvinixFunctions
     End Function
     Public Function CheckConnection(ByVal Host As String, ByVal port As Integer) As Boolean
         Try
-            Dim oSocket As New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
             Dim bRet As Boolean = False
+            Using oSocket As New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
 
-            oSocket.Connect(Host, port)
-            bRet = oSocket.Connected
+                oSocket.Connect(Host, port)
+                bRet = oSocket.Connected
 
-            oSocket.Close()
+                oSocket.Close()
+            End Using
 
             Return bRet
         Catch ex As Exception
