@@ -175,8 +175,8 @@ Property LabelType() As TypeLabel
             End If
             If _MotionDirection = MotionDirectionType.DownDirection Then
                 Me.Top = Me.Top + _MotionSpeed
-                ' The vertical wrap is measured against the host's Top, not its Height.
-                If Me.Top > _frm.Top + Me.Height + 20 Then
+                ' The vertical wrap is measured against the host's Height.
+                If Me.Top > _frm.Height + Me.Height + 20 Then
                     Me.Top = (0 - Me.Height) + 20
                 End If
 
@@ -207,6 +207,11 @@ Property LabelType() As TypeLabel
         Me.BackColor = Color.Transparent
         Me.Font = New Font("Tahoma", 9)
 
+    End Sub
+    Private Sub NorvinixLabel_DisposedRelease(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        TimeTool.Enabled = False
+        TimeTool.Dispose()
+        ToolTip.Dispose()
     End Sub
 
 End Class
