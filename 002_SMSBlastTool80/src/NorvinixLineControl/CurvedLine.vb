@@ -31,6 +31,7 @@ Public Class CurvedLine
     ' Shrinks by half the pen width so the stroke stays inside the control. For example, Width 50,
     ' Height 30 and Thickness 4 give a box of (2, 2, 96, 56).
     rect.Inflate(CInt((0 - Me.Thickness) / 2), CInt((0 - Me.Thickness) / 2))
+    If Me.pen IsNot Nothing Then Me.pen.Dispose()
     Me.pen = New Pen(Me.ForeColor, Me.Thickness)
     If (Me.AntiAlias) Then
       e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
