@@ -71,16 +71,16 @@ Public Class NorvinixPictureBox
 
                 Me.BackColor = Drawing.Color.White
 
-                If (Not _firstPicture Is Nothing) Then
+                If TypeOf _firstPicture Is PictureBox Then
                     Dim picture1 As New PictureBox
-                    ' A linked control that is not a PictureBox makes this cast throw, and the
-                    ' empty Catch skips every step after it.
+                    ' A linked control that is not a PictureBox is skipped, so the steps after it
+                    ' still run.
                     picture1 = CType(_firstPicture, PictureBox)
                     picture1.Image = Nothing
                     picture1.BackColor = Drawing.Color.White
                 End If
 
-                If (Not _SecondPicture Is Nothing) Then
+                If TypeOf _SecondPicture Is PictureBox Then
                     Dim picture2 As New PictureBox
                     picture2 = CType(_SecondPicture, PictureBox)
                     picture2.Image = Nothing
@@ -418,13 +418,16 @@ DefaultValue(0)> _
                 FilePath = FilePath.Substring(FilePath.LastIndexOf("\") + 1)
             End If
 
-            If Not _displayFileName Is Nothing Then
+            If Not _displayFileName Is Nothing AndAlso _displayFileName.Text <> FilePath Then
                 _displayFileName.Text = FilePath
+            Else
+                CLVar.PicFromFile = False
             End If
             ' Always holds the full path, whatever FileFullPath says.
             _filename = FileDialog.FileName
 
         Catch ex As Exception
+            CLVar.PicFromFile = False
             MsgBox("Invalid Picture", MsgBoxStyle.Information, "Choose another picture")
         End Try
     End Sub
@@ -452,7 +455,7 @@ DefaultValue(0)> _
 
 
         Catch ex As Exception
-
+            Image = Nothing
         End Try
     End Sub
 
@@ -476,7 +479,7 @@ DefaultValue(0)> _
             End If
 
         Catch ex As Exception
-
+            Image = Nothing
         End Try
     End Sub
 End Class
