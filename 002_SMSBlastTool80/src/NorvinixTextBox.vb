@@ -2,6 +2,7 @@ Option Explicit On
 Imports System.ComponentModel
 Imports System.Windows.Forms
 Imports System.Drawing
+Imports System.Text.RegularExpressions
 Public Class NorvinixTextBox
     Inherits TextBox
     Enum AllowedXter
@@ -78,7 +79,11 @@ Public Class NorvinixTextBox
 
         ' Add any initialization after the InitializeComponent() call.
         ToolTip.SetToolTip(Me, _ToolTixText)
+        ToolTip.IsBalloon = _ToolTipBallon
 
+    End Sub
+    Private Sub NorvinixTextBox_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Disposed
+        ToolTip.Dispose()
     End Sub
     <Category("Norvinix"), Description("Specify Hover Control in which hover message will be displayed on"), DefaultValue(CObj(Nothing))> Public Property HoverControl() As Control
         Get
@@ -166,12 +171,12 @@ Public Class NorvinixTextBox
         Set(ByVal value As TextSpecialXterType)
             _SpecialSecurityEntry = value
             If value = TextSpecialXterType.TextUsername Then
-                Me.Text = "Enter Username"
+                Me.Text = _UsernameCaption
                 If _FontOnUsername Is Nothing Then _FontOnUsername = Me.Font
 
             ElseIf value = TextSpecialXterType.TextPassword Then
                 If _FontOnPassword Is Nothing Then _FontOnPassword = Me.Font
-                Me.Text = "Enter Password"
+                Me.Text = _PasswordCaption
                 Me.PasswordChar = Nothing
             Else
                 Me.Font = _FontOnNone
@@ -541,7 +546,7 @@ Public Class NorvinixTextBox
                 CLVar.GenTool.CommandText = UniqueSQL1
                 CLVar.GenTool.FillGrid(Grd1, Nothing, True)
                 CLVar.GenTool.FillTaggedBox(_frm, Grd1, 0, False)
-                If Trim(Me.Text) = "" Then
+                If Trim(Me.Text) = "" OrElse Not CLVar.GenTool.HasRows(UniqueSQL1) Then
                     CLVar.dbHandleState = True
                     If _Control2Change IsNot Nothing Then
                         'This will enable save button to come in
@@ -684,9 +689,10 @@ Public Class NorvinixTextBox
                 End If
                 Dim groupByCart As String = ""
                 Dim sqlChipEnd As String = bodySQL
-                If sqlChipEnd.Replace("  ", " ").ToUpper.Contains("GROUP BY") Then
-                    groupByCart = sqlChipEnd.Substring(InStr(sqlChipEnd.Replace("  ", " ").ToUpper, "GROUP BY") - 1)
-                    sqlChipEnd = sqlChipEnd.Substring(0, InStr(sqlChipEnd.Replace("  ", " ").ToUpper, "GROUP BY") - 1)
+                Dim groupByMatch As Match = Regex.Match(sqlChipEnd, "GROUP\s+BY", RegexOptions.IgnoreCase)
+                If groupByMatch.Success Then
+                    groupByCart = sqlChipEnd.Substring(groupByMatch.Index)
+                    sqlChipEnd = sqlChipEnd.Substring(0, groupByMatch.Index)
                 End If
                 CLVar.GenTool.CommandText = sqlChipEnd & " " & SQL & " " & groupByCart
                 CLVar.GenTool.FillGrid(_GrdView, Nothing, True)
@@ -709,7 +715,7 @@ Public Class NorvinixTextBox
 
             If _BaseSQL4UniqueTabbed = True Then UniqueSalesSQL = _BaseSQL4UniqueRestricted Else UniqueSalesSQL = _BaseSQL4Unique
             If _ValueIsUnique = True And UniqueSalesSQL.Trim <> "" Then
-                Dim BaseF As String = IIf(_BaseField = "", Me.Tag, _BaseField)
+                Dim BaseF As String = If(_BaseField = "", Convert.ToString(Me.Tag), _BaseField)
                 If BaseF.Trim = "" Then _SyntaxSQL = "" : Exit Sub
                 Dim check As String = UniqueSalesSQL.ToUpper
                 If InStr(check, " WHERE ") = 0 Then
