@@ -26,6 +26,7 @@ Partial Class NorvinixTimePicker
         If Me.Initialize2CurrentDate Then
             Me.Text = ""
         End If
+        Me.ResumeLayout(False)
 
     End Sub
 
