@@ -124,6 +124,7 @@ Public Class NorvinixTimePicker
 
         ' Add any initialization after the InitializeComponent() call.
         ToolTip.SetToolTip(Me, _ToolTixText)
+        ToolTip.IsBalloon = _ToolTipBallon
 
         ' Time format with an up-down spinner in place of the calendar drop-down.
         Me.Format = System.Windows.Forms.DateTimePickerFormat.Time
@@ -143,6 +144,10 @@ Public Class NorvinixTimePicker
         ' message.
         If _HoverControl IsNot Nothing AndAlso _HoverMessageLeave <> "" Then _HoverControl.Text = _HoverMessageLeave
 
+    End Sub
+
+    Private Sub NorvinixTimePicker_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        ToolTip.Dispose()
     End Sub
 
 
