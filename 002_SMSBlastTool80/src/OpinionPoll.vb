@@ -44,7 +44,7 @@ Public Class OpinionPoll
             isHighest = True
             For j = 0 To grd.RowCount - 1
                 If i <> j Then
-                    If Val(grd.Rows(i).Cells(3).Value) < Val(grd.Rows(j).Cells(3).Value) Then
+                    If cellCount(grd.Rows(i).Cells(3).Value) < cellCount(grd.Rows(j).Cells(3).Value) Then
                         isHighest = False
                         Exit For
                     End If
@@ -58,6 +58,10 @@ Public Class OpinionPoll
             End If
         Next
         Return 0
+    End Function
+
+    Private Function cellCount(ByVal v As Object) As Double
+        Return Val(Convert.ToString(v).Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberGroupSeparator, ""))
     End Function
 
     Private Function displayPoll() As Boolean
@@ -144,6 +148,7 @@ Public Class OpinionPoll
                     Return False
                 End If
             Catch ex As Exception
+                MessageBox.Show(ex.Message, "Error!")
                 Return False
             End Try
         End Using
