@@ -9,9 +9,12 @@ Public Class RGBColorSelector
             Return _ResultingBackColor
         End Get
         Set(ByVal Value As Color)
-            ' This stores the colour only; the sliders and preview keep their values and no event
-            ' is raised.
+            ' This moves the sliders to the colour, refreshes the preview and raises ColorChanged.
             _ResultingBackColor = Value
+            hbarRed.Value = Value.R
+            hbarGreen.Value = Value.G
+            hbarBlue.Value = Value.B
+            ShowSample()
         End Set
     End Property
 
