@@ -5,6 +5,7 @@ Public Class Read_Mail
 
     Private mFiles() As String
     Private msysFile() As String
+    Private mPrintRemain As String = ""
 
     Private Sub Read_Mail_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         mFiles = MailFileNames.Split(","c)
@@ -91,9 +92,24 @@ Public Class Read_Mail
         PrintPreviewDialog1.ShowDialog()
     End Sub
 
+    Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
+        mPrintRemain = txtMessagePrint.Text
+    End Sub
+
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        ' Draws everything at one spot and never sets HasMorePages, so only one page is made and
-        ' longer text is cut off.
-        e.Graphics.DrawString(txtMessagePrint.Text, txtMessagePrint.Font, Brushes.Black, 10, 10)
+        ' Draws as much text as fits in the margins and carries the rest over to the next page.
+        Dim mChars As Integer = 0
+        Dim mLines As Integer = 0
+        Using mFormat As New StringFormat(StringFormatFlags.LineLimit)
+            e.Graphics.MeasureString(mPrintRemain, txtMessagePrint.Font, New SizeF(e.MarginBounds.Width, e.MarginBounds.Height), mFormat, mChars, mLines)
+            e.Graphics.DrawString(mPrintRemain, txtMessagePrint.Font, Brushes.Black, New RectangleF(e.MarginBounds.Left, e.MarginBounds.Top, e.MarginBounds.Width, e.MarginBounds.Height), mFormat)
+        End Using
+        If mChars > 0 AndAlso mChars < mPrintRemain.Length Then
+            mPrintRemain = mPrintRemain.Substring(mChars)
+            e.HasMorePages = True
+        Else
+            mPrintRemain = ""
+            e.HasMorePages = False
+        End If
     End Sub
 End Class
