@@ -1177,7 +1177,7 @@ Partial Class ResellerRecharge
         Me.Controls.Add(Me.ShapeContainer1)
         Me.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Name = "ResellerRecharge"
-        Me.SQL = "select ID,SN,,UsernameOwner,PasswordOwner,UniqueCodeOwner,UniqueCodeReseller,U" & _
+        Me.SQL = "select ID,SN,UsernameOwner,PasswordOwner,UniqueCodeOwner,UniqueCodeReseller,U" & _
             "sernameReseller,PasswordReseller,smsqty,DateRecorded,ActionType from smsresell" & _
             "er"
         Me.Text = "Recharge A Client"
