@@ -9,11 +9,12 @@ Public Class ResellerTunner
 
             Dim NwCl As New NewReseller
             ' MdiParent is set before Show so the window opens inside frmGlobalSMSCenter. Windows
-            ' Forms throws if that form is not an MDI container, and the empty Catch drops it,
-            ' leaving no window and no message.
+            ' Forms throws if that form is not an MDI container, and the Catch shows the error
+            ' to the user in a message box.
             NwCl.MdiParent = frmGlobalSMSCenter
             NwCl.Show()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "New Reseller", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub btnUpdateReseller_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdateReseller.Click
@@ -42,6 +43,7 @@ Public Class ResellerTunner
             cwMgt.MdiParent = frmGlobalSMSCenter
             cwMgt.Show()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Credit Management", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub btnClientMgt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClientMgt.Click
