@@ -48,8 +48,8 @@ Public Class Reseller_Clients
         If (MessageBox.Show("Are You Sure You Want To Recharge " & grd.Rows(grd.SelectedRow).Cells(2).Value, "Choose Either Yes Or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question)) = Windows.Forms.DialogResult.No Then Exit Sub
         Dim InS As New ResellerRecharge
         InS.Show()
-        InS.txtCCompanyName.Text = grd.Rows(grd.SelectedRow).Cells(1).Value
-        InS.txtCCompanyAddress.Text = grd.Rows(grd.SelectedRow).Cells(3).Value
+        InS.txtCCompanyName.Text = grd.Rows(grd.SelectedRow).Cells(2).Value
+        InS.txtCCompanyAddress.Text = grd.Rows(grd.SelectedRow).Cells(4).Value
         InS.ClientMobile = grd.Rows(grd.SelectedRow).Cells(7).Value
     End Sub
 
@@ -96,12 +96,12 @@ Public Class Reseller_Clients
                 Else
                     TempSQL = "Update resellerclients SET " & Constraint & "  where UniqueCode=" & CLVar.GenTool.addbackslash(ds.Tables(0).Rows(RCount)("UniqueCode"), 0, False)
                 End If
-                Call CLVar.GenTool.ExecuteSQL(TempSQL)
+                If Not CLVar.GenTool.ExecuteDatabase(TempSQL) Then Throw New Exception("Saving a downloaded client failed")
                 CLVar.GenTool.Docountering(fm.Bar2, fm.lblCounter1, ds.Tables(0).Rows.Count, RCount, "")
             Next
             Exit Sub
         Catch ex As Exception
-
+            Throw
         Finally
             fm.Dispose()
         End Try
