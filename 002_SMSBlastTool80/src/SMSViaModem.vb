@@ -86,6 +86,8 @@ Public Class SMSViaModem
             AddressBook.SendToType = CLVar.SendTypeForm.useModem
             AddressBook.Show()
         Catch ex As Exception
+            GrabError(ex.Message, "btnImport_Click::: " & Me.Text)
+            MessageBox.Show("Error Occured... Please Try Again", "Failed", MessageBoxButtons.OK)
         End Try
 
     End Sub
@@ -139,12 +141,11 @@ Public Class SMSViaModem
             If MessageBox.Show("Are you really sure you want to SEND Message(s) to " & Qty2Send.ToString & " mobile numbers", "Choose either Yes or No", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.No Then
                 Exit Sub
             End If
-            ' Users with AllowedMaxSmsQuantity skip this check. For others, the batch is deducted
-            ' from MaxSMS first, and a negative result stops the send. For example, MaxSMS 5 and
+            ' Users with AllowedMaxSmsQuantity skip this check. For others, the batch is checked
+            ' against MaxSMS, and a negative remainder stops the send. For example, MaxSMS 5 and
             ' Qty2Send 6 gives -1.
             If Not AllowedMaxSmsQuantity Then
-                MaxSMS = MaxSMS - Qty2Send
-                If MaxSMS < 0 Then
+                If MaxSMS - Qty2Send < 0 Then
                     MessageBox.Show("You have exceeded the Privilege given to you.", "SMS exhausted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
@@ -158,6 +159,7 @@ Public Class SMSViaModem
             ' Saved with status "pending", unlike "Draft" in btnDraft_Click, and ReportLocation
             ' tags the record as modem-routed.
             If GenTool.GoSaveDraftMsg(txtmsg.Text, txtmobile.Text, txtSimNumber.Text, "pending", GenCode, cboPortname.Text, "Text", Unique, ReportLocation) = True Then
+                If Not AllowedMaxSmsQuantity Then MaxSMS = MaxSMS - Qty2Send
                 GenTool.CreateAuditHistory("Sent Bulk SMS Sent Via Modem On Port " & cboPortname.Text)
                 ' Users without SystemConfigRight have their stored QtySent reduced by the same
                 ' batch cost. Both values inserted into the SQL are numeric.
@@ -264,6 +266,8 @@ Public Class SMSViaModem
             AddressBook.SendToType = CLVar.SendTypeForm.useModem
             AddressBook.Show()
         Catch ex As Exception
+            GrabError(ex.Message, "btnImport4rmSystem_Click::: " & Me.Text)
+            MessageBox.Show("Error Occured... Please Try Again", "Failed", MessageBoxButtons.OK)
         End Try
     End Sub
 
@@ -327,10 +331,9 @@ Public Class SMSViaModem
         ' Stored so txtmsg_TextChanged can price the message without splitting the list again.
         ObtainNed = ControlData.Length
         Qty2Send = ControlData.Length * IIf(TotalCr = 0, 1, TotalCr)
-        ' Empty text still splits into one element. Subtracting 1 brings a single-part message
-        ' down to 0.
+        ' Empty text still splits into one element, so the count is set to 0.
         If txtmobile.Text = "" Then
-            Qty2Send = Qty2Send - 1
+            Qty2Send = 0
         End If
     End Sub
 
