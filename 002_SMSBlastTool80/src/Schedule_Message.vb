@@ -38,7 +38,7 @@ Public Class Schedule_Message
             ObtainNed = GetMobileArray.Length
 
             CLVar.Qty2Send = GetMobileArray.Length * IIf(CLVar.TotalCr = 0, 1, CLVar.TotalCr)
-            CLVar.Qty2Send = IIf(txtmobile.Text = "", CLVar.Qty2Send - 1, CLVar.Qty2Send)
+            CLVar.Qty2Send = IIf(txtmobile.Text = "", 0, CLVar.Qty2Send)
             Text = "After sending: " & CLVar.Qty2Send.ToString & " sms :: you have " & Format$(CLVar.QtyLeft - (CLVar.Qty2Send), "0,0")
         Catch ex As Exception
         End Try
@@ -89,12 +89,10 @@ Public Class Schedule_Message
 
             GenTool.CommandText = GenTool.GenerateSQL(Me, "Draft", "", True)
             If Not CLVar.SystemConfigRight Then
-                CLVar.MaxSMS = CLVar.MaxSMS - CLVar.Qty2Send
-                If CLVar.MaxSMS < 0 Then
+                If CLVar.MaxSMS - CLVar.Qty2Send < 0 Then
                     MessageBox.Show("You have exceeded the privilege given to you.", "SMS exhausted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
-                GenTool.ExecuteSQL("Update applicationusers set QtySent=QtySent-" & CLVar.Qty2Send.ToString & " where sysID=" & CLVar.UserID.ToString)
             End If
 
             Dim messageStatus As String = "schedule"
@@ -120,6 +118,11 @@ Public Class Schedule_Message
                     MessageBox.Show("Internet timeout,please connect to internet and try again", "Internet timeout")
                     Exit Sub
                 End Try
+            End If
+
+            If Not CLVar.SystemConfigRight Then
+                CLVar.MaxSMS = CLVar.MaxSMS - CLVar.Qty2Send
+                GenTool.ExecuteSQL("Update applicationusers set QtySent=QtySent-" & CLVar.Qty2Send.ToString & " where sysID=" & CLVar.UserID.ToString)
             End If
 
             If GenTool.GoSaveDraftMsg(txtmsg.Text, txtmobile.Text, txtName.Text, messageStatus, uniqueCode, "", IIf(chkmsgOption.Checked, "Text", "Flash"), draftCode, "Schedule") = True Then
@@ -155,6 +158,9 @@ Public Class Schedule_Message
             Application.DoEvents()
             GenTool.getSMSBalance(Me, btnLogin)
         Catch ex As Exception
+            GrabError(ex.Message, "btnLogin_Click::: " & Text)
+            Text = "Could not connect to the server please try again"
+            MessageBox.Show("Error occured... please try again", "Failed", MessageBoxButtons.OK)
         End Try
 
 
@@ -166,11 +172,15 @@ Public Class Schedule_Message
             v.SendToType = CLVar.SendTypeForm.ScheduleSMS
             v.Show()
         Catch ex As Exception
+            GrabError(ex.Message, "btnImport_Click::: " & Text)
+            MessageBox.Show("Error occured... please try again", "Failed", MessageBoxButtons.OK)
         End Try
     End Sub
 
     Private Sub NorvinixTimePicker1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles schTime.LostFocus
-        If schTime.Value.TimeOfDay <= Now.TimeOfDay Then
+        Dim schDay As Date
+        If Not Date.TryParse(schDate.Text, schDay) Then schDay = Today
+        If schDay.Date.Add(schTime.Value.TimeOfDay) <= Now Then
             MsgBox("You can't schedule with such time", MsgBoxStyle.Information, "Backward time")
             schTime.Value = Now
             Exit Sub
