@@ -54,9 +54,9 @@ Public Class Send_SMS
             ObtainNed = userArray.Length
 
             Qty2Send = userArray.Length * IIf(TotalCr = 0, 1, TotalCr)
-            ' Splitting an empty string still gives one element, so the count is lowered by one
+            ' Splitting an empty string still gives one element, so the count is set to zero
             ' when no numbers are entered.
-            If txtmobile.Text = "" Then Qty2Send = Qty2Send - 1
+            If txtmobile.Text = "" Then Qty2Send = 0
 
             Text = "Account details: After sending: " & Qty2Send.ToString & " sms :: you have " & _
                 Format((QtyLeft - Qty2Send), "0,0") & " : Account Balance:: " & Format(QtyLeft, "0,0")
@@ -125,6 +125,10 @@ Public Class Send_SMS
                 GenTool.getSMSBalance(Me, btnLogin)
             End If
         Catch ex As Exception
+            GrabError(ex.Message, "btnLogin_Click::: " & Text)
+            btnLogin.Enabled = True
+            Text = "Could not connect to the server please try again"
+            MessageBox.Show("Error occured... please try again", "Failed", MessageBoxButtons.OK)
         End Try
     End Sub
     Dim CheckFinised As Boolean
@@ -208,11 +212,12 @@ Public Class Send_SMS
                 End If
                 Application.DoEvents()
             Next
-            ' A null between two numbers leaves ",," behind, which is turned into a single comma
-            ' here.
-            txtmobile.Text = gotAll.Replace(",,", ",")
+            ' Empty entries left behind by null mobiles are dropped here.
+            txtmobile.Text = String.Join(",", gotAll.Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries))
             address_Data.Dispose()
         Catch ex As Exception
+            GrabError(ex.Message, "Send_SMS_Load::: " & Text)
+            MessageBox.Show("Error occured while loading the addressbook... please try again", "Failed", MessageBoxButtons.OK)
         Finally
             processForm.Dispose()
         End Try
@@ -228,6 +233,8 @@ Public Class Send_SMS
             importForm.Show()
 
         Catch ex As Exception
+            GrabError(ex.Message, "btnImport_Click::: " & Text)
+            MessageBox.Show("Error occured... please try again", "Failed", MessageBoxButtons.OK)
         End Try
     End Sub
 
@@ -279,13 +286,13 @@ Public Class Send_SMS
 
             If AllowedMaxSmsQuantity = False Then
 
-                ' The per-user cap applies only when AllowedMaxSmsQuantity is False. MaxSMS is
-                ' reduced by this send's count, and a negative result stops the send.
-                MaxSMS = MaxSMS - Qty2Send
-                If MaxSMS < 0 Then
+                ' The per-user cap applies only when AllowedMaxSmsQuantity is False. A send that
+                ' would make MaxSMS negative is stopped; otherwise MaxSMS is reduced by its count.
+                If MaxSMS - Qty2Send < 0 Then
                     MessageBox.Show("You have exceeded the privilege given to you.", "SMS exhausted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return
                 End If
+                MaxSMS = MaxSMS - Qty2Send
             End If
             ' Only users without SystemConfigRight have QtySent lowered by the number of messages
             ' sent.
@@ -332,6 +339,8 @@ Public Class Send_SMS
             importFromSystem.Show()
 
         Catch ex As Exception
+            GrabError(ex.Message, "btnImport4rmSystem_Click::: " & Text)
+            MessageBox.Show("Error occured... please try again", "Failed", MessageBoxButtons.OK)
         End Try
     End Sub
 
