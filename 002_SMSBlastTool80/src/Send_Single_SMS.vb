@@ -48,10 +48,9 @@ Public Class Send_Single_SMS
             ' recipients. txtmsg_TextChanged reuses this count.
             ObtainNed = result.Length
             CLVar.Qty2Send = result.Length * IIf(CLVar.TotalCr = 0, 1, CLVar.TotalCr)
-            ' Split on empty text still returns one element, so a blank box counts as one
-            ' recipient. Taking one away brings a blank box with a one-credit message down to
-            ' zero.
-            If txtmobile.Text = "" Then CLVar.Qty2Send = CLVar.Qty2Send - 1
+            ' Split on empty text still returns one element, so a blank box would count as one
+            ' recipient; the count is set to zero instead.
+            If txtmobile.Text = "" Then CLVar.Qty2Send = 0
             Text = "Account details: After sending: " & CLVar.Qty2Send.ToString & " sms :: " _
             & "you have " & Format(CLVar.QtyLeft - CLVar.Qty2Send, "0,0") & " : Account Balance:: " & Format(CLVar.QtyLeft, "0,0")
             ' The blast speed picker only appears when there are more recipients than
@@ -106,6 +105,9 @@ Public Class Send_Single_SMS
                 CLVar.GenTool.getSMSBalance(Me, btnLogin)
             End If
         Catch ex As Exception
+            CLVar.GrabError(ex.Message, "btnLogin_Click:::" & MyBase.Text)
+            MyBase.Text = "Account details: Account Balance:: " & Format(CLVar.QtyLeft, "0,0")
+            MessageBox.Show("Error occured while fetching your balance... please try again", "Failed", MessageBoxButtons.OK)
         End Try
     End Sub
 
@@ -186,6 +188,8 @@ Public Class Send_Single_SMS
             ImportFromAddressBook.SendToType = CLVar.SendTypeForm.SingleSMS
             ImportFromAddressBook.Show()
         Catch ex As Exception
+            CLVar.GrabError(ex.Message, "btnImport_Click:::" & MyBase.Text)
+            MessageBox.Show("Error occured... please try again", "Failed", MessageBoxButtons.OK)
         End Try
     End Sub
 #End Region
@@ -231,14 +235,14 @@ Public Class Send_Single_SMS
                 ' Qty2Send counts credits, not numbers. For example, 2 numbers with a 3-credit
                 ' message shows 6.
                 If MessageBox.Show("Are you really sure you want to Blast Message(s) to " & CLVar.Qty2Send.ToString & " mobile numbers", "Choose either Yes or No", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.No Then Exit Sub
-                ' When the quantity is limited, the user's quota is reduced by this send, and the
-                ' send is refused once it drops below zero.
+                ' When the quantity is limited, the send is refused if it would take the user's
+                ' quota below zero; otherwise the quota is reduced by this send.
                 If Not CLVar.AllowedMaxSmsQuantity Then
-                    CLVar.MaxSMS -= CLVar.Qty2Send
-                    If CLVar.MaxSMS < 0 Then
+                    If CLVar.MaxSMS - CLVar.Qty2Send < 0 Then
                         MessageBox.Show("You have exceeded the Privilege given to you.", "SMS exhausted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     End If
+                    CLVar.MaxSMS -= CLVar.Qty2Send
                 End If
                 ' The user's QtySent is adjusted only when the user lacks SystemConfigRight.
                 If Not CLVar.SystemConfigRight Then CLVar.GenTool.ExecuteSQL("Update applicationusers set QtySent=QtySent-" & CLVar.Qty2Send.ToString & " where sysID=" & CLVar.UserID.ToString)
