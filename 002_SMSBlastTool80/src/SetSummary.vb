@@ -94,8 +94,8 @@ Public Class SetSummary
                     CA = Val(wl(UserPrivilege))
                     ' Commas are stripped because Val stops at the first comma: "1,234.50" would
                     ' give 1, not 1234.5.
-                    Dim bv As Single = Val(_grdFormat.Rows(_grdFormat.RowCount - 1).Cells(CA).Value.ToString.Replace(",", ""))
-                    _grdFormat.Rows(_grdFormat.RowCount - 1).Cells(CA).Value = (bv + Val(_grdFormat.Rows(RowIndex).Cells(CA).Value.ToString.Replace(",", ""))).ToString
+                    Dim bv As Double = Val(_grdFormat.Rows(_grdFormat.RowCount - 1).Cells(CA).Value.ToString.Replace(",", ""))
+                    _grdFormat.Rows(_grdFormat.RowCount - 1).Cells(CA).Value = (bv + Val(Convert.ToString(_grdFormat.Rows(RowIndex).Cells(CA).Value).Replace(",", ""))).ToString
                 Next
                 Application.DoEvents()
             Next
