@@ -851,7 +851,7 @@ Partial Class SetupGSMPorts
         Me.btnDelete.frmContainingFunction = Nothing
         Me.btnDelete.GenSQLUsingTable = ""
         Me.btnDelete.GrdView = Me.grd
-        Me.btnDelete.HistoryBook = "address book"
+        Me.btnDelete.HistoryBook = "Setup GSM Ports"
         Me.btnDelete.HoverControl = Nothing
         Me.btnDelete.HoverImage = Nothing
         Me.btnDelete.HoverMessage = "Hit To Delete Record"
