@@ -32,7 +32,7 @@ Public Class SetupGSMPorts
             Next
             grd.FillGrid()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Me.Text)
         End Try
     End Sub
 End Class
