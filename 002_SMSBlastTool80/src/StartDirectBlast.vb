@@ -116,6 +116,7 @@ Retry:          Application.DoEvents()
                         CLVar.GenTool.ExecuteSQL(SQL)
                         i += 1
                         grd.Rows(X).Cells(6).Value = MsgAttempt
+                        MsgAttempt += 1
                         ' With i counting from 1, the first four failures of the run retry without
                         ' asking.
                         If i <= 4 Then GoTo Retry
@@ -128,6 +129,7 @@ Retry:          Application.DoEvents()
                         SQL = "Update draft Set SendAttempt=" & MsgAttempt & ",Status='fail' Where sysID=" & CLVar.GenTool.addbackslash(MsgSysID, 0, False)
                         CLVar.GenTool.ExecuteSQL(SQL)
                         grd.Rows(X).Cells(6).Value = MsgAttempt
+                        MsgAttempt += 1
                         ' An empty server reply is not shown.
                         If Not RecieptMsgType = "" Then MessageBox.Show(RecieptMsgType, "Server returns")
                         If MessageBox.Show("Are you sure you want to RESEND this current failed message,Record no. " & RecordSN, "Choose either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
@@ -149,6 +151,7 @@ chking:         If frm.CancelStartedProcess = True Then
             Next
             MakeFinallMsg()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error")
             MakeFinallMsg()
         Finally
             ' Runs even after Exit Sub, so timeChecker always gets to re-enable the buttons.
@@ -232,6 +235,7 @@ chking:         If frm.CancelStartedProcess = True Then
         ' the new batch.
         xgTransCode = CLVar.GenTool.BuildPendingBlast(NewMobile, NewMsg, MsgSender, CLVar.BlastOnce, MsgType, "", ggTransCode)
         FinalSQL = CompleteSQL & " where gTranscode=" & CLVar.GenTool.addbackslash(xgTransCode, 0, False)
+        grd.CommandText = FinalSQL
         CLVar.GenTool.CreateAuditHistory(grd.RowCount & " record send to MESSAGE Queue")
         IsFreshBlast = False
         IntializedBlast()
