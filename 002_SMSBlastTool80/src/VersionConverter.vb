@@ -111,6 +111,7 @@ Public Class VersionConverter
         Dim arrSQL As New ArrayList
         Dim sSQL As String = ""
         Dim dsData As DataSet
+        Dim mConnect As OleDbConnection = Nothing
         Try
             frmGlobalSMSCenter.Timer4Download.Enabled = False
             Dim ConnString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & sPath & ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
@@ -119,7 +120,7 @@ Public Class VersionConverter
             Dim colColumn As New ArrayList
             If Isversion5 Then
                 colColumn.Add(" GroupName ")
-                colColumn.Add(" CompleteName,MobileNumbers,EmailAddress,DOB,GroupName ")
+                colColumn.Add(" CompleteName,MobileNumbers,DOB,EmailAddress,GroupName ")
                 colColumn.Add(" GSM,SenderName,MessageBody,DateSaved,TimeSave,Status,ReportLocation ") 'Draft
 
             Else
@@ -190,24 +191,26 @@ Public Class VersionConverter
             Next
             frmProc.Bar2.Visible = False
             frmProc.lblCounter1.Visible = False
-            dsData.Dispose()
+            If Not dsData Is Nothing Then dsData.Dispose()
             SQL = "Update config SET conversionStatus=1"
             arrSQL.Add(SQL)
             frmProc.Text = "Insert script to the database"
-            Dim mConnect As New OleDbConnection(_ConnectionString)
+            mConnect = New OleDbConnection(_ConnectionString)
             mConnect.Open()
+            Dim trans As OleDbTransaction = mConnect.BeginTransaction()
             Dim iCount As Int64
             Dim cmd As OleDbCommand
             For iCount = 0 To arrSQL.Count - 1
                 GenTool.Docountering(frmProc.Bar1, frmProc.lblCounter, arrSQL.Count, iCount, "")
                 sSQL = arrSQL(iCount)
-                cmd = New OleDbCommand(sSQL, mConnect)
+                cmd = New OleDbCommand(sSQL, mConnect, trans)
                 cmd.ExecuteNonQuery()
                 cmd.Dispose()
                 Application.DoEvents()
             Next
+            trans.Commit()
 
-            dsData.Dispose()
+            If Not dsData Is Nothing Then dsData.Dispose()
 
             dsData = GenTool.DataSetData("Select GName from addressbook group by  GName")
             arrSQL.Clear()
@@ -241,7 +244,7 @@ Public Class VersionConverter
                 Application.DoEvents()
             Next
 
-            dsData.Dispose()
+            If Not dsData Is Nothing Then dsData.Dispose()
             mConnect.Dispose()
             MessageBox.Show("Data/version conversion was successful", "Success")
         Catch ex As Exception
@@ -249,6 +252,7 @@ Public Class VersionConverter
             MessageBox.Show("Error occured please try again later or consult the vendor", "Fail")
         Finally
             frmGlobalSMSCenter.Timer4Download.Enabled = True
+            If Not mConnect Is Nothing Then mConnect.Dispose()
             frmProc.Dispose()
         End Try
     End Sub
