@@ -123,6 +123,7 @@ Public Class WebProcessors
     Public Sub tdGetBalanceExtra()
         tmGetBalance.Start()
         tmGetBalStarted = True
+        Threading.Interlocked.Increment(balPending)
         Dim xdGetBalance = New Threading.Thread(AddressOf xBalanceResponseExtra)
         xdGetBalance.Start()
     End Sub
@@ -130,6 +131,7 @@ Public Class WebProcessors
     Public Sub tdGetBalance()
         tmGetBalance.Start()
         tmGetBalStarted = True
+        Threading.Interlocked.Increment(balPending)
         Dim xdgetbal = New Threading.Thread(AddressOf xBalanceResponse)
         xdgetbal.Start()
     End Sub
@@ -140,6 +142,7 @@ Public Class WebProcessors
     ''' whichever call finished last.
     ''' </summary>
     Dim br As New BalanceResponse
+    Private balPending As Integer
     Private Sub xBalanceResponse()
         Try
             If makeSettings() = False Then
@@ -150,6 +153,7 @@ Public Class WebProcessors
         Catch ex As Exception
             br = Nothing
         Finally
+            Threading.Interlocked.Decrement(balPending)
             tmGetBalStarted = False
         End Try
     End Sub
@@ -164,13 +168,14 @@ Public Class WebProcessors
         Catch ex As Exception
             br = Nothing
         Finally
+            Threading.Interlocked.Decrement(balPending)
             tmGetBalStarted = False
         End Try
     End Sub
 
     Private Sub tmGetBalance_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmGetBalance.Tick
         Try
-            If Not tmGetBalStarted Then
+            If Not tmGetBalStarted AndAlso Threading.Thread.VolatileRead(balPending) = 0 Then
                 tmGetBalance.Stop()
                 RaiseEvent eventMsgBalanceResponse(br)
             End If
@@ -258,9 +263,7 @@ Public Class WebProcessors
         Try
             If makeSettings() = False Then
                 xmsgResponse = Nothing
-                ' Raised here on the worker thread. Exit Sub still runs Finally, so the tick later
-                ' raises this event again with Nothing.
-                RaiseEvent eventBlastResponseMessage(xmsgResponse)
+                ' Exit Sub still runs Finally, so the tick raises this event with Nothing.
                 Exit Sub
             End If
 
