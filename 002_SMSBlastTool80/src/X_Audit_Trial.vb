@@ -17,7 +17,7 @@ Public Class X_Audit_Trial
             If chkActivities.Checked Then moreSearch &= " AND audit.Activity='" & SqlSafe(cboSearchByAct.Text) & "'"
             LoadSQL(moreSearch)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     ''' <summary>
