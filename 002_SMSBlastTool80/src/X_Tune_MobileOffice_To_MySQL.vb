@@ -31,7 +31,7 @@ Friend Class X_Tune_MobileOffice_To_MySQL
 
     Private Sub TuneDB()
         If txtMySQLUsername.Text = "" Or txtMySQLPassword.Text = "" Then
-            MsgBox("You have not filled your username and password", MsgBoxStyle.Critical + MsgBoxStyle.Information, "Error")
+            MsgBox("You have not filled your username and password", MsgBoxStyle.Critical, "Error")
             Exit Sub
         End If
 
