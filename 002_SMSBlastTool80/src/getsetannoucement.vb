@@ -50,6 +50,7 @@ Public Class getsetannoucement
                 MessageBox.Show("Connection was not successful", "Network Error")
             End If
         Catch Mye As System.Exception
+            MessageBox.Show("Connection was not successful", "Network Error")
         End Try
     End Sub
 
