@@ -43,10 +43,9 @@ Public Class import_text_file
                     proccess.PleaseWait1.LabelName = "Extracting mobile ..." & cc & " please wait"
                     For i = 0 To arr_line.Length - 1
                         GenTool.Docountering(proccess.Bar2, proccess.lblCounter1, arr_line.Length, i, "")
-                        ' This test runs before trimming, so only truly empty pieces are skipped,
-                        ' such as those from blank lines or a trailing comma. A piece holding only
-                        ' spaces still passes.
-                        If Not arr_line(i) = "" Then
+                        ' This test trims first, so empty or space-only pieces are skipped,
+                        ' such as those from blank lines or a trailing comma.
+                        If Not arr_line(i).Trim = "" Then
                             If ckhReformat.Checked Then
                                 If mobile = "" Then
                                     mobile = getformatmobile(arr_line(i)).Trim
@@ -97,7 +96,7 @@ Public Class import_text_file
                 mobile = ""
                 For cc = 0 To lstarr.Length - 1
                     GenTool.Docountering(proccess.Bar1, proccess.lblCounter, lstarr.Length - 1, cc, "")
-                    If Not lstarr(cc) = "" Then
+                    If Not lstarr(cc).Trim = "" Then
                         proccess.PleaseWait1.LabelName = "Extracting mobile ..." & cc & " please wait"
                         If mobile = "" Then
                             mobile = getformatmobile(lstarr(cc)).Trim
