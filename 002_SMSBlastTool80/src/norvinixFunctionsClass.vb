@@ -134,7 +134,7 @@ Partial Public Class NorvinixFunctions
             If i = Listcontact.Length - 1 Then
                 structurer &= Listcontact(i).ToString
             Else
-                If cnt > CLVar.BlastOnce Then
+                If cnt >= CLVar.BlastOnce Then
                     structurer &= Listcontact(i).ToString
                 Else
                     structurer &= Listcontact(i).ToString & ","
@@ -142,7 +142,7 @@ Partial Public Class NorvinixFunctions
             End If
 
 
-            If cnt > CLVar.BlastOnce Then
+            If cnt >= CLVar.BlastOnce Then
                 MyArray.Add(structurer)
                 cnt = 0
                 structurer = ""
@@ -195,7 +195,7 @@ Partial Public Class NorvinixFunctions
         Next
         Return BringLinkTogether
     End Function
-    Function GetSource(ByVal webAddress As String, Optional ByVal Status As Boolean = False) As String
+    Function GetSource(ByVal webAddress As String, Optional ByRef Status As Boolean = False) As String
         'What Web address do You want to read ?
         Dim ObjContent As New System.Text.StringBuilder("")
         Try
@@ -205,10 +205,14 @@ Partial Public Class NorvinixFunctions
             ObjWReq = System.Net.WebRequest.Create(webAddress) 'Initialize a Web Request....
             ObjWReq.ContentType = "application/x-www-form-urlencoded"
             ObjWResp = ObjWReq.GetResponse() 'Request the Web Resonce to Connect and acquire the Source of the Web Address.....
-            ObjStream = New System.IO.StreamReader(ObjWResp.GetResponseStream, System.Text.Encoding.ASCII) 'return the source of the webpage into a Stream
-            System.Threading.Thread.Sleep(2000)
-            Status = True
-            Return ObjStream.ReadToEnd()
+            Using ObjWResp
+                ObjStream = New System.IO.StreamReader(ObjWResp.GetResponseStream, System.Text.Encoding.ASCII) 'return the source of the webpage into a Stream
+                Using ObjStream
+                    System.Threading.Thread.Sleep(2000)
+                    Status = True
+                    Return ObjStream.ReadToEnd()
+                End Using
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Status = False
@@ -297,7 +301,7 @@ Partial Public Class NorvinixFunctions
             If i = Listcontact.Length - 1 Then
                 structurer &= Listcontact(i).ToString
             Else
-                If cnt > BlastOnceA Then
+                If cnt >= BlastOnceA Then
                     structurer &= Listcontact(i).ToString
                 Else
                     structurer &= Listcontact(i).ToString & ","
@@ -305,7 +309,7 @@ Partial Public Class NorvinixFunctions
             End If
 
 
-            If cnt > BlastOnceA Then
+            If cnt >= BlastOnceA Then
                 MyArray.Add(structurer)
                 cnt = 0
                 structurer = ""
