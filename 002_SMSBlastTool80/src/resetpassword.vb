@@ -8,7 +8,7 @@ Public Class resetpassword
             Dim svc As xsmsblast.mitatiasmsBlast = CLVar.GenTool.MakeSoapLink
             Dim ok As Boolean
             ok = svc.ResetPassword(CLVar.UniqueCode, txtemail.Text, CLVar.cUniqueCode)
-            If ok = False Then
+            If ok = True Then
                 If MessageBox.Show("Are you sure you want to reset your system credential", "Choose either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Exit Sub
                 Dim password As String = CLVar.GenTool.PasswordEncrypt("master") 'Encryption of password
                 Dim username As String = CLVar.GenTool.SingleValue("Select Username from applicationusers")
@@ -23,9 +23,13 @@ Public Class resetpassword
                 Else
                     MessageBox.Show("Reset was not successful", "Fail")
                 End If
+            Else
+                MessageBox.Show("Reset was not successful", "Fail")
             End If
-        Catch ex As Exception
+        Catch ex As System.Net.WebException
             MessageBox.Show("Internet connection error,please try again", "Access denied")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Access denied")
         End Try
 
 
