@@ -166,7 +166,7 @@ Public Class NorvinixWebClient
         Dim components() As String = emailaddress.Split("@")
         If components.Length <= 1 Then Return False
         If components(0) = "" Or components(1) = "" Then Return False
-        components = emailaddress.Split(".")
+        components = components(1).Split(".")
         If components.Length <= 1 Then Return False
         If components(0) = "" Or components(1) = "" Then Return False
         Return True
