@@ -39,11 +39,11 @@ Public Class Send_Recharge_Card
             End If
             If MessageBox.Show("Are you really sure you want to send " & msgs.Count & " recharge card(s)", "Choose either Yes or No", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.No Then Exit Sub
             If Not CLVar.AllowedMaxSmsQuantity Then
-                CLVar.MaxSMS -= CLVar.Qty2Send
-                If CLVar.MaxSMS < 0 Then
+                If CLVar.MaxSMS - CLVar.Qty2Send < 0 Then
                     MessageBox.Show("You have exceeded the Privilege given to you.", "SMS exhausted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
+                CLVar.MaxSMS -= CLVar.Qty2Send
             End If
             If Not CLVar.SystemConfigRight Then CLVar.GenTool.ExecuteWithValues("Update applicationusers set QtySent=QtySent-@p0 where sysID=@p1", CLVar.Qty2Send, CLVar.UserID)
             Dim TransID As String = CLVar.GenTool.GenerateRNDCode(True, True) & CLVar.GenTool.GenerateUID() & CLVar.GenTool.GenerateUniqueCode()
