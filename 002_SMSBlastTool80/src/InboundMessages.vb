@@ -10,7 +10,7 @@ Public Class InboundMessages
         grd.FillGrid()
     End Sub
     Private Sub txtSearchMobile_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSearchMobile.TextChanged
-        LoadSQL(" where Mobile=" & CLVar.GenTool.addbackslash(txtSearchMobile.Text, 0, False))
+        btnExecute_Click(Nothing, Nothing)
     End Sub
 
     Private Sub btnExecute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExecute.Click
