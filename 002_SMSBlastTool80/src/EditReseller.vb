@@ -263,7 +263,9 @@ Public Class EditReseller
         If xPathSS = "" Then Return
         Dim xqbb As String = ""
         Try
+            Dim xOldImage As Image = picSplashScreen.BackgroundImage
             picSplashScreen.BackgroundImage = Bitmap.FromFile(xPathSS)
+            If xOldImage IsNot Nothing Then xOldImage.Dispose()
             picSplashScreen.BackgroundImageLayout = ImageLayout.Stretch
             txtSplashScreen.Text = CLVar.GenTool.Base64Encode(xPathSS, xqbb)
         Catch ex As Exception
@@ -291,10 +293,11 @@ Public Class EditReseller
         ' session can be previewed.
         If xPathSS = "" Then MessageBox.Show("Please choose your splash screen image", "Invalid image")
         Try
-            Dim frm = New Splash_Screen_temp
-            frm.BackgroundImage = Bitmap.FromFile(xPathSS)
-            frm.BackgroundImageLayout = ImageLayout.Stretch
-            frm.ShowDialog()
+            Using frm As New Splash_Screen_temp, xImage As Image = Bitmap.FromFile(xPathSS)
+                frm.BackgroundImage = xImage
+                frm.BackgroundImageLayout = ImageLayout.Stretch
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
         End Try
     End Sub
