@@ -85,8 +85,11 @@ Public Class AddressBookTests
         Assert.Equal("Smith", f.grd.Rows(0).Cells(2).Value)
         DoubleClickRow(f.grd, 0)
         f.txtSurname.Text = "Smythe"
+        f.NorvinixDatePicker1.Text = "12/25/1990" ' a month-first date, stored year-first once the box is left
+        Raise(f.NorvinixDatePicker1, "OnValidated", EventArgs.Empty)
         f.btnSave.PerformClick()
         Assert.Equal("Smythe", Value("select Surname from addressbook where Mobile='08031111111'"))
+        Assert.Equal("1990-12-25", Value("select DOB from addressbook where Mobile='08031111111'"))
         Enter(f, f.txtSearchMobile, "0803222")
         Assert.Equal("Jones", f.grd.Rows(0).Cells(2).Value)
         DoubleClickRow(f.grd, 0)
@@ -126,6 +129,13 @@ Public Class AddressBookTests
         ai.txtZipCode.Text = "234"
         ai.btnLoad.PerformClick()
         Assert.Equal("2348031111111,2348032222222", s.txtmobile.Text)
+        CLVar.GenTool.ExecuteSQL("update addressbook set DOB='1990-03-15' where Surname='Jones'")
+        s.btnImport.PerformClick()
+        ai = Application.OpenForms.OfType(Of AddressBookIMport)().Last()
+        ai.dptbirthday.Text = "1990-03-15"
+        ai.btnbirthday.PerformClick() ' the contacts born on that day
+        Assert.Equal("08032222222", String.Join(",", ai.grd.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(2).Value)))
+        ai.Dispose()
         s.btnImport4rmSystem.PerformClick()
         Dim u = Application.OpenForms.OfType(Of ImportSystemContacts)().Last()
         u.btnView.PerformClick()

@@ -32,7 +32,8 @@ Public Class LoginTests
     ' the Log In window taking input again. A UI timer works the open dialog as the user would.
     <Fact>
     Public Sub TheLoginWindowIsEnabledAfterItsDialogs()
-        FreshDatabase()
+        Dim user = WebServiceTests.Registered() ' the service grants the reset for the account's e-mail
+        WebServiceTests.Cleanup()
         Answer = DialogResult.Yes
         Dim f As New Login
         f.Show()
@@ -45,7 +46,7 @@ Public Class LoginTests
                                If d IsNot waited Then waited = d : Return
                                t.Stop() ' the message boxes run their own loops
                                If TypeOf d Is resetpassword Then
-                                   CType(d, resetpassword).txtemail.Text = "nobody@acme.example"
+                                   CType(d, resetpassword).txtemail.Text = user & "@acme.example"
                                    CType(d, resetpassword).btnresetPassword.PerformClick()
                                Else
                                    CType(d, ForgottenWebPassword).NorvinixButton2.PerformClick()

@@ -56,9 +56,14 @@ Public Class ModemTests
         f.cboPortname.SelectedIndex = f.cboPortname.Items.IndexOf(Port)
         Dim text As String = "Modem " & Guid.NewGuid().ToString("N")
         f.chkFormatWithZip.Checked = False
-        f.txtmobile.Text = "2348031234567,2348059876543"
         f.txtmsg.Text = text
+        CLVar.AllowedMaxSmsQuantity = False : CLVar.MaxSMS = 3 ' a user allowed 3 more messages
+        f.txtmobile.Text = "2348031234567,2348059876543,2348050000001,2348050000002"
         f.btnSMS.PerformClick()
+        Assert.Equal("You have exceeded the Privilege given to you.", Seen.Last())
+        f.txtmobile.Text = "2348031234567,2348059876543" ' 2 still fit
+        f.btnSMS.PerformClick()
+        Assert.Equal(1, CLVar.MaxSMS)
         f.Close()
         Assert.Equal("2348031234567,2348059876543", Value("select GSM from draft where ReportLocation='modem'"))
         Assert.True(WaitFor(Function() Value("select Status from draft where ReportLocation='modem'") = "success"), "not sent")
@@ -141,6 +146,10 @@ Public Class ModemTests
         Assert.Equal("Ada Obi  Lagos  was received and recorded.", t.txtMessages.Text)
         Assert.Equal("Ada", Value("select FirstPart from register where mobileNumber='+15555550100'"))
         Assert.Equal("Registered", Value("select MessageBody from draft where GSM='+15555550100'"))
+        ' A registration with fewer than three parts is recorded too.
+        t.txtPhoneMsg.Text = "REG Ben"
+        t.btnCodeTest.PerformClick()
+        Assert.Equal("1", Value("select count(*) from register where FirstPart='Ben' and secondPart=''"))
         t.Close()
         f.Close()
     End Sub

@@ -61,6 +61,22 @@ Public Class ReportTests
         Assert.Equal("Hello two", s.txtmsg.Text)
     End Sub
 
+    ' A recharge card message ("Enter amount to recharge, receipt: e-mail unit") goes back into
+    ' Send Recharge Card's cells, from Edit Current Message and from Edit Current Batch alike.
+    <Fact>
+    Public Sub MessageReportEditsARechargeCardMessageIntoItsCells()
+        For Each batch In {False, True}
+            Dim f = Open(Of MessageReport)()
+            CLVar.GenTool.GoSaveDraftMsg("Enter 1234-5678 to recharge, receipt: ade@acme.example 100", "08033333333", "Shop", "fail", "R1", "", "Text", "B2", "rechargecard")
+            f.cboProvider.Text = "fail"
+            f.btnExecute.PerformClick()
+            If batch Then f.mnuEditBybatch.PerformClick() Else f.ResendMsg.PerformClick()
+            Dim r = ToolsTests.Last(Of Send_Recharge_Card)()
+            Assert.Equal({"08033333333", "1234-5678", "100", "ade@acme.example"}, r.grd.Rows(0).Cells.Cast(Of DataGridViewCell).Take(4).Select(Function(c) Trim(Convert.ToString(c.Value))))
+            r.Dispose()
+        Next
+    End Sub
+
     <Fact>
     Public Sub MessageReportExportsItsRowsToAWorkbook()
         Dim f = Open(Of MessageReport)()

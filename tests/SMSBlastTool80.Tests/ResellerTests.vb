@@ -28,10 +28,14 @@ Public Class ResellerTests
 
     <Fact>
     Public Sub NewRegistrationIsChargedThenModified()
-        Reseller(False)
+        Dim f = Reseller(False)
         Assert.StartsWith("You have insufficient account balance,you will be charged 1000", Seen.Last())
-        Reseller(True)
+        f.grd.Rows(3).Cells(1).Value = "" ' a price emptied after a try: the earlier tiers are not sent
+        f.btnUpload.PerformClick()
+        Assert.Equal("Amount/Quantity generation was not successful", Seen.Last())
+        f = Reseller(True)
         Assert.Equal("Your reseller's acount was created successfully", Seen.Last())
+        Assert.Equal("Between 1 To 1,000", f.grd.Rows(0).Cells(0).Value) ' the tiers are labelled for the next entry
         Assert.Equal("Resell Co", Value("select rCompanyName from config"))
         Assert.NotEqual("", CLVar.ResellerPackage.ToString())
 
@@ -64,6 +68,10 @@ Public Class ResellerTests
         c.btnNewClient.PerformClick()
         Assert.Equal("Acme", Value("select CompanyName from resellerclients where UniqueCode='" & client & "'"))
         Assert.Equal(1, c.grd.RowCount)
+        ToolsTests.DoubleClick(c.grd, 0) ' recharge the client from its row
+        Dim d = Application.OpenForms.OfType(Of ResellerRecharge).Last()
+        Assert.Equal("Acme", d.txtCCompanyName.Text)
+        d.Close()
 
         t.btnCreditMgt.PerformClick()
         Dim r = Application.OpenForms.OfType(Of ResellerRecharge).Last()

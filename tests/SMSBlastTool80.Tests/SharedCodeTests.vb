@@ -80,6 +80,11 @@ Public Class SharedCodeTests
         Assert.Equal(2, CLVar.UserID)
         Assert.True(f.IsDisposed, "window left open")
         Assert.True(frmGlobalSMSCenter.Enabled, "main window left disabled")
+        ' The next Log In suggests the last user, not what is left of the longer name before it.
+        Dim l As New Login
+        l.Show()
+        Assert.Equal("clerk", l.txtUserName.Text)
+        l.Dispose()
     End Sub
 
     ' A main window's first tick runs the activation check: a registered copy without this
@@ -93,6 +98,27 @@ Public Class SharedCodeTests
         main.Timer4Download.Enabled = False
         Assert.Equal("graceperiod", CLVar.GenTool.DecryptSQL(Value("select smsParty from config")))
         Assert.Equal(Now.Date.AddDays(10), CDate(CLVar.GenTool.DecryptSQL(Value("select SMSQuery from config"))))
+    End Sub
+
+    ' With the birthday alert on, a main window's start offers the contacts born on today's day and
+    ' month in an earlier year, and Yes lists them.
+    <Fact>
+    Public Sub MainWindowStartOffersTodaysBirthdays()
+        FreshDatabase()
+        RegisteredPremium()
+        CLVar.GenTool.ExecuteSQL("update config set Birthday=1")
+        CLVar.GenTool.ExecuteSQL("insert into addressbook (TransCode,Surname,Othernames,Mobile,DOB,GroupID) values ('B1','Smith','Ade','08031111111','" & Format(Today.AddYears(-30), "yyyy-MM-dd") & "','1')")
+        Assert.True(LoginAsAdmin())
+        Answer = DialogResult.Yes
+        Seen.Clear()
+        Dim main As New GlobalSMSCenter
+        Raise(main, "OnShown", EventArgs.Empty)
+        main.Timer4Download.Enabled = False
+        Assert.Contains(Seen, Function(s) s.StartsWith("You have 1 person(s) celebrating"))
+        Dim x = Application.OpenForms.OfType(Of AddressBookIMport)().Last()
+        Assert.Equal("Smith Ade", x.grd.Rows(0).Cells(1).Value)
+        x.Dispose() : main.Dispose()
+        Answer = DialogResult.OK
     End Sub
 
     <Fact>

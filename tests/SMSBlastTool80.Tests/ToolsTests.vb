@@ -54,10 +54,17 @@ Public Class ToolsTests
         f.btnSave.PerformClick()
         Assert.Equal("0807", Value("select UniqueNetworkID from GSMProviders where Carrier='Glo'"))
         CLVar.GenTool.ExecuteSQL("insert into generatedmobile (GSM,UniqueID) values ('08071234567','0807')")
+        CLVar.GenTool.ExecuteSQL("insert into generatedmobile (GSM,UniqueID) values ('08077654321','0807')")
+        DoubleClick(f.grd, 0)
         f.cboProvider.Text = "Glo" : f.txtNetwordID.Text = "0807"
         f.btnDelete.PerformClick()
         Assert.Equal("0", Value("select count(*) from GSMProviders"))
         Assert.Equal("0", Value("select count(*) from generatedmobile"))
+        Assert.Equal("1", Value("select count(*) from audit where Activity='Deleted 2 when Glo was deleted'"))
+        ' The deleted row's update mode is left: Save stores the provider again as a new row.
+        f.cboProvider.Text = "Glo" : f.txtNetwordID.Text = "0807"
+        f.btnSave.PerformClick()
+        Assert.Equal("1", Value("select count(*) from GSMProviders"))
     End Sub
 
     <Fact>
@@ -87,6 +94,7 @@ Public Class ToolsTests
         d.cboProvider.SelectedIndex = 0 : d.CboNetworkID.SelectedIndex = 0
         d.btnDelete.PerformClick()
         Assert.Equal("0", Value("select count(*) from generatedmobile"))
+        Assert.Equal("1", Value("select count(*) from audit where Activity='Deleted 5 Mobile Numbers from Glo::0805'"))
     End Sub
 
     <Fact>
@@ -132,7 +140,7 @@ Public Class ToolsTests
         PickPath = Path.Combine(Path.GetTempPath(), "contacts.xlsx")
         Dim x As New Microsoft.Office.Interop.Excel.ApplicationClass
         Dim wb = x.Workbooks.Add()
-        For Each c In {"1|1|Name", "1|2|Mobile", "2|1|Adaeze Obi", "2|2|08031234567", "3|1|Chinedu Eze", "3|2|08039876543"}
+        For Each c In {"1|1|Name", "1|2|Mobile", "2|1|Adaeze Obi", "2|2|08031234567", "3|1|Chinedu Eze", "3|2|08039876543", "4|1|Obi", "4|2|08035551234"}
             Dim p = c.Split("|"c)
             x.Cells(CInt(p(0)), CInt(p(1))) = p(2)
         Next
@@ -143,13 +151,15 @@ Public Class ToolsTests
         f.cboExcelSheet.SelectedIndex = 0
         f.btnFExcel.PerformClick()
         Assert.Equal("08039876543", f.grdExcel.Rows(2).Cells(1).Value)
+        Assert.Equal(4, f.grdExcel.RowCount) ' a row each for the header and three contacts, none for the blank row that ends the sheet
 
         f.btnExcel2Address.PerformClick()
         Dim i = Last(Of Import_To_Address_Book)()
         i.cboName.Text = "1" : i.cboMobile.Text = "2" : i.cboDGN.Text = "Imported" : i.txtODBCZip.Text = "234"
         i.btnSave.PerformClick()
         Last(Of Save_Preview)().btnSave.PerformClick()
-        Assert.Equal("2", Value("select count(*) from addressbook a, addressgroup g where a.GroupID=g.TransCode and g.GroupName='Imported'"))
+        Assert.Equal("3", Value("select count(*) from addressbook a, addressgroup g where a.GroupID=g.TransCode and g.GroupName='Imported'"))
         Assert.Equal("2348039876543", Value("select Mobile from addressbook where Surname='Chinedu Eze'"))
+        Assert.Equal("Obi", Value("select Surname from addressbook where Mobile='2348035551234'")) ' a short name is kept
     End Sub
 End Class

@@ -116,11 +116,13 @@ Public Class WebServiceTests
 
         Dim r As New resetpassword
         r.Show()
+        Seen.Clear()
+        r.txtemail.Text = "other@acme.example" ' refused by the service: the local login stays
+        r.btnresetPassword.PerformClick()
+        Assert.DoesNotContain("Reset was successful, username: sysadm, password: master", Seen)
         r.txtemail.Text = user & "@acme.example"
         r.btnresetPassword.PerformClick()
         Assert.StartsWith("Your new web password is", Sent().Rows(0)("Message"))
-        r.txtemail.Text = "other@acme.example"
-        r.btnresetPassword.PerformClick()
         Assert.Equal("Reset was successful, username: sysadm, password: master", Seen.Last())
     End Sub
     <Fact>
@@ -181,6 +183,14 @@ Public Class WebServiceTests
         Assert.Equal(2, t.Rows.Count)
         Assert.Equal("08031111111,08032222222", t.Rows(0)("Mobile"))
         Assert.Equal("Hello one", t.Rows(1)("Message"))
+        ' With 2 a cycle saved in System Setup, three numbers go in two sends of 2 and 1.
+        CLVar.GenTool.ExecuteSQL("update config set BlastOnce=2")
+        Assert.True(LoginAsAdmin())
+        Blast(True, "08034444444,08035555555,08036666666", "Hello batch")
+        t = Sent()
+        Assert.Equal(4, t.Rows.Count)
+        Assert.Equal("08034444444,08035555555", t.Rows(2)("Mobile"))
+        Assert.Equal("08036666666", t.Rows(3)("Mobile"))
     End Sub
     ' Schedule Message: refused unpaid, scheduled with credit; Get Server Time; Edit Schedule lists and deletes it.
     <Fact>
