@@ -29,7 +29,7 @@ Public Class AddressBook
         If MessageBox.Show("Are you sure you want to save this record", "Choose either yes or no", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Return
         ' This code is the group key, and contacts refer to it through addressbook.GroupID.
         transCode = GenTool.GenerateRNDCode(True, True) & GenTool.GenerateUniqueCode() & GenTool.GenerateRNDCode(True, True)
-        If GenTool.ExecuteDatabase("Insert Into AddressGroup (IsPublic,GroupName,UserID,TransCode) VALUES (" & IIf(chkStatus.Checked, 1, 0) & "," & GenTool.addbackslash(txtGroup.Text, 0, False) & "," & UserID & "," & GenTool.addbackslash(transCode, 0, False) & " )", False) Then
+        If GenTool.ExecuteDatabase("Insert Into AddressGroup (IsPublic,GroupName,UserID,TransCode) VALUES (" & IIf(chkStatus.Checked, 1, 0) & "," & GenTool.addbackslash(txtGroup.Text, NorvinixFunctions.DBType.DBString, False) & "," & UserID & "," & GenTool.addbackslash(transCode, NorvinixFunctions.DBType.DBString, False) & " )", False) Then
             Call GenTool.CreateAuditHistory(txtGroup.Text & " Was Created On Address Book")
             Call GenTool.SaveInTempTable("AddressGroup", 1, transCode, "")
             MessageBox.Show("Record saved successfully", "Ok", MessageBoxButtons.OK, MessageBoxIcon.Question)
@@ -45,12 +45,12 @@ Public Class AddressBook
         If txtGroup.Text = "" Then Return
         ' Counts contacts in the selected group; at zero the extra warning is skipped. transCode
         ' is set by the list double-click, which is also the only place that enables this button.
-        Dim nosGroup As Int64 = CLng(Val(GenTool.JustAValue("Select Count(TransCode) from addressbook where GroupID=" & GenTool.addbackslash(transCode, 0, False))))
+        Dim nosGroup As Int64 = CLng(Val(GenTool.JustAValue("Select Count(TransCode) from addressbook where GroupID=" & GenTool.addbackslash(transCode, NorvinixFunctions.DBType.DBString, False))))
         If nosGroup > 0 Then
             If MessageBox.Show("You Have " & nosGroup.ToString & " Record(s) Associated With This Group Name,Doing This Will Clear The Records From Your Address Book, Do You Still Want To Continue", "Choose Either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
         End If
         If MessageBox.Show("Are you sure you want to delete this record", "Choose either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Return
-        If GenTool.ExecuteDatabase("Delete  from AddressGroup where transCode=" & GenTool.addbackslash(transCode, 0, False), False) Then
+        If GenTool.ExecuteDatabase("Delete  from AddressGroup where transCode=" & GenTool.addbackslash(transCode, NorvinixFunctions.DBType.DBString, False), False) Then
             GenTool.ExecuteWithValues("Insert into uploadtable(TableName,DbType,dbUID,ExtraSQL) select 'addressbook',3,TransCode,'' from addressbook where GroupID=@p0", transCode)
             GenTool.ExecuteWithValues("Delete from addressbook where GroupID=@p0", transCode)
             GenTool.CreateAuditHistory(" Address Group Name ::: " & txtGroup.Text & " :::Deleted!")
@@ -68,7 +68,7 @@ Public Class AddressBook
     Private Sub btnUpdateGruop_Click(sender As System.Object, e As System.EventArgs) Handles btnUpdateGruop.Click
         If txtGroup.Text = "" Then Return
         If MessageBox.Show("Are you sure you want to update this record", "Choose either yes or no", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Return
-        If GenTool.ExecuteSQL("Update AddressGroup set uploadstatus=0,GroupName=" & GenTool.addbackslash(txtGroup.Text, 0, False) & ",IsPublic=" & IIf(chkStatus.Checked, 1, 0) & " where TransCode=" & GenTool.addbackslash(transCode, 0, False)) Then
+        If GenTool.ExecuteSQL("Update AddressGroup set uploadstatus=0,GroupName=" & GenTool.addbackslash(txtGroup.Text, NorvinixFunctions.DBType.DBString, False) & ",IsPublic=" & IIf(chkStatus.Checked, 1, 0) & " where TransCode=" & GenTool.addbackslash(transCode, NorvinixFunctions.DBType.DBString, False)) Then
             GenTool.CreateAuditHistory(B4Edit & " Was Changed To " & txtGroup.Text & " In Address Book Group")
             B4Edit = ""
             MessageBox.Show("Record updated successfully", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -123,11 +123,11 @@ Public Class AddressBook
             ' must be set.
             If cboUser.Text <> "" And txtGruopID.Text <> "" Then
                 If MessageBox.Show("Are you sure you want to empty " & cboUser.Text, "Choose either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
-                Dim nosRecord As Int64 = CLng(Val(GenTool.getSingleValue("Select count(TransCode)  from addressbook where GroupID=" & GenTool.addbackslash(txtGruopID.Text, 0, False))))
+                Dim nosRecord As Int64 = CLng(Val(GenTool.getSingleValue("Select count(TransCode)  from addressbook where GroupID=" & GenTool.addbackslash(txtGruopID.Text, NorvinixFunctions.DBType.DBString, False))))
                 If MessageBox.Show("You are about to delete " & nosRecord.ToString & " data from  " & cboUser.Text & " Group,Are you SURE you wan to continue", "Choose either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
                 ' Contact codes are read before the delete runs, because afterwards they can no
                 ' longer be selected. Each one is then queued as a delete (code 3) below.
-                Dim DS As DataSet = GenTool.DataSetData("select TransCode from addressbook where GroupID=" & GenTool.addbackslash(txtGruopID.Text, 0, False))
+                Dim DS As DataSet = GenTool.DataSetData("select TransCode from addressbook where GroupID=" & GenTool.addbackslash(txtGruopID.Text, NorvinixFunctions.DBType.DBString, False))
                 Dim delData As String = ""
                 Prg.Show()
                 Prg.Text = "Preparing delete process..."
@@ -146,7 +146,7 @@ Public Class AddressBook
                     Next
                     DS.Dispose()
                 End If
-                If GenTool.ExecuteDatabase("Delete from addressbook where GroupID=" & GenTool.addbackslash(txtGruopID.Text, 0, False), False) Then
+                If GenTool.ExecuteDatabase("Delete from addressbook where GroupID=" & GenTool.addbackslash(txtGruopID.Text, NorvinixFunctions.DBType.DBString, False), False) Then
                     If nosRecord <> 0 Then GenTool.CreateAuditHistory("Deleted " & nosRecord.ToString & " contact(s) from " & cboUser.Text)
                     Dim fields() As String = delData.Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries)
                     Prg.Text = "Cleaing up the system...please wait"
@@ -178,14 +178,14 @@ Public Class AddressBook
             Case ChrW(Keys.Return)
                 ' The appended % makes this a prefix match, so "Smi" finds "Smith". Each search
                 ' replaces the previous filter rather than adding to it.
-                Call MakeGruopSearch(" And Surname like " & GenTool.addbackslash(txtSurnameSearch.Text & "%", 0, False))
+                Call MakeGruopSearch(" And Surname like " & GenTool.addbackslash(txtSurnameSearch.Text & "%", NorvinixFunctions.DBType.DBString, False))
         End Select
     End Sub
 
     Private Sub txtSearchMobile_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtSearchMobile.KeyPress
         Select Case e.KeyChar
             Case ChrW(Keys.Return)
-                Call MakeGruopSearch(" And addressbook.Mobile like " & GenTool.addbackslash(txtSearchMobile.Text & "%", 0, False))
+                Call MakeGruopSearch(" And addressbook.Mobile like " & GenTool.addbackslash(txtSearchMobile.Text & "%", NorvinixFunctions.DBType.DBString, False))
         End Select
     End Sub
 
@@ -195,7 +195,7 @@ Public Class AddressBook
     End Sub
 
     Private Sub cboSearchGruop_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cboSearchGruop.SelectedIndexChanged
-        MakeGruopSearch(" AND AddressGroup.GroupName=" & GenTool.addbackslash(cboSearchGruop.Text, 0, False))
+        MakeGruopSearch(" AND AddressGroup.GroupName=" & GenTool.addbackslash(cboSearchGruop.Text, NorvinixFunctions.DBType.DBString, False))
     End Sub
     Private Sub MakeGruopSearch(Optional ByVal SqlSearch As String = "")
         Dim qry As String = ""
@@ -225,7 +225,7 @@ Public Class AddressBook
     ''' may exist in another group. A fresh TransCode is written to txtTransCode for the new row.
     ''' </summary>
     Sub CheckMobileNos()
-        OnInsertClose = GenTool.HasRows("Select TransCode from addressbook where Mobile=" & GenTool.addbackslash(NorvinixTextBox1.Text, 0, False) & " AND GroupID=" & GenTool.addbackslash(txtGruopID.Text, 0, False))
+        OnInsertClose = GenTool.HasRows("Select TransCode from addressbook where Mobile=" & GenTool.addbackslash(NorvinixTextBox1.Text, NorvinixFunctions.DBType.DBString, False) & " AND GroupID=" & GenTool.addbackslash(txtGruopID.Text, NorvinixFunctions.DBType.DBString, False))
         If OnInsertClose Then
             MessageBox.Show("The Mobile Number Is Already Existing In The Group Selected,Please Choose Another Group Name Or Change The Number", "Duplicate Definition", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If

@@ -29,7 +29,7 @@ Public Class AddressBookIMport
         End Set
     End Property
     Private Sub cboSearchGruop_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSearchGruop.SelectedIndexChanged 
-        CompleteSQL(" AND addressbook.GroupID=" & CLVar.GenTool.addbackslash(txtGruopID.Text, 0, False))
+        CompleteSQL(" AND addressbook.GroupID=" & CLVar.GenTool.addbackslash(txtGruopID.Text, NorvinixFunctions.DBType.DBString, False))
        
     End Sub
 
@@ -213,17 +213,17 @@ Public Class AddressBookIMport
          OrElse CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC5_1 Then
 
                     CompleteSQL("  AND " & "  DOB=" & CLVar.GenTool.addbackslash(dtV.Value.Date, 2, False) _
-                                & "  AND GroupID=" & CLVar.GenTool.addbackslash(txtGruopID.Text, 0, False) _
+                                & "  AND GroupID=" & CLVar.GenTool.addbackslash(txtGruopID.Text, NorvinixFunctions.DBType.DBString, False) _
                                 & " Order By Surname")
                 ElseIf CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_MSSQL _
            OrElse CLVar._TypeOfDatabase = CLVar.DataBaseTypes.SQL_Server_Compact_Edition Then
                     CompleteSQL("  AND " & " DOB='" _
-                                & Format(dtV.Value.Date, "yyyy-MM-dd") & "' AND GroupID=" & CLVar.GenTool.addbackslash(txtGruopID.Text, 0, False) _
+                                & Format(dtV.Value.Date, "yyyy-MM-dd") & "' AND GroupID=" & CLVar.GenTool.addbackslash(txtGruopID.Text, NorvinixFunctions.DBType.DBString, False) _
                                 & " Order By Surname")
                 Else
                     CompleteSQL("  AND " & " format(DOB,'yyyy-mm-dd')='" _
                                 & (Format(dtV.Value.Date, "yyyy-MM-dd")) _
-                                & "' AND GroupID=" & CLVar.GenTool.addbackslash(txtGruopID.Text, 0, False) & " Order By Surname")
+                                & "' AND GroupID=" & CLVar.GenTool.addbackslash(txtGruopID.Text, NorvinixFunctions.DBType.DBString, False) & " Order By Surname")
                 End If
             End If
 

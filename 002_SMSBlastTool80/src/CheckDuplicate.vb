@@ -16,7 +16,7 @@ Public Class CheckDuplicate
     Private Sub btnExecute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExecute.Click
         SQLB = "Select count(addressbook.TransCode) as SN,max(GroupName) as [Group Name] ,count(Mobile) as Frequency,Mobile from addressbook,addressgroup where addressbook.GroupID=addressgroup.TransCode group by Mobile,GroupID HAVING count(Mobile)>1  "
         If CkhByGroupName.Checked Then
-            SQLB = "Select count(addressbook.TransCode) as SN,max(GroupName) as [Group Name] ,count(Mobile) as Frequency,Mobile from addressbook,addressgroup where addressbook.GroupID=addressgroup.TransCode AND addressgroup.TransCode=" & CLVar.GenTool.addbackslash(txtGroupID.Text, 0, False) & " group by Mobile,GroupID HAVING count(Mobile)>1  "
+            SQLB = "Select count(addressbook.TransCode) as SN,max(GroupName) as [Group Name] ,count(Mobile) as Frequency,Mobile from addressbook,addressgroup where addressbook.GroupID=addressgroup.TransCode AND addressgroup.TransCode=" & CLVar.GenTool.addbackslash(txtGroupID.Text, NorvinixFunctions.DBType.DBString, False) & " group by Mobile,GroupID HAVING count(Mobile)>1  "
         End If
         grd.CommandText = SQLB
         grd.FillGrid()
@@ -25,7 +25,7 @@ Public Class CheckDuplicate
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
             Dim DeleteOneByOne As New DeleteOnlyDuplicate
-            DeleteOneByOne.MobileSQL = "Select addressbook.TransCode,Mobile,GroupName,Surname,Othernames from addressbook,addressgroup where addressbook.GroupID=addressgroup.TransCode AND Mobile=" & CLVar.GenTool.addbackslash(CStr(grd.Rows(grd.SelectedRow).Cells(3).Value), 0, False)
+            DeleteOneByOne.MobileSQL = "Select addressbook.TransCode,Mobile,GroupName,Surname,Othernames from addressbook,addressgroup where addressbook.GroupID=addressgroup.TransCode AND Mobile=" & CLVar.GenTool.addbackslash(CStr(grd.Rows(grd.SelectedRow).Cells(3).Value), NorvinixFunctions.DBType.DBString, False)
             DeleteOneByOne.Show()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -38,7 +38,7 @@ Public Class CheckDuplicate
         End If
         Try
             Dim DeleteOneByOne As New DeleteOnlyDuplicate
-            DeleteOneByOne.MobileSQL = "Select addressbook.TransCode,Mobile,GroupName,Surname,Othernames from addressbook,addressgroup where addressbook.GroupID=addressgroup.TransCode AND Mobile=" & CLVar.GenTool.addbackslash(CStr(grd.Rows(grd.SelectedRow).Cells(3).Value), 0, False)
+            DeleteOneByOne.MobileSQL = "Select addressbook.TransCode,Mobile,GroupName,Surname,Othernames from addressbook,addressgroup where addressbook.GroupID=addressgroup.TransCode AND Mobile=" & CLVar.GenTool.addbackslash(CStr(grd.Rows(grd.SelectedRow).Cells(3).Value), NorvinixFunctions.DBType.DBString, False)
             DeleteOneByOne.Show()
         Catch ex As Exception
             MessageBox.Show(ex.Message)

@@ -26,7 +26,7 @@ Public Class ComplainMessages
             sd &= "   And DateSent>='" & FromDate.Text & "' AND  DateSent<='" & ToDate.Text & "'"
         End If
         If txtSearchMobile.Text <> "" Then
-            sd &= " AND Mobile=" & CLVar.GenTool.addbackslash(txtSearchMobile.Text, 0, False)
+            sd &= " AND Mobile=" & CLVar.GenTool.addbackslash(txtSearchMobile.Text, NorvinixFunctions.DBType.DBString, False)
         End If
         LoadSQL(sd)
         If OptFill.Checked Then grd.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill _

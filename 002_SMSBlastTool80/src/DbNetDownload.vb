@@ -88,7 +88,7 @@ Public Class DbNetDownload
             For iVx As Short = tblNumber To x2LocalDB.Length - 1
                 ' This first request only asks the server for the SysID range of the table,
                 ' limited to this account's unique codes.
-                xcnt2store = "Select Max(SysID),Min(SysID) from " & x2NetDB(iVx) & " where sysID>=" & TmpcntID & " AND uniqueCode=" & CLVar.GenTool.addbackslash(CLVar.UniqueCode, 0, False) & "  AND cuniqueCode=" & CLVar.GenTool.addbackslash(CLVar.cUniqueCode, 0, False)
+                xcnt2store = "Select Max(SysID),Min(SysID) from " & x2NetDB(iVx) & " where sysID>=" & TmpcntID & " AND uniqueCode=" & CLVar.GenTool.addbackslash(CLVar.UniqueCode, NorvinixFunctions.DBType.DBString, False) & "  AND cuniqueCode=" & CLVar.GenTool.addbackslash(CLVar.cUniqueCode, NorvinixFunctions.DBType.DBString, False)
                 CLVar.GenTool.Docountering(frmW.Bar1, frmW.lblCaption, x2LocalDB.Length - 1, iVx, "Downloading... " & frmW.grd.Rows(iVx).Cells(0).Value.ToString & ":::")
                 Dim dset As DataSet = SoapR.getDataSet(CLVar.UniqueCode, CLVar.GenTool.EncryptSQL(My.Computer.Name) & "|||" & xcnt2store, My.Computer.Name)
                 ' A missing or empty reply ends the whole restore and leaves DownLoadRange as last
@@ -132,7 +132,7 @@ Public Class DbNetDownload
 
                         ' xDBSQL(iVx) is the select for this table, and the where clause is
                         ' appended to it.
-                        xcnt2store = xDBSQL(iVx) & " where sysID>=" & TmpcntID & " AND sysID<=" & MinContactID & " AND uniqueCode=" & CLVar.GenTool.addbackslash(CLVar.UniqueCode, 0, False) & "  AND cuniqueCode=" & CLVar.GenTool.addbackslash(CLVar.cUniqueCode, 0, False)
+                        xcnt2store = xDBSQL(iVx) & " where sysID>=" & TmpcntID & " AND sysID<=" & MinContactID & " AND uniqueCode=" & CLVar.GenTool.addbackslash(CLVar.UniqueCode, NorvinixFunctions.DBType.DBString, False) & "  AND cuniqueCode=" & CLVar.GenTool.addbackslash(CLVar.cUniqueCode, NorvinixFunctions.DBType.DBString, False)
                         Dim success As Boolean = False
                         Dim Count001 As Short = 0
                         Do While success = False AndAlso Count001 < 20

@@ -44,9 +44,9 @@ Public Class DeleteAllDuplicate
 
                 CLVar.GenTool.Docountering(obShow.Bar1, obShow.lblCounter, grdA.RowCount, i, "")
                 If GTransCode <> "" Then
-                    Myquery = "Select addressbook.TransCode,Mobile,GroupName,Surname,Othernames from addressbook,addressgroup where addressbook.GroupID=addressgroup.TransCode AND Mobile=" & CLVar.GenTool.addbackslash(grdA.Rows(i).Cells(3).Value, 0, False) & " AND addressbook.GroupID=" & CLVar.GenTool.addbackslash(GTransCode, 0, False)
+                    Myquery = "Select addressbook.TransCode,Mobile,GroupName,Surname,Othernames from addressbook,addressgroup where addressbook.GroupID=addressgroup.TransCode AND Mobile=" & CLVar.GenTool.addbackslash(grdA.Rows(i).Cells(3).Value, NorvinixFunctions.DBType.DBString, False) & " AND addressbook.GroupID=" & CLVar.GenTool.addbackslash(GTransCode, NorvinixFunctions.DBType.DBString, False)
                 Else
-                    Myquery = "Select addressbook.TransCode,Mobile,GroupName,Surname,Othernames from addressbook,addressgroup where addressbook.GroupID=addressgroup.TransCode AND Mobile=" & CLVar.GenTool.addbackslash(grdA.Rows(i).Cells(3).Value, 0, False)
+                    Myquery = "Select addressbook.TransCode,Mobile,GroupName,Surname,Othernames from addressbook,addressgroup where addressbook.GroupID=addressgroup.TransCode AND Mobile=" & CLVar.GenTool.addbackslash(grdA.Rows(i).Cells(3).Value, NorvinixFunctions.DBType.DBString, False)
                 End If
                 grdB.CommandText = Myquery
                 grdB.FillGrid()
@@ -119,7 +119,7 @@ Public Class DeleteAllDuplicate
                     outcome = False
                 End Try
                 If outcome = True Then
-                    CLVar.GenTool.ExecuteSQL("Delete  From addressbook where TransCode=" & CLVar.GenTool.addbackslash(grd.Rows(i).Cells(1).Value, 0, False))
+                    CLVar.GenTool.ExecuteSQL("Delete  From addressbook where TransCode=" & CLVar.GenTool.addbackslash(grd.Rows(i).Cells(1).Value, NorvinixFunctions.DBType.DBString, False))
                 End If
             Next
             CLVar.GenTool.CreateAuditHistory("Deleted " & k.ToString & " Duplicated name(s) from addressbook")

@@ -68,7 +68,7 @@ Public Class DeleteOnlyDuplicate
                     MyChk = False
                 End Try
                 If MyChk = True Then
-                    GenTool.ExecuteSQL("Delete  From addressbook where TransCode=" & GenTool.addbackslash(grd.Rows(i).Cells(0).Value, 0, False))
+                    GenTool.ExecuteSQL("Delete  From addressbook where TransCode=" & GenTool.addbackslash(grd.Rows(i).Cells(0).Value, NorvinixFunctions.DBType.DBString, False))
                 End If
             Next
             GenTool.CreateAuditHistory("Deleted " & k.ToString & " Duplicated name(s) from addressbook")

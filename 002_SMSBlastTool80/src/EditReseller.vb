@@ -84,23 +84,23 @@ Public Class EditReseller
             If xResult = "1" Or xResult = "2" Then
                 CLVar.ResellerPackage = xRep.resellerCode
                 Dim strSql As String = "Update config Set " & _
-                                       "raccountName=" & CLVar.GenTool.addbackslash(xRep.paaccountName, 0, False) & "," & _
-                                        "raccountNumber=" & CLVar.GenTool.addbackslash(xRep.paaccountNumber, 0, False) & "," & _
-                                        "rbankBranch=" & CLVar.GenTool.addbackslash(xRep.pabankBranch, 0, False) & "," & _
-                                        "rbankName=" & CLVar.GenTool.addbackslash(xRep.pabankName, 0, False) & "," & _
-                                        "rMessage=" & CLVar.GenTool.addbackslash(xRep.paMessage, 0, False) & "," & _
-                                        "rCompanyName=" & CLVar.GenTool.addbackslash(xRep.companyName, 0, False) & "," & _
-                                        "rMobileContacts=" & CLVar.GenTool.addbackslash(xRep.mobileNumber, 0, False) & "," & _
-                                        "rCompanyWebSite=" & CLVar.GenTool.addbackslash(xRep.companywebSite, 0, False) & "," & _
-                                        "rCompanyAddress=" & CLVar.GenTool.addbackslash(xRep.companyAddress, 0, False) & "," & _
-                                        "rCompanyEmail=" & CLVar.GenTool.addbackslash(xRep.emailAddress, 0, False) & "," & _
-                                        "rqty=" & CLVar.GenTool.addbackslash(xRep.ptqty, 0, False) & "," & _
-                                        "ramt=" & CLVar.GenTool.addbackslash(xRep.ptamt, 0, False) & "," & _
+                                       "raccountName=" & CLVar.GenTool.addbackslash(xRep.paaccountName, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "raccountNumber=" & CLVar.GenTool.addbackslash(xRep.paaccountNumber, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "rbankBranch=" & CLVar.GenTool.addbackslash(xRep.pabankBranch, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "rbankName=" & CLVar.GenTool.addbackslash(xRep.pabankName, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "rMessage=" & CLVar.GenTool.addbackslash(xRep.paMessage, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "rCompanyName=" & CLVar.GenTool.addbackslash(xRep.companyName, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "rMobileContacts=" & CLVar.GenTool.addbackslash(xRep.mobileNumber, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "rCompanyWebSite=" & CLVar.GenTool.addbackslash(xRep.companywebSite, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "rCompanyAddress=" & CLVar.GenTool.addbackslash(xRep.companyAddress, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "rCompanyEmail=" & CLVar.GenTool.addbackslash(xRep.emailAddress, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "rqty=" & CLVar.GenTool.addbackslash(xRep.ptqty, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "ramt=" & CLVar.GenTool.addbackslash(xRep.ptamt, NorvinixFunctions.DBType.DBString, False) & "," & _
                                         "ShowReseller=" & "1," & _
-                                        "IsReseller=" & CLVar.GenTool.addbackslash(CLVar.GenTool.PasswordEncrypt("1"), 0, False)
+                                        "IsReseller=" & CLVar.GenTool.addbackslash(CLVar.GenTool.PasswordEncrypt("1"), NorvinixFunctions.DBType.DBString, False)
                 ' CLVar.ResellerPackage holds the code the reply returned. btnDisplay sends it
                 ' back as resellerCode.
-                strSql &= "," & "ResellerPackage=" & CLVar.GenTool.addbackslash(CLVar.ResellerPackage, 0, False)
+                strSql &= "," & "ResellerPackage=" & CLVar.GenTool.addbackslash(CLVar.ResellerPackage, NorvinixFunctions.DBType.DBString, False)
                 CLVar.ResellerSystem = True
 
                 CLVar.GenTool.ExecuteSQL(strSql)

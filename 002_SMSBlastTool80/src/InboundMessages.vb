@@ -17,10 +17,10 @@ Public Class InboundMessages
         Dim s As String = ""
         If chkUseD.Checked Then s = s & "   where DateSent>='" & FromDate.Text & "' AND  DateSent<='" & ToDate.Text & "'"
         If txtSearchMobile.Text <> "" Then
-            If s <> "" Then s += " AND Mobile=" & CLVar.GenTool.addbackslash(txtSearchMobile.Text, 0, False) Else s += " Where Mobile=" & CLVar.GenTool.addbackslash(txtSearchMobile.Text, 0, False)
+            If s <> "" Then s += " AND Mobile=" & CLVar.GenTool.addbackslash(txtSearchMobile.Text, NorvinixFunctions.DBType.DBString, False) Else s += " Where Mobile=" & CLVar.GenTool.addbackslash(txtSearchMobile.Text, NorvinixFunctions.DBType.DBString, False)
         End If
         If txtCName.Text <> "" Then
-            If s <> "" Then s += " AND codename=" & CLVar.GenTool.addbackslash(txtCName.Text, 0, False) Else s += " Where codename=" & CLVar.GenTool.addbackslash(txtCName.Text, 0, False)
+            If s <> "" Then s += " AND codename=" & CLVar.GenTool.addbackslash(txtCName.Text, NorvinixFunctions.DBType.DBString, False) Else s += " Where codename=" & CLVar.GenTool.addbackslash(txtCName.Text, NorvinixFunctions.DBType.DBString, False)
         End If
         LoadSQL(s)
         If OptFill.Checked Then

@@ -78,8 +78,8 @@ Public Class MailInbox
             Dim delmsg As String = grd.Rows(grd.SelectedRow).Cells(9).Value
             ' Attachment rows are deleted before the message row. Both deletes match on TransCode
             ' from column 9.
-            GenTool.ExecuteSQL("delete from messagefiles where TransCode=" & GenTool.addbackslash(delmsg, 0, False))
-            GenTool.ExecuteSQL("Delete  from messagehistory where TransCode=" & GenTool.addbackslash(delmsg, 0, False))
+            GenTool.ExecuteSQL("delete from messagefiles where TransCode=" & GenTool.addbackslash(delmsg, NorvinixFunctions.DBType.DBString, False))
+            GenTool.ExecuteSQL("Delete  from messagehistory where TransCode=" & GenTool.addbackslash(delmsg, NorvinixFunctions.DBType.DBString, False))
             MsgBox("Record deleted successfully", MsgBoxStyle.Information, "Ok")
             ' Re-runs the search with the current filter so the deleted row leaves the grid.
             btnExecute_Click(sender, e)
@@ -95,8 +95,8 @@ Public Class MailInbox
             If MessageBox.Show("Are you sure you want to resend the message ", "Choose either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Exit Sub
             Dim SMSBulk As New SendBulkMail
             Dim delmsg As String = grd.Rows(grd.SelectedRow).Cells(9).Value
-            GenTool.ExecuteSQL("delete from messagefiles where TransCode=" & GenTool.addbackslash(delmsg, 0, False))
-            GenTool.ExecuteSQL("Delete  from messagehistory where TransCode=" & GenTool.addbackslash(delmsg, 0, False))
+            GenTool.ExecuteSQL("delete from messagefiles where TransCode=" & GenTool.addbackslash(delmsg, NorvinixFunctions.DBType.DBString, False))
+            GenTool.ExecuteSQL("Delete  from messagehistory where TransCode=" & GenTool.addbackslash(delmsg, NorvinixFunctions.DBType.DBString, False))
             ' This handler does not refill the grid, so the selected row still holds its values
             ' after the deletes above.
             SMSBulk.txtBody.Text = grd.Rows(grd.SelectedRow).Cells(2).Value

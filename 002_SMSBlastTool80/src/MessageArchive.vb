@@ -18,16 +18,16 @@ Public Class MessageArchive
         End If
         If txtSearchMobile.Text <> "" Then
             If str <> "" Then
-                str = str & " AND Mobile=" & GenTool.addbackslash(txtSearchMobile.Text, 0, False)
+                str = str & " AND Mobile=" & GenTool.addbackslash(txtSearchMobile.Text, NorvinixFunctions.DBType.DBString, False)
             Else
-                str = str & " Where Mobile=" & GenTool.addbackslash(txtSearchMobile.Text, 0, False)
+                str = str & " Where Mobile=" & GenTool.addbackslash(txtSearchMobile.Text, NorvinixFunctions.DBType.DBString, False)
             End If
         End If
         If txtCName.Text <> "" Then
             If str <> "" Then
-                str = str & " AND codename=" & GenTool.addbackslash(txtCName.Text, 0, False)
+                str = str & " AND codename=" & GenTool.addbackslash(txtCName.Text, NorvinixFunctions.DBType.DBString, False)
             Else
-                str = str & " Where codename=" & GenTool.addbackslash(txtCName.Text, 0, False)
+                str = str & " Where codename=" & GenTool.addbackslash(txtCName.Text, NorvinixFunctions.DBType.DBString, False)
             End If
         End If
         LoadSQL(str)

@@ -29,10 +29,10 @@ Public Class MessageReport
             If cboProvider.Text <> "" AndAlso chkUseD.Checked = True Then
                 Whc = " where Status='" & Replace(cboProvider.Text, "'", "''") & "' AND DateSaved>=#" & FromDate.Text & "# AND  DateSaved<=#" & CDate(ToDate.Text).AddDays(1) & "#"
                 If CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC3_5 OrElse CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC5_1 Then
-                    Whc = " where Status='" & Replace(cboProvider.Text, "'", "''") & "' AND DateSaved>=" & CLVar.GenTool.addbackslash(FromDate.Text, 0, False) & " AND  DateSaved<=" & CLVar.GenTool.addbackslash(ToDate.Text, 0, False)
+                    Whc = " where Status='" & Replace(cboProvider.Text, "'", "''") & "' AND DateSaved>=" & CLVar.GenTool.addbackslash(FromDate.Text, NorvinixFunctions.DBType.DBString, False) & " AND  DateSaved<=" & CLVar.GenTool.addbackslash(ToDate.Text, NorvinixFunctions.DBType.DBString, False)
                 End If
                 If CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_MSSQL OrElse CLVar._TypeOfDatabase = CLVar.DataBaseTypes.SQL_Server_Compact_Edition Then
-                    Whc = " where Status='" & Replace(cboProvider.Text, "'", "''") & "' AND DateSaved>=" & CLVar.GenTool.addbackslash(FromDate.Text, 0, False) & " AND  DateSaved<=" & CLVar.GenTool.addbackslash(CStr(CDate(ToDate.Text).AddDays(1)), 0, False)
+                    Whc = " where Status='" & Replace(cboProvider.Text, "'", "''") & "' AND DateSaved>=" & CLVar.GenTool.addbackslash(FromDate.Text, NorvinixFunctions.DBType.DBString, False) & " AND  DateSaved<=" & CLVar.GenTool.addbackslash(CStr(CDate(ToDate.Text).AddDays(1)), NorvinixFunctions.DBType.DBString, False)
                 End If
 
             ElseIf cboProvider.Text <> "" Then
@@ -40,10 +40,10 @@ Public Class MessageReport
             ElseIf chkUseD.Checked = True Then
                 Whc = " where  DateSaved>=#" & FromDate.Text & "# AND DateSaved<=#" & CDate(ToDate.Text).AddDays(1) & "#"
                 If CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC3_5 OrElse CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC5_1 Then
-                    Whc = " where  DateSaved>=" & CLVar.GenTool.addbackslash(FromDate.Text, 0, False) & " AND DateSaved<=" & CLVar.GenTool.addbackslash(ToDate.Text, 0, False)
+                    Whc = " where  DateSaved>=" & CLVar.GenTool.addbackslash(FromDate.Text, NorvinixFunctions.DBType.DBString, False) & " AND DateSaved<=" & CLVar.GenTool.addbackslash(ToDate.Text, NorvinixFunctions.DBType.DBString, False)
                 End If
                 If CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_MSSQL OrElse CLVar._TypeOfDatabase = CLVar.DataBaseTypes.SQL_Server_Compact_Edition Then
-                    Whc = " where   DateSaved>=" & CLVar.GenTool.addbackslash(FromDate.Text, 0, False) & " AND DateSaved<=" & CLVar.GenTool.addbackslash(CStr(CDate(ToDate.Text).AddDays(1)), 0, False)
+                    Whc = " where   DateSaved>=" & CLVar.GenTool.addbackslash(FromDate.Text, NorvinixFunctions.DBType.DBString, False) & " AND DateSaved<=" & CLVar.GenTool.addbackslash(CStr(CDate(ToDate.Text).AddDays(1)), NorvinixFunctions.DBType.DBString, False)
                 End If
             End If
             If cboSmsMode.SelectedIndex = 0 Then
@@ -103,16 +103,16 @@ Public Class MessageReport
             Conn = ""
             Conn = Replace(cboField.Text, " ", "")
             If cboCriteria.SelectedIndex = 0 Then
-                c = Conn & "=" & CLVar.GenTool.addbackslash(txtFV.Text, 0, False)
+                c = Conn & "=" & CLVar.GenTool.addbackslash(txtFV.Text, NorvinixFunctions.DBType.DBString, False)
             End If
             If cboCriteria.SelectedIndex = 1 Then
-                c = Conn & "<>" & CLVar.GenTool.addbackslash(txtFV.Text, 0, False)
+                c = Conn & "<>" & CLVar.GenTool.addbackslash(txtFV.Text, NorvinixFunctions.DBType.DBString, False)
             End If
             If cboCriteria.SelectedIndex = 2 Then
-                c = Conn & "<" & CLVar.GenTool.addbackslash(txtFV.Text, 0, False)
+                c = Conn & "<" & CLVar.GenTool.addbackslash(txtFV.Text, NorvinixFunctions.DBType.DBString, False)
             End If
             If cboCriteria.SelectedIndex = 3 Then
-                c = Conn & ">" & CLVar.GenTool.addbackslash(txtFV.Text, 0, False)
+                c = Conn & ">" & CLVar.GenTool.addbackslash(txtFV.Text, NorvinixFunctions.DBType.DBString, False)
             End If
             If cboCriteria.SelectedIndex = 4 Then
                 c = Conn & " like'" & Replace(txtFV.Text, "'", "''") & "%'"
@@ -179,7 +179,7 @@ Public Class MessageReport
                 Exit Sub
             End If
 
-            CLVar.GenTool.ExecuteSQL("Delete  from draft where sysID=" & CLVar.GenTool.addbackslash(SN, 0, False))
+            CLVar.GenTool.ExecuteSQL("Delete  from draft where sysID=" & CLVar.GenTool.addbackslash(SN, NorvinixFunctions.DBType.DBString, False))
             MsgBox("Record delete successfully", vbInformation + vbOKOnly, "Ok")
             btnExecute_Click(sender, e)
 
@@ -225,7 +225,7 @@ Public Class MessageReport
             End If
             Dim SN As String = grd.Rows(grd.SelectedRow).Cells(1).Value
             SendDecisions()
-            CLVar.GenTool.ExecuteSQL("Delete  from draft where sysID=" & CLVar.GenTool.addbackslash(SN, 0, False))
+            CLVar.GenTool.ExecuteSQL("Delete  from draft where sysID=" & CLVar.GenTool.addbackslash(SN, NorvinixFunctions.DBType.DBString, False))
         Catch ex As Exception
             MessageBox.Show("Error occured please try again", "Error", MessageBoxButtons.OK)
         End Try
@@ -368,7 +368,7 @@ Public Class MessageReport
                         G = grd.Rows(CInt(N)).Cells(6).Value
                         CLVar.GenTool.GoSaveDraftMsg(MessageX, MobileNo, SenderName, "pending", RandomCode, "", G, TransCodeX, ReportLoc)
                         If G = "pending" OrElse G = "fail" Then
-                            CLVar.GenTool.ExecuteSQL("Delete from draft where sysID=" & CLVar.GenTool.addbackslash(CStr(grd.Rows(CInt(N)).Cells(1).Value), 0, False))
+                            CLVar.GenTool.ExecuteSQL("Delete from draft where sysID=" & CLVar.GenTool.addbackslash(CStr(grd.Rows(CInt(N)).Cells(1).Value), NorvinixFunctions.DBType.DBString, False))
                         End If
 
                         Application.DoEvents()
@@ -398,7 +398,7 @@ Public Class MessageReport
             Dim GtrancodX As String = grd.Rows(grd.SelectedRow).Cells(12).Value.ToString
             MessageX = grd.Rows(grd.SelectedRow).Cells(4).Value.ToString
 
-            Dim SQLs As String = "Select GSM,SenderName,ReportLocation,MessageBody from draft where GTransCode=" & CLVar.GenTool.addbackslash(GtrancodX, 0, False)
+            Dim SQLs As String = "Select GSM,SenderName,ReportLocation,MessageBody from draft where GTransCode=" & CLVar.GenTool.addbackslash(GtrancodX, NorvinixFunctions.DBType.DBString, False)
             Dim ds As DataSet
             Dim N As Long
             ds = CLVar.GenTool.DataSetData(SQLs)
@@ -464,7 +464,7 @@ Public Class MessageReport
             If MessageBox.Show("Are you sure you want to DELETE the current batch of message with transaction code " & GtrancodX, "Choose either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
                 Exit Sub
             End If
-            Dim SQL As String = "Delete from draft where GTransCode=" & CLVar.GenTool.addbackslash(GtrancodX, 0, False)
+            Dim SQL As String = "Delete from draft where GTransCode=" & CLVar.GenTool.addbackslash(GtrancodX, NorvinixFunctions.DBType.DBString, False)
             If CLVar.GenTool.ExecuteDatabase(SQL, False) = True Then
                 MessageBox.Show("Batch was deleted successfully", "Success")
                 grd.FillGrid()

@@ -160,10 +160,10 @@ Partial Public Class Mobile_Extractor
                                                     grdText.RowCount, i, "")
                     sql = ("Insert into addressbook(Surname,Mobile,TransCode,GroupID,UserID) " & _
                            "Values (" & _
-                           CLVar.GenTool.addbackslash(grdText.Rows(i).Cells(1).Value, 0, True) & _
-                           CLVar.GenTool.addbackslash(grdText.Rows(i).Cells(2).Value, 0, True) & _
-                           CLVar.GenTool.addbackslash(CLVar.GenTool.GenerateRNDCode(True, True) & CLVar.GenTool.GenerateUniqueCode() & CLVar.GenTool.GenerateRNDCode(True, True), 0, True) & _
-                           CLVar.GenTool.addbackslash(grdText.Rows(i).Cells(4).Value, 0, True) & _
+                           CLVar.GenTool.addbackslash(grdText.Rows(i).Cells(1).Value, NorvinixFunctions.DBType.DBString, True) & _
+                           CLVar.GenTool.addbackslash(grdText.Rows(i).Cells(2).Value, NorvinixFunctions.DBType.DBString, True) & _
+                           CLVar.GenTool.addbackslash(CLVar.GenTool.GenerateRNDCode(True, True) & CLVar.GenTool.GenerateUniqueCode() & CLVar.GenTool.GenerateRNDCode(True, True), NorvinixFunctions.DBType.DBString, True) & _
+                           CLVar.GenTool.addbackslash(grdText.Rows(i).Cells(4).Value, NorvinixFunctions.DBType.DBString, True) & _
                            CLVar.UserID & ")")
                     Call CLVar.GenTool.ExecuteDatabase(sql, False)
                     System.Windows.Forms.Application.DoEvents()

@@ -10,7 +10,7 @@ Public Class Mobile_Generator
     Private Sub cboProvider_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboProvider.SelectedIndexChanged
         CboNetworkID.Items.Clear()
         CboNetworkID.Text = ""
-        CboNetworkID.CommandText = "Select UniqueNetworkID from GSMProviders where Carrier=" & CLVar.GenTool.addbackslash(cboProvider.Text.Trim, 0, False)
+        CboNetworkID.CommandText = "Select UniqueNetworkID from GSMProviders where Carrier=" & CLVar.GenTool.addbackslash(cboProvider.Text.Trim, NorvinixFunctions.DBType.DBString, False)
         CboNetworkID.Refresh_SQL(False, "")
     End Sub
 

@@ -155,19 +155,19 @@ Public Class NewReseller
                 ' The stored values come from the object the service returned, not from the text
                 ' boxes. Each value goes through addbackslash before it is joined into the
                 ' statement. IsReseller holds the encrypted form of "1".
-                Dim adminQury As String = "Update config Set raccountName=" & CLVar.GenTool.addbackslash(asmsService.paaccountName, 0, False) & _
-                                            ",raccountNumber=" & CLVar.GenTool.addbackslash(asmsService.paaccountNumber, 0, False) & _
-                                            ",rbankBranch=" & CLVar.GenTool.addbackslash(asmsService.pabankBranch, 0, False) & _
-                                            ",rbankName=" & CLVar.GenTool.addbackslash(asmsService.pabankName, 0, False) & _
-                                            ",rMessage=" & CLVar.GenTool.addbackslash(asmsService.paMessage, 0, False) & _
-                                            ",rCompanyName=" & CLVar.GenTool.addbackslash(asmsService.companyName, 0, False) & _
-                                            ",rMobileContacts=" & CLVar.GenTool.addbackslash(asmsService.mobileNumber, 0, False) & _
-                                            ",rCompanyWebSite=" & CLVar.GenTool.addbackslash(asmsService.companywebSite, 0, False) & _
-                                            ",rCompanyAddress=" & CLVar.GenTool.addbackslash(asmsService.companyAddress, 0, False) & _
-                                            ",rCompanyEmail=" & CLVar.GenTool.addbackslash(asmsService.emailAddress, 0, False) & _
-                                            ",rqty=" & CLVar.GenTool.addbackslash(asmsService.ptqty, 0, False) & _
-                                            ",ramt=" & CLVar.GenTool.addbackslash(asmsService.ptamt, 0, False) & _
-                                            ",ShowReseller=1,IsReseller=" & CLVar.GenTool.addbackslash(CLVar.GenTool.PasswordEncrypt("1"), 0, False) & ",ResellerPackage=" & CLVar.GenTool.addbackslash(CLVar.ResellerPackage, 0, False)
+                Dim adminQury As String = "Update config Set raccountName=" & CLVar.GenTool.addbackslash(asmsService.paaccountName, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",raccountNumber=" & CLVar.GenTool.addbackslash(asmsService.paaccountNumber, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",rbankBranch=" & CLVar.GenTool.addbackslash(asmsService.pabankBranch, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",rbankName=" & CLVar.GenTool.addbackslash(asmsService.pabankName, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",rMessage=" & CLVar.GenTool.addbackslash(asmsService.paMessage, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",rCompanyName=" & CLVar.GenTool.addbackslash(asmsService.companyName, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",rMobileContacts=" & CLVar.GenTool.addbackslash(asmsService.mobileNumber, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",rCompanyWebSite=" & CLVar.GenTool.addbackslash(asmsService.companywebSite, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",rCompanyAddress=" & CLVar.GenTool.addbackslash(asmsService.companyAddress, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",rCompanyEmail=" & CLVar.GenTool.addbackslash(asmsService.emailAddress, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",rqty=" & CLVar.GenTool.addbackslash(asmsService.ptqty, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",ramt=" & CLVar.GenTool.addbackslash(asmsService.ptamt, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",ShowReseller=1,IsReseller=" & CLVar.GenTool.addbackslash(CLVar.GenTool.PasswordEncrypt("1"), NorvinixFunctions.DBType.DBString, False) & ",ResellerPackage=" & CLVar.GenTool.addbackslash(CLVar.ResellerPackage, NorvinixFunctions.DBType.DBString, False)
                 ' This flag is set before the update runs, so it is already true even if
                 ' ExecuteSQL fails.
                 CLVar.ResellerSystem = True

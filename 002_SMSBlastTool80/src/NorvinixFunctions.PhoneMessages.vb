@@ -67,7 +67,7 @@ Partial Public Class NorvinixFunctions
                         End If
                         reformatedInboxMessage = reformatedInboxMessage.Trim
                         thiscodeLeft = Left(reformatedInboxMessage, codeConfigArray(foxP3, 0).Length)
-                        CodeMatchCount = Val(getSingleValue("select sysID from codeconfig where codeName=" & addbackslash(thiscodeLeft, 0, False)))
+                        CodeMatchCount = Val(getSingleValue("select sysID from codeconfig where codeName=" & addbackslash(thiscodeLeft, NorvinixFunctions.DBType.DBString, False)))
                         If CodeMatchCount > 0 Then
                             dsCodeConfirm = DataSetData("select * from codeconfig where sysID=" & Val(CodeMatchCount))
                             If Not (dsCodeConfirm Is Nothing OrElse dsCodeConfirm.Tables(0).Rows.Count <= 0) Then
@@ -157,7 +157,7 @@ Partial Public Class NorvinixFunctions
             SQL_STATEMENT = ""
             If Trim(codeSeperator) = "" Then codeSeperator = " "
 
-            SQL_STATEMENT = "update intbound set trialTimes=trialTimes+1 where transCode=" & addbackslash(transCode, 0, False)
+            SQL_STATEMENT = "update intbound set trialTimes=trialTimes+1 where transCode=" & addbackslash(transCode, NorvinixFunctions.DBType.DBString, False)
             ExecuteSQL(SQL_STATEMENT)
 
             If codeType = "Help" Then
@@ -166,7 +166,7 @@ Partial Public Class NorvinixFunctions
                     SaveInMessageQueue(ReplyMode, helpMsgas, MobileNumber)
                 End If
 
-                SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, 0, False)
+                SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, NorvinixFunctions.DBType.DBString, False)
                 Call ExecuteSQL(SQL_STATEMENT)
                 Return helpMsgas
             ElseIf codeType = "Complaint" Then
@@ -176,7 +176,7 @@ Partial Public Class NorvinixFunctions
                 End If
                 reFormattedMsg = Right(inboxMessage, inboxMessage.Length - codeName.Length)
                 reFormattedMsg = reFormattedMsg.Trim
-                SQL_STATEMENT = "update intbound set executed=1,ComplaintMsg=" & addbackslash(reFormattedMsg, 0, False) & " where transCode=" & addbackslash(transCode, 0, False)
+                SQL_STATEMENT = "update intbound set executed=1,ComplaintMsg=" & addbackslash(reFormattedMsg, NorvinixFunctions.DBType.DBString, False) & " where transCode=" & addbackslash(transCode, NorvinixFunctions.DBType.DBString, False)
                 Call ExecuteSQL(SQL_STATEMENT)
                 Return reFormattedMsg
 
@@ -203,14 +203,14 @@ Partial Public Class NorvinixFunctions
                         thirdPart = thirdPart & " " & codeparameters(fox)
                     Next
                 End If
-                SQL_STATEMENT = "insert into  register (mobileNumber,FirstPart,secondPart,thirdPart,dateCreated,timeCreated,codeName) Values (" + addbackslash(MobileNumber, 0, True) + addbackslash(firstPart, 0, True) + addbackslash(secondPart, 0, True) + addbackslash(thirdPart, 0, True) + "date(),time()," & addbackslash(codeName, 0, False) & ")"
+                SQL_STATEMENT = "insert into  register (mobileNumber,FirstPart,secondPart,thirdPart,dateCreated,timeCreated,codeName) Values (" + addbackslash(MobileNumber, NorvinixFunctions.DBType.DBString, True) + addbackslash(firstPart, NorvinixFunctions.DBType.DBString, True) + addbackslash(secondPart, NorvinixFunctions.DBType.DBString, True) + addbackslash(thirdPart, NorvinixFunctions.DBType.DBString, True) + "date(),time()," & addbackslash(codeName, NorvinixFunctions.DBType.DBString, False) & ")"
 
                 If CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC3_5 OrElse CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC5_1 Then
-                    SQL_STATEMENT = "insert into  register (mobileNumber,FirstPart,secondPart,thirdPart,dateCreated,timeCreated,codeName) Values (" + addbackslash(MobileNumber, 0, True) + addbackslash(firstPart, 0, True) + addbackslash(secondPart, 0, True) + addbackslash(thirdPart, 0, True) + "date(now()),time(now())," & addbackslash(codeName, 0, False) & ")"
+                    SQL_STATEMENT = "insert into  register (mobileNumber,FirstPart,secondPart,thirdPart,dateCreated,timeCreated,codeName) Values (" + addbackslash(MobileNumber, NorvinixFunctions.DBType.DBString, True) + addbackslash(firstPart, NorvinixFunctions.DBType.DBString, True) + addbackslash(secondPart, NorvinixFunctions.DBType.DBString, True) + addbackslash(thirdPart, NorvinixFunctions.DBType.DBString, True) + "date(now()),time(now())," & addbackslash(codeName, NorvinixFunctions.DBType.DBString, False) & ")"
                 End If
 
                 If ExecuteSQL(SQL_STATEMENT) Then
-                    SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, 0, False)
+                    SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, NorvinixFunctions.DBType.DBString, False)
                     ExecuteSQL(SQL_STATEMENT)
                     If ReplyMessage <> "" AndAlso CanReply Then
                         ReportLocation = "Modem"
@@ -219,7 +219,7 @@ Partial Public Class NorvinixFunctions
                 End If
                 Return firstPart & " " & secondPart & " " & thirdPart & "  was received and recorded."
             ElseIf codeType = "Opinion Poll" Then
-                SQL_STATEMENT = "update intbound set executed=1,CodeName=" & addbackslash(codeName, 0, False) & " where transCode=" & addbackslash(transCode, 0, False)
+                SQL_STATEMENT = "update intbound set executed=1,CodeName=" & addbackslash(codeName, NorvinixFunctions.DBType.DBString, False) & " where transCode=" & addbackslash(transCode, NorvinixFunctions.DBType.DBString, False)
                 Call ExecuteSQL(SQL_STATEMENT)
                 If ReplyMessage <> "" AndAlso CanReply Then
                     ReportLocation = "Modem"
@@ -228,7 +228,7 @@ Partial Public Class NorvinixFunctions
                 Return ReplyMessage
             ElseIf codeType = "Two Way Messaging From Database" Then
                 Dim SearchText As String
-                SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, 0, False)
+                SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, NorvinixFunctions.DBType.DBString, False)
                 Call ExecuteSQL(SQL_STATEMENT)
 
                 SQL_STATEMENT = CommandText
@@ -240,7 +240,7 @@ Partial Public Class NorvinixFunctions
                 Dim inmessages() As String = Split(Right(inboxMessage, inboxMessage.Length - codeName.Length).Trim, codeSeperator)
                 If inmessages.Length > 0 Then
                     Dim codeUpload As String = inmessages(0)
-                    codeUpload = "select sysID from codeconfig where codePassword=" & addbackslash(codeUpload, 0, False) & " AND codeName=" & addbackslash(codeName, 0, False)
+                    codeUpload = "select sysID from codeconfig where codePassword=" & addbackslash(codeUpload, NorvinixFunctions.DBType.DBString, False) & " AND codeName=" & addbackslash(codeName, NorvinixFunctions.DBType.DBString, False)
                     If Not HasRows(codeUpload) Then
                         ReplyMessage = "Access denied;please enter correct codename" & codeSeperator & "code password" & codeSeperator & " and other optional field(s) where necessary"
                         If CanReply Then
@@ -297,11 +297,11 @@ Partial Public Class NorvinixFunctions
 
 
                     Dim sqlStmt As String = "Select codeName from codeconfig where " & _
-                    " codeName=" & addbackslash(codeName, 0, False) & " AND codePassword=" & addbackslash(VarCodePassword, 0, False)
+                    " codeName=" & addbackslash(codeName, NorvinixFunctions.DBType.DBString, False) & " AND codePassword=" & addbackslash(VarCodePassword, NorvinixFunctions.DBType.DBString, False)
                     If Not HasRows(sqlStmt) Then
                         ReplyMessage = "Access denied;please enter correct codename" & codeSeperator & "code group" & codeSeperator & " and code password"
                     Else
-                        Dim codesInGp As DataSet = DataSetData("select codeName,codeRealName from codeconfig where  codeGroup=" & addbackslash(VarCodeGroup, 0, False))
+                        Dim codesInGp As DataSet = DataSetData("select codeName,codeRealName from codeconfig where  codeGroup=" & addbackslash(VarCodeGroup, NorvinixFunctions.DBType.DBString, False))
 
                         If Not (codesInGp Is Nothing OrElse codesInGp.Tables(0).Rows.Count <= 0) Then
                             Dim statArray(codesInGp.Tables(0).Rows.Count, 2) As String
@@ -311,9 +311,9 @@ Partial Public Class NorvinixFunctions
                             For foxp = 0 To codesInGp.Tables(0).Rows.Count - 1
                                 Dim dsrow As DataRow = codesInGp.Tables(0).Rows(foxp)
                                 If uniqueMobile Then
-                                    SQL_STATEMENT = "select count(distinct Mobile) from intbound where CodeName<>'' AND CodeName=" & addbackslash(dsrow(0), 0, False)
+                                    SQL_STATEMENT = "select count(distinct Mobile) from intbound where CodeName<>'' AND CodeName=" & addbackslash(dsrow(0), NorvinixFunctions.DBType.DBString, False)
                                 Else
-                                    SQL_STATEMENT = "select count(sysID) from intbound where CodeName<>'' AND CodeName=" & addbackslash(dsrow(0), 0, False)
+                                    SQL_STATEMENT = "select count(sysID) from intbound where CodeName<>'' AND CodeName=" & addbackslash(dsrow(0), NorvinixFunctions.DBType.DBString, False)
                                 End If
 
                                 statArray(foxp, 0) = dsrow(1)
@@ -341,7 +341,7 @@ Partial Public Class NorvinixFunctions
                         End If
                     End If
                 End If
-                SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, 0, False)
+                SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, NorvinixFunctions.DBType.DBString, False)
                 Call ExecuteSQL(SQL_STATEMENT)
                 If CanReply Then
                     ReportLocation = "Modem"
@@ -350,7 +350,7 @@ Partial Public Class NorvinixFunctions
                 Return ReplyMessage
             ElseIf codeType = "Advanced Adminitration" Then
                 Dim SearchText As String
-                SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, 0, False)
+                SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, NorvinixFunctions.DBType.DBString, False)
                 Call ExecuteSQL(SQL_STATEMENT)
                 SQL_STATEMENT = CommandText
                 Dim searchingString As String = ""
@@ -362,7 +362,7 @@ Partial Public Class NorvinixFunctions
 
                 If allMemberVariables.Length > 0 Then
                     Dim codeUpload As String = allMemberVariables(0)
-                    codeUpload = "select sysID from codeconfig where codePassword=" & addbackslash(codeUpload, 0, False) & " AND codeName=" & addbackslash(codeName, 0, False)
+                    codeUpload = "select sysID from codeconfig where codePassword=" & addbackslash(codeUpload, NorvinixFunctions.DBType.DBString, False) & " AND codeName=" & addbackslash(codeName, NorvinixFunctions.DBType.DBString, False)
                     If Not HasRows(codeUpload) Then
                         ReplyMessage = "Access denied;please enter correct codename" & codeSeperator & "code password" & codeSeperator & " and other optional field(s) where necessary"
                         If CanReply Then

@@ -14,8 +14,8 @@ Partial Public Class NorvinixFunctions
         ' add double ''
         Try
             If svalue = "" Then
-                'if stype=0 Add ''
-                If stype = 0 Then
+                'if stype is DBString add ''
+                If stype = DBType.DBString Then
                     Return "''" & IIf(addcomma, ",", "")
                 ElseIf stype = 2 Then
                     Return "0000-00-00" & IIf(addcomma, ",", "")
@@ -23,7 +23,7 @@ Partial Public Class NorvinixFunctions
                     Return "0" & IIf(addcomma, ",", "")
                 End If
             Else
-                If stype = 0 Then
+                If stype = DBType.DBString Then
                     If _TypeOfDatabase = DataBaseTypes.db_ACCESS Or _TypeOfDatabase = DataBaseTypes.db_MSSQL Then
                         Return ("'" & svalue.Replace("'", "''") & "'") & IIf(addcomma, ",", "")
                     ElseIf _TypeOfDatabase = DataBaseTypes.db_ODBC3_5 Or _TypeOfDatabase = DataBaseTypes.db_ODBC5_1 Then

@@ -204,13 +204,13 @@ Partial Public Class NorvinixFunctions
     End Function
     Sub CreateAuditHistory(ByVal Xactivity As String)
         Dim _sql As String = ""
-        _sql = "insert into  audit (Activity, DateRecorded, TimeRecorded,UserID,SystemName) VALUES (" & addbackslash(Xactivity, 0, False) & ",date(),time()," & CLVar.UserID.ToString & ",'" & My.Computer.Name & "')"
+        _sql = "insert into  audit (Activity, DateRecorded, TimeRecorded,UserID,SystemName) VALUES (" & addbackslash(Xactivity, NorvinixFunctions.DBType.DBString, False) & ",date(),time()," & CLVar.UserID.ToString & ",'" & My.Computer.Name & "')"
         If CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC3_5 _
             Or CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC5_1 Then
-            _sql = "insert into  audit (Activity, DateRecorded, TimeRecorded,UserID,SystemName) VALUES (" & addbackslash(Xactivity, 0, False) & ",date(now()),time(now())," & CLVar.UserID.ToString & ",'" & My.Computer.Name & "')"
+            _sql = "insert into  audit (Activity, DateRecorded, TimeRecorded,UserID,SystemName) VALUES (" & addbackslash(Xactivity, NorvinixFunctions.DBType.DBString, False) & ",date(now()),time(now())," & CLVar.UserID.ToString & ",'" & My.Computer.Name & "')"
         ElseIf CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_MSSQL _
             Or CLVar._TypeOfDatabase = CLVar.DataBaseTypes.SQL_Server_Compact_Edition Then
-            _sql = "insert into  audit (Activity, DateRecorded, TimeRecorded,UserID,SystemName) VALUES (" & addbackslash(Xactivity, 0, False) & ",getdate(),getdate()," & CLVar.UserID.ToString & ",'" & My.Computer.Name & "')"
+            _sql = "insert into  audit (Activity, DateRecorded, TimeRecorded,UserID,SystemName) VALUES (" & addbackslash(Xactivity, NorvinixFunctions.DBType.DBString, False) & ",getdate(),getdate()," & CLVar.UserID.ToString & ",'" & My.Computer.Name & "')"
         End If
         ExecuteSQL(_sql)
     End Sub

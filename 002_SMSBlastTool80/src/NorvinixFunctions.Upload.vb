@@ -49,7 +49,7 @@ Partial Public Class NorvinixFunctions
                     SysId = .Item("sysID")
                 End With
 
-                sSQL = "Select * from " & TableName & " where TransCode=" & addbackslash(dbUid, 0, False)
+                sSQL = "Select * from " & TableName & " where TransCode=" & addbackslash(dbUid, NorvinixFunctions.DBType.DBString, False)
                 Dim FieldCollection As String = getTableFields(sSQL, Nothing)
                 If FieldCollection <> "" Then
                     ' The constant columns travel with every detail row, so the server sees which
@@ -58,7 +58,7 @@ Partial Public Class NorvinixFunctions
                         cUniqueCode & "' as cuniquecode" & ",'" & UniqueCode & "' As UniqueCode,'" & _
                         SysId & "' as sysID"
 
-                    sSQL = "Select " & FieldCollection & " from " & TableName & " where TransCode=" & addbackslash(dbUid, 0, False)
+                    sSQL = "Select " & FieldCollection & " from " & TableName & " where TransCode=" & addbackslash(dbUid, NorvinixFunctions.DBType.DBString, False)
                     detailTable = DataSetDataTable(sSQL)
                     If detailTable Is Nothing = False AndAlso detailTable.Rows.Count > 0 Then
                         ' The loop index makes each table name unique within the DataSet, so two
@@ -204,17 +204,17 @@ Partial Public Class NorvinixFunctions
                 ShowReseller = IIf(Val(ajaxreport.showResellerModule) = 1, True, False)
 
                 'Generate SQL Code for activate client
-                SQLCode = "Update config Set raccountName=" & addbackslash(ajaxreport.paaccountName, 0, False) & ",raccountNumber=" & _
-                        addbackslash(ajaxreport.paaccountNumber, 0, False) & ",rbankBranch=" & addbackslash(ajaxreport.pabankBranch, 0, False) & ","
+                SQLCode = "Update config Set raccountName=" & addbackslash(ajaxreport.paaccountName, NorvinixFunctions.DBType.DBString, False) & ",raccountNumber=" & _
+                        addbackslash(ajaxreport.paaccountNumber, NorvinixFunctions.DBType.DBString, False) & ",rbankBranch=" & addbackslash(ajaxreport.pabankBranch, NorvinixFunctions.DBType.DBString, False) & ","
 
-                SQLCode &= "rbankName=" & addbackslash(ajaxreport.pabankName, 0, False) & ",rMessage=" & addbackslash(ajaxreport.paMessage, 0, False) & _
-                    ",rCompanyName=" & addbackslash(ajaxreport.companyName, 0, False) & ",rMobileContacts=" & _
-                        addbackslash(ajaxreport.mobileNumber, 0, False) & ",rCompanyWebSite=" & addbackslash(ajaxreport.companywebSite, 0, False) & ","
+                SQLCode &= "rbankName=" & addbackslash(ajaxreport.pabankName, NorvinixFunctions.DBType.DBString, False) & ",rMessage=" & addbackslash(ajaxreport.paMessage, NorvinixFunctions.DBType.DBString, False) & _
+                    ",rCompanyName=" & addbackslash(ajaxreport.companyName, NorvinixFunctions.DBType.DBString, False) & ",rMobileContacts=" & _
+                        addbackslash(ajaxreport.mobileNumber, NorvinixFunctions.DBType.DBString, False) & ",rCompanyWebSite=" & addbackslash(ajaxreport.companywebSite, NorvinixFunctions.DBType.DBString, False) & ","
 
-                SQLCode &= "rCompanyAddress=" & addbackslash(ajaxreport.companyAddress, 0, False) & _
-                    ",rCompanyEmail=" & addbackslash(ajaxreport.emailAddress, 0, False) & ",rqty=" & addbackslash(ajaxreport.ptqty, 0, False) & _
-                        ",ramt=" & addbackslash(ajaxreport.ptamt, 0, False) & ",ShowReseller=" & Val(ajaxreport.showResellerModule) & _
-                    ",CurName=" & addbackslash(ajaxreport.pacurrencyName, 0, False)
+                SQLCode &= "rCompanyAddress=" & addbackslash(ajaxreport.companyAddress, NorvinixFunctions.DBType.DBString, False) & _
+                    ",rCompanyEmail=" & addbackslash(ajaxreport.emailAddress, NorvinixFunctions.DBType.DBString, False) & ",rqty=" & addbackslash(ajaxreport.ptqty, NorvinixFunctions.DBType.DBString, False) & _
+                        ",ramt=" & addbackslash(ajaxreport.ptamt, NorvinixFunctions.DBType.DBString, False) & ",ShowReseller=" & Val(ajaxreport.showResellerModule) & _
+                    ",CurName=" & addbackslash(ajaxreport.pacurrencyName, NorvinixFunctions.DBType.DBString, False)
                 ' The method still returns True after a failed update. The message appears only in
                 ' the foreground.
                 If ExecuteDatabase(SQLCode, False) = False And IsBackGround = False Then

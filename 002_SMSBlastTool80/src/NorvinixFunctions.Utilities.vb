@@ -269,7 +269,7 @@ Partial Public Class NorvinixFunctions
         If TypeName = "Int16" OrElse TypeName = "Int32" OrElse TypeName = "Int64" OrElse TypeName = "Double" Then
             RetValue = Val(TypeValue)
         ElseIf TypeName = "String" Then
-            RetValue = addbackslash(TypeValue, 0, False)
+            RetValue = addbackslash(TypeValue, NorvinixFunctions.DBType.DBString, False)
         ElseIf TypeName = "DateTime" Then
             Dim dte As Date
             If IsDate(TypeValue) Then
@@ -279,7 +279,7 @@ Partial Public Class NorvinixFunctions
                 RetValue = "'" & "0000-00-00" & "'"
             End If
         Else
-            RetValue = addbackslash(TypeValue, 0, False)
+            RetValue = addbackslash(TypeValue, NorvinixFunctions.DBType.DBString, False)
         End If
         Return RetValue
     End Function
@@ -371,7 +371,7 @@ Partial Public Class NorvinixFunctions
                 End If
             Next
             transCode = IIf(ds.Tables(0).Rows(RowCount).IsNull("Transcode"), "", ds.Tables(0).Rows(RowCount).Item("Transcode"))
-            Condition = " TransCode=" & addbackslash(transCode, 0, False)
+            Condition = " TransCode=" & addbackslash(transCode, NorvinixFunctions.DBType.DBString, False)
             SQL = "Select TransCode from " & tblName & " where " & Condition
             If Not HasRows(SQL) Then
                 StrSQL = "Insert Into " & tblName & " (" & fields & ") " & "VALUES" & " (" & sqls & ")"

@@ -82,7 +82,7 @@ Public Class OpinionPoll
                     Return False
                 End If
 
-                ds = CLVar.GenTool.DataSetData("select codeName,codeRealName,uniqueMobile from codeconfig where  codeGroup=" & CLVar.GenTool.addbackslash(cboCodeGroup.Text, 0, False))
+                ds = CLVar.GenTool.DataSetData("select codeName,codeRealName,uniqueMobile from codeconfig where  codeGroup=" & CLVar.GenTool.addbackslash(cboCodeGroup.Text, NorvinixFunctions.DBType.DBString, False))
                 If Not ds Is Nothing AndAlso ds.Tables(0).Rows.Count > 0 Then
                     'put all that should b in the drop down in array
                     Dim pollArray(,) As String
@@ -100,9 +100,9 @@ Public Class OpinionPoll
                             ' When uniqueMobile is 1, each mobile counts once. Otherwise every
                             ' message counts.
                             If Val(.Item(2)) = 1 Then
-                                SQL = "select count(distinct Mobile) from " & tblName & " where CodeName<>'' AND CodeName=" & CLVar.GenTool.addbackslash(CStr(.Item(0)), 0, False)
+                                SQL = "select count(distinct Mobile) from " & tblName & " where CodeName<>'' AND CodeName=" & CLVar.GenTool.addbackslash(CStr(.Item(0)), NorvinixFunctions.DBType.DBString, False)
                             Else
-                                SQL = "select count(sysID) from " & tblName & " where CodeName<>'' AND CodeName=" & CLVar.GenTool.addbackslash(CStr(.Item(0)), 0, False)
+                                SQL = "select count(sysID) from " & tblName & " where CodeName<>'' AND CodeName=" & CLVar.GenTool.addbackslash(CStr(.Item(0)), NorvinixFunctions.DBType.DBString, False)
                             End If
                             ' The code and real name are joined with this separator and split
                             ' apart again when the rows are displayed.

@@ -31,7 +31,7 @@ Public Class ResellerRecharge
             Dim result As String = GenTool.ExtractResult(SoapLK.AccountTransfer(UniqueCode, Me.txtRUsername.Text, Me.txtRPassword.Text, Me.cboCCode.Text, CLng(Val(Me.txtSMSQTY.Text))))
             If result = "1" Then
                 Me.Text = "Connection to the server was successful"
-                Dim sql As String = "Insert into smsreseller(UniqueCodeOwner,UniqueCodeResold,smsqty,DateRecorded) Values (" & GenTool.addbackslash(Me.txtRUniqueCode.Text, 0, False) & "," & GenTool.addbackslash(Me.cboCCode.Text, 0, False) & "," & Val(Me.txtSMSQTY.Text) & "," & GenTool.addbackslash(Me.dptTranfer.Text, 0, False) & ")"
+                Dim sql As String = "Insert into smsreseller(UniqueCodeOwner,UniqueCodeResold,smsqty,DateRecorded) Values (" & GenTool.addbackslash(Me.txtRUniqueCode.Text, NorvinixFunctions.DBType.DBString, False) & "," & GenTool.addbackslash(Me.cboCCode.Text, NorvinixFunctions.DBType.DBString, False) & "," & Val(Me.txtSMSQTY.Text) & "," & GenTool.addbackslash(Me.dptTranfer.Text, NorvinixFunctions.DBType.DBString, False) & ")"
                 If GenTool.ExecuteDatabase(sql, False) Then
                     MessageBox.Show("Transfer was successful,update was successful", "Success")
                 Else
@@ -58,7 +58,7 @@ Public Class ResellerRecharge
         End Set
     End Property
     Private Sub cboCCode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboCCode.SelectedIndexChanged
-        Dim ds As DataSet = GenTool.DataSetData("Select CompanyName,CompanyAddress,Mobile from resellerclients where UniqueCode=" & GenTool.addbackslash(Me.cboCCode.Text, 0, False))
+        Dim ds As DataSet = GenTool.DataSetData("Select CompanyName,CompanyAddress,Mobile from resellerclients where UniqueCode=" & GenTool.addbackslash(Me.cboCCode.Text, NorvinixFunctions.DBType.DBString, False))
         Try
             If IsNothing(ds) = False AndAlso ds.Tables(0).Rows.Count >= 1 Then
                 Dim dr As Data.DataRow = ds.Tables(0).Rows(0)

@@ -90,11 +90,11 @@ Public Class Reseller_Clients
                     End If
                     CLVar.GenTool.Docountering(fm.Bar1, fm.lblCounter, ds.Tables(0).Columns.Count, rCols, "")
                 Next
-                SQL = "Select TransCode from resellerclients where UniqueCode=" & CLVar.GenTool.addbackslash(ds.Tables(0).Rows(RCount)("UniqueCode"), 0, False)
+                SQL = "Select TransCode from resellerclients where UniqueCode=" & CLVar.GenTool.addbackslash(ds.Tables(0).Rows(RCount)("UniqueCode"), NorvinixFunctions.DBType.DBString, False)
                 If Not CLVar.GenTool.HasRows(SQL) Then
                     TempSQL = "Insert Into resellerclients(" & fields & ") VALUES (" & values & ")"
                 Else
-                    TempSQL = "Update resellerclients SET " & Constraint & "  where UniqueCode=" & CLVar.GenTool.addbackslash(ds.Tables(0).Rows(RCount)("UniqueCode"), 0, False)
+                    TempSQL = "Update resellerclients SET " & Constraint & "  where UniqueCode=" & CLVar.GenTool.addbackslash(ds.Tables(0).Rows(RCount)("UniqueCode"), NorvinixFunctions.DBType.DBString, False)
                 End If
                 If Not CLVar.GenTool.ExecuteDatabase(TempSQL) Then Throw New Exception("Saving a downloaded client failed")
                 CLVar.GenTool.Docountering(fm.Bar2, fm.lblCounter1, ds.Tables(0).Rows.Count, RCount, "")

@@ -99,7 +99,7 @@ Retry:          Application.DoEvents()
                 If RecieptMsgType = "1" Then
                     frm.PleaseWait1.LabelName = "Blasting message with record no. " & RecordSN & " was successful,message continues..."
                     Application.DoEvents()
-                    SQL = "Update draft Set Status='success' Where sysID=" & CLVar.GenTool.addbackslash(MsgSysID, 0, False)
+                    SQL = "Update draft Set Status='success' Where sysID=" & CLVar.GenTool.addbackslash(MsgSysID, NorvinixFunctions.DBType.DBString, False)
                     CLVar.GenTool.ExecuteSQL(SQL)
                     grd.Rows(X).Cells(4).Value = "success"
                     ' The total grows by the value getBlastValue returns for this mobile and
@@ -112,7 +112,7 @@ Retry:          Application.DoEvents()
                     If OPtAutoRetry.Checked = True Then
                         frm.PleaseWait1.LabelName = "Resending the message with record no. " & RecordSN & " " & MsgAttempt & " time(s)"
                         Application.DoEvents()
-                        SQL = "Update draft Set SendAttempt=" & MsgAttempt & ",Status='fail' Where sysID=" & CLVar.GenTool.addbackslash(MsgSysID, 0, False)
+                        SQL = "Update draft Set SendAttempt=" & MsgAttempt & ",Status='fail' Where sysID=" & CLVar.GenTool.addbackslash(MsgSysID, NorvinixFunctions.DBType.DBString, False)
                         CLVar.GenTool.ExecuteSQL(SQL)
                         i += 1
                         grd.Rows(X).Cells(6).Value = MsgAttempt
@@ -126,7 +126,7 @@ Retry:          Application.DoEvents()
                             GoTo chking
                         End If
                     ElseIf OptPrompt.Checked = True Then
-                        SQL = "Update draft Set SendAttempt=" & MsgAttempt & ",Status='fail' Where sysID=" & CLVar.GenTool.addbackslash(MsgSysID, 0, False)
+                        SQL = "Update draft Set SendAttempt=" & MsgAttempt & ",Status='fail' Where sysID=" & CLVar.GenTool.addbackslash(MsgSysID, NorvinixFunctions.DBType.DBString, False)
                         CLVar.GenTool.ExecuteSQL(SQL)
                         grd.Rows(X).Cells(6).Value = MsgAttempt
                         MsgAttempt += 1
@@ -139,7 +139,7 @@ Retry:          Application.DoEvents()
                         End If
                     ElseIf OptNoRetry.Checked = True Then
                         grd.Rows(X).Cells(6).Value = MsgAttempt
-                        SQL = "Update draft Set SendAttempt=" & MsgAttempt & ",Status='fail' Where sysID=" & CLVar.GenTool.addbackslash(MsgSysID, 0, False)
+                        SQL = "Update draft Set SendAttempt=" & MsgAttempt & ",Status='fail' Where sysID=" & CLVar.GenTool.addbackslash(MsgSysID, NorvinixFunctions.DBType.DBString, False)
                         CLVar.GenTool.ExecuteSQL(SQL)
                     End If
                 End If
@@ -181,14 +181,14 @@ chking:         If frm.CancelStartedProcess = True Then
         ' 1 RecordNo, 2 Mobile, 3 Message, 4 Status, 5 Sender, 6 SendAttempt, 7 msgtype, 8
         ' TransCode, 9 GTransCode, 10 ReportLocation.
         CompleteSQL = "Select '0' as SN,sysID as RecordNo,GSM as Mobile,MessageBody as Message,Status,SenderName as Sender,SendAttempt,msgtype,TransCode,GTransCode,ReportLocation from Draft "
-        FinalSQL = CompleteSQL & " where gTranscode=" & CLVar.GenTool.addbackslash(xgTransCode, 0, False)
+        FinalSQL = CompleteSQL & " where gTranscode=" & CLVar.GenTool.addbackslash(xgTransCode, NorvinixFunctions.DBType.DBString, False)
         grd.AutoNumberFirstRows = True
         grd.CommandText = FinalSQL
         grd.FillGrid()
     End Sub
     Private Sub btnRetry_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRetry.Click
         ' Only failed rows of the current group are sent again.
-        FinalSQL = CompleteSQL & " where gTranscode=" & CLVar.GenTool.addbackslash(xgTransCode, 0, False) & " AND Status='fail'"
+        FinalSQL = CompleteSQL & " where gTranscode=" & CLVar.GenTool.addbackslash(xgTransCode, NorvinixFunctions.DBType.DBString, False) & " AND Status='fail'"
         IsFreshBlast = False
         IntializedBlast()
 
@@ -206,7 +206,7 @@ chking:         If frm.CancelStartedProcess = True Then
         End Try
         IsFreshBlast = True
         ' Only pending rows are sent, so rows already marked success or fail are skipped.
-        FinalSQL = CompleteSQL & " where gTranscode=" & CLVar.GenTool.addbackslash(xgTransCode, 0, False) & " AND Status='pending'"
+        FinalSQL = CompleteSQL & " where gTranscode=" & CLVar.GenTool.addbackslash(xgTransCode, NorvinixFunctions.DBType.DBString, False) & " AND Status='pending'"
         BlastBeginNow()
     End Sub
 
@@ -234,7 +234,7 @@ chking:         If frm.CancelStartedProcess = True Then
         ' xgTransCode is replaced by the returned group code, so later Retry and Continue act on
         ' the new batch.
         xgTransCode = CLVar.GenTool.BuildPendingBlast(NewMobile, NewMsg, MsgSender, CLVar.BlastOnce, MsgType, "", ggTransCode)
-        FinalSQL = CompleteSQL & " where gTranscode=" & CLVar.GenTool.addbackslash(xgTransCode, 0, False)
+        FinalSQL = CompleteSQL & " where gTranscode=" & CLVar.GenTool.addbackslash(xgTransCode, NorvinixFunctions.DBType.DBString, False)
         grd.CommandText = FinalSQL
         CLVar.GenTool.CreateAuditHistory(grd.RowCount & " record send to MESSAGE Queue")
         IsFreshBlast = False

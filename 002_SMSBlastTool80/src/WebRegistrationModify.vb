@@ -112,10 +112,10 @@ Public Class WebRegistrationModify
                 CLVar.ResellerPackage = regSMS.resellerNo
                 ' The password and service type go through PasswordEncrypt before storing. The
                 ' username and company name are stored as typed.
-                mySQL = "Update Config set WebUserName = " + GenTool.addbackslash(WebUserName, 0, False) +
-                ", WebPassword = " + GenTool.addbackslash(GenTool.PasswordEncrypt(WebPassword, True), 0, False) + _
-                ",RegisteredCompanyName=" + GenTool.addbackslash(txtCompName.Text, 0, False) + _
-                ",ServiceType=" + GenTool.addbackslash(GenTool.PasswordEncrypt(regSMS.registeredVersion.ToString, True), 0, False) + _
+                mySQL = "Update Config set WebUserName = " + GenTool.addbackslash(WebUserName, NorvinixFunctions.DBType.DBString, False) +
+                ", WebPassword = " + GenTool.addbackslash(GenTool.PasswordEncrypt(WebPassword, True), NorvinixFunctions.DBType.DBString, False) + _
+                ",RegisteredCompanyName=" + GenTool.addbackslash(txtCompName.Text, NorvinixFunctions.DBType.DBString, False) + _
+                ",ServiceType=" + GenTool.addbackslash(GenTool.PasswordEncrypt(regSMS.registeredVersion.ToString, True), NorvinixFunctions.DBType.DBString, False) + _
                 ",ResellerPackage=" & regSMS.resellerNo
                 GenTool.ExecuteSQL(mySQL)
                 ' This clears the form, including the new credentials just saved.

@@ -150,7 +150,7 @@ Public Class X_Utilities
     Private Sub btnToolExpiry_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnToolExpiry.Click
         Try
             Dim res As String = "select dateStarted,renewedDate,expiryDate,datediff(expiryDate,dateStarted) " & _
-                "as expiryDay from clienthistory where uniqueCode=" & CLVar.GenTool.addbackslash(CLVar.UniqueCode, 0, False)
+                "as expiryDay from clienthistory where uniqueCode=" & CLVar.GenTool.addbackslash(CLVar.UniqueCode, NorvinixFunctions.DBType.DBString, False)
             Dim sms As xsmsblast.mitatiasmsBlast = CLVar.GenTool.MakeSoapLink
             Dim ds As DataSet = sms.getDataSet(CLVar.UniqueCode, CLVar.GenTool.EncryptSQL(My.Computer.Name) & "|||" & res, My.Computer.Name)
             If ds IsNot Nothing AndAlso ds.Tables(0).Rows.Count > 0 Then

@@ -3,7 +3,7 @@ Public Class frmfetchSchedule
     Private Sub btnExecute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExecute.Click
         Try
             MessageBox.Show("Please wait while your system connects to server to service your request,it might take time depends on the speed of your internet", "Continue")
-            Dim sqlStr As String = "select sysID as SN,TransCode,sDate as ScheduledDate,sTime as ScheduledTime,DateSaved,TimeSaved,Message,Mobile,alphaTag,Status,expiryDate,MsgType,dateModified from schedules where DateSaved>=" & GenTool.addbackslash(FromDate.Text, 0, False) & " AND DateSaved<=" & GenTool.addbackslash(ToDate.Text, 0, False)
+            Dim sqlStr As String = "select sysID as SN,TransCode,sDate as ScheduledDate,sTime as ScheduledTime,DateSaved,TimeSaved,Message,Mobile,alphaTag,Status,expiryDate,MsgType,dateModified from schedules where DateSaved>=" & GenTool.addbackslash(FromDate.Text, NorvinixFunctions.DBType.DBString, False) & " AND DateSaved<=" & GenTool.addbackslash(ToDate.Text, NorvinixFunctions.DBType.DBString, False)
             Try
                 Dim myDataSet As DataSet
                 myDataSet = xmBlast.getDataSet(UniqueCode, GenTool.EncryptSQL(My.Computer.Name) & "|||" & sqlStr, My.Computer.Name)
@@ -41,12 +41,12 @@ Public Class frmfetchSchedule
 
     Private Sub mnuDeleteMessage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDeleteMessage.Click
         If grd.RowCount = 0 Then Exit Sub
-        Dim Sqlstr As String = "Delete  from schedulessystem where TransCode=" & GenTool.addbackslash(CStr(grd.Rows(grd.SelectedRow).Cells(1).Value), 0, False)
+        Dim Sqlstr As String = "Delete  from schedulessystem where TransCode=" & GenTool.addbackslash(CStr(grd.Rows(grd.SelectedRow).Cells(1).Value), NorvinixFunctions.DBType.DBString, False)
         Try
             Dim Ans As Boolean = xmBlast.SetDataLevel(UniqueCode, GenTool.EncryptSQL(My.Computer.Name) & "|||" & Sqlstr, My.Computer.Name)
 
             If Ans = True Then
-                Sqlstr = "Delete  from schedules where TransCode=" & GenTool.addbackslash(CStr(grd.Rows(grd.SelectedRow).Cells(1).Value), 0, False)
+                Sqlstr = "Delete  from schedules where TransCode=" & GenTool.addbackslash(CStr(grd.Rows(grd.SelectedRow).Cells(1).Value), NorvinixFunctions.DBType.DBString, False)
                 Ans = xmBlast.SetDataLevel(UniqueCode, GenTool.EncryptSQL(My.Computer.Name) & "|||" & Sqlstr, My.Computer.Name)
 
                 If Ans = True Then

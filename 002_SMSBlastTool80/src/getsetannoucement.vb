@@ -7,7 +7,7 @@ Public Class getsetannoucement
         Try
             Dim Sqlx As String = "Select smsQty,companyStatus,displayMessage " _
                                  & "from clienthistory" _
-                                 & " where uniqueCode=" & CLVar.GenTool.addbackslash(_UniqueCode, 0, False)
+                                 & " where uniqueCode=" & CLVar.GenTool.addbackslash(_UniqueCode, NorvinixFunctions.DBType.DBString, False)
             Dim Smsb As xsmsblast.mitatiasmsBlast = CLVar.GenTool.MakeSoapLink()
             dsTmp = Smsb.getDataSet(_UniqueCode, CLVar.GenTool.EncryptSQL(My.Computer.Name) & "|||" & Sqlx, My.Computer.Name)
             If Not dsTmp Is Nothing AndAlso dsTmp.Tables(0).Rows.Count > 0 Then
@@ -38,9 +38,9 @@ Public Class getsetannoucement
                                MessageBoxButtons.YesNo, _
                                MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Exit Sub
             Sqlx = "update clienthistory" _
-                 & " set displayMessage=" & CLVar.GenTool.addbackslash(txtAnnouce.Text, 0, False) _
+                 & " set displayMessage=" & CLVar.GenTool.addbackslash(txtAnnouce.Text, NorvinixFunctions.DBType.DBString, False) _
                 & ",companyStatus=" & IIf(chkStatus.Checked, "1", "0") _
-                & " where uniqueCode=" & CLVar.GenTool.addbackslash(_UniqueCode, 0, False)
+                & " where uniqueCode=" & CLVar.GenTool.addbackslash(_UniqueCode, NorvinixFunctions.DBType.DBString, False)
             Dim Smsb As xsmsblast.mitatiasmsBlast = CLVar.GenTool.MakeSoapLink()
             Dim ResultC As Boolean
             ResultC = Smsb.SetDataLevel(_UniqueCode, CLVar.GenTool.EncryptSQL(My.Computer.Name) & "|||" & Sqlx, My.Computer.Name)

@@ -16,7 +16,7 @@ Public Class resetpassword
                     MessageBox.Show("Reset was not successful", "Fail")
                     Exit Sub
                 End If
-                Dim sql As String = "Update applicationusers SET RecordStatus=0,Username='sysadm',Userpassword=" & CLVar.GenTool.addbackslash(password, 0, False) & " Where Username=" & CLVar.GenTool.addbackslash(username, 0, False)
+                Dim sql As String = "Update applicationusers SET RecordStatus=0,Username='sysadm',Userpassword=" & CLVar.GenTool.addbackslash(password, NorvinixFunctions.DBType.DBString, False) & " Where Username=" & CLVar.GenTool.addbackslash(username, NorvinixFunctions.DBType.DBString, False)
                 If CLVar.GenTool.ExecuteSQL(sql) Then
                     MessageBox.Show("Reset was successful, username: sysadm, password: master", "success")
                     Me.Close()
