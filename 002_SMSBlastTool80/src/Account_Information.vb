@@ -227,7 +227,7 @@ Public Class Account_Information
     ''' Polls the worker's flag on the UI thread, so the grid and title are only touched from that
     ''' thread. Disabling the timer first makes the database load run once.
     ''' </summary>
-    Private Sub timerSend_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timerSendA.Tick
+    Private Sub timerSendA_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timerSendA.Tick
         If IsItProcesses Then
             timerSendA.Enabled = False
             timerSendA.Stop()

@@ -116,7 +116,7 @@ Public Class AddressBook
     End Sub
 
 
-    Private Sub NorvinixButton2_Click(sender As Object, e As EventArgs) Handles btnEmptyGroup.Click
+    Private Sub btnEmptyGroup_Click(sender As Object, e As EventArgs) Handles btnEmptyGroup.Click
         Dim Prg As New SendSMSProcess
         Try
             ' txtGruopID is the hidden code filled from cboUser, its AssociateControl, and both

@@ -36,10 +36,10 @@ Public Class CompareDatabase
             Application.DoEvents()
             dbCount1 = xLocalDB.Split(","c)
             Dim strCountrsDB As String = ""
-            Dim zdoit As xsmsblast.mitatiasmsBlast = GenTool.MakeSoapLink
+            Dim soap As xsmsblast.mitatiasmsBlast = GenTool.MakeSoapLink
             For i = 0 To dbCount1.Length - 1
                 strCountrsDB = "select count(UniqueCode) from " & dbCount1(i) & " where UniqueCode=" & GenTool.addbackslash(UniqueCode, NorvinixFunctions.DBType.DBString, False) & " AND cUniqueCode=" & GenTool.addbackslash(cUniqueCode, NorvinixFunctions.DBType.DBString, False)
-                Dim objValue As String = zdoit.getTextLevel(UniqueCode, GenTool.EncryptSQL(My.Computer.Name) & "|||" & strCountrsDB, My.Computer.Name)
+                Dim objValue As String = soap.getTextLevel(UniqueCode, GenTool.EncryptSQL(My.Computer.Name) & "|||" & strCountrsDB, My.Computer.Name)
                 If Trim(objValue) <> "" Then
                     grd.Rows(i).Cells(2).Value = Format(Val(objValue), "0,0")
                 Else

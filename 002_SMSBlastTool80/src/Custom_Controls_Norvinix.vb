@@ -74,7 +74,7 @@ Public Class NorvinixRadioButton
 #Region "Key_Even List and Declaration"
 
 #Region "Declaration"
-    Private _ToolTixText As String = ""
+    Private _ToolTipText As String = ""
     Private ToolTip As New ToolTip()
     Private _ToolTipBallon As Boolean = True
 
@@ -299,10 +299,10 @@ Property UseEnterKey4Tab() As Boolean
     System.ComponentModel.DefaultValue(0)> _
     Public Property ToolTipValue() As String
         Get
-            Return _ToolTixText
+            Return _ToolTipText
         End Get
         Set(ByVal _Value As String)
-            _ToolTixText = _Value
+            _ToolTipText = _Value
             ' Re-registers the tip each time, so an empty string leaves the control with no
             ' visible tip.
             ToolTip.SetToolTip(Me, _Value)
@@ -480,7 +480,7 @@ Property UseEnterKey4Tab() As Boolean
     Public Sub New()
         ' Registers an empty tip before the designer properties are applied. ToolTipValue replaces
         ' it once set.
-        ToolTip.SetToolTip(Me, _ToolTixText)
+        ToolTip.SetToolTip(Me, _ToolTipText)
         InitializeComponent()
         ' A transparent background lets the button blend with the parent container.
         Me.BackColor = System.Drawing.Color.Transparent

@@ -261,13 +261,13 @@ Public Class EditReseller
         ' text keeps its previous value.
         xPathSS = CLVar.GenTool.getAnyFile("*.*|*.*", False, False)
         If xPathSS = "" Then Return
-        Dim xqbb As String = ""
+        Dim encodedImage As String = ""
         Try
             Dim xOldImage As Image = picSplashScreen.BackgroundImage
             picSplashScreen.BackgroundImage = Bitmap.FromFile(xPathSS)
             If xOldImage IsNot Nothing Then xOldImage.Dispose()
             picSplashScreen.BackgroundImageLayout = ImageLayout.Stretch
-            txtSplashScreen.Text = CLVar.GenTool.Base64Encode(xPathSS, xqbb)
+            txtSplashScreen.Text = CLVar.GenTool.Base64Encode(xPathSS, encodedImage)
         Catch ex As Exception
             MessageBox.Show("Invalid picture", "Please select image file")
         End Try
@@ -276,11 +276,11 @@ Public Class EditReseller
     Private Sub btnAboutUs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAboutUs.Click
         xPathAB = CLVar.GenTool.getAnyFile("*.*|*.*", False, False)
         If xPathAB = "" Then Return
-        Dim xqbb As String = ""
+        Dim encodedImage As String = ""
         Try
             PicAboutUS.BackgroundImage = Bitmap.FromFile(xPathAB)
             PicAboutUS.BackgroundImageLayout = ImageLayout.Stretch
-            txtAboutUS.Text = CLVar.GenTool.Base64Encode(xPathAB, xqbb)
+            txtAboutUS.Text = CLVar.GenTool.Base64Encode(xPathAB, encodedImage)
         Catch ex As Exception
             MessageBox.Show("Invalid picture", "Please select image file")
         End Try

@@ -256,10 +256,9 @@ Public Class GlobalSMSCenter
         mnuHelpHelp_Click(Nothing, Nothing)
     End Sub
     ''' <summary>
-    ''' Despite its name, this handler is wired to the Opinion Poll toolbar button and opens the
-    ''' opinion poll report.
+    ''' The Opinion Poll toolbar button opens the opinion poll report.
     ''' </summary>
-    Private Sub mnubarContactReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnubarOpinionPoll.Click
+    Private Sub mnubarOpinionPoll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnubarOpinionPoll.Click
         mnuReportOpinionPoll_Click(Nothing, Nothing)
     End Sub
     Private Sub mnuHomeCodeSetup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHomeCodeSetup.Click
@@ -278,7 +277,7 @@ Public Class GlobalSMSCenter
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub EmailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMsgBlastEmail.Click
+    Private Sub mnuMsgBlastEmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMsgBlastEmail.Click
         Try
             Dim x As New GlobalBulkEmailCenter
             x.MdiParent = Me
@@ -464,10 +463,10 @@ Public Class GlobalSMSCenter
                 ' Drops the last character, assumed to be a trailing separator, e.g. "C:\Temp\"
                 ' becomes "C:\Temp". An empty path makes the length -1, so Strings.Left throws and
                 ' the inner Catch skips the cleanup.
-                Dim corop As String = Strings.Left(CLVar.GlobalTempFolderPath, CLVar.GlobalTempFolderPath.Length - 1)
+                Dim tempFolder As String = Strings.Left(CLVar.GlobalTempFolderPath, CLVar.GlobalTempFolderPath.Length - 1)
                 ' Only files directly in the folder are deleted; subfolders stay. The first file
                 ' that cannot be deleted ends the loop and leaves the rest.
-                Dim fileUsers() As String = System.IO.Directory.GetFiles(corop)
+                Dim fileUsers() As String = System.IO.Directory.GetFiles(tempFolder)
                 For j As Integer = 0 To fileUsers.Length - 1
                     System.IO.File.Delete(fileUsers(j))
                     Application.DoEvents()

@@ -89,7 +89,7 @@ Public Class MailInbox
         End Try
     End Sub
 
-    Private Sub ResendAndDeleteCurrentMessageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResendAndDeleteCurrentMsg.Click
+    Private Sub ResendAndDeleteCurrentMsg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResendAndDeleteCurrentMsg.Click
         Try
             If grd.ColumnCount = 0 Then Exit Sub
             If MessageBox.Show("Are you sure you want to resend the message ", "Choose either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Exit Sub

@@ -113,7 +113,7 @@ Public Class MailOubox
         End Try
     End Sub
 
-    Private Sub ResendAndDeleteCurrentMessageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResendAndDeleteCurrentMsg.Click
+    Private Sub ResendAndDeleteCurrentMsg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResendAndDeleteCurrentMsg.Click
         Try
             If grd.ColumnCount = 0 Then Exit Sub
             Dim sn As String = grd.Rows(grd.SelectedRow).Cells(1).Value

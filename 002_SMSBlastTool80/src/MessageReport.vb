@@ -395,10 +395,10 @@ Public Class MessageReport
             If grd.ColumnCount = 0 Then
                 Exit Sub
             End If
-            Dim GtrancodX As String = grd.Rows(grd.SelectedRow).Cells(12).Value.ToString
+            Dim rowTransCode As String = grd.Rows(grd.SelectedRow).Cells(12).Value.ToString
             MessageX = grd.Rows(grd.SelectedRow).Cells(4).Value.ToString
 
-            Dim SQLs As String = "Select GSM,SenderName,ReportLocation,MessageBody from draft where GTransCode=" & CLVar.GenTool.addbackslash(GtrancodX, NorvinixFunctions.DBType.DBString, False)
+            Dim SQLs As String = "Select GSM,SenderName,ReportLocation,MessageBody from draft where GTransCode=" & CLVar.GenTool.addbackslash(rowTransCode, NorvinixFunctions.DBType.DBString, False)
             Dim ds As DataSet
             Dim N As Long
             ds = CLVar.GenTool.DataSetData(SQLs)
@@ -460,11 +460,11 @@ Public Class MessageReport
         If grd.ColumnCount = 0 Then
 
         Else
-            Dim GtrancodX As String = grd.Rows(grd.SelectedRow).Cells(12).Value.ToString
-            If MessageBox.Show("Are you sure you want to DELETE the current batch of message with transaction code " & GtrancodX, "Choose either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
+            Dim rowTransCode As String = grd.Rows(grd.SelectedRow).Cells(12).Value.ToString
+            If MessageBox.Show("Are you sure you want to DELETE the current batch of message with transaction code " & rowTransCode, "Choose either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
                 Exit Sub
             End If
-            Dim SQL As String = "Delete from draft where GTransCode=" & CLVar.GenTool.addbackslash(GtrancodX, NorvinixFunctions.DBType.DBString, False)
+            Dim SQL As String = "Delete from draft where GTransCode=" & CLVar.GenTool.addbackslash(rowTransCode, NorvinixFunctions.DBType.DBString, False)
             If CLVar.GenTool.ExecuteDatabase(SQL, False) = True Then
                 MessageBox.Show("Batch was deleted successfully", "Success")
                 grd.FillGrid()

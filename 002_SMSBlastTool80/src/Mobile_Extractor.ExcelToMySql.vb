@@ -74,7 +74,7 @@ Partial Public Class Mobile_Extractor
         ' running import to see.
         StopProcess = True
     End Sub
-    Private Sub NorvinixButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBlastFromExcel.Click
+    Private Sub btnBlastFromExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBlastFromExcel.Click
         BlastNow(txtExcelZip.Text, ExcelDigitMax.Text, ExcelMobileCol.Text, grdExcel)
     End Sub
 

@@ -19,7 +19,7 @@ Partial Public Class Mobile_Extractor
                             "Invalid entry")
         Else
             Dim reader As TextReader
-            Dim Dtsnd As New TextBox
+            Dim fileText As New TextBox
             Dim MobileNumber As String = ""
             Dim mono As Long
 
@@ -42,16 +42,16 @@ Partial Public Class Mobile_Extractor
 
             Try : SendProcess.CancelStartedProcess = False
                 reader = File.OpenText(TextPath)
-                Dtsnd.Text = reader.ReadToEnd()
+                fileText.Text = reader.ReadToEnd()
                 reader.Close()
                 SendProcess.Show(Me)
                 SendProcess.PleaseWait1.Visible = True
                 mono = 0
                 If optLines.Checked = True Then
-                    For mt As Long = 0 To Dtsnd.Lines.Length - 1
-                        Dim Lines() As String = Dtsnd.Lines(mt).Split(",")
+                    For mt As Long = 0 To fileText.Lines.Length - 1
+                        Dim Lines() As String = fileText.Lines(mt).Split(",")
                         Call CLVar.GenTool.Docountering(SendProcess.Bar2, SendProcess.lblCounter1, _
-                                                        Dtsnd.Lines.Length, mt, "")
+                                                        fileText.Lines.Length, mt, "")
                         SendProcess.PleaseWait1.LabelName = "Extracting mobile ..." & CStr(mt) & _
                                                             " please wait"
                         For jj As Short = 0 To Lines.Length - 1
@@ -95,7 +95,7 @@ Partial Public Class Mobile_Extractor
                     Next
                 Else
                     mono = 0
-                    Dim Lines() As String = Dtsnd.Text.Split(",")
+                    Dim Lines() As String = fileText.Text.Split(",")
                     Dim tempString As String = ""
                     For k As Long = 0 To Lines.Length - 1
                         Call CLVar.GenTool.Docountering(SendProcess.Bar1, SendProcess.lblCounter, _

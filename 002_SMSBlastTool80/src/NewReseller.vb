@@ -87,13 +87,13 @@ Public Class NewReseller
             End If
             Dim ReplyDetails() As String = ReplyInformation.Split("|")
             Dim xplanamt As String
-            Dim xZms As String
-            Dim xZrAint As String
+            Dim packageCharge As String
+            Dim balanceAfter As String
             ' The fields are read as balance, charge and balance after the charge.
             If ReplyDetails.Length > 2 Then
                 xplanamt = ReplyDetails(0)
-                xZms = ReplyDetails(1)
-                xZrAint = ReplyDetails(2)
+                packageCharge = ReplyDetails(1)
+                balanceAfter = ReplyDetails(2)
             Else
                 MessageBox.Show("Your details was not correct,please try again,if it continues contact admin", "data error")
                 Exit Sub
@@ -101,14 +101,14 @@ Public Class NewReseller
             ' Example: balance 100 and charge 150 give -50, so the charge is refused. Val returns
             ' 0 for a non-numeric field, and Val("-0") is 0, so both of those go on to the
             ' confirmation.
-            If Val(xZrAint) < 0 Then
+            If Val(balanceAfter) < 0 Then
                 MessageBox.Show("You have insufficient account balance,you will be charged " & _
-                                xZms & " for subscribing to this package, your account balance is " & _
+                                packageCharge & " for subscribing to this package, your account balance is " & _
                                 xplanamt & ", please fund your account and try again")
                 Exit Sub
             Else
-                If MessageBox.Show("You will be charged " & xZms & " for this package,your account balance after will be " & _
-                                xZrAint & ".Do you want to continue", "Choose either Yes Or No", _
+                If MessageBox.Show("You will be charged " & packageCharge & " for this package,your account balance after will be " & _
+                                balanceAfter & ".Do you want to continue", "Choose either Yes Or No", _
                          MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
                     Exit Sub
                 End If

@@ -85,7 +85,7 @@ Public Class NorvinixButton
     'Constant value when button class is used.
     Dim _ControlCaption As String = "&Save Record"
     Dim _UpdateCaption As String = "&Update Record"
-    Dim _ToolTixText As String = ""
+    Dim _ToolTipText As String = ""
     Dim ToolTip As New ToolTip
     Dim _ToolTipBallon As Boolean = True
     Dim _SetButton2Standard As Boolean = True
@@ -101,7 +101,7 @@ Public Class NorvinixButton
 
     Public Sub New()
         ' Prepare Tool Tip
-        ToolTip.SetToolTip(Me, _ToolTixText)
+        ToolTip.SetToolTip(Me, _ToolTipText)
         ToolTip.IsBalloon = _ToolTipBallon
         InitializeComponent()
         Me.Font = New Font("Tahoma", 9)
@@ -339,10 +339,10 @@ Public Property Method2InvokeOnUpdate() As String
     <ComponentModel.Category("Norvinix"), ComponentModel.Description("Tool Tip Text"), ComponentModel.DefaultValue("")> _
    Public Property ToolTipValue() As String
         Get
-            Return _ToolTixText
+            Return _ToolTipText
         End Get
         Set(ByVal value As String)
-            _ToolTixText = value
+            _ToolTipText = value
             ToolTip.SetToolTip(Me, value)
         End Set
     End Property

@@ -16,7 +16,7 @@ Public Class NorvinixCheckBox
     ''' Back colour given to a linked text box while it is disabled.
     ''' </summary>
     Private _ActionControlColor As Color = Color.Gainsboro
-    Private _ToolTixText As String = ""
+    Private _ToolTipText As String = ""
     Private ToolTip As New ToolTip
     Private _ToolTipBallon As Boolean = True
     Private _CheckedLabel As String = ""
@@ -58,7 +58,7 @@ Public Class NorvinixCheckBox
         Me.Font = New Font("Tahoma", 9)
         ' Registers the tooltip with empty text. ToolTipValue registers it again with the real
         ' text.
-        ToolTip.SetToolTip(Me, _ToolTixText)
+        ToolTip.SetToolTip(Me, _ToolTipText)
         ToolTip.IsBalloon = _ToolTipBallon
     End Sub
 
@@ -237,10 +237,10 @@ Public Class NorvinixCheckBox
     <ComponentModel.DefaultValue(0), ComponentModel.Category("Norvinix"), ComponentModel.Description("Tool Tip Text")> _
     Public Property ToolTipValue() As String
         Get
-            Return _ToolTixText
+            Return _ToolTipText
         End Get
         Set(ByVal Value As String)
-            _ToolTixText = Value
+            _ToolTipText = Value
             ' The tooltip shows the new text straight away; an empty string shows no tooltip.
             ToolTip.SetToolTip(Me, Value)
         End Set

@@ -78,13 +78,13 @@ Public Class NorvinixComboBox
     Private _ControlObjectDisplayCaption As Control = Nothing
     Private _CaptionMsg As String = ""
     Private _NoClearStatus As Boolean = False
-    Private _ShowFridFillStatus As Boolean = False
+    Private _ShowGridFillStatus As Boolean = False
     Private _PopulateGridOnClick As Boolean = False
     Private _GrdView As DataGridView = Nothing
     Private _PopulateControl As Control
     Private _xPopulateControl As Control
     Private _UseFirstAssociatedControl As Boolean
-    Private _ToolTixText As String = ""
+    Private _ToolTipText As String = ""
     Private ToolTip As ToolTip = New ToolTip
     Private _ToolTipBallon As Boolean = True
     Private _ClearItemList As Boolean = False
@@ -103,7 +103,7 @@ Public Class NorvinixComboBox
         'This call is required by the Windows Form Designer.
         InitializeComponent()
         Me.Font = New Font("Tahoma", 9)
-        Me.ToolTip.SetToolTip(CType(Me, Control), _ToolTixText)
+        Me.ToolTip.SetToolTip(CType(Me, Control), _ToolTipText)
         Me.ToolTip.IsBalloon = _ToolTipBallon
     End Sub
     Private Sub NorvinixComboBox_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
@@ -173,10 +173,10 @@ Public Class NorvinixComboBox
     <Description("Tool Tip Text"), Category("Norvinix"), DefaultValue(0)> _
    Property ToolTipValue() As String
         Get
-            Return _ToolTixText
+            Return _ToolTipText
         End Get
         Set(ByVal Value As String)
-            _ToolTixText = Value
+            _ToolTipText = Value
             Me.ToolTip.SetToolTip(CType(Me, Control), Value)
         End Set
     End Property
@@ -598,7 +598,7 @@ Public Class NorvinixComboBox
     ''' SyntaxSQL therefore change only when the selected index changes; typing alone rebuilds none
     ''' of them.
     ''' </summary>
-    Private Sub NorvinixComboBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SelectedIndexChanged
+    Private Sub NorvinixComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SelectedIndexChanged
         ' With no selection the method ends here, leaving AssociateControl's text and SyntaxSQL as
         ' they were.
         If SelectedIndex < 0 Then

@@ -27,20 +27,20 @@ Partial Public Class NorvinixFunctions
 
     End Sub
     Private Sub createDateObjects()
-        Dim pof As New X_DB_Creator
+        Dim dbCreator As New X_DB_Creator
 
         ' SQL Server Compact runs one statement per command and does not understand the GO
         ' separator, so the script is cut at each "GO" and the pieces run one at a time in order.
         Dim x() As String = Split(My.Resources.dbString, "GO")
 
 
-        pof.Show()
+        dbCreator.Show()
         Try
             Using myConn As New SqlCeConnection(CLVar._ConnectionString)
             myConn.Open()
             For i As Integer = 0 To x.Length - 1
                 _CommandText = x(i)
-                Docountering(pof.PBar, Nothing, x.Length - 1, i, "")
+                Docountering(dbCreator.PBar, Nothing, x.Length - 1, i, "")
                 ' Empty pieces, such as the one after a trailing GO, are skipped.
                 If _CommandText <> "" Then
                     Dim cmd As New SqlCeCommand(_CommandText, myConn)
@@ -56,7 +56,7 @@ Partial Public Class NorvinixFunctions
             MessageBox.Show("Error occured please try again", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             If File.Exists(Application.StartupPath + "\xsmsblaster1.sdf") Then File.Delete(Application.StartupPath + "\xsmsblaster1.sdf")
         Finally
-            pof.Dispose()
+            dbCreator.Dispose()
         End Try
     End Sub
     Public Function CreateShortCut(ByVal shortcutName As String, _
@@ -77,8 +77,8 @@ Partial Public Class NorvinixFunctions
             If Not Directory.Exists(creationDir) Then
                 ' Answering No leaves the directory absent and returns False without making the
                 ' shortcut.
-                Dim diso As MsgBoxResult = MsgBox(creationDir & " does not exist. Do you wish to create it?", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
-                If diso = MsgBoxResult.Yes Then
+                Dim answer As MsgBoxResult = MsgBox(creationDir & " does not exist. Do you wish to create it?", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
+                If answer = MsgBoxResult.Yes Then
                     Directory.CreateDirectory(creationDir)
                 Else
                     Return False

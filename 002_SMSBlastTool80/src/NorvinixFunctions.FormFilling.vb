@@ -144,14 +144,14 @@ Partial Public Class NorvinixFunctions
                 If SerialNoRow Then
                     grd.Rows(r).Cells(0).Value = r + 1
                 End If
-                If Not _frm Is Nothing And _ShowFridFillStatus Then
+                If Not _frm Is Nothing And _ShowGridFillStatus Then
                     ' VB turns the string into a number before adding: for r = 4 this shows "5".
                     _frm.Text = txtStr & ":-  " & (1 + r.ToString) & " Record(s) Found so far"
                     recordnum = r + 1
                 End If
             Next
 
-            If Not _frm Is Nothing And _ShowFridFillStatus Then
+            If Not _frm Is Nothing And _ShowGridFillStatus Then
                 _frm.Text = txtStr & ":-  " & recordnum.ToString & " Record(s) Found"
             End If
             ds.Dispose()
@@ -284,14 +284,14 @@ Partial Public Class NorvinixFunctions
                 If SerialNoRow Then
                     grd.Rows(r).Cells(0).Value = r + 1
                 End If
-                If Not _frm Is Nothing And _ShowFridFillStatus Then
+                If Not _frm Is Nothing And _ShowGridFillStatus Then
                     ' For r = 4 this shows "5", as in FillGrid.
                     _frm.Text = txtStr & ":-  " & (1 + r.ToString) & " Record(s) Found so far"
                     recordnum = r + 1
                 End If
             Next
 
-            If Not _frm Is Nothing And _ShowFridFillStatus Then
+            If Not _frm Is Nothing And _ShowGridFillStatus Then
                 _frm.Text = txtStr & ":-  " & recordnum.ToString & " Record(s) Found"
             End If
             ds.Dispose()

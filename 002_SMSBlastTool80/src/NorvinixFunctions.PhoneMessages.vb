@@ -30,11 +30,11 @@ Partial Public Class NorvinixFunctions
                 Dim noCodeComfirm As Long = dsCodeConfirm.Tables(0).Rows.Count
                 Dim codeConfigArray(dsCodeConfirm.Tables(0).Rows.Count, 2) As String
 
-                Dim foxp As Long
-                For foxp = 0 To dsCodeConfirm.Tables(0).Rows.Count - 1
-                    Dim dsrow As DataRow = dsCodeConfirm.Tables(0).Rows(foxp)
-                    codeConfigArray(foxp, 0) = dsrow(0)
-                    codeConfigArray(foxp, 1) = dsrow(1)
+                Dim codeRow As Long
+                For codeRow = 0 To dsCodeConfirm.Tables(0).Rows.Count - 1
+                    Dim dsrow As DataRow = dsCodeConfirm.Tables(0).Rows(codeRow)
+                    codeConfigArray(codeRow, 0) = dsrow(0)
+                    codeConfigArray(codeRow, 1) = dsrow(1)
                     dsrow = Nothing
 
                     Application.DoEvents()
@@ -43,10 +43,10 @@ Partial Public Class NorvinixFunctions
 
                 Dim dsInboxsms As DataSet = DataSetData("select Message,Mobile,transCode,trialTimes from intbound where executed=0 AND trialTimes<11")
                 Dim inTimesToTry As Int16 = 0
-                Dim foxP2 As Long
+                Dim inboxRow As Long
 
-                For foxP2 = 0 To dsInboxsms.Tables(0).Rows.Count - 1
-                    Dim dsRow2 As DataRow = dsInboxsms.Tables(0).Rows(foxP2)
+                For inboxRow = 0 To dsInboxsms.Tables(0).Rows.Count - 1
+                    Dim dsRow2 As DataRow = dsInboxsms.Tables(0).Rows(inboxRow)
                     Dim inboxMessage, inMobileNumber, inTransCode As String
                     inboxMessage = dsRow2(0)
                     inMobileNumber = dsRow2(1)
@@ -58,15 +58,15 @@ Partial Public Class NorvinixFunctions
                     Dim reformatedInboxMessage As String = ""
                     Dim thiscodeLeft As String = ""
 
-                    Dim foxP3 As Long
-                    For foxP3 = 0 To noCodeComfirm - 1
-                        If Val(codeConfigArray(foxP3, 1)) = 1 Then
+                    Dim codeIndex As Long
+                    For codeIndex = 0 To noCodeComfirm - 1
+                        If Val(codeConfigArray(codeIndex, 1)) = 1 Then
                             reformatedInboxMessage = reformatinboxmsg(inboxMessage)
                         Else
                             reformatedInboxMessage = inboxMessage
                         End If
                         reformatedInboxMessage = reformatedInboxMessage.Trim
-                        thiscodeLeft = Left(reformatedInboxMessage, codeConfigArray(foxP3, 0).Length)
+                        thiscodeLeft = Left(reformatedInboxMessage, codeConfigArray(codeIndex, 0).Length)
                         CodeMatchCount = Val(getSingleValue("select sysID from codeconfig where codeName=" & addbackslash(thiscodeLeft, NorvinixFunctions.DBType.DBString, False)))
                         If CodeMatchCount > 0 Then
                             dsCodeConfirm = DataSetData("select * from codeconfig where sysID=" & Val(CodeMatchCount))
@@ -307,32 +307,32 @@ Partial Public Class NorvinixFunctions
                             Dim statArray(codesInGp.Tables(0).Rows.Count, 2) As String
                             Dim nocodes As Integer = codesInGp.Tables(0).Rows.Count
                             Dim sumCount As Long
-                            Dim foxp As Integer
-                            For foxp = 0 To codesInGp.Tables(0).Rows.Count - 1
-                                Dim dsrow As DataRow = codesInGp.Tables(0).Rows(foxp)
+                            Dim codeRow As Integer
+                            For codeRow = 0 To codesInGp.Tables(0).Rows.Count - 1
+                                Dim dsrow As DataRow = codesInGp.Tables(0).Rows(codeRow)
                                 If uniqueMobile Then
                                     SQL_STATEMENT = "select count(distinct Mobile) from intbound where CodeName<>'' AND CodeName=" & addbackslash(dsrow(0), NorvinixFunctions.DBType.DBString, False)
                                 Else
                                     SQL_STATEMENT = "select count(sysID) from intbound where CodeName<>'' AND CodeName=" & addbackslash(dsrow(0), NorvinixFunctions.DBType.DBString, False)
                                 End If
 
-                                statArray(foxp, 0) = dsrow(1)
-                                statArray(foxp, 1) = getSingleValue(SQL_STATEMENT)
-                                sumCount = sumCount + Val(statArray(foxp, 1))
+                                statArray(codeRow, 0) = dsrow(1)
+                                statArray(codeRow, 1) = getSingleValue(SQL_STATEMENT)
+                                sumCount = sumCount + Val(statArray(codeRow, 1))
                                 dsrow = Nothing
                             Next
                             ReplyMessageAll = ""
-                            For foxp = 0 To nocodes - 1
+                            For codeRow = 0 To nocodes - 1
                                 Dim percent As String = "0"
-                                If Val(statArray(foxp, 1)) > 0 Then
-                                    percent = Format((Val(statArray(foxp, 1)) / sumCount) * 100, "0.00")
+                                If Val(statArray(codeRow, 1)) > 0 Then
+                                    percent = Format((Val(statArray(codeRow, 1)) / sumCount) * 100, "0.00")
                                     percent = Val(percent)
                                 End If
                                 percent = percent & "%,"
                                 If ReplyMessageAll <> "" Then
                                     ReplyMessageAll = ReplyMessageAll & vbNewLine
                                 End If
-                                ReplyMessageAll = ReplyMessageAll & statArray(foxp, 0) & " scored " & statArray(foxp, 1) & " " & IIf(Val(statArray(foxp, 1)) > 1, "votes", "vote") & "," & percent
+                                ReplyMessageAll = ReplyMessageAll & statArray(codeRow, 0) & " scored " & statArray(codeRow, 1) & " " & IIf(Val(statArray(codeRow, 1)) > 1, "votes", "vote") & "," & percent
                                 Application.DoEvents()
                             Next
                             ReplyMessage = ReplyMessageAll & vbNewLine & "Total vote is " & Format(sumCount, "0,0") & "."

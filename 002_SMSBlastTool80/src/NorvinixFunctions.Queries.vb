@@ -291,21 +291,21 @@ redo:
                 Return mydataTable
             End If
             If TabledbType = DataBaseTypes.db_ACCESS Then
-                Dim oledTa As New OleDbDataAdapter(SQLCommandText, __ConnectionString)
-                oledTa.Fill(mydataTable)
+                Dim adapter As New OleDbDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable)
             ElseIf TabledbType = DataBaseTypes.SQL_Server_Compact_Edition Then
-                Dim olceT As New SqlCeDataAdapter(SQLCommandText, __ConnectionString)
-                olceT.Fill(mydataTable)
+                Dim adapter As New SqlCeDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable)
             ElseIf TabledbType = DataBaseTypes.db_Oracle Then
-                Dim oledTa As New OracleClient.OracleDataAdapter(SQLCommandText, __ConnectionString)
-                oledTa.Fill(mydataTable)
+                Dim adapter As New OracleClient.OracleDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable)
             ElseIf TabledbType = DataBaseTypes.db_MSSQL Then
-                Dim olceT As New SqlClient.SqlDataAdapter(SQLCommandText, __ConnectionString)
-                olceT.Fill(mydataTable)
+                Dim adapter As New SqlClient.SqlDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable)
 
             ElseIf TabledbType = DataBaseTypes.db_ODBC3_5 Or TabledbType = DataBaseTypes.db_ODBC5_1 Or TabledbType = DataBaseTypes.db_DSN Then
-                Dim olceT As New Odbc.OdbcDataAdapter(SQLCommandText, __ConnectionString)
-                olceT.Fill(mydataTable)
+                Dim adapter As New Odbc.OdbcDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable)
 
             End If
             Return mydataTable
@@ -334,21 +334,21 @@ redo:
                 Return mydataTable
             End If
             If TabledbType = DataBaseTypes.db_ACCESS Then
-                Dim oledTa As New OleDbDataAdapter(SQLCommandText, __ConnectionString)
-                oledTa.Fill(mydataTable, "Table")
+                Dim adapter As New OleDbDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable, "Table")
             ElseIf TabledbType = DataBaseTypes.SQL_Server_Compact_Edition Then
-                Dim olceT As New SqlCeDataAdapter(SQLCommandText, __ConnectionString)
-                olceT.Fill(mydataTable)
+                Dim adapter As New SqlCeDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable)
             ElseIf TabledbType = DataBaseTypes.db_Oracle Then
-                Dim oledTa As New OracleClient.OracleDataAdapter(SQLCommandText, __ConnectionString)
-                oledTa.Fill(mydataTable, "Table")
+                Dim adapter As New OracleClient.OracleDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable, "Table")
             ElseIf TabledbType = DataBaseTypes.db_MSSQL Then
-                Dim olceT As New SqlClient.SqlDataAdapter(SQLCommandText, __ConnectionString)
-                olceT.Fill(mydataTable, "Table")
+                Dim adapter As New SqlClient.SqlDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable, "Table")
 
             ElseIf TabledbType = DataBaseTypes.db_ODBC3_5 Or TabledbType = DataBaseTypes.db_ODBC5_1 Or TabledbType = DataBaseTypes.db_DSN Then
-                Dim olceT As New Odbc.OdbcDataAdapter(SQLCommandText, __ConnectionString)
-                olceT.Fill(mydataTable, "Table")
+                Dim adapter As New Odbc.OdbcDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable, "Table")
 
             End If
             Return mydataTable

@@ -32,7 +32,7 @@ Partial Public Class NorvinixFunctions
     Dim LoginLenght As Short = 0
     Dim ATTP(5) As String
     Dim DoItOnce As Boolean = False
-    Private _ShowFridFillStatus As Boolean = False
+    Private _ShowGridFillStatus As Boolean = False
     Private _ProcessStatus As String = ""
     Dim dataUploadStarted As Boolean
     Public DontShowProgressBar As Boolean
@@ -55,10 +55,10 @@ Partial Public Class NorvinixFunctions
         <DefaultValue(0)> _
         Public Property ShowGridFillStatus() As Boolean
         Get
-            Return _ShowFridFillStatus
+            Return _ShowGridFillStatus
         End Get
         Set(ByVal value As Boolean)
-            _ShowFridFillStatus = value
+            _ShowGridFillStatus = value
         End Set
     End Property
 
@@ -137,7 +137,7 @@ Partial Public Class NorvinixFunctions
 
 
     End Function
-    Public Function Base64Encode(filepath As String, ByRef decodedData As String) As String
+    Public Function Base64Encode(filepath As String, ByRef encodedData As String) As String
         Try
             If Not String.IsNullOrEmpty(filepath) Then
                 Dim data As Byte()
@@ -146,8 +146,8 @@ Partial Public Class NorvinixFunctions
                     fs.Read(data, 0, Convert.ToInt32(fs.Length))
                     fs.Close()
                 End Using
-                decodedData = System.Convert.ToBase64String(data, Base64FormattingOptions.InsertLineBreaks)
-                Return decodedData
+                encodedData = System.Convert.ToBase64String(data, Base64FormattingOptions.InsertLineBreaks)
+                Return encodedData
 
             End If
             Return ""
@@ -157,11 +157,11 @@ Partial Public Class NorvinixFunctions
     End Function
 
 
-    Public Function Base64Decode(Outputfilepath As String, encodedeData As String) As Boolean
+    Public Function Base64Decode(Outputfilepath As String, encodedData As String) As Boolean
 
         Try
             If Not String.IsNullOrEmpty(Outputfilepath) Then
-                Dim data As Byte() = Convert.FromBase64String(encodedeData)
+                Dim data As Byte() = Convert.FromBase64String(encodedData)
                 Using stream As New FileStream(Outputfilepath, FileMode.Create, FileAccess.Write, FileShare.None)
                     stream.Write(data, 0, data.Length)
 
@@ -175,12 +175,9 @@ Partial Public Class NorvinixFunctions
         End Try
     End Function
 
-    Public Function Base64Encode(encodedeData As String) As String
+    Public Function Base64Encode(plainText As String) As String
         Try
-            Dim encData_byte As Byte() = New Byte(encodedeData.Length - 1) {}
-            encData_byte = System.Text.Encoding.UTF8.GetBytes(encodedeData)
-            Dim encodedData As String = Convert.ToBase64String(encData_byte)
-            Return encodedData
+            Return Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(plainText))
 
         Catch ex As Exception
             Return ""

@@ -19,7 +19,7 @@ Public Class NorvinixLabel
     Dim _LabelType As TypeLabel
     Dim _MotionDirection As MotionDirectionType = MotionDirectionType.RightDirection
 
-    Dim _ToolTixText As String = ""
+    Dim _ToolTipText As String = ""
     Dim ToolTip As New ToolTip
     Dim _ToolTipBallon As Boolean = True
     Dim _LabelString As String = "To edit record;double click the grid,make changes & hit update button"
@@ -72,10 +72,10 @@ Property LabelType() As TypeLabel
     <System.ComponentModel.DefaultValue(0)> _
     Public Property ToolTipValue() As String
         Get
-            Return _ToolTixText
+            Return _ToolTipText
         End Get
         Set(ByVal value As String)
-            _ToolTixText = value
+            _ToolTipText = value
             ToolTip.SetToolTip(Me, value)
         End Set
     End Property
@@ -203,7 +203,7 @@ Property LabelType() As TypeLabel
     End Sub
     Public Sub New()
         InitializeComponent()
-        ToolTip.SetToolTip(Me, _ToolTixText)
+        ToolTip.SetToolTip(Me, _ToolTipText)
         Me.BackColor = Color.Transparent
         Me.Font = New Font("Tahoma", 9)
 

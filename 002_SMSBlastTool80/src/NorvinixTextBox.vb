@@ -57,7 +57,7 @@ Public Class NorvinixTextBox
     Private _BaseSQL4Unique As String = ""
     Private _CharacterFilter As AllowedXter
     Private _SpecialSecurityEntry As TextSpecialXterType = TextSpecialXterType.TextNone
-    Private _ToolTixText As String = ""
+    Private _ToolTipText As String = ""
     Private ToolTip As New ToolTip
     Private _ToolTipBallon As Boolean = True
     Private _FontOnPassword As Font
@@ -78,7 +78,7 @@ Public Class NorvinixTextBox
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        ToolTip.SetToolTip(Me, _ToolTixText)
+        ToolTip.SetToolTip(Me, _ToolTipText)
         ToolTip.IsBalloon = _ToolTipBallon
 
     End Sub
@@ -203,10 +203,10 @@ Public Class NorvinixTextBox
     End Property
     <Category("Norvinix"), Description("Tool Tip Text"), DefaultValue(CObj(Nothing))> Public Property ToolTipValue() As String
         Get
-            Return _ToolTixText
+            Return _ToolTipText
         End Get
         Set(ByVal value As String)
-            _ToolTixText = value
+            _ToolTipText = value
             ToolTip.SetToolTip(Me, value)
         End Set
     End Property

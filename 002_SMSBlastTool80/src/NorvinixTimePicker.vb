@@ -21,7 +21,7 @@ Public Class NorvinixTimePicker
             If Value Then Me.Value = Date.Now
         End Set
     End Property
-    Dim _ToolTixText As String = ""
+    Dim _ToolTipText As String = ""
     Dim ToolTip As ToolTip = New ToolTip
     Dim _ToolTipBallon As Boolean = True
     Dim _HoverMessage As String = ""
@@ -109,10 +109,10 @@ Public Class NorvinixTimePicker
     <CategoryAttribute("Norvinix"), DefaultValueAttribute(0), Description("Tool Tip Text")> _
     Public Property ToolTipValue() As String
         Get
-            Return _ToolTixText
+            Return _ToolTipText
         End Get
         Set(ByVal Value As String)
-            _ToolTixText = Value
+            _ToolTipText = Value
             ToolTip.SetToolTip(Me, Value)
         End Set
     End Property
@@ -123,7 +123,7 @@ Public Class NorvinixTimePicker
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        ToolTip.SetToolTip(Me, _ToolTixText)
+        ToolTip.SetToolTip(Me, _ToolTipText)
         ToolTip.IsBalloon = _ToolTipBallon
 
         ' Time format with an up-down spinner in place of the calendar drop-down.

@@ -54,7 +54,7 @@ Public Class Object_Display
     ObjectBrowser.Print()
   End Sub
 
-  Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolClose.Click
+  Private Sub ToolClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolClose.Click
     Me.Close()
 
   End Sub

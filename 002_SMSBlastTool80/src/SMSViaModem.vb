@@ -1,7 +1,7 @@
 Public Class SMSViaModem
     Dim ReportLocation As String = "modem"
     Dim AllMobileNos As String = ""
-    Dim ObtainNed As Long = 0
+    Dim RecipientCount As Long = 0
 
     Private Sub btnDraft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDraft.Click
         Try
@@ -277,8 +277,8 @@ Public Class SMSViaModem
             TotalCr = GenTool.getWholeWord(txtmsg.Text)
             ' Before any numbers are entered, one recipient is assumed so the estimate is not
             ' zero.
-            ObtainNed = IIf(ObtainNed = 0, 1, ObtainNed)
-            Qty2Send = ObtainNed * IIf(TotalCr = 0, 1, TotalCr)
+            RecipientCount = IIf(RecipientCount = 0, 1, RecipientCount)
+            Qty2Send = RecipientCount * IIf(TotalCr = 0, 1, TotalCr)
 
             If Len(txtmsg.Text) = 1 Then
                 lblCounter.Text = Len(txtmsg.Text) & " Xter (" & TotalCr.ToString & ")"
@@ -329,7 +329,7 @@ Public Class SMSViaModem
         TotalCr = GenTool.getWholeWord(txtmsg.Text)
         Dim ControlData() As Object = txtmobile.Text.Split(",")
         ' Stored so txtmsg_TextChanged can price the message without splitting the list again.
-        ObtainNed = ControlData.Length
+        RecipientCount = ControlData.Length
         Qty2Send = ControlData.Length * IIf(TotalCr = 0, 1, TotalCr)
         ' Empty text still splits into one element, so the count is set to 0.
         If txtmobile.Text = "" Then

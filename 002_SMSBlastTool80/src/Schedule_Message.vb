@@ -1,5 +1,5 @@
 Public Class Schedule_Message
-    Private ObtainNed As Long = 0
+    Private RecipientCount As Long = 0
 
     Private WithEvents timerSend As New Timer
     Private CheckFinised As Boolean
@@ -9,9 +9,9 @@ Public Class Schedule_Message
         Try
             If txtmsg.Text = "" Then Exit Sub
             CLVar.TotalCr = GenTool.getWholeWord(txtmsg.Text)
-            ObtainNed = IIf(ObtainNed = 0, 1, ObtainNed)
+            RecipientCount = IIf(RecipientCount = 0, 1, RecipientCount)
 
-            CLVar.Qty2Send = ObtainNed * IIf(CLVar.TotalCr = 0, 1, CLVar.TotalCr)
+            CLVar.Qty2Send = RecipientCount * IIf(CLVar.TotalCr = 0, 1, CLVar.TotalCr)
 
             Text = "Account details: After sending: " & CLVar.Qty2Send.ToString & " sms :: you have " & Format$(CLVar.QtyLeft - (CLVar.Qty2Send), "0,0") & " : Account Balance:: " & Format$(CLVar.QtyLeft, "0,0")
 
@@ -35,7 +35,7 @@ Public Class Schedule_Message
             Dim GetMobileArray As String()
 
             GetMobileArray = txtmobile.Text.Split(","c)
-            ObtainNed = GetMobileArray.Length
+            RecipientCount = GetMobileArray.Length
 
             CLVar.Qty2Send = GetMobileArray.Length * IIf(CLVar.TotalCr = 0, 1, CLVar.TotalCr)
             CLVar.Qty2Send = IIf(txtmobile.Text = "", 0, CLVar.Qty2Send)
@@ -177,7 +177,7 @@ Public Class Schedule_Message
         End Try
     End Sub
 
-    Private Sub NorvinixTimePicker1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles schTime.LostFocus
+    Private Sub schTime_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles schTime.LostFocus
         Dim schDay As Date
         If Not Date.TryParse(schDate.Text, schDay) Then schDay = Today
         If schDay.Date.Add(schTime.Value.TimeOfDay) <= Now Then

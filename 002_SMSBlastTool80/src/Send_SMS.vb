@@ -15,10 +15,10 @@ Public Class Send_SMS
         Try
             If txtmsg.Text = "" Then Return
             TotalCr = GenTool.getWholeWord(txtmsg.Text)
-            ' Before any numbers are typed ObtainNed is 0, so it counts as one recipient and the
+            ' Before any numbers are typed RecipientCount is 0, so it counts as one recipient and the
             ' title still shows the cost of one message.
-            ObtainNed = IIf(ObtainNed = 0, 1, ObtainNed)
-            Qty2Send = ObtainNed * IIf(TotalCr = 0, 1, TotalCr)
+            RecipientCount = IIf(RecipientCount = 0, 1, RecipientCount)
+            Qty2Send = RecipientCount * IIf(TotalCr = 0, 1, TotalCr)
 
             ' Example: QtyLeft 1500 and Qty2Send 4 shows "After sending: 4 sms :: you have 1,496 :
             ' Account Balance:: 1,500".
@@ -51,7 +51,7 @@ Public Class Send_SMS
             ' Example: "080,081" with TotalCr 2 gives 2 * 2 = 4.
             Dim userArray() As String = txtmobile.Text.Split(",")
 
-            ObtainNed = userArray.Length
+            RecipientCount = userArray.Length
 
             Qty2Send = userArray.Length * IIf(TotalCr = 0, 1, TotalCr)
             ' Splitting an empty string still gives one element, so the count is set to zero
@@ -62,7 +62,7 @@ Public Class Send_SMS
                 Format((QtyLeft - Qty2Send), "0,0") & " : Account Balance:: " & Format(QtyLeft, "0,0")
 
             ' The blast speed choice is shown only when there are more recipients than BlastOnce.
-            If ObtainNed > BlastOnce Then
+            If RecipientCount > BlastOnce Then
                 cboBlastSpeed.Visible = True
                 lblBlastSpeed.Visible = True
             Else
@@ -369,6 +369,6 @@ Public Class Send_SMS
     ''' Recipient count from the last change to txtmobile. It is read by txtmsg_TextChanged to price
     ''' the message.
     ''' </summary>
-    Private ObtainNed As Long = 0
+    Private RecipientCount As Long = 0
 
 End Class

@@ -1,7 +1,7 @@
 Public Class Send_Single_SMS
     Private ReportLocation As String = "single"
     Private HasSMSCompleted As Boolean
-    Private ObtainNed As Long = 0
+    Private RecipientCount As Long = 0
     Private WithEvents timerSend As New Timer
     Private CheckFinised As Boolean
     Private resultBalance As String = ""
@@ -12,10 +12,10 @@ Public Class Send_Single_SMS
             CLVar.TotalCr = CLVar.GenTool.getWholeWord(txtmsg.Text)
             ' Zero means the mobile box has not been edited yet. One recipient is assumed so the
             ' preview still shows the cost of the message.
-            ObtainNed = IIf(ObtainNed = 0, 1, ObtainNed)
+            RecipientCount = IIf(RecipientCount = 0, 1, RecipientCount)
             ' Credits are recipients times message credits, with zero credits counted as one. For
             ' example, 3 numbers with a 2-credit message gives 6.
-            CLVar.Qty2Send = ObtainNed * IIf(CLVar.TotalCr = 0, 1, CLVar.TotalCr)
+            CLVar.Qty2Send = RecipientCount * IIf(CLVar.TotalCr = 0, 1, CLVar.TotalCr)
             ' The "0,0" pattern always shows at least two digits, so 5 shows as "05" and a
             ' shortfall of 3 shows as "-03".
             Text = "Account details: After sending: " & CLVar.Qty2Send.ToString & " sms :: " _
@@ -46,7 +46,7 @@ Public Class Send_Single_SMS
             Dim result() As String = txtmobile.Text.Split(",")
             ' A trailing comma adds an empty entry that is counted, so "a,b," counts three
             ' recipients. txtmsg_TextChanged reuses this count.
-            ObtainNed = result.Length
+            RecipientCount = result.Length
             CLVar.Qty2Send = result.Length * IIf(CLVar.TotalCr = 0, 1, CLVar.TotalCr)
             ' Split on empty text still returns one element, so a blank box would count as one
             ' recipient; the count is set to zero instead.
@@ -55,7 +55,7 @@ Public Class Send_Single_SMS
             & "you have " & Format(CLVar.QtyLeft - CLVar.Qty2Send, "0,0") & " : Account Balance:: " & Format(CLVar.QtyLeft, "0,0")
             ' The blast speed picker only appears when there are more recipients than
             ' CLVar.BlastOnce.
-            If ObtainNed > CLVar.BlastOnce Then
+            If RecipientCount > CLVar.BlastOnce Then
                 cboBlastSpeed.Visible = True
                 lblBlastSpeed.Visible = True
             Else

@@ -276,7 +276,7 @@ Public Class WebRegistration
             btnCheckRoute.Enabled = True : Application.DoEvents()
         End Try
     End Sub
-    Private Sub cypro_responseDataset(ByVal xdataset As DataSet) Handles getRouteInfor.eventResponsegetRouteDs
+    Private Sub getRouteInfor_eventResponsegetRouteDs(ByVal xdataset As DataSet) Handles getRouteInfor.eventResponsegetRouteDs
         populateCombo(xdataset)
     End Sub
 
