@@ -1,4 +1,4 @@
-' The address book jobs (issue 10, item 1) from the main window: groups, contacts, Empty Group, the
+' The address book jobs from the main window: groups, contacts, Empty Group, the
 ' report, picking recipients into Send SMS, blasting to the whole book, drafts.
 Public Class AddressBookTests
     Const Hidden As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance

@@ -1,4 +1,4 @@
-' The e-mail jobs (issue 8) through the program's own forms against the local mail server that
+' The e-mail jobs through the program's own forms against the local mail server that
 ' tests/mailserver.sh starts (postfix on localhost:25 with STARTTLS, dovecot POP3 on localhost:110,
 ' local domains only). Sending and reading are Premium-only and switched in config: each test begins
 ' behind those checks, its setup writing the edition and a registered UniqueCode as a passed

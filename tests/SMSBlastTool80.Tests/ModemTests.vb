@@ -1,4 +1,4 @@
-' The GSM modem jobs (issue 9) through the program's own forms against the modem stand-in that
+' The GSM modem jobs through the program's own forms against the modem stand-in that
 ' tests/gsmmodem.sh starts (port /dev/ttyUSB0; what it sends is in /tmp/gsmmodem/sent.txt, incoming
 ' SMS are dropped into /tmp/gsmmodem/sim). Modem sending/reading and two-way messaging are Premium-only
 ' and switched in config: each test begins behind those checks, its setup writing a registered

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-' The shared pieces of issues 4 and 6 as the main window reaches them: a grid form's fill and row pick,
+' The shared pieces as the main window reaches them: a grid form's fill and row pick,
 ' System Setup, LogOff with another user's login, the background tick, an image attachment, and the
 ' error table the Error Viewer reads.
 Public Class SharedCodeTests

@@ -1,4 +1,4 @@
-' Users and rights (issue 10, items 2 and 5) from the main window: user groups, users, the restricted
+' Users and rights from the main window: user groups, users, the restricted
 ' user screen, Change Password, the audit report, and a user refused what the group does not grant.
 Public Class UserTests
     Private Shared ReadOnly Main As GlobalSMSCenter = MoreVariables.frmGlobalSMSCenter
@@ -46,7 +46,7 @@ Public Class UserTests
         n.Dispose()
     End Sub
 
-    ' Issue 15: each new group and user draws a sysID of its own (a second group hung, a second user was refused).
+    ' Each new group and user draws a sysID of its own (a second group hung, a second user was refused).
     <Fact>
     Public Sub SecondGroupAndSecondUserAreSaved()
         FreshDatabase() : LoginAsAdmin()
