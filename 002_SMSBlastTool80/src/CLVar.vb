@@ -2,8 +2,6 @@ Imports System.Data.OleDb
 Imports System.Data.Odbc
 Imports System.Data.SqlClient
 Imports System.Windows.Forms.MessageBox
-Imports SMS_Blast_Tool_8._0.CLSMain
-Imports SMS_Blast_Tool_8._0.SeriousShared
 
 Public Module CLVar
     Friend ToolVersionType As GeneralToolVersionType

@@ -1,12 +1,7 @@
-Imports SMS_Blast_Tool_8._0.pCLVar.Mobile_Extractor
 Imports System.Data.SqlClient
-Imports SMS_Blast_Tool_8._0.SharedFunctions
 Imports System.Data.OracleClient
 Imports System.DirectoryServices
 Imports System.Data.SqlServerCe
-Imports SMS_Blast_Tool_8._0.pCLVar
-Imports SMS_Blast_Tool_8._0.PopUpVar
-Imports SMS_Blast_Tool_8._0.basCLVarWhatsapp
 Imports SMS_Blast_Tool_8._0.Mobile_Extractor
 Imports SMS_Blast_Tool_8._0.Login
 

@@ -103,7 +103,7 @@ Public Class NorvinixComboBox
         'This call is required by the Windows Form Designer.
         InitializeComponent()
         Me.Font = New Font("Tahoma", 9)
-        Me.ToolTip.SetToolTip(CType(Me, Control), _ToolTipText)
+        Me.ToolTip.SetToolTip(Me, _ToolTipText)
         Me.ToolTip.IsBalloon = _ToolTipBallon
     End Sub
     Private Sub NorvinixComboBox_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
@@ -177,7 +177,7 @@ Public Class NorvinixComboBox
         End Get
         Set(ByVal Value As String)
             _ToolTipText = Value
-            Me.ToolTip.SetToolTip(CType(Me, Control), Value)
+            Me.ToolTip.SetToolTip(Me, Value)
         End Set
     End Property
     <Description("Determines whether refresh the control after save is made"), Category("Norvinix"), DefaultValue(0)> _

@@ -1,5 +1,4 @@
 Imports System.Data.OleDb
-Imports System.Data.OdbcConnection
 Imports System.Data.Odbc
 Imports System.Data.SqlClient
 

@@ -3,7 +3,6 @@ Imports System.Data.OleDb
 Imports System.Data
 Imports Microsoft.VisualBasic.PowerPacks
 Imports Microsoft
-Imports ASmsCtrl
 Imports System.Windows
 
 Imports System.Web

@@ -11,7 +11,6 @@ Imports Microsoft.Office.Interop
 
 Imports System.Data.SqlClient
 Imports System.Data.OleDb
-Imports ASMSCTRLLib
 Partial Public Class NorvinixFunctions
 
 #Region "Process Phone Message"

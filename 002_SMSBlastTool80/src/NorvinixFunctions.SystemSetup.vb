@@ -5,7 +5,6 @@ Imports System.Data.OleDb
 Imports System.Security.Cryptography
 Imports System.ServiceProcess
 Imports System.Data.SqlServerCe
-Imports SMS_Blast_Tool_8._0.ClsBulkSMSNew
 Partial Public Class NorvinixFunctions
 
 #Region "Variables"

@@ -3,7 +3,6 @@ Imports System.DirectoryServices
 Imports System.Web.Services.Protocols
 Imports System.Net.Mail
 Imports System.Drawing.Printing
-Imports System.Printing
 Imports System.Web
 Imports System.Web.HttpUtility
 Imports System.Globalization
@@ -172,8 +171,7 @@ Partial Public Class NorvinixFunctions
         Dim msg As String = getWholeWord(Message)
         ' Total = message parts × recipients. "a,b,c" with 2 parts gives 6. A parts value of 0
         ' counts as 1, and a trailing comma adds an empty recipient.
-        Dim TotalContact As Long = IIf(Val(msg) = 0, 1, msg) * MobileArray.Length
-        Return TotalContact
+        Return IIf(Val(msg) = 0, 1, msg) * MobileArray.Length
     End Function
 
     Public Sub goCheckReseller(Optional ByVal IsBackGround As Boolean = False)

@@ -543,8 +543,7 @@ Partial Public Class NorvinixFunctions
         Try
 
             Dim cstmBrowser As New CustomBrowser
-            Dim MemWebpage As String = cstmBrowser.GetWebpage(URL)
-            Return MemWebpage
+            Return cstmBrowser.GetWebpage(URL)
         Catch
             Return ""
         End Try

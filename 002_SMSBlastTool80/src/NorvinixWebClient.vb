@@ -9,7 +9,6 @@ Imports System.Threading
 Imports System.Data
 Imports SMS_Blast_Tool_8._0.CLVar
 Imports System.Net.NetworkInformation
-Imports SMS_Blast_Tool_8._0.NorvinixMainLib
 Public Class NorvinixWebClient
 #Region "Variables"
     Private Body As String

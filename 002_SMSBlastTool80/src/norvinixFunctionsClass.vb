@@ -3,7 +3,6 @@ Imports System.Net
 Imports System.Text
 Imports System.IO.Ports
 Imports System.Threading
-Imports ASMSLib
 Imports System.Data.SqlServerCe
 
 Partial Public Class NorvinixFunctions
