@@ -36,10 +36,10 @@ Public Class CompareDatabase
             Application.DoEvents()
             dbCount1 = xLocalDB.Split(","c)
             Dim strCountrsDB As String = ""
-            Dim zdoit As xsmsblast.mitatiasmsBlast = GenTool.MakeSoapLink
+            Dim soap As xsmsblast.mitatiasmsBlast = GenTool.MakeSoapLink
             For i = 0 To dbCount1.Length - 1
-                strCountrsDB = "select count(UniqueCode) from " & dbCount1(i) & " where UniqueCode=" & GenTool.addbackslash(UniqueCode, 0, False) & " AND cUniqueCode=" & GenTool.addbackslash(cUniqueCode, 0, False)
-                Dim objValue As String = zdoit.getTextLevel(UniqueCode, GenTool.EncryptSQL(My.Computer.Name) & "|||" & strCountrsDB, My.Computer.Name)
+                strCountrsDB = "select count(UniqueCode) from " & dbCount1(i) & " where UniqueCode=" & GenTool.addbackslash(UniqueCode, NorvinixFunctions.DBType.DBString, False) & " AND cUniqueCode=" & GenTool.addbackslash(cUniqueCode, NorvinixFunctions.DBType.DBString, False)
+                Dim objValue As String = soap.getTextLevel(UniqueCode, GenTool.EncryptSQL(My.Computer.Name) & "|||" & strCountrsDB, My.Computer.Name)
                 If Trim(objValue) <> "" Then
                     grd.Rows(i).Cells(2).Value = Format(Val(objValue), "0,0")
                 Else
@@ -60,7 +60,11 @@ Public Class CompareDatabase
                 End If
             Next
             For i = 0 To dbCount1.Length - 1
-                grd.Rows(i).Cells(3).Value = Val(grd.Rows(i).Cells(1).Value.ToString().Replace(",", "")) - Val(grd.Rows(i).Cells(2).Value.ToString().Replace(",", ""))
+                If grd.Rows(i).Cells(2).Value.ToString() = "error!" Then
+                    grd.Rows(i).Cells(3).Value = "error!"
+                Else
+                    grd.Rows(i).Cells(3).Value = Val(grd.Rows(i).Cells(1).Value.ToString().Replace(",", "")) - Val(grd.Rows(i).Cells(2).Value.ToString().Replace(",", ""))
+                End If
             Next
         Catch ex As Exception
             GrabError(ex.Message, Me.Text)

@@ -16,7 +16,7 @@ Public Class ComplainMessages
 
     End Sub
     Private Sub txtSearchMobile_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtSearchMobile.TextChanged
-        LoadSQL(" AND Mobile=" & CLVar.GenTool.addbackslash(txtSearchMobile.Text, 0, False))
+        btnExecute_Click(Nothing, Nothing)
     End Sub
 
     Private Sub btnExecute_Click(sender As System.Object, e As System.EventArgs) Handles btnExecute.Click
@@ -26,7 +26,7 @@ Public Class ComplainMessages
             sd &= "   And DateSent>='" & FromDate.Text & "' AND  DateSent<='" & ToDate.Text & "'"
         End If
         If txtSearchMobile.Text <> "" Then
-            sd &= " AND Mobile=" & CLVar.GenTool.addbackslash(txtSearchMobile.Text, 0, False)
+            sd &= " AND Mobile=" & CLVar.GenTool.addbackslash(txtSearchMobile.Text, NorvinixFunctions.DBType.DBString, False)
         End If
         LoadSQL(sd)
         If OptFill.Checked Then grd.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill _

@@ -33,7 +33,8 @@ Public Class DeleteOnlyDuplicate
             grd.Columns(1).ReadOnly = True
             grd.Columns(2).ReadOnly = True
         Catch ex As Exception
-
+            GrabError(ex.Message, Text)
+            MessageBox.Show("Error occured please try again", "Error", MessageBoxButtons.OK)
         End Try
     End Sub
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
@@ -67,7 +68,7 @@ Public Class DeleteOnlyDuplicate
                     MyChk = False
                 End Try
                 If MyChk = True Then
-                    GenTool.ExecuteSQL("Delete  From addressbook where TransCode=" & GenTool.addbackslash(grd.Rows(i).Cells(0).Value, 0, False))
+                    GenTool.ExecuteSQL("Delete  From addressbook where TransCode=" & GenTool.addbackslash(grd.Rows(i).Cells(0).Value, NorvinixFunctions.DBType.DBString, False))
                 End If
             Next
             GenTool.CreateAuditHistory("Deleted " & k.ToString & " Duplicated name(s) from addressbook")

@@ -84,23 +84,23 @@ Public Class EditReseller
             If xResult = "1" Or xResult = "2" Then
                 CLVar.ResellerPackage = xRep.resellerCode
                 Dim strSql As String = "Update config Set " & _
-                                       "raccountName=" & CLVar.GenTool.addbackslash(xRep.paaccountName, 0, False) & "," & _
-                                        "raccountNumber=" & CLVar.GenTool.addbackslash(xRep.paaccountNumber, 0, False) & "," & _
-                                        "rbankBranch=" & CLVar.GenTool.addbackslash(xRep.pabankBranch, 0, False) & "," & _
-                                        "rbankName=" & CLVar.GenTool.addbackslash(xRep.pabankName, 0, False) & "," & _
-                                        "rMessage=" & CLVar.GenTool.addbackslash(xRep.paMessage, 0, False) & "," & _
-                                        "rCompanyName=" & CLVar.GenTool.addbackslash(xRep.companyName, 0, False) & "," & _
-                                        "rMobileContacts=" & CLVar.GenTool.addbackslash(xRep.mobileNumber, 0, False) & "," & _
-                                        "rCompanyWebSite=" & CLVar.GenTool.addbackslash(xRep.companywebSite, 0, False) & "," & _
-                                        "rCompanyAddress=" & CLVar.GenTool.addbackslash(xRep.companyAddress, 0, False) & "," & _
-                                        "rCompanyEmail=" & CLVar.GenTool.addbackslash(xRep.emailAddress, 0, False) & "," & _
-                                        "rqty=" & CLVar.GenTool.addbackslash(xRep.ptqty, 0, False) & "," & _
-                                        "ramt=" & CLVar.GenTool.addbackslash(xRep.ptamt, 0, False) & "," & _
+                                       "raccountName=" & CLVar.GenTool.addbackslash(xRep.paaccountName, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "raccountNumber=" & CLVar.GenTool.addbackslash(xRep.paaccountNumber, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "rbankBranch=" & CLVar.GenTool.addbackslash(xRep.pabankBranch, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "rbankName=" & CLVar.GenTool.addbackslash(xRep.pabankName, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "rMessage=" & CLVar.GenTool.addbackslash(xRep.paMessage, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "rCompanyName=" & CLVar.GenTool.addbackslash(xRep.companyName, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "rMobileContacts=" & CLVar.GenTool.addbackslash(xRep.mobileNumber, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "rCompanyWebSite=" & CLVar.GenTool.addbackslash(xRep.companywebSite, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "rCompanyAddress=" & CLVar.GenTool.addbackslash(xRep.companyAddress, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "rCompanyEmail=" & CLVar.GenTool.addbackslash(xRep.emailAddress, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "rqty=" & CLVar.GenTool.addbackslash(xRep.ptqty, NorvinixFunctions.DBType.DBString, False) & "," & _
+                                        "ramt=" & CLVar.GenTool.addbackslash(xRep.ptamt, NorvinixFunctions.DBType.DBString, False) & "," & _
                                         "ShowReseller=" & "1," & _
-                                        "IsReseller=" & CLVar.GenTool.addbackslash(CLVar.GenTool.PasswordEncrypt("1"), 0, False)
+                                        "IsReseller=" & CLVar.GenTool.addbackslash(CLVar.GenTool.PasswordEncrypt("1"), NorvinixFunctions.DBType.DBString, False)
                 ' CLVar.ResellerPackage holds the code the reply returned. btnDisplay sends it
                 ' back as resellerCode.
-                strSql &= "," & "ResellerPackage=" & CLVar.GenTool.addbackslash(CLVar.ResellerPackage, 0, False)
+                strSql &= "," & "ResellerPackage=" & CLVar.GenTool.addbackslash(CLVar.ResellerPackage, NorvinixFunctions.DBType.DBString, False)
                 CLVar.ResellerSystem = True
 
                 CLVar.GenTool.ExecuteSQL(strSql)
@@ -261,11 +261,13 @@ Public Class EditReseller
         ' text keeps its previous value.
         xPathSS = CLVar.GenTool.getAnyFile("*.*|*.*", False, False)
         If xPathSS = "" Then Return
-        Dim xqbb As String = ""
+        Dim encodedImage As String = ""
         Try
+            Dim xOldImage As Image = picSplashScreen.BackgroundImage
             picSplashScreen.BackgroundImage = Bitmap.FromFile(xPathSS)
+            If xOldImage IsNot Nothing Then xOldImage.Dispose()
             picSplashScreen.BackgroundImageLayout = ImageLayout.Stretch
-            txtSplashScreen.Text = CLVar.GenTool.Base64Encode(xPathSS, xqbb)
+            txtSplashScreen.Text = CLVar.GenTool.Base64Encode(xPathSS, encodedImage)
         Catch ex As Exception
             MessageBox.Show("Invalid picture", "Please select image file")
         End Try
@@ -274,11 +276,11 @@ Public Class EditReseller
     Private Sub btnAboutUs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAboutUs.Click
         xPathAB = CLVar.GenTool.getAnyFile("*.*|*.*", False, False)
         If xPathAB = "" Then Return
-        Dim xqbb As String = ""
+        Dim encodedImage As String = ""
         Try
             PicAboutUS.BackgroundImage = Bitmap.FromFile(xPathAB)
             PicAboutUS.BackgroundImageLayout = ImageLayout.Stretch
-            txtAboutUS.Text = CLVar.GenTool.Base64Encode(xPathAB, xqbb)
+            txtAboutUS.Text = CLVar.GenTool.Base64Encode(xPathAB, encodedImage)
         Catch ex As Exception
             MessageBox.Show("Invalid picture", "Please select image file")
         End Try
@@ -291,10 +293,11 @@ Public Class EditReseller
         ' session can be previewed.
         If xPathSS = "" Then MessageBox.Show("Please choose your splash screen image", "Invalid image")
         Try
-            Dim frm = New Splash_Screen_temp
-            frm.BackgroundImage = Bitmap.FromFile(xPathSS)
-            frm.BackgroundImageLayout = ImageLayout.Stretch
-            frm.ShowDialog()
+            Using frm As New Splash_Screen_temp, xImage As Image = Bitmap.FromFile(xPathSS)
+                frm.BackgroundImage = xImage
+                frm.BackgroundImageLayout = ImageLayout.Stretch
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
         End Try
     End Sub

@@ -175,13 +175,13 @@ Public Class GlobalSMSCenter
                 If CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC3_5 Or CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC5_1 Then
                     ' Val turns an empty or non-numeric result into 0, which skips the birthday
                     ' prompt.
-                    totalBirthDay = Val(CLVar.GenTool.getSingleValue("Select count(GroupID) from addressbook where DOB=date(now())"))
+                    totalBirthDay = Val(CLVar.GenTool.getSingleValue("Select count(GroupID) from addressbook where date_format(DOB,'%m-%d')=date_format(now(),'%m-%d')"))
                 ElseIf CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_MSSQL Then
-                    totalBirthDay = Val(CLVar.GenTool.getSingleValue("Select count(GroupID) from addressbook where convert(varchar, DOB, 101)=convert(varchar, getdate(), 101)"))
+                    totalBirthDay = Val(CLVar.GenTool.getSingleValue("Select count(GroupID) from addressbook where convert(varchar(5), DOB, 101)=convert(varchar(5), getdate(), 101)"))
                 ElseIf CLVar._TypeOfDatabase = CLVar.DataBaseTypes.SQL_Server_Compact_Edition Then
-                    totalBirthDay = Val(CLVar.GenTool.getSingleValue("Select count(GroupID) from addressbook where convert(nvarchar, DOB, 101)=convert(nvarchar, getdate(), 101)"))
+                    totalBirthDay = Val(CLVar.GenTool.getSingleValue("Select count(GroupID) from addressbook where convert(nvarchar(5), DOB, 101)=convert(nvarchar(5), getdate(), 101)"))
                 Else
-                    totalBirthDay = Val(CLVar.GenTool.getSingleValue("Select count(GroupID) from addressbook where format(DOB,'yyyy-mm-dd')=format(now(),'yyyy-mm-dd')"))
+                    totalBirthDay = Val(CLVar.GenTool.getSingleValue("Select count(GroupID) from addressbook where format(DOB,'mm-dd')=format(now(),'mm-dd')"))
                 End If
                 If totalBirthDay > 0 Then
                     If MessageBox.Show("You have " & totalBirthDay & " person(s) celebrating his/her/their birth day today,do you want to send good will message(s) to him/her/them", "Choose either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
@@ -194,13 +194,13 @@ Public Class GlobalSMSCenter
                         x.cboSearchGruop.Enabled = False
                         x.Show()
                         If CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC3_5 Or CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC5_1 Then
-                            x.grd.CommandText = "Select  GroupID,concat(Surname , ' ' , Othernames) as CompleteName, Mobile,DOB from addressbook where DOB=date(now())"
+                            x.grd.CommandText = "Select  GroupID,concat(Surname , ' ' , Othernames) as CompleteName, Mobile,DOB from addressbook where date_format(DOB,'%m-%d')=date_format(now(),'%m-%d')"
                         ElseIf CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_MSSQL Then
-                            x.grd.CommandText = "Select  GroupID,Surname & ' ' & Othernames as CompleteName, Mobile,DOB from addressbook where  convert(varchar, DOB, 101)=convert(varchar, getdate(), 101)"
+                            x.grd.CommandText = "Select  GroupID,Surname + ' ' + Othernames as CompleteName, Mobile,DOB from addressbook where  convert(varchar(5), DOB, 101)=convert(varchar(5), getdate(), 101)"
                         ElseIf CLVar._TypeOfDatabase = CLVar.DataBaseTypes.SQL_Server_Compact_Edition Then
-                            x.grd.CommandText = "Select  GroupID,Surname & ' ' & Othernames as CompleteName, Mobile,DOB from addressbook where  convert(nvarchar, DOB, 101)=convert(nvarchar, getdate(), 101)"
+                            x.grd.CommandText = "Select  GroupID,Surname + ' ' + Othernames as CompleteName, Mobile,DOB from addressbook where  convert(nvarchar(5), DOB, 101)=convert(nvarchar(5), getdate(), 101)"
                         Else
-                            x.grd.CommandText = "Select  GroupID,Surname & ' ' & Othernames as CompleteName, Mobile,DOB from addressbook where format(DOB,'yyyy-mm-dd')=format(now(),'yyyy-mm-dd')"
+                            x.grd.CommandText = "Select  GroupID,Surname & ' ' & Othernames as CompleteName, Mobile,DOB from addressbook where format(DOB,'mm-dd')=format(now(),'mm-dd')"
                         End If
                         x.grd.FillGrid()
 
@@ -256,10 +256,9 @@ Public Class GlobalSMSCenter
         mnuHelpHelp_Click(Nothing, Nothing)
     End Sub
     ''' <summary>
-    ''' Despite its name, this handler is wired to the Opinion Poll toolbar button and opens the
-    ''' opinion poll report.
+    ''' The Opinion Poll toolbar button opens the opinion poll report.
     ''' </summary>
-    Private Sub mnubarContactReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnubarOpinionPoll.Click
+    Private Sub mnubarOpinionPoll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnubarOpinionPoll.Click
         mnuReportOpinionPoll_Click(Nothing, Nothing)
     End Sub
     Private Sub mnuHomeCodeSetup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHomeCodeSetup.Click
@@ -278,7 +277,7 @@ Public Class GlobalSMSCenter
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub EmailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMsgBlastEmail.Click
+    Private Sub mnuMsgBlastEmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMsgBlastEmail.Click
         Try
             Dim x As New GlobalBulkEmailCenter
             x.MdiParent = Me
@@ -464,10 +463,10 @@ Public Class GlobalSMSCenter
                 ' Drops the last character, assumed to be a trailing separator, e.g. "C:\Temp\"
                 ' becomes "C:\Temp". An empty path makes the length -1, so Strings.Left throws and
                 ' the inner Catch skips the cleanup.
-                Dim corop As String = Strings.Left(CLVar.GlobalTempFolderPath, CLVar.GlobalTempFolderPath.Length - 1)
+                Dim tempFolder As String = Strings.Left(CLVar.GlobalTempFolderPath, CLVar.GlobalTempFolderPath.Length - 1)
                 ' Only files directly in the folder are deleted; subfolders stay. The first file
                 ' that cannot be deleted ends the loop and leaves the rest.
-                Dim fileUsers() As String = System.IO.Directory.GetFiles(corop)
+                Dim fileUsers() As String = System.IO.Directory.GetFiles(tempFolder)
                 For j As Integer = 0 To fileUsers.Length - 1
                     System.IO.File.Delete(fileUsers(j))
                     Application.DoEvents()

@@ -10,17 +10,17 @@ Public Class InboundMessages
         grd.FillGrid()
     End Sub
     Private Sub txtSearchMobile_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSearchMobile.TextChanged
-        LoadSQL(" where Mobile=" & CLVar.GenTool.addbackslash(txtSearchMobile.Text, 0, False))
+        btnExecute_Click(Nothing, Nothing)
     End Sub
 
     Private Sub btnExecute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExecute.Click
         Dim s As String = ""
         If chkUseD.Checked Then s = s & "   where DateSent>='" & FromDate.Text & "' AND  DateSent<='" & ToDate.Text & "'"
         If txtSearchMobile.Text <> "" Then
-            If s <> "" Then s += " AND Mobile=" & CLVar.GenTool.addbackslash(txtSearchMobile.Text, 0, False) Else s += " Where Mobile=" & CLVar.GenTool.addbackslash(txtSearchMobile.Text, 0, False)
+            If s <> "" Then s += " AND Mobile=" & CLVar.GenTool.addbackslash(txtSearchMobile.Text, NorvinixFunctions.DBType.DBString, False) Else s += " Where Mobile=" & CLVar.GenTool.addbackslash(txtSearchMobile.Text, NorvinixFunctions.DBType.DBString, False)
         End If
         If txtCName.Text <> "" Then
-            If s <> "" Then s += " AND codename=" & CLVar.GenTool.addbackslash(txtCName.Text, 0, False) Else s += " Where codename=" & CLVar.GenTool.addbackslash(txtCName.Text, 0, False)
+            If s <> "" Then s += " AND codename=" & CLVar.GenTool.addbackslash(txtCName.Text, NorvinixFunctions.DBType.DBString, False) Else s += " Where codename=" & CLVar.GenTool.addbackslash(txtCName.Text, NorvinixFunctions.DBType.DBString, False)
         End If
         LoadSQL(s)
         If OptFill.Checked Then

@@ -59,6 +59,8 @@ Public Class MailOubox
             ' Column 0 holds the grid's row number, so it is hidden rather than removed.
             grd.Columns(0).Visible = False
         Catch ex As Exception
+            MessageBox.Show("Error occured please try again", "Error", MessageBoxButtons.OK)
+            CLVar.GrabError(ex.Message, Me.Text)
         End Try
     End Sub
 
@@ -111,7 +113,7 @@ Public Class MailOubox
         End Try
     End Sub
 
-    Private Sub ResendAndDeleteCurrentMessageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResendAndDeleteCurrentMsg.Click
+    Private Sub ResendAndDeleteCurrentMsg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResendAndDeleteCurrentMsg.Click
         Try
             If grd.ColumnCount = 0 Then Exit Sub
             Dim sn As String = grd.Rows(grd.SelectedRow).Cells(1).Value

@@ -87,13 +87,13 @@ Public Class NewReseller
             End If
             Dim ReplyDetails() As String = ReplyInformation.Split("|")
             Dim xplanamt As String
-            Dim xZms As String
-            Dim xZrAint As String
+            Dim packageCharge As String
+            Dim balanceAfter As String
             ' The fields are read as balance, charge and balance after the charge.
             If ReplyDetails.Length > 2 Then
                 xplanamt = ReplyDetails(0)
-                xZms = ReplyDetails(1)
-                xZrAint = ReplyDetails(2)
+                packageCharge = ReplyDetails(1)
+                balanceAfter = ReplyDetails(2)
             Else
                 MessageBox.Show("Your details was not correct,please try again,if it continues contact admin", "data error")
                 Exit Sub
@@ -101,14 +101,14 @@ Public Class NewReseller
             ' Example: balance 100 and charge 150 give -50, so the charge is refused. Val returns
             ' 0 for a non-numeric field, and Val("-0") is 0, so both of those go on to the
             ' confirmation.
-            If Val(xZrAint) < 0 Then
+            If Val(balanceAfter) < 0 Then
                 MessageBox.Show("You have insufficient account balance,you will be charged " & _
-                                xZms & " for subscribing to this package, your account balance is " & _
+                                packageCharge & " for subscribing to this package, your account balance is " & _
                                 xplanamt & ", please fund your account and try again")
                 Exit Sub
             Else
-                If MessageBox.Show("You will be charged " & xZms & " for this package,your account balance after will be " & _
-                                xZrAint & ".Do you want to continue", "Choose either Yes Or No", _
+                If MessageBox.Show("You will be charged " & packageCharge & " for this package,your account balance after will be " & _
+                                balanceAfter & ".Do you want to continue", "Choose either Yes Or No", _
                          MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
                     Exit Sub
                 End If
@@ -155,19 +155,19 @@ Public Class NewReseller
                 ' The stored values come from the object the service returned, not from the text
                 ' boxes. Each value goes through addbackslash before it is joined into the
                 ' statement. IsReseller holds the encrypted form of "1".
-                Dim adminQury As String = "Update config Set raccountName=" & CLVar.GenTool.addbackslash(asmsService.paaccountName, 0, False) & _
-                                            ",raccountNumber=" & CLVar.GenTool.addbackslash(asmsService.paaccountNumber, 0, False) & _
-                                            ",rbankBranch=" & CLVar.GenTool.addbackslash(asmsService.pabankBranch, 0, False) & _
-                                            ",rbankName=" & CLVar.GenTool.addbackslash(asmsService.pabankName, 0, False) & _
-                                            ",rMessage=" & CLVar.GenTool.addbackslash(asmsService.paMessage, 0, False) & _
-                                            ",rCompanyName=" & CLVar.GenTool.addbackslash(asmsService.companyName, 0, False) & _
-                                            ",rMobileContacts=" & CLVar.GenTool.addbackslash(asmsService.mobileNumber, 0, False) & _
-                                            ",rCompanyWebSite=" & CLVar.GenTool.addbackslash(asmsService.companywebSite, 0, False) & _
-                                            ",rCompanyAddress=" & CLVar.GenTool.addbackslash(asmsService.companyAddress, 0, False) & _
-                                            ",rCompanyEmail=" & CLVar.GenTool.addbackslash(asmsService.emailAddress, 0, False) & _
-                                            ",rqty=" & CLVar.GenTool.addbackslash(asmsService.ptqty, 0, False) & _
-                                            ",ramt=" & CLVar.GenTool.addbackslash(asmsService.ptamt, 0, False) & _
-                                            ",ShowReseller=1,IsReseller=" & CLVar.GenTool.addbackslash(CLVar.GenTool.PasswordEncrypt("1"), 0, False) & ",ResellerPackage=" & CLVar.GenTool.addbackslash(CLVar.ResellerPackage, 0, False)
+                Dim adminQury As String = "Update config Set raccountName=" & CLVar.GenTool.addbackslash(asmsService.paaccountName, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",raccountNumber=" & CLVar.GenTool.addbackslash(asmsService.paaccountNumber, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",rbankBranch=" & CLVar.GenTool.addbackslash(asmsService.pabankBranch, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",rbankName=" & CLVar.GenTool.addbackslash(asmsService.pabankName, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",rMessage=" & CLVar.GenTool.addbackslash(asmsService.paMessage, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",rCompanyName=" & CLVar.GenTool.addbackslash(asmsService.companyName, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",rMobileContacts=" & CLVar.GenTool.addbackslash(asmsService.mobileNumber, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",rCompanyWebSite=" & CLVar.GenTool.addbackslash(asmsService.companywebSite, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",rCompanyAddress=" & CLVar.GenTool.addbackslash(asmsService.companyAddress, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",rCompanyEmail=" & CLVar.GenTool.addbackslash(asmsService.emailAddress, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",rqty=" & CLVar.GenTool.addbackslash(asmsService.ptqty, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",ramt=" & CLVar.GenTool.addbackslash(asmsService.ptamt, NorvinixFunctions.DBType.DBString, False) & _
+                                            ",ShowReseller=1,IsReseller=" & CLVar.GenTool.addbackslash(CLVar.GenTool.PasswordEncrypt("1"), NorvinixFunctions.DBType.DBString, False) & ",ResellerPackage=" & CLVar.GenTool.addbackslash(CLVar.ResellerPackage, NorvinixFunctions.DBType.DBString, False)
                 ' This flag is set before the update runs, so it is already true even if
                 ' ExecuteSQL fails.
                 CLVar.ResellerSystem = True
@@ -180,13 +180,13 @@ Public Class NewReseller
                     MessageBox.Show(xReponseResult, "Some section failed,please modify your account to downaload for final configuration")
                 End If
                 CLVar.GenTool.ClearControls(Me)
-                ' Column 0 range labels are blanked too. The Tag bounds remain, so genCollection
-                ' can still build quantities, but the labels only come back when the form loads
-                ' again.
+                ' Column 0 range labels are blanked too, then the load routine puts the labels and
+                ' Tag bounds back so the grid is ready for the next entry.
                 For i As Int16 = 0 To grd.RowCount - 1
                     grd.Rows(i).Cells(0).Value = ""
                     grd.Rows(i).Cells(1).Value = ""
                 Next
+                NewReseller_Load(Me, EventArgs.Empty)
             Else
                 MessageBox.Show(xReponseResult, "System Notice")
             End If
@@ -203,10 +203,12 @@ Public Class NewReseller
         ' Rows are read from last to first, so both lists run from the highest tier down. Position
         ' n in the prices pairs with position n in the bounds. Example bounds:
         ' "5000000,2000000,1000000,500000,200000,100000,50000,10000,1000,0". If one price cell is
-        ' empty, this returns without touching txtAmt or txtQty.
+        ' empty, this empties txtAmt and txtQty and returns.
         For i As Int16 = grd.RowCount - 1 To 0 Step -1
             If grd.Rows(i).Cells(1).Value Is Nothing OrElse grd.Rows(i).Cells(1).Value.ToString = "" Then
                 MessageBox.Show("You Have Not Entered Price Per Sms For The Row Containing " & grd.Rows(i).Cells(0).Value.ToString, "Please Fill All The Fields")
+                Me.txtAmt.Text = ""
+                Me.txtQty.Text = ""
                 Exit Sub
             End If
             If xsAmt = "" Then
@@ -238,7 +240,9 @@ Public Class NewReseller
         Dim xfilevalue As String = ""
         Try
             ' Image.FromFile keeps the file locked while the image is in use.
+            Dim xOldImage As Image = picSplashScreen.BackgroundImage
             picSplashScreen.BackgroundImage = Bitmap.FromFile(xPathSS)
+            If xOldImage IsNot Nothing Then xOldImage.Dispose()
             picSplashScreen.BackgroundImageLayout = ImageLayout.Stretch
             txtSplashScreen.Text = CLVar.GenTool.Base64Encode(xPathSS, xfilevalue)
         Catch ex As Exception
@@ -265,10 +269,13 @@ Public Class NewReseller
         ' the empty Catch swallows it.
         If xPathSS = "" Then MessageBox.Show("Please choose your splash screen image", "Invalid image")
         Try
-            Dim xSplashScreen_temp As New Splash_Screen_temp()
-            xSplashScreen_temp.BackgroundImage = Bitmap.FromFile(xPathSS)
-            xSplashScreen_temp.BackgroundImageLayout = ImageLayout.Stretch
-            xSplashScreen_temp.ShowDialog()
+            Using xSplashScreen_temp As New Splash_Screen_temp()
+                Using xImage As Image = Bitmap.FromFile(xPathSS)
+                    xSplashScreen_temp.BackgroundImage = xImage
+                    xSplashScreen_temp.BackgroundImageLayout = ImageLayout.Stretch
+                    xSplashScreen_temp.ShowDialog()
+                End Using
+            End Using
         Catch ex As Exception
 
         End Try

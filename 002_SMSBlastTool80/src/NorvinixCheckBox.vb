@@ -16,7 +16,7 @@ Public Class NorvinixCheckBox
     ''' Back colour given to a linked text box while it is disabled.
     ''' </summary>
     Private _ActionControlColor As Color = Color.Gainsboro
-    Private _ToolTixText As String = ""
+    Private _ToolTipText As String = ""
     Private ToolTip As New ToolTip
     Private _ToolTipBallon As Boolean = True
     Private _CheckedLabel As String = ""
@@ -58,7 +58,8 @@ Public Class NorvinixCheckBox
         Me.Font = New Font("Tahoma", 9)
         ' Registers the tooltip with empty text. ToolTipValue registers it again with the real
         ' text.
-        ToolTip.SetToolTip(Me, _ToolTixText)
+        ToolTip.SetToolTip(Me, _ToolTipText)
+        ToolTip.IsBalloon = _ToolTipBallon
     End Sub
 
 #Region "ClassProperties"
@@ -236,10 +237,10 @@ Public Class NorvinixCheckBox
     <ComponentModel.DefaultValue(0), ComponentModel.Category("Norvinix"), ComponentModel.Description("Tool Tip Text")> _
     Public Property ToolTipValue() As String
         Get
-            Return _ToolTixText
+            Return _ToolTipText
         End Get
         Set(ByVal Value As String)
-            _ToolTixText = Value
+            _ToolTipText = Value
             ' The tooltip shows the new text straight away; an empty string shows no tooltip.
             ToolTip.SetToolTip(Me, Value)
         End Set
@@ -455,9 +456,9 @@ Public Class NorvinixCheckBox
             End If
         End If
 
-        ' The SetOn targets are written on every run, whether checked or not. SetOnChecked picks
-        ' the mode for all four targets: blank text, or the configured value.
-        If Not _SetOnUnCheckedControl1 Is Nothing Then
+        ' The SetOnUnChecked targets are written while unchecked, the SetOnChecked targets while
+        ' checked. SetOnChecked picks the mode for all four targets: blank text, or the configured value.
+        If Not _SetOnUnCheckedControl1 Is Nothing AndAlso Not Checked Then
             If _SetOnChecked = EnumSetValue.SetObjectEmpty Then
                 _SetOnUnCheckedControl1.Text = ""
             Else
@@ -465,7 +466,7 @@ Public Class NorvinixCheckBox
             End If
         End If
 
-        If Not _SetOnUnCheckedControl2 Is Nothing Then
+        If Not _SetOnUnCheckedControl2 Is Nothing AndAlso Not Checked Then
             If _SetOnChecked = EnumSetValue.SetObjectEmpty Then
                 _SetOnUnCheckedControl2.Text = ""
             Else
@@ -473,7 +474,7 @@ Public Class NorvinixCheckBox
             End If
         End If
 
-        If Not _SetOnCheckedControl1 Is Nothing Then
+        If Not _SetOnCheckedControl1 Is Nothing AndAlso Checked Then
             If _SetOnChecked = EnumSetValue.SetObjectEmpty Then
                 _SetOnCheckedControl1.Text = ""
             Else
@@ -481,7 +482,7 @@ Public Class NorvinixCheckBox
             End If
         End If
 
-        If Not _SetOnCheckedControl2 Is Nothing Then
+        If Not _SetOnCheckedControl2 Is Nothing AndAlso Checked Then
             If _SetOnChecked = EnumSetValue.SetObjectEmpty Then
                 _SetOnCheckedControl2.Text = ""
             Else
@@ -523,6 +524,10 @@ Public Class NorvinixCheckBox
             End If
         End If
 
+    End Sub
+
+    Private Sub NorvinixCheckBox_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Disposed
+        ToolTip.Dispose()
     End Sub
 
 #End Region

@@ -78,13 +78,13 @@ Public Class NorvinixComboBox
     Private _ControlObjectDisplayCaption As Control = Nothing
     Private _CaptionMsg As String = ""
     Private _NoClearStatus As Boolean = False
-    Private _ShowFridFillStatus As Boolean = False
+    Private _ShowGridFillStatus As Boolean = False
     Private _PopulateGridOnClick As Boolean = False
     Private _GrdView As DataGridView = Nothing
     Private _PopulateControl As Control
     Private _xPopulateControl As Control
     Private _UseFirstAssociatedControl As Boolean
-    Private _ToolTixText As String = ""
+    Private _ToolTipText As String = ""
     Private ToolTip As ToolTip = New ToolTip
     Private _ToolTipBallon As Boolean = True
     Private _ClearItemList As Boolean = False
@@ -103,7 +103,11 @@ Public Class NorvinixComboBox
         'This call is required by the Windows Form Designer.
         InitializeComponent()
         Me.Font = New Font("Tahoma", 9)
-        Me.ToolTip.SetToolTip(CType(Me, Control), _ToolTixText)
+        Me.ToolTip.SetToolTip(Me, _ToolTipText)
+        Me.ToolTip.IsBalloon = _ToolTipBallon
+    End Sub
+    Private Sub NorvinixComboBox_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        Me.ToolTip.Dispose()
     End Sub
     <Description("Specify Hover Control in which hover message will be displayed on"), Category("Norvinix"), DefaultValue(0)> _
     Public Property HoverControl() As Control
@@ -169,11 +173,11 @@ Public Class NorvinixComboBox
     <Description("Tool Tip Text"), Category("Norvinix"), DefaultValue(0)> _
    Property ToolTipValue() As String
         Get
-            Return _ToolTixText
+            Return _ToolTipText
         End Get
         Set(ByVal Value As String)
-            _ToolTixText = Value
-            Me.ToolTip.SetToolTip(CType(Me, Control), Value)
+            _ToolTipText = Value
+            Me.ToolTip.SetToolTip(Me, Value)
         End Set
     End Property
     <Description("Determines whether refresh the control after save is made"), Category("Norvinix"), DefaultValue(0)> _
@@ -594,7 +598,7 @@ Public Class NorvinixComboBox
     ''' SyntaxSQL therefore change only when the selected index changes; typing alone rebuilds none
     ''' of them.
     ''' </summary>
-    Private Sub NorvinixComboBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SelectedIndexChanged
+    Private Sub NorvinixComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SelectedIndexChanged
         ' With no selection the method ends here, leaving AssociateControl's text and SyntaxSQL as
         ' they were.
         If SelectedIndex < 0 Then
@@ -689,7 +693,7 @@ Public Class NorvinixComboBox
         ' rather than being cleared.
         If _ValueIsUnique And SQL.Trim <> "" Then
             ' The column comes from BaseField, or from Tag when BaseField is empty.
-            Dim Sexp As String = IIf(_BaseField = "", Me.Tag, _BaseField)
+            Dim Sexp As String = IIf(_BaseField = "", Convert.ToString(Me.Tag), _BaseField)
             If Sexp.Trim = "" Then
                 _SyntaxSQL = ""
                 Exit Sub
@@ -729,10 +733,10 @@ Public Class NorvinixComboBox
         If e.KeyChar = ChrW(13) And _EnableEnterSearch And CLVar.FillGrdSQL.Trim <> "" Then
             Dim xSQL As String = ""
             ' Here any AccessibleName other than 0 means numeric, while the uniqueness query needs
-            ' exactly 1, so a value such as 2 is numeric here but quoted there. Even the quoted
-            ' form passes through Val, so "007" is searched as '7'.
+            ' exactly 1, so a value such as 2 is numeric here but quoted there. The quoted
+            ' form uses the text as entered, with apostrophes doubled.
             If Val(Me.AccessibleName) = 0 Then
-                xSQL = CLVar.FillGrdSQL & " where " & Me.Tag & "=" & "'" & Val(Me.Text) & "'"
+                xSQL = CLVar.FillGrdSQL & " where " & Me.Tag & "=" & "'" & Me.Text.Replace("'", "''") & "'"
             Else
                 xSQL = CLVar.FillGrdSQL & " where " & Me.Tag & "=" & Val(Me.Text)
             End If
@@ -745,7 +749,7 @@ Public Class NorvinixComboBox
                 Dim frm As PleaseWait = New PleaseWait
                 CLVar.GenTool.FillGrid(xgrd, frm, True)
                 CLVar.GenTool.FillTaggedBox(_frm, xgrd, 1, False)
-                If Trim(Me.Text) = "" Then
+                If Trim(Me.Text) = "" OrElse Not CLVar.GenTool.HasRows(xSQL) Then
                     If Not _Control2Change Is Nothing Then
                         ' The cast requires the target to be a NorvinixButton; any other control
                         ' type throws here.

@@ -32,7 +32,7 @@ Partial Public Class NorvinixFunctions
     Dim LoginLenght As Short = 0
     Dim ATTP(5) As String
     Dim DoItOnce As Boolean = False
-    Private _ShowFridFillStatus As Boolean = False
+    Private _ShowGridFillStatus As Boolean = False
     Private _ProcessStatus As String = ""
     Dim dataUploadStarted As Boolean
     Public DontShowProgressBar As Boolean
@@ -55,10 +55,10 @@ Partial Public Class NorvinixFunctions
         <DefaultValue(0)> _
         Public Property ShowGridFillStatus() As Boolean
         Get
-            Return _ShowFridFillStatus
+            Return _ShowGridFillStatus
         End Get
         Set(ByVal value As Boolean)
-            _ShowFridFillStatus = value
+            _ShowGridFillStatus = value
         End Set
     End Property
 
@@ -137,15 +137,17 @@ Partial Public Class NorvinixFunctions
 
 
     End Function
-    Public Function Base64Encode(filepath As String, ByRef decodedData As String) As String
+    Public Function Base64Encode(filepath As String, ByRef encodedData As String) As String
         Try
             If Not String.IsNullOrEmpty(filepath) Then
-                Dim fs As New FileStream(filepath, FileMode.Open, FileAccess.Read)
-                Dim data As Byte() = New Byte(fs.Length - 1) {}
-                fs.Read(data, 0, Convert.ToInt32(fs.Length))
-                fs.Close()
-                decodedData = System.Convert.ToBase64String(data, Base64FormattingOptions.InsertLineBreaks)
-                Return decodedData
+                Dim data As Byte()
+                Using fs As New FileStream(filepath, FileMode.Open, FileAccess.Read)
+                    data = New Byte(fs.Length - 1) {}
+                    fs.Read(data, 0, Convert.ToInt32(fs.Length))
+                    fs.Close()
+                End Using
+                encodedData = System.Convert.ToBase64String(data, Base64FormattingOptions.InsertLineBreaks)
+                Return encodedData
 
             End If
             Return ""
@@ -155,15 +157,16 @@ Partial Public Class NorvinixFunctions
     End Function
 
 
-    Public Function Base64Decode(Outputfilepath As String, encodedeData As String) As Boolean
+    Public Function Base64Decode(Outputfilepath As String, encodedData As String) As Boolean
 
         Try
             If Not String.IsNullOrEmpty(Outputfilepath) Then
-                Dim data As Byte() = Convert.FromBase64String(encodedeData)
-                Dim stream As New FileStream(Outputfilepath, FileMode.CreateNew, FileAccess.Write, FileShare.None)
-                stream.Write(data, 0, data.Length)
+                Dim data As Byte() = Convert.FromBase64String(encodedData)
+                Using stream As New FileStream(Outputfilepath, FileMode.Create, FileAccess.Write, FileShare.None)
+                    stream.Write(data, 0, data.Length)
 
-                stream.Close()
+                    stream.Close()
+                End Using
 
             End If
             Return True
@@ -172,12 +175,9 @@ Partial Public Class NorvinixFunctions
         End Try
     End Function
 
-    Public Function Base64Encode(encodedeData As String) As String
+    Public Function Base64Encode(plainText As String) As String
         Try
-            Dim encData_byte As Byte() = New Byte(encodedeData.Length - 1) {}
-            encData_byte = System.Text.Encoding.UTF8.GetBytes(encodedeData)
-            Dim encodedData As String = Convert.ToBase64String(encData_byte)
-            Return encodedData
+            Return Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(plainText))
 
         Catch ex As Exception
             Return ""
@@ -245,6 +245,7 @@ Partial Public Class NorvinixFunctions
                 Next
                 Return CLng(sngl + strText)
             End If
+            Return CLng(Math.Floor(DateTimeValue.Subtract(epochStart).TotalMilliseconds))
 
         Catch ex As OverflowException
             Return -1
@@ -365,7 +366,7 @@ Partial Public Class NorvinixFunctions
         Dim memailaddress() As String = emailaddress.Split("@"c)
         If memailaddress.Length <= 1 Then Return False
         If memailaddress(0) = "" Or memailaddress(1) = "" Then Return False
-        memailaddress = emailaddress.Split("."c)
+        memailaddress = memailaddress(1).Split("."c)
         If memailaddress.Length <= 1 Then Return False
         If memailaddress(0) = "" Or memailaddress(1) = "" Then Return False
         Return True
@@ -405,7 +406,7 @@ Partial Public Class NorvinixFunctions
                 Select Case Domain.SchemaClassName
                     Case "Domain"
                         Dim DomainNode As New TreeNode(Domain.Name)
-                        Dim NetworkEntry As New DirectoryEntry()
+                        Using NetworkEntry As New DirectoryEntry()
                         NetworkEntry.Path = "WinNT://" & Domain.Name
                         For Each ComputersADs As DirectoryEntry In NetworkEntry.Children
                             Dim ComputerNode As New TreeNode(ComputersADs.Name)
@@ -414,8 +415,11 @@ Partial Public Class NorvinixFunctions
                                     DomainNode.Nodes.Add(ComputerNode)
                                     netList &= ComputersADs.Name & ";"
                             End Select
+                            ComputersADs.Dispose()
                         Next
+                        End Using
                 End Select
+                Domain.Dispose()
             Next
             If netList.Length > 2 Then
                 netList = netList.Substring(0, netList.Length - 1)
@@ -424,6 +428,7 @@ Partial Public Class NorvinixFunctions
         Catch ex As Exception
             Return (netList)
         Finally
+            MyDirectoryEntry.Dispose()
             MyDirectoryEntry = Nothing
         End Try
         Return (netList)
@@ -508,13 +513,14 @@ Partial Public Class NorvinixFunctions
     End Function
     Public Function CheckConnection(ByVal Host As String, ByVal port As Integer) As Boolean
         Try
-            Dim oSocket As New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
             Dim bRet As Boolean = False
+            Using oSocket As New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
 
-            oSocket.Connect(Host, port)
-            bRet = oSocket.Connected
+                oSocket.Connect(Host, port)
+                bRet = oSocket.Connected
 
-            oSocket.Close()
+                oSocket.Close()
+            End Using
 
             Return bRet
         Catch ex As Exception
@@ -537,8 +543,7 @@ Partial Public Class NorvinixFunctions
         Try
 
             Dim cstmBrowser As New CustomBrowser
-            Dim MemWebpage As String = cstmBrowser.GetWebpage(URL)
-            Return MemWebpage
+            Return cstmBrowser.GetWebpage(URL)
         Catch
             Return ""
         End Try

@@ -21,7 +21,7 @@ Public Class NorvinixTimePicker
             If Value Then Me.Value = Date.Now
         End Set
     End Property
-    Dim _ToolTixText As String = ""
+    Dim _ToolTipText As String = ""
     Dim ToolTip As ToolTip = New ToolTip
     Dim _ToolTipBallon As Boolean = True
     Dim _HoverMessage As String = ""
@@ -109,10 +109,10 @@ Public Class NorvinixTimePicker
     <CategoryAttribute("Norvinix"), DefaultValueAttribute(0), Description("Tool Tip Text")> _
     Public Property ToolTipValue() As String
         Get
-            Return _ToolTixText
+            Return _ToolTipText
         End Get
         Set(ByVal Value As String)
-            _ToolTixText = Value
+            _ToolTipText = Value
             ToolTip.SetToolTip(Me, Value)
         End Set
     End Property
@@ -123,7 +123,8 @@ Public Class NorvinixTimePicker
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        ToolTip.SetToolTip(Me, _ToolTixText)
+        ToolTip.SetToolTip(Me, _ToolTipText)
+        ToolTip.IsBalloon = _ToolTipBallon
 
         ' Time format with an up-down spinner in place of the calendar drop-down.
         Me.Format = System.Windows.Forms.DateTimePickerFormat.Time
@@ -143,6 +144,10 @@ Public Class NorvinixTimePicker
         ' message.
         If _HoverControl IsNot Nothing AndAlso _HoverMessageLeave <> "" Then _HoverControl.Text = _HoverMessageLeave
 
+    End Sub
+
+    Private Sub NorvinixTimePicker_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        ToolTip.Dispose()
     End Sub
 
 

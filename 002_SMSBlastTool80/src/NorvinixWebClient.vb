@@ -9,7 +9,6 @@ Imports System.Threading
 Imports System.Data
 Imports SMS_Blast_Tool_8._0.CLVar
 Imports System.Net.NetworkInformation
-Imports SMS_Blast_Tool_8._0.NorvinixMainLib
 Public Class NorvinixWebClient
 #Region "Variables"
     Private Body As String
@@ -166,7 +165,7 @@ Public Class NorvinixWebClient
         Dim components() As String = emailaddress.Split("@")
         If components.Length <= 1 Then Return False
         If components(0) = "" Or components(1) = "" Then Return False
-        components = emailaddress.Split(".")
+        components = components(1).Split(".")
         If components.Length <= 1 Then Return False
         If components(0) = "" Or components(1) = "" Then Return False
         Return True

@@ -44,7 +44,7 @@ Public Class OpinionPoll
             isHighest = True
             For j = 0 To grd.RowCount - 1
                 If i <> j Then
-                    If Val(grd.Rows(i).Cells(3).Value) < Val(grd.Rows(j).Cells(3).Value) Then
+                    If cellCount(grd.Rows(i).Cells(3).Value) < cellCount(grd.Rows(j).Cells(3).Value) Then
                         isHighest = False
                         Exit For
                     End If
@@ -58,6 +58,10 @@ Public Class OpinionPoll
             End If
         Next
         Return 0
+    End Function
+
+    Private Function cellCount(ByVal v As Object) As Double
+        Return Val(Convert.ToString(v).Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberGroupSeparator, ""))
     End Function
 
     Private Function displayPoll() As Boolean
@@ -78,7 +82,7 @@ Public Class OpinionPoll
                     Return False
                 End If
 
-                ds = CLVar.GenTool.DataSetData("select codeName,codeRealName,uniqueMobile from codeconfig where  codeGroup=" & CLVar.GenTool.addbackslash(cboCodeGroup.Text, 0, False))
+                ds = CLVar.GenTool.DataSetData("select codeName,codeRealName,uniqueMobile from codeconfig where  codeGroup=" & CLVar.GenTool.addbackslash(cboCodeGroup.Text, NorvinixFunctions.DBType.DBString, False))
                 If Not ds Is Nothing AndAlso ds.Tables(0).Rows.Count > 0 Then
                     'put all that should b in the drop down in array
                     Dim pollArray(,) As String
@@ -96,9 +100,9 @@ Public Class OpinionPoll
                             ' When uniqueMobile is 1, each mobile counts once. Otherwise every
                             ' message counts.
                             If Val(.Item(2)) = 1 Then
-                                SQL = "select count(distinct Mobile) from " & tblName & " where CodeName<>'' AND CodeName=" & CLVar.GenTool.addbackslash(CStr(.Item(0)), 0, False)
+                                SQL = "select count(distinct Mobile) from " & tblName & " where CodeName<>'' AND CodeName=" & CLVar.GenTool.addbackslash(CStr(.Item(0)), NorvinixFunctions.DBType.DBString, False)
                             Else
-                                SQL = "select count(sysID) from " & tblName & " where CodeName<>'' AND CodeName=" & CLVar.GenTool.addbackslash(CStr(.Item(0)), 0, False)
+                                SQL = "select count(sysID) from " & tblName & " where CodeName<>'' AND CodeName=" & CLVar.GenTool.addbackslash(CStr(.Item(0)), NorvinixFunctions.DBType.DBString, False)
                             End If
                             ' The code and real name are joined with this separator and split
                             ' apart again when the rows are displayed.
@@ -144,6 +148,7 @@ Public Class OpinionPoll
                     Return False
                 End If
             Catch ex As Exception
+                MessageBox.Show(ex.Message, "Error!")
                 Return False
             End Try
         End Using

@@ -48,8 +48,8 @@ Public Class Reseller_Clients
         If (MessageBox.Show("Are You Sure You Want To Recharge " & grd.Rows(grd.SelectedRow).Cells(2).Value, "Choose Either Yes Or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question)) = Windows.Forms.DialogResult.No Then Exit Sub
         Dim InS As New ResellerRecharge
         InS.Show()
-        InS.txtCCompanyName.Text = grd.Rows(grd.SelectedRow).Cells(1).Value
-        InS.txtCCompanyAddress.Text = grd.Rows(grd.SelectedRow).Cells(3).Value
+        InS.txtCCompanyName.Text = grd.Rows(grd.SelectedRow).Cells(2).Value
+        InS.txtCCompanyAddress.Text = grd.Rows(grd.SelectedRow).Cells(4).Value
         InS.ClientMobile = grd.Rows(grd.SelectedRow).Cells(7).Value
     End Sub
 
@@ -90,18 +90,18 @@ Public Class Reseller_Clients
                     End If
                     CLVar.GenTool.Docountering(fm.Bar1, fm.lblCounter, ds.Tables(0).Columns.Count, rCols, "")
                 Next
-                SQL = "Select TransCode from resellerclients where UniqueCode=" & CLVar.GenTool.addbackslash(ds.Tables(0).Rows(RCount)("UniqueCode"), 0, False)
+                SQL = "Select TransCode from resellerclients where UniqueCode=" & CLVar.GenTool.addbackslash(ds.Tables(0).Rows(RCount)("UniqueCode"), NorvinixFunctions.DBType.DBString, False)
                 If Not CLVar.GenTool.HasRows(SQL) Then
                     TempSQL = "Insert Into resellerclients(" & fields & ") VALUES (" & values & ")"
                 Else
-                    TempSQL = "Update resellerclients SET " & Constraint & "  where UniqueCode=" & CLVar.GenTool.addbackslash(ds.Tables(0).Rows(RCount)("UniqueCode"), 0, False)
+                    TempSQL = "Update resellerclients SET " & Constraint & "  where UniqueCode=" & CLVar.GenTool.addbackslash(ds.Tables(0).Rows(RCount)("UniqueCode"), NorvinixFunctions.DBType.DBString, False)
                 End If
-                Call CLVar.GenTool.ExecuteSQL(TempSQL)
+                If Not CLVar.GenTool.ExecuteDatabase(TempSQL) Then Throw New Exception("Saving a downloaded client failed")
                 CLVar.GenTool.Docountering(fm.Bar2, fm.lblCounter1, ds.Tables(0).Rows.Count, RCount, "")
             Next
             Exit Sub
         Catch ex As Exception
-
+            Throw
         Finally
             fm.Dispose()
         End Try

@@ -1,7 +1,7 @@
 Public Class SMSViaModem
     Dim ReportLocation As String = "modem"
     Dim AllMobileNos As String = ""
-    Dim ObtainNed As Long = 0
+    Dim RecipientCount As Long = 0
 
     Private Sub btnDraft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDraft.Click
         Try
@@ -86,6 +86,8 @@ Public Class SMSViaModem
             AddressBook.SendToType = CLVar.SendTypeForm.useModem
             AddressBook.Show()
         Catch ex As Exception
+            GrabError(ex.Message, "btnImport_Click::: " & Me.Text)
+            MessageBox.Show("Error Occured... Please Try Again", "Failed", MessageBoxButtons.OK)
         End Try
 
     End Sub
@@ -139,12 +141,11 @@ Public Class SMSViaModem
             If MessageBox.Show("Are you really sure you want to SEND Message(s) to " & Qty2Send.ToString & " mobile numbers", "Choose either Yes or No", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.No Then
                 Exit Sub
             End If
-            ' Users with AllowedMaxSmsQuantity skip this check. For others, the batch is deducted
-            ' from MaxSMS first, and a negative result stops the send. For example, MaxSMS 5 and
+            ' Users with AllowedMaxSmsQuantity skip this check. For others, the batch is checked
+            ' against MaxSMS, and a negative remainder stops the send. For example, MaxSMS 5 and
             ' Qty2Send 6 gives -1.
             If Not AllowedMaxSmsQuantity Then
-                MaxSMS = MaxSMS - Qty2Send
-                If MaxSMS < 0 Then
+                If MaxSMS - Qty2Send < 0 Then
                     MessageBox.Show("You have exceeded the Privilege given to you.", "SMS exhausted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
@@ -158,6 +159,7 @@ Public Class SMSViaModem
             ' Saved with status "pending", unlike "Draft" in btnDraft_Click, and ReportLocation
             ' tags the record as modem-routed.
             If GenTool.GoSaveDraftMsg(txtmsg.Text, txtmobile.Text, txtSimNumber.Text, "pending", GenCode, cboPortname.Text, "Text", Unique, ReportLocation) = True Then
+                If Not AllowedMaxSmsQuantity Then MaxSMS = MaxSMS - Qty2Send
                 GenTool.CreateAuditHistory("Sent Bulk SMS Sent Via Modem On Port " & cboPortname.Text)
                 ' Users without SystemConfigRight have their stored QtySent reduced by the same
                 ' batch cost. Both values inserted into the SQL are numeric.
@@ -264,6 +266,8 @@ Public Class SMSViaModem
             AddressBook.SendToType = CLVar.SendTypeForm.useModem
             AddressBook.Show()
         Catch ex As Exception
+            GrabError(ex.Message, "btnImport4rmSystem_Click::: " & Me.Text)
+            MessageBox.Show("Error Occured... Please Try Again", "Failed", MessageBoxButtons.OK)
         End Try
     End Sub
 
@@ -273,8 +277,8 @@ Public Class SMSViaModem
             TotalCr = GenTool.getWholeWord(txtmsg.Text)
             ' Before any numbers are entered, one recipient is assumed so the estimate is not
             ' zero.
-            ObtainNed = IIf(ObtainNed = 0, 1, ObtainNed)
-            Qty2Send = ObtainNed * IIf(TotalCr = 0, 1, TotalCr)
+            RecipientCount = IIf(RecipientCount = 0, 1, RecipientCount)
+            Qty2Send = RecipientCount * IIf(TotalCr = 0, 1, TotalCr)
 
             If Len(txtmsg.Text) = 1 Then
                 lblCounter.Text = Len(txtmsg.Text) & " Xter (" & TotalCr.ToString & ")"
@@ -325,12 +329,11 @@ Public Class SMSViaModem
         TotalCr = GenTool.getWholeWord(txtmsg.Text)
         Dim ControlData() As Object = txtmobile.Text.Split(",")
         ' Stored so txtmsg_TextChanged can price the message without splitting the list again.
-        ObtainNed = ControlData.Length
+        RecipientCount = ControlData.Length
         Qty2Send = ControlData.Length * IIf(TotalCr = 0, 1, TotalCr)
-        ' Empty text still splits into one element. Subtracting 1 brings a single-part message
-        ' down to 0.
+        ' Empty text still splits into one element, so the count is set to 0.
         If txtmobile.Text = "" Then
-            Qty2Send = Qty2Send - 1
+            Qty2Send = 0
         End If
     End Sub
 

@@ -111,6 +111,7 @@ Public Class VersionConverter
         Dim arrSQL As New ArrayList
         Dim sSQL As String = ""
         Dim dsData As DataSet
+        Dim mConnect As OleDbConnection = Nothing
         Try
             frmGlobalSMSCenter.Timer4Download.Enabled = False
             Dim ConnString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & sPath & ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
@@ -119,7 +120,7 @@ Public Class VersionConverter
             Dim colColumn As New ArrayList
             If Isversion5 Then
                 colColumn.Add(" GroupName ")
-                colColumn.Add(" CompleteName,MobileNumbers,EmailAddress,DOB,GroupName ")
+                colColumn.Add(" CompleteName,MobileNumbers,DOB,EmailAddress,GroupName ")
                 colColumn.Add(" GSM,SenderName,MessageBody,DateSaved,TimeSave,Status,ReportLocation ") 'Draft
 
             Else
@@ -153,20 +154,20 @@ Public Class VersionConverter
                         ''''''''''''''''''########################
 
                         If indexMT = 0 Then
-                            generateSQL = "Insert Into addressgroup(GroupName,TransCode,UserID,IsPublic) Values(" & GenTool.addbackslash(IIf(datRow.IsNull(0), "", datRow(0)), 0, False) & "," & GenTool.addbackslash(rowCode, 0, False) & "," & UserID & ",0)"
+                            generateSQL = "Insert Into addressgroup(GroupName,TransCode,UserID,IsPublic) Values(" & GenTool.addbackslash(IIf(datRow.IsNull(0), "", datRow(0)), NorvinixFunctions.DBType.DBString, False) & "," & GenTool.addbackslash(rowCode, NorvinixFunctions.DBType.DBString, False) & "," & UserID & ",0)"
                         ElseIf indexMT = 1 Then
                             rowCode = GenTool.GenerateUniqueCode() & GenTool.GenerateRNDCode(True, True) & GenTool.GenerateRNDCode(True, True) & GenTool.GenerateUniqueCode() & gIncrement.ToString
-                            generateSQL = "Insert into addressbook(Surname,Mobile,DOB,EmailAddress,GName,Status,UserID,TransCode) Values (" & GenTool.addbackslash(IIf(datRow.IsNull(0), "", datRow(0)), 0, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(1), "", datRow(1)), 0, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(2), "", datRow(2)), 2, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(3), "", datRow(3)), 0, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(4), "", datRow(4)), 0, False) & ",0," & UserID & "," & GenTool.addbackslash(rowCode, 0, False) & ")"
+                            generateSQL = "Insert into addressbook(Surname,Mobile,DOB,EmailAddress,GName,Status,UserID,TransCode) Values (" & GenTool.addbackslash(IIf(datRow.IsNull(0), "", datRow(0)), NorvinixFunctions.DBType.DBString, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(1), "", datRow(1)), NorvinixFunctions.DBType.DBString, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(2), "", datRow(2)), 2, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(3), "", datRow(3)), NorvinixFunctions.DBType.DBString, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(4), "", datRow(4)), NorvinixFunctions.DBType.DBString, False) & ",0," & UserID & "," & GenTool.addbackslash(rowCode, NorvinixFunctions.DBType.DBString, False) & ")"
                         ElseIf indexMT = 2 Then
                             rowCode = GenTool.GenerateRNDCode(True, True) & GenTool.GenerateUniqueCode() & GenTool.GenerateRNDCode(True, True) & GenTool.GenerateUniqueCode() & gIncrement.ToString
                             Dim uniqueGroupCode As String = GenTool.GenerateRNDCode(True, True) & GenTool.GenerateRNDCode(True, True) & GenTool.GenerateUniqueCode() & GenTool.GenerateRNDCode(True, True)
                             If Isversion5 Then
-                                generateSQL = "Insert into draft(GSM,SenderName,MessageBody,DateSaved,TimeSave,Status,ReportLocation,msgType,UserID,TransCode,GTransCode) Values(" & GenTool.addbackslash(IIf(datRow.IsNull(0), "", datRow(0)), 0, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(1), "", datRow(1)), 0, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(2), "", datRow(2)), 0, False) _
-                                            & "," & GenTool.addbackslash(IIf(datRow.IsNull(3), "", datRow(3)), 2, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(4), "", datRow(4)), 0, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(5), "", datRow(5)), 0, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(6), "", datRow(6)), 0, False) & ",'Text'," & UserID & "," & GenTool.addbackslash(rowCode, 0, False) & "," & GenTool.addbackslash(uniqueGroupCode, 0, False) & ")"
+                                generateSQL = "Insert into draft(GSM,SenderName,MessageBody,DateSaved,TimeSave,Status,ReportLocation,msgType,UserID,TransCode,GTransCode) Values(" & GenTool.addbackslash(IIf(datRow.IsNull(0), "", datRow(0)), NorvinixFunctions.DBType.DBString, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(1), "", datRow(1)), NorvinixFunctions.DBType.DBString, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(2), "", datRow(2)), NorvinixFunctions.DBType.DBString, False) _
+                                            & "," & GenTool.addbackslash(IIf(datRow.IsNull(3), "", datRow(3)), 2, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(4), "", datRow(4)), NorvinixFunctions.DBType.DBString, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(5), "", datRow(5)), NorvinixFunctions.DBType.DBString, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(6), "", datRow(6)), NorvinixFunctions.DBType.DBString, False) & ",'Text'," & UserID & "," & GenTool.addbackslash(rowCode, NorvinixFunctions.DBType.DBString, False) & "," & GenTool.addbackslash(uniqueGroupCode, NorvinixFunctions.DBType.DBString, False) & ")"
                             Else
                                 Dim uniqueDifferentCode As String = GenTool.GenerateRNDCode(True, True) & GenTool.GenerateRNDCode(True, True) & GenTool.GenerateRNDCode(True, True) & GenTool.GenerateUniqueCode() & gIncrement.ToString
-                                generateSQL = "Insert into draft(GSM,SenderName,MessageBody,DateSaved,TimeSave,Status,ReportLocation,msgType,UserID,TransCode,GTransCode) Values(" & GenTool.addbackslash(IIf(datRow.IsNull(0), "", datRow(0)), 0, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(1), "", datRow(1)), 0, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(2), "", datRow(2)), 0, False) _
-                                       & "," & GenTool.addbackslash(IIf(datRow.IsNull(3), "", datRow(3)), 2, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(4), "", datRow(4)), 0, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(5), "", datRow(5)), 0, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(6), "", datRow(6)), 0, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(8), "", datRow(8)), 0, False) & "," & UserID & "," & GenTool.addbackslash(rowCode, 0, False) & "," & GenTool.addbackslash(uniqueDifferentCode, 0, False) & ")"
+                                generateSQL = "Insert into draft(GSM,SenderName,MessageBody,DateSaved,TimeSave,Status,ReportLocation,msgType,UserID,TransCode,GTransCode) Values(" & GenTool.addbackslash(IIf(datRow.IsNull(0), "", datRow(0)), NorvinixFunctions.DBType.DBString, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(1), "", datRow(1)), NorvinixFunctions.DBType.DBString, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(2), "", datRow(2)), NorvinixFunctions.DBType.DBString, False) _
+                                       & "," & GenTool.addbackslash(IIf(datRow.IsNull(3), "", datRow(3)), 2, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(4), "", datRow(4)), NorvinixFunctions.DBType.DBString, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(5), "", datRow(5)), NorvinixFunctions.DBType.DBString, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(6), "", datRow(6)), NorvinixFunctions.DBType.DBString, False) & "," & GenTool.addbackslash(IIf(datRow.IsNull(8), "", datRow(8)), NorvinixFunctions.DBType.DBString, False) & "," & UserID & "," & GenTool.addbackslash(rowCode, NorvinixFunctions.DBType.DBString, False) & "," & GenTool.addbackslash(uniqueDifferentCode, NorvinixFunctions.DBType.DBString, False) & ")"
                             End If
 
                         End If
@@ -190,24 +191,26 @@ Public Class VersionConverter
             Next
             frmProc.Bar2.Visible = False
             frmProc.lblCounter1.Visible = False
-            dsData.Dispose()
+            If Not dsData Is Nothing Then dsData.Dispose()
             SQL = "Update config SET conversionStatus=1"
             arrSQL.Add(SQL)
             frmProc.Text = "Insert script to the database"
-            Dim mConnect As New OleDbConnection(_ConnectionString)
+            mConnect = New OleDbConnection(_ConnectionString)
             mConnect.Open()
+            Dim trans As OleDbTransaction = mConnect.BeginTransaction()
             Dim iCount As Int64
             Dim cmd As OleDbCommand
             For iCount = 0 To arrSQL.Count - 1
                 GenTool.Docountering(frmProc.Bar1, frmProc.lblCounter, arrSQL.Count, iCount, "")
                 sSQL = arrSQL(iCount)
-                cmd = New OleDbCommand(sSQL, mConnect)
+                cmd = New OleDbCommand(sSQL, mConnect, trans)
                 cmd.ExecuteNonQuery()
                 cmd.Dispose()
                 Application.DoEvents()
             Next
+            trans.Commit()
 
-            dsData.Dispose()
+            If Not dsData Is Nothing Then dsData.Dispose()
 
             dsData = GenTool.DataSetData("Select GName from addressbook group by  GName")
             arrSQL.Clear()
@@ -220,8 +223,8 @@ Public Class VersionConverter
 
                     Dim rowData As DataRow = dsData.Tables(0).Rows(rowIndex)
                     GName = IIf(rowData.IsNull(0), "", rowData(0))
-                    groupID = GenTool.SingleValue("Select TransCode from addressgroup where GroupName=" & GenTool.addbackslash(GName, 0, False))
-                    SQL = "Update addressbook SET GroupID=" & GenTool.addbackslash(groupID, 0, False) & " where GName=" & GenTool.addbackslash(GName, 0, False)
+                    groupID = GenTool.SingleValue("Select TransCode from addressgroup where GroupName=" & GenTool.addbackslash(GName, NorvinixFunctions.DBType.DBString, False))
+                    SQL = "Update addressbook SET GroupID=" & GenTool.addbackslash(groupID, NorvinixFunctions.DBType.DBString, False) & " where GName=" & GenTool.addbackslash(GName, NorvinixFunctions.DBType.DBString, False)
                     arrSQL.Add(SQL)
 
 
@@ -241,7 +244,7 @@ Public Class VersionConverter
                 Application.DoEvents()
             Next
 
-            dsData.Dispose()
+            If Not dsData Is Nothing Then dsData.Dispose()
             mConnect.Dispose()
             MessageBox.Show("Data/version conversion was successful", "Success")
         Catch ex As Exception
@@ -249,6 +252,7 @@ Public Class VersionConverter
             MessageBox.Show("Error occured please try again later or consult the vendor", "Fail")
         Finally
             frmGlobalSMSCenter.Timer4Download.Enabled = True
+            If Not mConnect Is Nothing Then mConnect.Dispose()
             frmProc.Dispose()
         End Try
     End Sub

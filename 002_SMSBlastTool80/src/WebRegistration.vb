@@ -143,9 +143,9 @@ Public Class WebRegistration
                 ' Both updates write the same columns; account movement also sets
                 ' conversionStatus=1.
                 If Not _IsAccountMovement Then
-                    SQL = "Update Config set UniqueCode=" & GenTool.addbackslash(UniqueCode, 0, False) & ",WebUserName=" & GenTool.addbackslash(WebUserName, 0, False) & ",WebPassword=" & GenTool.addbackslash(GenTool.PasswordEncrypt(WebPassword, True), 0, False) & ",cUniqueCode=" & GenTool.addbackslash(cUniqueCode, 0, False) & ",RegisteredCompanyName=" & GenTool.addbackslash(txtCompName.Text, 0, False) & ",smsParty=" & GenTool.addbackslash(GenTool.EncryptSQL("registered"), 0, False) & ",ServiceType=" & GenTool.addbackslash(GenTool.PasswordEncrypt(nc.registeredVersion.ToString, True), 0, False)
+                    SQL = "Update Config set UniqueCode=" & GenTool.addbackslash(UniqueCode, NorvinixFunctions.DBType.DBString, False) & ",WebUserName=" & GenTool.addbackslash(WebUserName, NorvinixFunctions.DBType.DBString, False) & ",WebPassword=" & GenTool.addbackslash(GenTool.PasswordEncrypt(WebPassword, True), NorvinixFunctions.DBType.DBString, False) & ",cUniqueCode=" & GenTool.addbackslash(cUniqueCode, NorvinixFunctions.DBType.DBString, False) & ",RegisteredCompanyName=" & GenTool.addbackslash(txtCompName.Text, NorvinixFunctions.DBType.DBString, False) & ",smsParty=" & GenTool.addbackslash(GenTool.EncryptSQL("registered"), NorvinixFunctions.DBType.DBString, False) & ",ServiceType=" & GenTool.addbackslash(GenTool.PasswordEncrypt(nc.registeredVersion.ToString, True), NorvinixFunctions.DBType.DBString, False)
                 Else
-                    SQL = "Update Config set UniqueCode=" & GenTool.addbackslash(UniqueCode, 0, False) & ",WebUserName=" & GenTool.addbackslash(WebUserName, 0, False) & ",WebPassword=" & GenTool.addbackslash(GenTool.PasswordEncrypt(WebPassword, True), 0, False) & ",cUniqueCode=" & GenTool.addbackslash(cUniqueCode, 0, False) & ",RegisteredCompanyName=" & GenTool.addbackslash(txtCompName.Text, 0, False) & ",smsParty=" & GenTool.addbackslash(GenTool.EncryptSQL("registered"), 0, False) & ",ServiceType=" & GenTool.addbackslash(GenTool.PasswordEncrypt(nc.registeredVersion.ToString, True), 0, False) & ",conversionStatus=1"
+                    SQL = "Update Config set UniqueCode=" & GenTool.addbackslash(UniqueCode, NorvinixFunctions.DBType.DBString, False) & ",WebUserName=" & GenTool.addbackslash(WebUserName, NorvinixFunctions.DBType.DBString, False) & ",WebPassword=" & GenTool.addbackslash(GenTool.PasswordEncrypt(WebPassword, True), NorvinixFunctions.DBType.DBString, False) & ",cUniqueCode=" & GenTool.addbackslash(cUniqueCode, NorvinixFunctions.DBType.DBString, False) & ",RegisteredCompanyName=" & GenTool.addbackslash(txtCompName.Text, NorvinixFunctions.DBType.DBString, False) & ",smsParty=" & GenTool.addbackslash(GenTool.EncryptSQL("registered"), NorvinixFunctions.DBType.DBString, False) & ",ServiceType=" & GenTool.addbackslash(GenTool.PasswordEncrypt(nc.registeredVersion.ToString, True), NorvinixFunctions.DBType.DBString, False) & ",conversionStatus=1"
                 End If
 
                 If GenTool.ExecuteDatabase(SQL, False) Then
@@ -276,7 +276,7 @@ Public Class WebRegistration
             btnCheckRoute.Enabled = True : Application.DoEvents()
         End Try
     End Sub
-    Private Sub cypro_responseDataset(ByVal xdataset As DataSet) Handles getRouteInfor.eventResponsegetRouteDs
+    Private Sub getRouteInfor_eventResponsegetRouteDs(ByVal xdataset As DataSet) Handles getRouteInfor.eventResponsegetRouteDs
         populateCombo(xdataset)
     End Sub
 

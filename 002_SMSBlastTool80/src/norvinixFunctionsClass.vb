@@ -3,7 +3,6 @@ Imports System.Net
 Imports System.Text
 Imports System.IO.Ports
 Imports System.Threading
-Imports ASMSLib
 Imports System.Data.SqlServerCe
 
 Partial Public Class NorvinixFunctions
@@ -134,7 +133,7 @@ Partial Public Class NorvinixFunctions
             If i = Listcontact.Length - 1 Then
                 structurer &= Listcontact(i).ToString
             Else
-                If cnt > CLVar.BlastOnce Then
+                If cnt >= CLVar.BlastOnce Then
                     structurer &= Listcontact(i).ToString
                 Else
                     structurer &= Listcontact(i).ToString & ","
@@ -142,7 +141,7 @@ Partial Public Class NorvinixFunctions
             End If
 
 
-            If cnt > CLVar.BlastOnce Then
+            If cnt >= CLVar.BlastOnce Then
                 MyArray.Add(structurer)
                 cnt = 0
                 structurer = ""
@@ -195,7 +194,7 @@ Partial Public Class NorvinixFunctions
         Next
         Return BringLinkTogether
     End Function
-    Function GetSource(ByVal webAddress As String, Optional ByVal Status As Boolean = False) As String
+    Function GetSource(ByVal webAddress As String, Optional ByRef Status As Boolean = False) As String
         'What Web address do You want to read ?
         Dim ObjContent As New System.Text.StringBuilder("")
         Try
@@ -205,10 +204,14 @@ Partial Public Class NorvinixFunctions
             ObjWReq = System.Net.WebRequest.Create(webAddress) 'Initialize a Web Request....
             ObjWReq.ContentType = "application/x-www-form-urlencoded"
             ObjWResp = ObjWReq.GetResponse() 'Request the Web Resonce to Connect and acquire the Source of the Web Address.....
-            ObjStream = New System.IO.StreamReader(ObjWResp.GetResponseStream, System.Text.Encoding.ASCII) 'return the source of the webpage into a Stream
-            System.Threading.Thread.Sleep(2000)
-            Status = True
-            Return ObjStream.ReadToEnd()
+            Using ObjWResp
+                ObjStream = New System.IO.StreamReader(ObjWResp.GetResponseStream, System.Text.Encoding.ASCII) 'return the source of the webpage into a Stream
+                Using ObjStream
+                    System.Threading.Thread.Sleep(2000)
+                    Status = True
+                    Return ObjStream.ReadToEnd()
+                End Using
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Status = False
@@ -297,7 +300,7 @@ Partial Public Class NorvinixFunctions
             If i = Listcontact.Length - 1 Then
                 structurer &= Listcontact(i).ToString
             Else
-                If cnt > BlastOnceA Then
+                If cnt >= BlastOnceA Then
                     structurer &= Listcontact(i).ToString
                 Else
                     structurer &= Listcontact(i).ToString & ","
@@ -305,7 +308,7 @@ Partial Public Class NorvinixFunctions
             End If
 
 
-            If cnt > BlastOnceA Then
+            If cnt >= BlastOnceA Then
                 MyArray.Add(structurer)
                 cnt = 0
                 structurer = ""

@@ -8,7 +8,7 @@ Public Class resetpassword
             Dim svc As xsmsblast.mitatiasmsBlast = CLVar.GenTool.MakeSoapLink
             Dim ok As Boolean
             ok = svc.ResetPassword(CLVar.UniqueCode, txtemail.Text, CLVar.cUniqueCode)
-            If ok = False Then
+            If ok = True Then
                 If MessageBox.Show("Are you sure you want to reset your system credential", "Choose either Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Exit Sub
                 Dim password As String = CLVar.GenTool.PasswordEncrypt("master") 'Encryption of password
                 Dim username As String = CLVar.GenTool.SingleValue("Select Username from applicationusers")
@@ -16,16 +16,20 @@ Public Class resetpassword
                     MessageBox.Show("Reset was not successful", "Fail")
                     Exit Sub
                 End If
-                Dim sql As String = "Update applicationusers SET RecordStatus=0,Username='sysadm',Userpassword=" & CLVar.GenTool.addbackslash(password, 0, False) & " Where Username=" & CLVar.GenTool.addbackslash(username, 0, False)
+                Dim sql As String = "Update applicationusers SET RecordStatus=0,Username='sysadm',Userpassword=" & CLVar.GenTool.addbackslash(password, NorvinixFunctions.DBType.DBString, False) & " Where Username=" & CLVar.GenTool.addbackslash(username, NorvinixFunctions.DBType.DBString, False)
                 If CLVar.GenTool.ExecuteSQL(sql) Then
                     MessageBox.Show("Reset was successful, username: sysadm, password: master", "success")
                     Me.Close()
                 Else
                     MessageBox.Show("Reset was not successful", "Fail")
                 End If
+            Else
+                MessageBox.Show("Reset was not successful", "Fail")
             End If
-        Catch ex As Exception
+        Catch ex As System.Net.WebException
             MessageBox.Show("Internet connection error,please try again", "Access denied")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Access denied")
         End Try
 
 

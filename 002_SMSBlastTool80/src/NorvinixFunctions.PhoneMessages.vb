@@ -11,12 +11,12 @@ Imports Microsoft.Office.Interop
 
 Imports System.Data.SqlClient
 Imports System.Data.OleDb
-Imports ASMSCTRLLib
 Partial Public Class NorvinixFunctions
 
 #Region "Process Phone Message"
 
     Public Sub ProcessPhoneMessage()
+        If CLVar.HasInboxProcessOn Then Exit Sub
         Try
             If Not CLVar.HasInboxProcessOn Then
                 CLVar.HasInboxProcessOn = True
@@ -29,11 +29,11 @@ Partial Public Class NorvinixFunctions
                 Dim noCodeComfirm As Long = dsCodeConfirm.Tables(0).Rows.Count
                 Dim codeConfigArray(dsCodeConfirm.Tables(0).Rows.Count, 2) As String
 
-                Dim foxp As Long
-                For foxp = 0 To dsCodeConfirm.Tables(0).Rows.Count - 1
-                    Dim dsrow As DataRow = dsCodeConfirm.Tables(0).Rows(foxp)
-                    codeConfigArray(foxp, 0) = dsrow(0)
-                    codeConfigArray(foxp, 1) = dsrow(1)
+                Dim codeRow As Long
+                For codeRow = 0 To dsCodeConfirm.Tables(0).Rows.Count - 1
+                    Dim dsrow As DataRow = dsCodeConfirm.Tables(0).Rows(codeRow)
+                    codeConfigArray(codeRow, 0) = dsrow(0)
+                    codeConfigArray(codeRow, 1) = dsrow(1)
                     dsrow = Nothing
 
                     Application.DoEvents()
@@ -42,10 +42,10 @@ Partial Public Class NorvinixFunctions
 
                 Dim dsInboxsms As DataSet = DataSetData("select Message,Mobile,transCode,trialTimes from intbound where executed=0 AND trialTimes<11")
                 Dim inTimesToTry As Int16 = 0
-                Dim foxP2 As Long
+                Dim inboxRow As Long
 
-                For foxP2 = 0 To dsInboxsms.Tables(0).Rows.Count - 1
-                    Dim dsRow2 As DataRow = dsInboxsms.Tables(0).Rows(foxP2)
+                For inboxRow = 0 To dsInboxsms.Tables(0).Rows.Count - 1
+                    Dim dsRow2 As DataRow = dsInboxsms.Tables(0).Rows(inboxRow)
                     Dim inboxMessage, inMobileNumber, inTransCode As String
                     inboxMessage = dsRow2(0)
                     inMobileNumber = dsRow2(1)
@@ -57,16 +57,16 @@ Partial Public Class NorvinixFunctions
                     Dim reformatedInboxMessage As String = ""
                     Dim thiscodeLeft As String = ""
 
-                    Dim foxP3 As Long
-                    For foxP3 = 0 To noCodeComfirm - 1
-                        If Val(codeConfigArray(foxP3, 1)) = 1 Then
+                    Dim codeIndex As Long
+                    For codeIndex = 0 To noCodeComfirm - 1
+                        If Val(codeConfigArray(codeIndex, 1)) = 1 Then
                             reformatedInboxMessage = reformatinboxmsg(inboxMessage)
                         Else
                             reformatedInboxMessage = inboxMessage
                         End If
                         reformatedInboxMessage = reformatedInboxMessage.Trim
-                        thiscodeLeft = Left(reformatedInboxMessage, codeConfigArray(foxP3, 0).Length)
-                        CodeMatchCount = Val(getSingleValue("select sysID from codeconfig where codeName=" & addbackslash(thiscodeLeft, 0, False)))
+                        thiscodeLeft = Left(reformatedInboxMessage, codeConfigArray(codeIndex, 0).Length)
+                        CodeMatchCount = Val(getSingleValue("select sysID from codeconfig where codeName=" & addbackslash(thiscodeLeft, NorvinixFunctions.DBType.DBString, False)))
                         If CodeMatchCount > 0 Then
                             dsCodeConfirm = DataSetData("select * from codeconfig where sysID=" & Val(CodeMatchCount))
                             If Not (dsCodeConfirm Is Nothing OrElse dsCodeConfirm.Tables(0).Rows.Count <= 0) Then
@@ -122,7 +122,7 @@ Partial Public Class NorvinixFunctions
         If sm = "MySQL" Then Return CLVar.DataBaseTypes.db_ODBC3_5
         If sm = "MSSQL" Then Return CLVar.DataBaseTypes.db_MSSQL
         If sm = "Oracle" Then Return CLVar.DataBaseTypes.db_Oracle
-        If sm = "Access" Then Return CLVar.DataBaseTypes.db_Oracle
+        If sm = "Access" Then Return CLVar.DataBaseTypes.db_ACCESS
         If sm = "DSN" Then Return CLVar.DataBaseTypes.db_DSN
         Return CLVar.DataBaseTypes.db_ODBC3_5
     End Function
@@ -156,7 +156,7 @@ Partial Public Class NorvinixFunctions
             SQL_STATEMENT = ""
             If Trim(codeSeperator) = "" Then codeSeperator = " "
 
-            SQL_STATEMENT = "update intbound set trialTimes=trialTimes+1 where transCode=" & addbackslash(transCode, 0, False)
+            SQL_STATEMENT = "update intbound set trialTimes=trialTimes+1 where transCode=" & addbackslash(transCode, NorvinixFunctions.DBType.DBString, False)
             ExecuteSQL(SQL_STATEMENT)
 
             If codeType = "Help" Then
@@ -165,7 +165,7 @@ Partial Public Class NorvinixFunctions
                     SaveInMessageQueue(ReplyMode, helpMsgas, MobileNumber)
                 End If
 
-                SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, 0, False)
+                SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, NorvinixFunctions.DBType.DBString, False)
                 Call ExecuteSQL(SQL_STATEMENT)
                 Return helpMsgas
             ElseIf codeType = "Complaint" Then
@@ -175,7 +175,7 @@ Partial Public Class NorvinixFunctions
                 End If
                 reFormattedMsg = Right(inboxMessage, inboxMessage.Length - codeName.Length)
                 reFormattedMsg = reFormattedMsg.Trim
-                SQL_STATEMENT = "update intbound set executed=1,ComplaintMsg=" & addbackslash(reFormattedMsg, 0, False) & " where transCode=" & addbackslash(transCode, 0, False)
+                SQL_STATEMENT = "update intbound set executed=1,ComplaintMsg=" & addbackslash(reFormattedMsg, NorvinixFunctions.DBType.DBString, False) & " where transCode=" & addbackslash(transCode, NorvinixFunctions.DBType.DBString, False)
                 Call ExecuteSQL(SQL_STATEMENT)
                 Return reFormattedMsg
 
@@ -192,24 +192,24 @@ Partial Public Class NorvinixFunctions
                 If Not codeparameters(0) Is Nothing Then
                     firstPart = codeparameters(0)
                 End If
-                If Not codeparameters(1) Is Nothing Then
+                If codeparameters.Length > 1 AndAlso Not codeparameters(1) Is Nothing Then
                     secondPart = codeparameters(1)
                 End If
-                If Not codeparameters(2) Is Nothing Then
+                If codeparameters.Length > 2 AndAlso Not codeparameters(2) Is Nothing Then
                     thirdPart = ""
                     Dim fox As Int16
                     For fox = 2 To codeparameters.Length - 1
                         thirdPart = thirdPart & " " & codeparameters(fox)
                     Next
                 End If
-                SQL_STATEMENT = "insert into  register (mobileNumber,FirstPart,secondPart,thirdPart,dateCreated,timeCreated,codeName) Values (" + addbackslash(MobileNumber, 0, True) + addbackslash(firstPart, 0, True) + addbackslash(secondPart, 0, True) + addbackslash(thirdPart, 0, True) + "date(),time()," & addbackslash(codeName, 0, False) & ")"
+                SQL_STATEMENT = "insert into  register (mobileNumber,FirstPart,secondPart,thirdPart,dateCreated,timeCreated,codeName) Values (" + addbackslash(MobileNumber, NorvinixFunctions.DBType.DBString, True) + addbackslash(firstPart, NorvinixFunctions.DBType.DBString, True) + addbackslash(secondPart, NorvinixFunctions.DBType.DBString, True) + addbackslash(thirdPart, NorvinixFunctions.DBType.DBString, True) + "date(),time()," & addbackslash(codeName, NorvinixFunctions.DBType.DBString, False) & ")"
 
                 If CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC3_5 OrElse CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_ODBC5_1 Then
-                    SQL_STATEMENT = "insert into  register (mobileNumber,FirstPart,secondPart,thirdPart,dateCreated,timeCreated,codeName) Values (" + addbackslash(MobileNumber, 0, True) + addbackslash(firstPart, 0, True) + addbackslash(secondPart, 0, True) + addbackslash(thirdPart, 0, True) + "date(now()),time(now())," & addbackslash(codeName, 0, False) & ")"
+                    SQL_STATEMENT = "insert into  register (mobileNumber,FirstPart,secondPart,thirdPart,dateCreated,timeCreated,codeName) Values (" + addbackslash(MobileNumber, NorvinixFunctions.DBType.DBString, True) + addbackslash(firstPart, NorvinixFunctions.DBType.DBString, True) + addbackslash(secondPart, NorvinixFunctions.DBType.DBString, True) + addbackslash(thirdPart, NorvinixFunctions.DBType.DBString, True) + "date(now()),time(now())," & addbackslash(codeName, NorvinixFunctions.DBType.DBString, False) & ")"
                 End If
 
                 If ExecuteSQL(SQL_STATEMENT) Then
-                    SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, 0, False)
+                    SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, NorvinixFunctions.DBType.DBString, False)
                     ExecuteSQL(SQL_STATEMENT)
                     If ReplyMessage <> "" AndAlso CanReply Then
                         ReportLocation = "Modem"
@@ -218,7 +218,7 @@ Partial Public Class NorvinixFunctions
                 End If
                 Return firstPart & " " & secondPart & " " & thirdPart & "  was received and recorded."
             ElseIf codeType = "Opinion Poll" Then
-                SQL_STATEMENT = "update intbound set executed=1,CodeName=" & addbackslash(codeName, 0, False) & " where transCode=" & addbackslash(transCode, 0, False)
+                SQL_STATEMENT = "update intbound set executed=1,CodeName=" & addbackslash(codeName, NorvinixFunctions.DBType.DBString, False) & " where transCode=" & addbackslash(transCode, NorvinixFunctions.DBType.DBString, False)
                 Call ExecuteSQL(SQL_STATEMENT)
                 If ReplyMessage <> "" AndAlso CanReply Then
                     ReportLocation = "Modem"
@@ -227,7 +227,7 @@ Partial Public Class NorvinixFunctions
                 Return ReplyMessage
             ElseIf codeType = "Two Way Messaging From Database" Then
                 Dim SearchText As String
-                SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, 0, False)
+                SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, NorvinixFunctions.DBType.DBString, False)
                 Call ExecuteSQL(SQL_STATEMENT)
 
                 SQL_STATEMENT = CommandText
@@ -239,7 +239,7 @@ Partial Public Class NorvinixFunctions
                 Dim inmessages() As String = Split(Right(inboxMessage, inboxMessage.Length - codeName.Length).Trim, codeSeperator)
                 If inmessages.Length > 0 Then
                     Dim codeUpload As String = inmessages(0)
-                    codeUpload = "select sysID from codeconfig where codePassword=" & addbackslash(codeUpload, 0, False) & " AND codeName=" & addbackslash(codeName, 0, False)
+                    codeUpload = "select sysID from codeconfig where codePassword=" & addbackslash(codeUpload, NorvinixFunctions.DBType.DBString, False) & " AND codeName=" & addbackslash(codeName, NorvinixFunctions.DBType.DBString, False)
                     If Not HasRows(codeUpload) Then
                         ReplyMessage = "Access denied;please enter correct codename" & codeSeperator & "code password" & codeSeperator & " and other optional field(s) where necessary"
                         If CanReply Then
@@ -296,42 +296,42 @@ Partial Public Class NorvinixFunctions
 
 
                     Dim sqlStmt As String = "Select codeName from codeconfig where " & _
-                    " codeName=" & addbackslash(codeName, 0, False) & " AND codePassword=" & addbackslash(VarCodePassword, 0, False)
+                    " codeName=" & addbackslash(codeName, NorvinixFunctions.DBType.DBString, False) & " AND codePassword=" & addbackslash(VarCodePassword, NorvinixFunctions.DBType.DBString, False)
                     If Not HasRows(sqlStmt) Then
                         ReplyMessage = "Access denied;please enter correct codename" & codeSeperator & "code group" & codeSeperator & " and code password"
                     Else
-                        Dim codesInGp As DataSet = DataSetData("select codeName,codeRealName from codeconfig where  codeGroup=" & addbackslash(VarCodeGroup, 0, False))
+                        Dim codesInGp As DataSet = DataSetData("select codeName,codeRealName from codeconfig where  codeGroup=" & addbackslash(VarCodeGroup, NorvinixFunctions.DBType.DBString, False))
 
                         If Not (codesInGp Is Nothing OrElse codesInGp.Tables(0).Rows.Count <= 0) Then
                             Dim statArray(codesInGp.Tables(0).Rows.Count, 2) As String
                             Dim nocodes As Integer = codesInGp.Tables(0).Rows.Count
                             Dim sumCount As Long
-                            Dim foxp As Integer
-                            For foxp = 0 To codesInGp.Tables(0).Rows.Count - 1
-                                Dim dsrow As DataRow = codesInGp.Tables(0).Rows(foxp)
+                            Dim codeRow As Integer
+                            For codeRow = 0 To codesInGp.Tables(0).Rows.Count - 1
+                                Dim dsrow As DataRow = codesInGp.Tables(0).Rows(codeRow)
                                 If uniqueMobile Then
-                                    SQL_STATEMENT = "select count(distinct Mobile) from intbound where CodeName<>'' AND CodeName=" & addbackslash(dsrow(0), 0, False)
+                                    SQL_STATEMENT = "select count(distinct Mobile) from intbound where CodeName<>'' AND CodeName=" & addbackslash(dsrow(0), NorvinixFunctions.DBType.DBString, False)
                                 Else
-                                    SQL_STATEMENT = "select count(sysID) from intbound where CodeName<>'' AND CodeName=" & addbackslash(dsrow(0), 0, False)
+                                    SQL_STATEMENT = "select count(sysID) from intbound where CodeName<>'' AND CodeName=" & addbackslash(dsrow(0), NorvinixFunctions.DBType.DBString, False)
                                 End If
 
-                                statArray(foxp, 0) = dsrow(1)
-                                statArray(foxp, 1) = getSingleValue(SQL_STATEMENT)
-                                sumCount = sumCount + Val(statArray(foxp, 1))
+                                statArray(codeRow, 0) = dsrow(1)
+                                statArray(codeRow, 1) = getSingleValue(SQL_STATEMENT)
+                                sumCount = sumCount + Val(statArray(codeRow, 1))
                                 dsrow = Nothing
                             Next
                             ReplyMessageAll = ""
-                            For foxp = 0 To nocodes - 1
+                            For codeRow = 0 To nocodes - 1
                                 Dim percent As String = "0"
-                                If Val(statArray(foxp, 1)) > 0 Then
-                                    percent = Format((Val(statArray(foxp, 1)) / sumCount) * 100, "0.00")
+                                If Val(statArray(codeRow, 1)) > 0 Then
+                                    percent = Format((Val(statArray(codeRow, 1)) / sumCount) * 100, "0.00")
                                     percent = Val(percent)
                                 End If
                                 percent = percent & "%,"
                                 If ReplyMessageAll <> "" Then
                                     ReplyMessageAll = ReplyMessageAll & vbNewLine
                                 End If
-                                ReplyMessageAll = ReplyMessageAll & statArray(foxp, 0) & " scored " & statArray(foxp, 1) & " " & IIf(Val(statArray(foxp, 1)) > 1, "votes", "vote") & "," & percent
+                                ReplyMessageAll = ReplyMessageAll & statArray(codeRow, 0) & " scored " & statArray(codeRow, 1) & " " & IIf(Val(statArray(codeRow, 1)) > 1, "votes", "vote") & "," & percent
                                 Application.DoEvents()
                             Next
                             ReplyMessage = ReplyMessageAll & vbNewLine & "Total vote is " & Format(sumCount, "0,0") & "."
@@ -340,7 +340,7 @@ Partial Public Class NorvinixFunctions
                         End If
                     End If
                 End If
-                SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, 0, False)
+                SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, NorvinixFunctions.DBType.DBString, False)
                 Call ExecuteSQL(SQL_STATEMENT)
                 If CanReply Then
                     ReportLocation = "Modem"
@@ -349,7 +349,7 @@ Partial Public Class NorvinixFunctions
                 Return ReplyMessage
             ElseIf codeType = "Advanced Adminitration" Then
                 Dim SearchText As String
-                SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, 0, False)
+                SQL_STATEMENT = "update intbound set executed=1 where transCode=" & addbackslash(transCode, NorvinixFunctions.DBType.DBString, False)
                 Call ExecuteSQL(SQL_STATEMENT)
                 SQL_STATEMENT = CommandText
                 Dim searchingString As String = ""
@@ -361,7 +361,7 @@ Partial Public Class NorvinixFunctions
 
                 If allMemberVariables.Length > 0 Then
                     Dim codeUpload As String = allMemberVariables(0)
-                    codeUpload = "select sysID from codeconfig where codePassword=" & addbackslash(codeUpload, 0, False) & " AND codeName=" & addbackslash(codeName, 0, False)
+                    codeUpload = "select sysID from codeconfig where codePassword=" & addbackslash(codeUpload, NorvinixFunctions.DBType.DBString, False) & " AND codeName=" & addbackslash(codeName, NorvinixFunctions.DBType.DBString, False)
                     If Not HasRows(codeUpload) Then
                         ReplyMessage = "Access denied;please enter correct codename" & codeSeperator & "code password" & codeSeperator & " and other optional field(s) where necessary"
                         If CanReply Then

@@ -3,7 +3,6 @@ Imports System.Data.OleDb
 Imports System.Data
 Imports Microsoft.VisualBasic.PowerPacks
 Imports Microsoft
-Imports ASmsCtrl
 Imports System.Windows
 
 Imports System.Web
@@ -144,14 +143,14 @@ Partial Public Class NorvinixFunctions
                 If SerialNoRow Then
                     grd.Rows(r).Cells(0).Value = r + 1
                 End If
-                If Not _frm Is Nothing And _ShowFridFillStatus Then
+                If Not _frm Is Nothing And _ShowGridFillStatus Then
                     ' VB turns the string into a number before adding: for r = 4 this shows "5".
                     _frm.Text = txtStr & ":-  " & (1 + r.ToString) & " Record(s) Found so far"
                     recordnum = r + 1
                 End If
             Next
 
-            If Not _frm Is Nothing And _ShowFridFillStatus Then
+            If Not _frm Is Nothing And _ShowGridFillStatus Then
                 _frm.Text = txtStr & ":-  " & recordnum.ToString & " Record(s) Found"
             End If
             ds.Dispose()
@@ -231,8 +230,8 @@ Partial Public Class NorvinixFunctions
                 Next
             End If
 
-            ' With no rows and no header request, the grid ends with zero rows.
-            grd.RowCount = ds.Tables(0).Rows.Count
+            ' A grid that allows user-added rows keeps its one new-record row when the result has none.
+            grd.RowCount = IIf(ds.Tables(0).Rows.Count = 0 And grd.AllowUserToAddRows, 1, ds.Tables(0).Rows.Count)
             For r As Integer = 0 To ds.Tables(0).Rows.Count - 1
                 Application.DoEvents()
                 If _CancelProcess Then
@@ -284,14 +283,14 @@ Partial Public Class NorvinixFunctions
                 If SerialNoRow Then
                     grd.Rows(r).Cells(0).Value = r + 1
                 End If
-                If Not _frm Is Nothing And _ShowFridFillStatus Then
+                If Not _frm Is Nothing And _ShowGridFillStatus Then
                     ' For r = 4 this shows "5", as in FillGrid.
                     _frm.Text = txtStr & ":-  " & (1 + r.ToString) & " Record(s) Found so far"
                     recordnum = r + 1
                 End If
             Next
 
-            If Not _frm Is Nothing And _ShowFridFillStatus Then
+            If Not _frm Is Nothing And _ShowGridFillStatus Then
                 _frm.Text = txtStr & ":-  " & recordnum.ToString & " Record(s) Found"
             End If
             ds.Dispose()
@@ -363,10 +362,10 @@ Partial Public Class NorvinixFunctions
                                 If dtp.Format = DateTimePickerFormat.Time Then
 
                                     ' An empty cell sets the picker to the current time.
-                                    dtp.Text = IIf(grdView.Rows(rowIndex).Cells(c).Value = "", Date.Now.ToLocalTime, grdView.Rows(rowIndex).Cells(c).Value)
+                                    dtp.Text = IIf(Convert.ToString(grdView.Rows(rowIndex).Cells(c).Value) = "", Date.Now.ToLocalTime, grdView.Rows(rowIndex).Cells(c).Value)
                                 Else
 
-                                    dtp.Value = IIf(grdView.Rows(rowIndex).Cells(c).Value = "", Date.Now, grdView.Rows(rowIndex).Cells(c).Value)
+                                    dtp.Value = IIf(Convert.ToString(grdView.Rows(rowIndex).Cells(c).Value) = "", Date.Now, grdView.Rows(rowIndex).Cells(c).Value)
                                 End If
 
 
@@ -411,9 +410,8 @@ Partial Public Class NorvinixFunctions
                     Next
                 End If
                 If ctl.HasChildren Then
-                    ' Nested controls are searched too, but UseHeaderName isn't passed on, so they
-                    ' always match by HeaderText.
-                    FillTaggedBox(ctl, grdView, rowIndex)
+                    ' Nested controls are searched too, with the same UseHeaderName setting.
+                    FillTaggedBox(ctl, grdView, rowIndex, UseHeaderName)
                 End If
             Next
         Catch ex As Exception

@@ -3,7 +3,6 @@ Imports System.DirectoryServices
 Imports System.Web.Services.Protocols
 Imports System.Net.Mail
 Imports System.Drawing.Printing
-Imports System.Printing
 Imports System.Web
 Imports System.Web.HttpUtility
 Imports System.Globalization
@@ -49,7 +48,7 @@ Partial Public Class NorvinixFunctions
                     SysId = .Item("sysID")
                 End With
 
-                sSQL = "Select * from " & TableName & " where TransCode=" & addbackslash(dbUid, 0, False)
+                sSQL = "Select * from " & TableName & " where TransCode=" & addbackslash(dbUid, NorvinixFunctions.DBType.DBString, False)
                 Dim FieldCollection As String = getTableFields(sSQL, Nothing)
                 If FieldCollection <> "" Then
                     ' The constant columns travel with every detail row, so the server sees which
@@ -58,7 +57,7 @@ Partial Public Class NorvinixFunctions
                         cUniqueCode & "' as cuniquecode" & ",'" & UniqueCode & "' As UniqueCode,'" & _
                         SysId & "' as sysID"
 
-                    sSQL = "Select " & FieldCollection & " from " & TableName & " where TransCode=" & addbackslash(dbUid, 0, False)
+                    sSQL = "Select " & FieldCollection & " from " & TableName & " where TransCode=" & addbackslash(dbUid, NorvinixFunctions.DBType.DBString, False)
                     detailTable = DataSetDataTable(sSQL)
                     If detailTable Is Nothing = False AndAlso detailTable.Rows.Count > 0 Then
                         ' The loop index makes each table name unique within the DataSet, so two
@@ -146,9 +145,11 @@ Partial Public Class NorvinixFunctions
                 Application.DoEvents()
                 SendSMSProcess.Dispose()
                 Call goUploadData()
+                NoTried = 0
+                Exit Sub
             End If
-            ' This runs after the retry call returns, so the counter is reset and the message
-            ' below is shown whether or not a retry happened.
+            ' This runs only when no retry is made, so the counter is reset and the message
+            ' below is shown once.
             NoTried = 0
 
             If Me.DontShowProgressBar = False Then MessageBox.Show("Upload was not successful,please try again later", "connection error")
@@ -170,8 +171,7 @@ Partial Public Class NorvinixFunctions
         Dim msg As String = getWholeWord(Message)
         ' Total = message parts × recipients. "a,b,c" with 2 parts gives 6. A parts value of 0
         ' counts as 1, and a trailing comma adds an empty recipient.
-        Dim TotalContact As Long = IIf(Val(msg) = 0, 1, msg) * MobileArray.Length
-        Return TotalContact
+        Return IIf(Val(msg) = 0, 1, msg) * MobileArray.Length
     End Function
 
     Public Sub goCheckReseller(Optional ByVal IsBackGround As Boolean = False)
@@ -202,17 +202,17 @@ Partial Public Class NorvinixFunctions
                 ShowReseller = IIf(Val(ajaxreport.showResellerModule) = 1, True, False)
 
                 'Generate SQL Code for activate client
-                SQLCode = "Update config Set raccountName=" & addbackslash(ajaxreport.paaccountName, 0, False) & ",raccountNumber=" & _
-                        addbackslash(ajaxreport.paaccountNumber, 0, False) & ",rbankBranch=" & addbackslash(ajaxreport.pabankBranch, 0, False) & ","
+                SQLCode = "Update config Set raccountName=" & addbackslash(ajaxreport.paaccountName, NorvinixFunctions.DBType.DBString, False) & ",raccountNumber=" & _
+                        addbackslash(ajaxreport.paaccountNumber, NorvinixFunctions.DBType.DBString, False) & ",rbankBranch=" & addbackslash(ajaxreport.pabankBranch, NorvinixFunctions.DBType.DBString, False) & ","
 
-                SQLCode &= "rbankName=" & addbackslash(ajaxreport.pabankName, 0, False) & ",rMessage=" & addbackslash(ajaxreport.paMessage, 0, False) & _
-                    ",rCompanyName=" & addbackslash(ajaxreport.companyName, 0, False) & ",rMobileContacts=" & _
-                        addbackslash(ajaxreport.mobileNumber, 0, False) & ",rCompanyWebSite=" & addbackslash(ajaxreport.companywebSite, 0, False) & ","
+                SQLCode &= "rbankName=" & addbackslash(ajaxreport.pabankName, NorvinixFunctions.DBType.DBString, False) & ",rMessage=" & addbackslash(ajaxreport.paMessage, NorvinixFunctions.DBType.DBString, False) & _
+                    ",rCompanyName=" & addbackslash(ajaxreport.companyName, NorvinixFunctions.DBType.DBString, False) & ",rMobileContacts=" & _
+                        addbackslash(ajaxreport.mobileNumber, NorvinixFunctions.DBType.DBString, False) & ",rCompanyWebSite=" & addbackslash(ajaxreport.companywebSite, NorvinixFunctions.DBType.DBString, False) & ","
 
-                SQLCode &= "rCompanyAddress=" & addbackslash(ajaxreport.companyAddress, 0, False) & _
-                    ",rCompanyEmail=" & addbackslash(ajaxreport.emailAddress, 0, False) & ",rqty=" & addbackslash(ajaxreport.ptqty, 0, False) & _
-                        ",ramt=" & addbackslash(ajaxreport.ptamt, 0, False) & ",ShowReseller=" & Val(ajaxreport.showResellerModule) & _
-                    ",CurName=" & addbackslash(ajaxreport.pacurrencyName, 0, False)
+                SQLCode &= "rCompanyAddress=" & addbackslash(ajaxreport.companyAddress, NorvinixFunctions.DBType.DBString, False) & _
+                    ",rCompanyEmail=" & addbackslash(ajaxreport.emailAddress, NorvinixFunctions.DBType.DBString, False) & ",rqty=" & addbackslash(ajaxreport.ptqty, NorvinixFunctions.DBType.DBString, False) & _
+                        ",ramt=" & addbackslash(ajaxreport.ptamt, NorvinixFunctions.DBType.DBString, False) & ",ShowReseller=" & Val(ajaxreport.showResellerModule) & _
+                    ",CurName=" & addbackslash(ajaxreport.pacurrencyName, NorvinixFunctions.DBType.DBString, False)
                 ' The method still returns True after a failed update. The message appears only in
                 ' the foreground.
                 If ExecuteDatabase(SQLCode, False) = False And IsBackGround = False Then
@@ -344,7 +344,7 @@ Partial Public Class NorvinixFunctions
                         value = IIf(chController.Checked = True, "1", "0")
                     ElseIf FindObjectProp(txt, "NorvinixDateTimeUniqueName", FindTypeOption.TextOption) = True Then
                         value = IIf(txt.Text <> "", txt.Text, "0000-00-00")
-                    ElseIf Not Boolean.TryParse(GetObjectProp(txt, "UndoCurrencyFormat", FindTypeOption.TextOption), IsNorvinixDateField) Then
+                    ElseIf Boolean.TryParse(GetObjectProp(txt, "UndoCurrencyFormat", FindTypeOption.TextOption), IsNorvinixDateField) AndAlso IsNorvinixDateField Then
                         value = txt.Text.Replace(",", "")
                     Else
                         IsFlaggedField = False
@@ -358,6 +358,10 @@ Partial Public Class NorvinixFunctions
                             ' EncryptPassword result does not carry over.
                             Boolean.TryParse(GetObjectProp(txt, "HoldingFilePath", FindTypeOption.TextOption), IsFlaggedField)
                             If IsFlaggedField Then
+                                value = txt.Text.Replace("\", "\\")
+                            ElseIf (_TypeOfDatabase = DataBaseTypes.db_ODBC3_5 Or _TypeOfDatabase = DataBaseTypes.db_ODBC5_1) And Convert.ToInt16(txt.AccessibleName) = 0 Then
+                                ' MySQL reads a backslash as an escape, so it is doubled there;
+                                ' SQL Server Compact keeps the text as typed.
                                 value = txt.Text.Replace("\", "\\")
                             Else
                                 value = txt.Text

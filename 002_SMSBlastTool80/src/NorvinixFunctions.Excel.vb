@@ -13,8 +13,8 @@ Partial Public Class NorvinixFunctions
             ' kilobytes, so the file may grow to about 4000 MB.
             GenTool.ConnectionString = "Data Source=" + _
            Application.StartupPath + "\xsmsblaster1.sdf;Max Database Size=4000;Password=YOUR_DB_PASSWORD;Persist Security Info=True;Temp File Max Size=4000;Max Buffer Size=60969"
-            ' The database is created and filled only when the file is missing; once it exists, a
-            ' later start never reruns the script, even if an earlier run stopped partway.
+            ' The database is created and filled only when the file is missing; a run whose script
+            ' fails partway removes the file, so a later start runs the script again.
             If File.Exists(Application.StartupPath + "\xsmsblaster1.sdf") = False Then
                 Dim en As New SqlCeEngine(GenTool.ConnectionString)
                 en.CreateDatabase()
@@ -27,35 +27,36 @@ Partial Public Class NorvinixFunctions
 
     End Sub
     Private Sub createDateObjects()
-        Dim pof As New X_DB_Creator
+        Dim dbCreator As New X_DB_Creator
 
         ' SQL Server Compact runs one statement per command and does not understand the GO
         ' separator, so the script is cut at each "GO" and the pieces run one at a time in order.
         Dim x() As String = Split(My.Resources.dbString, "GO")
 
 
-        pof.Show()
+        dbCreator.Show()
         Try
-            Dim myConn As New SqlCeConnection(CLVar._ConnectionString)
+            Using myConn As New SqlCeConnection(CLVar._ConnectionString)
             myConn.Open()
             For i As Integer = 0 To x.Length - 1
                 _CommandText = x(i)
-                Docountering(pof.PBar, Nothing, x.Length - 1, i, "")
+                Docountering(dbCreator.PBar, Nothing, x.Length - 1, i, "")
                 ' Empty pieces, such as the one after a trailing GO, are skipped.
                 If _CommandText <> "" Then
                     Dim cmd As New SqlCeCommand(_CommandText, myConn)
-                    ' If a statement throws, the remaining pieces are not run and no message is
-                    ' shown.
+                    ' If a statement throws, the remaining pieces are not run; the error is
+                    ' reported and the database file is removed.
                     cmd.ExecuteNonQuery()
                 End If
                 ' Keeps the progress form repainting while the statements run on the UI thread.
                 Application.DoEvents()
             Next
-            myConn.Dispose()
+            End Using
         Catch ex As Exception
-
+            MessageBox.Show("Error occured please try again", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If File.Exists(Application.StartupPath + "\xsmsblaster1.sdf") Then File.Delete(Application.StartupPath + "\xsmsblaster1.sdf")
         Finally
-            pof.Dispose()
+            dbCreator.Dispose()
         End Try
     End Sub
     Public Function CreateShortCut(ByVal shortcutName As String, _
@@ -76,8 +77,8 @@ Partial Public Class NorvinixFunctions
             If Not Directory.Exists(creationDir) Then
                 ' Answering No leaves the directory absent and returns False without making the
                 ' shortcut.
-                Dim diso As MsgBoxResult = MsgBox(creationDir & " does not exist. Do you wish to create it?", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
-                If diso = MsgBoxResult.Yes Then
+                Dim answer As MsgBoxResult = MsgBox(creationDir & " does not exist. Do you wish to create it?", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
+                If answer = MsgBoxResult.Yes Then
                     Directory.CreateDirectory(creationDir)
                 Else
                     Return False
@@ -357,6 +358,8 @@ Partial Public Class NorvinixFunctions
                         If MessageBox.Show("Are you sure you want to stop the process", "Choose either Yes or No", MessageBoxButtons.YesNo) = MsgBoxResult.No Then
                             CancelBlastAuto = False
                         Else
+                            xlWorkBook.Close(False)
+                            xlApp.Quit()
                             pforFmtFarm.Dispose()
                             Return
                         End If
@@ -374,7 +377,7 @@ Partial Public Class NorvinixFunctions
 
 
                 Dim fname As String = SaveExcelFile(".xls|*.xls|.xlsx|*.xlsx", "")
-                If fname = "" Then Return
+                If fname = "" Then xlWorkBook.Close(False) : xlApp.Quit() : Return
 
 
                 Dim bGoodFile As Boolean = False
@@ -436,7 +439,7 @@ Partial Public Class NorvinixFunctions
             CLVar.StopProcess = False
             Application.DoEvents()
 
-            If Not System.IO.File.Exists(Filepath) = True Then Exit Sub
+            If Not System.IO.File.Exists(Filepath) = True Then xlApp.Quit() : Exit Sub
 
             xlWorkbook = xlApp.Workbooks.Open(Filepath)
 
@@ -524,8 +527,9 @@ Partial Public Class NorvinixFunctions
                 Next
 20:         Next
 SendReport:
-40:         xlApp = Nothing
             xlWorkbook.Close()
+40:         xlApp.Quit()
+            xlApp = Nothing
             xlWorkSheet = Nothing
             xlWorkbook = Nothing
 

@@ -1,12 +1,7 @@
-Imports SMS_Blast_Tool_8._0.pCLVar.Mobile_Extractor
 Imports System.Data.SqlClient
-Imports SMS_Blast_Tool_8._0.SharedFunctions
 Imports System.Data.OracleClient
 Imports System.DirectoryServices
 Imports System.Data.SqlServerCe
-Imports SMS_Blast_Tool_8._0.pCLVar
-Imports SMS_Blast_Tool_8._0.PopUpVar
-Imports SMS_Blast_Tool_8._0.basCLVarWhatsapp
 Imports SMS_Blast_Tool_8._0.Mobile_Extractor
 Imports SMS_Blast_Tool_8._0.Login
 
@@ -74,7 +69,7 @@ Partial Public Class Mobile_Extractor
         ' running import to see.
         StopProcess = True
     End Sub
-    Private Sub NorvinixButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBlastFromExcel.Click
+    Private Sub btnBlastFromExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBlastFromExcel.Click
         BlastNow(txtExcelZip.Text, ExcelDigitMax.Text, ExcelMobileCol.Text, grdExcel)
     End Sub
 

@@ -14,8 +14,8 @@ Partial Public Class NorvinixFunctions
         ' add double ''
         Try
             If svalue = "" Then
-                'if stype=0 Add ''
-                If stype = 0 Then
+                'if stype is DBString add ''
+                If stype = DBType.DBString Then
                     Return "''" & IIf(addcomma, ",", "")
                 ElseIf stype = 2 Then
                     Return "0000-00-00" & IIf(addcomma, ",", "")
@@ -23,7 +23,7 @@ Partial Public Class NorvinixFunctions
                     Return "0" & IIf(addcomma, ",", "")
                 End If
             Else
-                If stype = 0 Then
+                If stype = DBType.DBString Then
                     If _TypeOfDatabase = DataBaseTypes.db_ACCESS Or _TypeOfDatabase = DataBaseTypes.db_MSSQL Then
                         Return ("'" & svalue.Replace("'", "''") & "'") & IIf(addcomma, ",", "")
                     ElseIf _TypeOfDatabase = DataBaseTypes.db_ODBC3_5 Or _TypeOfDatabase = DataBaseTypes.db_ODBC5_1 Then
@@ -47,7 +47,7 @@ Partial Public Class NorvinixFunctions
                 Return Val(svalue) & IIf(addcomma, ",", "")
             End If
         Catch ex As Exception
-            Return "''"
+            Return "''" & IIf(addcomma, ",", "")
         End Try
     End Function
 
@@ -104,7 +104,7 @@ Partial Public Class NorvinixFunctions
             dateObj.Format = DateTimePickerFormat.Time
             Dim objTime As TimeSpan
             Try
-                dateObj.Value = CDate(TypeValue)
+                dateObj.Value = Today.Add(CDate(TypeValue).TimeOfDay)
             Catch ex As Exception
                 dateObj.Value = Now
             End Try
@@ -224,7 +224,7 @@ redo:
     End Function
 
     Public Function getSingleValue(ByVal SQLScript As String, ByVal connectionstring As String) As String
-        Dim ds As DataSet = DataSetData(SQLScript)
+        Dim ds As DataSet = DataSetData(SQLScript, connectionstring, _TypeOfDatabase)
         Try
             If Not (ds Is Nothing) AndAlso ds.Tables(0).Rows.Count > 0 Then
                 getSingleValue = IIf(ds.Tables(0).Rows(0).Item(0) Is DBNull.Value, "", ds.Tables(0).Rows(0).Item(0).ToString)
@@ -291,21 +291,21 @@ redo:
                 Return mydataTable
             End If
             If TabledbType = DataBaseTypes.db_ACCESS Then
-                Dim oledTa As New OleDbDataAdapter(SQLCommandText, __ConnectionString)
-                oledTa.Fill(mydataTable)
+                Dim adapter As New OleDbDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable)
             ElseIf TabledbType = DataBaseTypes.SQL_Server_Compact_Edition Then
-                Dim olceT As New SqlCeDataAdapter(SQLCommandText, __ConnectionString)
-                olceT.Fill(mydataTable)
+                Dim adapter As New SqlCeDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable)
             ElseIf TabledbType = DataBaseTypes.db_Oracle Then
-                Dim oledTa As New OracleClient.OracleDataAdapter(SQLCommandText, __ConnectionString)
-                oledTa.Fill(mydataTable)
+                Dim adapter As New OracleClient.OracleDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable)
             ElseIf TabledbType = DataBaseTypes.db_MSSQL Then
-                Dim olceT As New SqlClient.SqlDataAdapter(SQLCommandText, __ConnectionString)
-                olceT.Fill(mydataTable)
+                Dim adapter As New SqlClient.SqlDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable)
 
             ElseIf TabledbType = DataBaseTypes.db_ODBC3_5 Or TabledbType = DataBaseTypes.db_ODBC5_1 Or TabledbType = DataBaseTypes.db_DSN Then
-                Dim olceT As New Odbc.OdbcDataAdapter(SQLCommandText, __ConnectionString)
-                olceT.Fill(mydataTable)
+                Dim adapter As New Odbc.OdbcDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable)
 
             End If
             Return mydataTable
@@ -334,21 +334,21 @@ redo:
                 Return mydataTable
             End If
             If TabledbType = DataBaseTypes.db_ACCESS Then
-                Dim oledTa As New OleDbDataAdapter(SQLCommandText, __ConnectionString)
-                oledTa.Fill(mydataTable, "Table")
+                Dim adapter As New OleDbDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable, "Table")
             ElseIf TabledbType = DataBaseTypes.SQL_Server_Compact_Edition Then
-                Dim olceT As New SqlCeDataAdapter(SQLCommandText, __ConnectionString)
-                olceT.Fill(mydataTable)
+                Dim adapter As New SqlCeDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable)
             ElseIf TabledbType = DataBaseTypes.db_Oracle Then
-                Dim oledTa As New OracleClient.OracleDataAdapter(SQLCommandText, __ConnectionString)
-                oledTa.Fill(mydataTable, "Table")
+                Dim adapter As New OracleClient.OracleDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable, "Table")
             ElseIf TabledbType = DataBaseTypes.db_MSSQL Then
-                Dim olceT As New SqlClient.SqlDataAdapter(SQLCommandText, __ConnectionString)
-                olceT.Fill(mydataTable, "Table")
+                Dim adapter As New SqlClient.SqlDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable, "Table")
 
             ElseIf TabledbType = DataBaseTypes.db_ODBC3_5 Or TabledbType = DataBaseTypes.db_ODBC5_1 Or TabledbType = DataBaseTypes.db_DSN Then
-                Dim olceT As New Odbc.OdbcDataAdapter(SQLCommandText, __ConnectionString)
-                olceT.Fill(mydataTable, "Table")
+                Dim adapter As New Odbc.OdbcDataAdapter(SQLCommandText, __ConnectionString)
+                adapter.Fill(mydataTable, "Table")
 
             End If
             Return mydataTable
