@@ -15,6 +15,9 @@ pkill -f "mono SmsWebService.exe"; rm -f out/SmsWebService.db
 (cd out && nohup mono SmsWebService.exe 8089,80 > /tmp/smswebservice.log 2>&1 &)
 cd out
 export MONO_IOMAP=all
+# Mono's file dialog reopens the folder it last showed; if an earlier run's folder is gone it starts in
+# ~/Desktop, and where that is missing too it refuses every name the tests type. Start without that memory.
+rm -f ~/.mono/mwf_config
 xvfb-run -a mono xunit.console.exe SMSBlastTool80.Tests.dll -parallel none -noshadow -xml ../out/results.xml 2>&1 | tee /tmp/xunit.log | grep -vE "^\s*$"
 total=$(grep -oE 'total="[0-9]+"' results.xml | head -1 | grep -oE '[0-9]+')
 failed=$(grep -oE 'failed="[0-9]+"' results.xml | head -1 | grep -oE '[0-9]+')
