@@ -16,12 +16,13 @@ Partial Public Class NorvinixFunctions
                 CLVar.OleDb = New OleDb.OleDbConnection(CLVar._ConnectionString)
                 CLVar.OleCmd = New OleDb.OleDbCommand(_CommandText, CLVar.OleDb)
                 CLVar.OleDb.Open()
-                CLVar.OleCmd.Transaction.Begin(IsolationLevel.Snapshot)
+                CLVar.OleCmd.Transaction = CLVar.OleDb.BeginTransaction(IsolationLevel.Snapshot)
             ElseIf _TransType = TransType.CommitTransaction Then
                 CLVar.OleCmd.Transaction.Commit()
             ElseIf _TransType = TransType.RollbackTransaction Then
                 CLVar.OleCmd.Transaction.Rollback()
             Else
+                CLVar.OleCmd.CommandText = _CommandText
                 CLVar.OleCmd.ExecuteNonQuery()
             End If
             If _TransType = TransType.CommitTransaction Or _TransType = TransType.RollbackTransaction Then
@@ -44,8 +45,8 @@ Partial Public Class NorvinixFunctions
                 CLVar.OleCmdODBC.ExecuteNonQuery()
                 ' Saves the session's current foreign key setting in @OLD_FOREIGN_KEY_CHECKS, then
                 ' turns the checks off. Later statements can then fill tables that reference each
-                ' other in any order. The setting belongs to this connection only, and Commit or
-                ' Rollback disposes that connection.
+                ' other in any order. Commit or Rollback restores the saved setting before it
+                ' disposes the connection, which a pool may hand to a later caller.
                 CLVar.OleCmdODBC.CommandText = "SET @OLD_FOREIGN_KEY_CHECKS=@@FOREIGN_KEY_CHECKS, FOREIGN_KEY_CHECKS=0"
                 CLVar.OleCmdODBC.ExecuteNonQuery()
                 ' With empty text, Begin only opens the transaction. Any other text runs as its
@@ -69,6 +70,8 @@ Partial Public Class NorvinixFunctions
             ' After Commit or Rollback the command and connection are disposed, so the next call
             ' for this database type must be a Begin.
             If _TransType = TransType.CommitTransaction Or _TransType = TransType.RollbackTransaction Then
+                CLVar.OleCmdODBC.CommandText = "SET FOREIGN_KEY_CHECKS=@OLD_FOREIGN_KEY_CHECKS"
+                CLVar.OleCmdODBC.ExecuteNonQuery()
                 CLVar.OleCmdODBC.Dispose()
                 CLVar.OleDbODBC.Dispose()
             End If
@@ -77,12 +80,13 @@ Partial Public Class NorvinixFunctions
                 CLVar.OleDbOracle = New OracleClient.OracleConnection(CLVar._ConnectionString)
                 CLVar.OleCmdOracle = New OracleClient.OracleCommand(_CommandText, CLVar.OleDbOracle)
                 CLVar.OleDbOracle.Open()
-                CLVar.OleCmdOracle.Connection.BeginTransaction()
+                CLVar.OleCmdOracle.Transaction = CLVar.OleCmdOracle.Connection.BeginTransaction()
             ElseIf _TransType = TransType.CommitTransaction Then
                 CLVar.OleCmdOracle.Transaction.Commit()
             ElseIf _TransType = TransType.RollbackTransaction Then
                 CLVar.OleCmdOracle.Transaction.Rollback()
             Else
+                CLVar.OleCmdOracle.CommandText = _CommandText
                 CLVar.OleCmdOracle.ExecuteNonQuery()
             End If
             If _TransType = TransType.CommitTransaction Or _TransType = TransType.RollbackTransaction Then
@@ -94,12 +98,13 @@ Partial Public Class NorvinixFunctions
                 CLVar.OleDbSQLSERVER = New SqlClient.SqlConnection(CLVar._ConnectionString)
                 CLVar.OleCmdSQLSERVER = New SqlClient.SqlCommand(_CommandText, CLVar.OleDbSQLSERVER)
                 CLVar.OleDbSQLSERVER.Open()
-                CLVar.OleCmdSQLSERVER.Connection.BeginTransaction()
+                CLVar.OleCmdSQLSERVER.Transaction = CLVar.OleCmdSQLSERVER.Connection.BeginTransaction()
             ElseIf _TransType = TransType.CommitTransaction Then
                 CLVar.OleCmdSQLSERVER.Transaction.Commit()
             ElseIf _TransType = TransType.RollbackTransaction Then
                 CLVar.OleCmdSQLSERVER.Transaction.Rollback()
             Else
+                CLVar.OleCmdSQLSERVER.CommandText = _CommandText
                 CLVar.OleCmdSQLSERVER.ExecuteNonQuery()
             End If
             If _TransType = TransType.CommitTransaction Or _TransType = TransType.RollbackTransaction Then
@@ -122,7 +127,7 @@ Partial Public Class NorvinixFunctions
                 CLVar.OleDb = New OleDb.OleDbConnection(CLVar._ConnectionString)
                 CLVar.OleCmd = New OleDb.OleDbCommand(_CommandText, CLVar.OleDb)
                 CLVar.OleDb.Open()
-                CLVar.OleCmd.Transaction.Begin(IsolationLevel.Snapshot)
+                CLVar.OleCmd.Transaction = CLVar.OleDb.BeginTransaction(IsolationLevel.Snapshot)
             ElseIf _TransType = TransType.CommitTransaction Then
                 CLVar.OleCmd.CommandText = _CommandText
                 CLVar.OleCmd.Transaction.Commit()
@@ -174,12 +179,13 @@ Partial Public Class NorvinixFunctions
                 CLVar.OleDbOracle = New OracleClient.OracleConnection(CLVar._ConnectionString)
                 CLVar.OleCmdOracle = New OracleClient.OracleCommand(_CommandText, CLVar.OleDbOracle)
                 CLVar.OleDbOracle.Open()
-                CLVar.OleCmdOracle.Connection.BeginTransaction()
+                CLVar.OleCmdOracle.Transaction = CLVar.OleCmdOracle.Connection.BeginTransaction()
             ElseIf _TransType = TransType.CommitTransaction Then
                 CLVar.OleCmdOracle.Transaction.Commit()
             ElseIf _TransType = TransType.RollbackTransaction Then
                 CLVar.OleCmdOracle.Transaction.Rollback()
             Else
+                CLVar.OleCmdOracle.CommandText = _CommandText
                 CLVar.OleCmdOracle.ExecuteNonQuery()
             End If
             If _TransType = TransType.CommitTransaction Or _TransType = TransType.RollbackTransaction Then
@@ -191,12 +197,13 @@ Partial Public Class NorvinixFunctions
                 CLVar.OleDbSQLSERVER = New SqlClient.SqlConnection(CLVar._ConnectionString)
                 CLVar.OleCmdSQLSERVER = New SqlClient.SqlCommand(_CommandText, CLVar.OleDbSQLSERVER)
                 CLVar.OleDbSQLSERVER.Open()
-                CLVar.OleCmdSQLSERVER.Connection.BeginTransaction()
+                CLVar.OleCmdSQLSERVER.Transaction = CLVar.OleCmdSQLSERVER.Connection.BeginTransaction()
             ElseIf _TransType = TransType.CommitTransaction Then
                 CLVar.OleCmdSQLSERVER.Transaction.Commit()
             ElseIf _TransType = TransType.RollbackTransaction Then
                 CLVar.OleCmdSQLSERVER.Transaction.Rollback()
             Else
+                CLVar.OleCmdSQLSERVER.CommandText = _CommandText
                 CLVar.OleCmdSQLSERVER.ExecuteNonQuery()
             End If
             If _TransType = TransType.CommitTransaction Or _TransType = TransType.RollbackTransaction Then
@@ -461,7 +468,7 @@ Partial Public Class NorvinixFunctions
 
         ElseIf CLVar._TypeOfDatabase = CLVar.DataBaseTypes.db_MSSQL Then
             If UserId = "" And Password = "" Then
-                CLVar._ConnectionString = "Data Source=(" & Server_name & " );" & "Initial Catalog=" & _
+                CLVar._ConnectionString = "Data Source=" & Server_name & ";" & "Initial Catalog=" & _
                                         Database & ";Integrated Security=SSPI"
             Else
                 ' DBMSSOCN selects TCP/IP, and the port is fixed at 1433 after the comma.
