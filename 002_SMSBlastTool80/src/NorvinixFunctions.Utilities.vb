@@ -48,18 +48,15 @@ Partial Public Class NorvinixFunctions
         End Try
         fs.Close()
     End Sub
-    Public Function LoadXml(ByVal filename As String) As Object
-        Dim xImage As Image = Image.FromFile(filename)
+    Public Function LoadXml(ByVal filename As String, ByVal objType As Type) As Object
         Try
-            Dim serializer As XmlSerializer = New XmlSerializer(xImage.GetType())
+            Dim serializer As XmlSerializer = New XmlSerializer(objType)
             Using fs As New FileStream(filename, FileMode.Open)
                 Return serializer.Deserialize(fs)
             End Using
         Catch ex As Exception
             MsgBox(ex.InnerException.ToString(), vbCritical + vbOKOnly, ex.Message)
             Return ""
-        Finally
-            xImage.Dispose()
         End Try
     End Function
     Public Sub SaveBinary(ByVal filename As String, ByVal obj As Object)

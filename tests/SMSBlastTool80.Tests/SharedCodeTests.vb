@@ -133,6 +133,15 @@ Public Class SharedCodeTests
         p.Dispose()
     End Sub
 
+    ' A file SaveXml wrote is read back by LoadXml, given the saved object's type.
+    <Fact>
+    Public Sub LoadXmlReadsBackWhatSaveXmlWrote()
+        Dim xml As String = Path.Combine(Path.GetTempPath(), "saved.xml")
+        CLVar.GenTool.SaveXml(xml, New List(Of String) From {"Acme", "08033333333"})
+        Dim back As List(Of String) = CLVar.GenTool.LoadXml(xml, GetType(List(Of String)))
+        Assert.Equal({"Acme", "08033333333"}, back.ToArray())
+    End Sub
+
     ' What the Error Viewer shows: a failed query is kept in errortable with its statement.
     <Fact>
     Public Sub AFailedQueryIsLoggedForTheErrorViewer()
