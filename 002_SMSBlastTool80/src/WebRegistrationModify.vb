@@ -32,8 +32,8 @@ Public Class WebRegistrationModify
 
     End Sub
     Private Sub txtPassword1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPassword1.KeyPress
-        ' Enter in the existing-password box starts retrieval.
-        If e.KeyChar = Chr(13) Then
+        ' Enter in the existing-password box starts retrieval, as Retrieve does while it is enabled.
+        If e.KeyChar = Chr(13) AndAlso btnRetrieve.Enabled Then
             btnRetrieve_Click(sender, e)
         End If
     End Sub

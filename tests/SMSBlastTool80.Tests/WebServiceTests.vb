@@ -90,6 +90,14 @@ Public Class WebServiceTests
             Assert.Contains("Account Updated Succesfully", Seen) ' the status label follows the hint box's focus
             Assert.Equal("Acme Two", Value("select RegisteredCompanyName from config"))
         Next
+
+        ' Without the configuration right Retrieve is disabled, and Enter in the password box retrieves nothing either.
+        CLVar.SystemConfigRight = False
+        m = Opened(Of WebRegistrationModify)()
+        CLVar.SystemConfigRight = True
+        m.txtUsername1.Text = user : m.txtPassword1.Text = "secret2"
+        AddressBookTests.Raise(m.txtPassword1, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Assert.False(WaitFor(Function() m.txtCompName.Text <> "", 3), m.lblHoverControl.Text)
     End Sub
 
     ' Activate Existing Account on another start, then Help's lost-password forms.
