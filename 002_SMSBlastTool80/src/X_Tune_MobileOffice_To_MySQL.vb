@@ -45,15 +45,13 @@ Friend Class X_Tune_MobileOffice_To_MySQL
         CLVar.GenTool.ConnectionString = CLVar.GenTool.DatabaseCreationConString("Localhost", CLVar.LocaldbUsername, txtMySQLUsername.Text, txtMySQLPassword.Text)
         Dim SQL As String = ""
         Try
-            ' MySQL keys account rows on host plus user, so the old localhost row is removed first
-            ' or the insert below would collide with it.
-            SQL = "delete from mysql.user where user='" & Replace(CLVar.LocaldbUsername, "'", "''") & "' and host='localhost'"
+            ' MySQL keys account rows on host plus user, so the insert below is a REPLACE: it removes
+            ' the old localhost row only when the new one is stored.
             Me.Enabled = False
-            CLVar.GenTool.ExecuteDatabase(SQL, False)
             Me.Text = "Please wait while database is tuned."
             ' Each 'Y' pairs by position with a privilege column: 28 here and 14 in the second
             ' insert. A new column needs a matching value at the same spot.
-            SQL = "insert into mysql.user ( host, user, password, " & _
+            SQL = "replace into mysql.user ( host, user, password, " & _
                              "select_priv, insert_priv, update_priv, delete_priv, " & _
                              " create_priv, drop_priv, reload_priv, shutdown_priv, " & _
                              "process_priv, " & _
